@@ -1,0 +1,58 @@
+Imports System.ComponentModel
+Imports CrystalDecisions.ReportSource
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Shared
+
+''' <summary>
+''' The toolbox icon is the report.bmp resource beside ExportOptions in the Crystal Reports
+''' assembly.
+''' </summary>
+<ToolboxBitmap(GetType(ExportOptions), "report.bmp")> _
+Public Class CachedrptSummeryReportNandurbar
+Inherits Component
+Implements ICachedReport
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
+        ' A new report is built on every call and given this component's Site.
+        Dim report As EGramsevakPro.rptSummeryReportNandurbar = New EGramsevakPro.rptSummeryReportNandurbar()
+        report.Site = Site
+        Return report
+    End Function
+
+    Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
+        Dim key as string
+        ' Nothing leaves the cache key to the cache's default, and the request is never read.
+        key = Nothing
+        Return key
+    End Function
+
+    ''' <summary>
+    ''' Assigned values are dropped because the setter is empty.
+    ''' </summary>
+    Public Overridable Property CacheTimeOut() As TimeSpan Implements CrystalDecisions.ReportSource.ICachedReport.CacheTimeOut
+        Get
+            Return CachedReportConstants.DEFAULT_TIMEOUT
+        End Get
+        Set
+        End Set
+    End Property
+    Public Overridable Property IsCacheable() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
+        Get
+            Return True
+        End Get
+        Set
+        End Set
+    End Property
+    Public Overridable Property ShareDBLogonInfo() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
+        Get
+            Return False
+        End Get
+        Set
+        End Set
+    End Property
+
+End Class

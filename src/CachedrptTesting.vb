@@ -1,0 +1,58 @@
+Imports System.ComponentModel
+Imports CrystalDecisions.ReportSource
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Shared
+
+''' <summary>
+''' The toolbox icon is the report.bmp resource beside ExportOptions in the Crystal Reports
+''' assembly.
+''' </summary>
+<ToolboxBitmap(GetType(ExportOptions), "report.bmp")> _
+Public Class CachedrptTesting
+Inherits Component
+Implements ICachedReport
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Overridable Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument Implements CrystalDecisions.ReportSource.ICachedReport.CreateReport
+        ' Every call yields a new rptTesting holding this component's Site.
+        Dim report As EGramsevakPro.rptTesting = New EGramsevakPro.rptTesting()
+        report.Site = Site
+        Return report
+    End Function
+
+    Public Overridable Function GetCustomizedCacheKey(ByVal request As RequestContext) As String Implements CrystalDecisions.ReportSource.ICachedReport.GetCustomizedCacheKey
+        ' Nothing means no custom key, so the request is not consulted.
+        Dim key as string
+        key = Nothing
+        Return key
+    End Function
+
+    ''' <summary>
+    ''' Every instance reports the shared default timeout, and setting another value has no effect.
+    ''' </summary>
+    Public Overridable Property CacheTimeOut() As TimeSpan Implements CrystalDecisions.ReportSource.ICachedReport.CacheTimeOut
+        Get
+            Return CachedReportConstants.DEFAULT_TIMEOUT
+        End Get
+        Set
+        End Set
+    End Property
+    Public Overridable Property IsCacheable() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.IsCacheable
+        Get
+            Return True
+        End Get
+        Set
+        End Set
+    End Property
+    Public Overridable Property ShareDBLogonInfo() As Boolean Implements CrystalDecisions.ReportSource.ICachedReport.ShareDBLogonInfo
+        Get
+            Return False
+        End Get
+        Set
+        End Set
+    End Property
+
+End Class

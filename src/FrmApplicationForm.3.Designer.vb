@@ -1,0 +1,4 @@
+Partial Class FrmApplicationForm
+    Inherits System.Windows.Forms.Form
+
+End Class

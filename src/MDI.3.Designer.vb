@@ -1,0 +1,4 @@
+Partial Class MDI
+    Inherits System.Windows.Forms.Form
+
+End Class

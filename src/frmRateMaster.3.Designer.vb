@@ -1,0 +1,5 @@
+Partial Class frmRateMaster
+    Inherits System.Windows.Forms.Form
+
+
+End Class

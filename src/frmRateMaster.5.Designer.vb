@@ -1,0 +1,4 @@
+Partial Class frmRateMaster
+    Inherits System.Windows.Forms.Form
+
+End Class
