@@ -1,0 +1,64 @@
+Imports System.Data.OleDb
+
+Partial Public Class frmReport
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Loads the property index picked on frmRepIndexNew and shows RptIndexNew. The query is
+    ''' complete text (values written in), so no parameters are bound.
+    ''' </summary>
+    Private Sub FillIndex()
+        Dim ds As New dsIndex
+        ConnectToDatabase()
+        Dim da As New OleDbDataAdapter(frmRepIndexNew.lblSqlQuery.Text, cnn)
+        ' Filled by column name into the typed table the index layout is bound to.
+        da.Fill(ds, "tblApplicationNew")
+
+        Dim rpt As New RptIndexNew
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        rpt.SetDataSource(ds)
+        CrystalReportViewer1.ReportSource = rpt
+    End Sub
+
+    ''' <summary>
+    ''' Loads the transfer entry saved on frmFerfar and shows rptFerfar.
+    ''' </summary>
+    Private Sub FillFerfar()
+        Dim ds As New dsIndex
+        ConnectToDatabase()
+        Dim da As New OleDbDataAdapter(frmFerfar.lblSql.Text, cnn)
+        da.Fill(ds, "tblFerfar")
+
+        Dim rpt As New rptFerfar
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        rpt.SetDataSource(ds)
+        CrystalReportViewer1.ReportSource = rpt
+    End Sub
+
+    ''' <summary>
+    ''' Loads the transfers between the two dates picked on frmFerfarRegister, sets the header text
+    ''' as FillDakhlaRegistar does, and shows rptFerfarRegistar.
+    ''' </summary>
+    Private Sub FillFerfarRegister()
+        Dim ds As New dsIndex
+        ConnectToDatabase()
+        Dim da As New OleDbDataAdapter(frmFerfarRegister.lblSql.Text, cnn)
+        ' Bound by position, in the order of the placeholders in the register query.
+        da.SelectCommand.Parameters.Add(New OleDbParameter("@tmpFromDate", frmFerfarRegister.dtFromDate.Value.Date))
+        da.SelectCommand.Parameters.Add(New OleDbParameter("@tmpToDate", frmFerfarRegister.dtToDate.Value.Date))
+        da.Fill(ds, "tblFerfar")
+
+        Dim rpt As New rptFerfarRegistar
+        Dim txt1 As CrystalDecisions.CrystalReports.Engine.TextObject
+        txt1 = rpt.ReportDefinition.Sections(4).ReportObjects("txtFromDate")
+        txt1.Text = frmFerfarRegister.dtFromDate.Value.Date
+        txt1 = rpt.ReportDefinition.Sections(4).ReportObjects("txtToDate")
+        txt1.Text = frmFerfarRegister.dtToDate.Value.Date
+        txt1 = rpt.ReportDefinition.Sections(4).ReportObjects("txtTitle")
+        txt1.Text = "ग्रामपंचायत % " & frmSplash.lblGram.Text & " तालुका % " & frmSplash.lblTaluka.Text & "  जिल्हा % " & frmSplash.lblDistrict.Text
+
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        rpt.SetDataSource(ds)
+        CrystalReportViewer1.ReportSource = rpt
+    End Sub
+End Class
