@@ -55,7 +55,7 @@ Public Class frmFerfar
         FrmApplicationFormNew.txtNAme.Text = txtNewName.Text
         FrmApplicationFormNew.txtWifeName.Text = txtNewWifeName.Text
         btnSave.Enabled = False
-        MsgBox("फेरफार नोंद जतन झाली, फेरफार क्र. " & lblID.Text)
+        MsgBox("फेरफार क्र. " & lblID.Text & " साठविण्यात आला आहे, धन्यवाद !", vbInformation, "ई-ग्रामसेवक संगणक प्रणाली")
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
