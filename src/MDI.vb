@@ -343,8 +343,8 @@ Partial Public Class MDI
     End Sub
 
     Private Sub AToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AToolStripMenuItem.Click
-        RepNamunaTen.MdiParent = Me
-        RepNamunaTen.Show()
+        RepNamunaTen2019.MdiParent = Me
+        RepNamunaTen2019.Show()
 
     End Sub
 

@@ -38,8 +38,9 @@ Public Class frmNamuna10VasuliPavtiEdit
         Dim ds As DataSet = New DataSet()
         ' OleDb ignores parameter names and binds values by position, so values must be added in
         ' the order their placeholders appear in the SQL text.
+        da.SelectCommand.Parameters.AddWithValue("@tmpPavtiFYR", If(FinYEar, ""))
         da.SelectCommand.Parameters.AddWithValue("@tmpPavtiIsDeleted", tmpPavtiIsDeleted)
-        da.SelectCommand.Parameters.AddWithValue("@tmpVillage", Module1.tmpVillage)
+        da.SelectCommand.Parameters.AddWithValue("@tmpVillage", Module1.VarVillage)
         ' Dates are passed as dd/MM/yyyy text, the same format the pickers show.
         da.SelectCommand.Parameters.AddWithValue("@tmpStartDate", tmpStartDate.Date.ToString("dd/MM/yyyy"))
         da.SelectCommand.Parameters.AddWithValue("@tmpEndDate", tmpEndDate.Date.ToString("dd/MM/yyyy"))
