@@ -2,7 +2,7 @@
 ' no layout engine: the viewer shows what the report was given, that is the report's name, the
 ' text of its named objects and its parameter values in a list, and the rows of each data table
 ' that has any, one tab per table. It has no toolbar, so the Show*Button, ToolPanelView and
-' selection formula properties only keep what the form designer sets.
+' selection formula properties only keep what the form designer sets; Zoom scales its font.
 Imports System.Collections.Generic
 Imports System.Data
 Imports System.Drawing
@@ -39,6 +39,7 @@ Namespace CrystalDecisions.Windows.Forms
             baseFont = Font
             tabTables.Dock = DockStyle.Fill
             lvText.Dock = DockStyle.Top
+            lvText.Visible = False
             lvText.Height = 160
             lvText.View = View.Details
             lvText.FullRowSelect = True
@@ -82,6 +83,7 @@ Namespace CrystalDecisions.Windows.Forms
             Next
             If report Is Nothing Then
                 lblTitle.Text = ""
+                lvText.Visible = False
                 Return
             End If
             lblTitle.Text = report.Title
@@ -98,6 +100,8 @@ Namespace CrystalDecisions.Windows.Forms
             For Each param As KeyValuePair(Of String, Object) In report.Parameters
                 lvText.Items.Add(New ListViewItem(New String() {"{?" & param.Key & "}", Convert.ToString(param.Value)}))
             Next
+
+            lvText.Visible = lvText.Items.Count > 0
 
             For Each table As DataTable In report.Tables
                 If table.Rows.Count = 0 Then Continue For
