@@ -169,7 +169,7 @@ Public Module Module1
     ''' in Marathi and in English.
     ''' </summary>
     Public Sub AddDakhlaRegister(ByVal regType As String, ByVal regName As String, ByVal regDate As Date, ByVal regNo As String, ByVal regFee As Double, ByVal regVillage As String, ByVal regVillageEnglish As String)
-        Dim strSql As String = "Insert into tblDakhlaRegister (RegType,RegName,RegDate,RegNo,RegFee,RegVillage,RegVillageEnglish) values (@RegType,@RegName,@RegDate,@RegNo,@RegFee,@RegVillage,@RegVillageEnglish)"
+        Dim strSql As String = "Insert into tblDakhlaRegister (RegDakhla,RegName,RegDate,RegDakhlaNo,RegFee,RegVillage1,RegVillage2) values (@RegType,@RegName,@RegDate,@RegNo,@RegFee,@RegVillage,@RegVillageEnglish)"
         ConnectToDatabase()
         Using cmd As New OleDbCommand(strSql, cnn)
             ' OleDb binds by position: the order follows the placeholders.

@@ -326,6 +326,19 @@ CREATE TABLE tblGhasaraMaster (
     Ghasara_Value2              DOUBLE
 );
 
+-- The panchayat's identity that frmSplash shows and frmUpdateGPSetting edits (single row, ID = 1).
+CREATE TABLE tblGPSetting (
+    ID                          INTEGER PRIMARY KEY,
+    GP_ID                       TEXT,      -- GP registration id (online tblGPMaster)
+    GP_Gram                     TEXT,
+    GP_Taluka                   TEXT,
+    GP_District                 TEXT,
+    GP_Sun1                     TEXT,      -- assessment period "yyyy-yyyy"
+    GP_Sun2                     TEXT,
+    GP_Mobile                   TEXT,      -- GPMobile: SMS and OTP target
+    GP_OTPLogin                 YESNO NOT NULL DEFAULT 0
+);
+
 CREATE TABLE tblGram (
     Gram_ID                     INTEGER,   -- app-assigned
     Gram_Name                   TEXT,
@@ -672,6 +685,8 @@ VALUES (1, 0, 0, 0, 0);
 
 -- English GP, taluka and district for certificates (one row, set from the menu).
 INSERT INTO tblDakhlaGP (DakhlaGP, DakhlaTaluka, DakhlaDistrict) VALUES ('', '', '');
+INSERT INTO tblGPSetting (ID, GP_ID, GP_Gram, GP_Taluka, GP_District, GP_Sun1, GP_Sun2, GP_Mobile, GP_OTPLogin)
+VALUES (1, '', '', '', '', '', '', '', 0);
 
 -- Construction kinds, Rate_ID 1..9 in list order (Rate_ID = combo index + 1). Descriptions are
 -- Kruti Dev text like the two the code looks up by name: '[kkyh tkxk' (open land, Rate_ID 5,
