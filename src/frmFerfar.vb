@@ -54,7 +54,11 @@ Public Class frmFerfar
         ' Namuna 8 shows the new holder, so its next update does not write the old name back.
         FrmApplicationFormNew.txtNAme.Text = txtNewName.Text
         FrmApplicationFormNew.txtWifeName.Text = txtNewWifeName.Text
-        btnSave.Enabled = False
+        ' The labels now show the new holder, and the boxes are ready for the next transfer.
+        ShowEntry()
+        txtNewName.Text = ""
+        txtNewWifeName.Text = ""
+        txtReason.Text = ""
         MsgBox("फेरफार क्र. " & lblID.Text & " साठविण्यात आला आहे, धन्यवाद !", vbInformation, "ई-ग्रामसेवक संगणक प्रणाली")
     End Sub
 
