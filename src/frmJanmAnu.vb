@@ -1,0 +1,175 @@
+''' <summary>
+''' जन्म/मृत्यू अनुपलब्धता: entry, list and print, on the pattern of frmJanmachaDakhla. Rows are kept in tblJanmAnu;
+''' Print hands frmReport the query in lblSql and ReportMode "JanmAnu".
+''' </summary>
+Public Class frmJanmAnu
+    ''' <summary>
+    ''' False makes SaveData insert a new row. True makes it update the row whose id is selected in
+    ''' lstID. SearchData sets it to True and btnNEw_Click sets it back to False.
+    ''' </summary>
+    Dim EditMode As Boolean = False
+    Private Sub frmJanmAnu_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Call AddVillageToComboBox("Select * from tblVillageMaster where Village_Gram=@VarGram", cmbPlace1, "Village_Name", True)
+        Call AddVillageToComboBox("Select * from tblVillageEnglish", cmbPlace2, "VillageName", False)
+        ' The proposed certificate number is the current row count plus 100000.
+        txtID.Text = CheckTotalRecords("Select * from tblJanmAnu", "tblJanmAnu") + 100000
+        ' The form stays locked until New is pressed or a record is picked from the list.
+        btnSave.Enabled = False
+        Panel1.Enabled = False
+        Call FillList()
+    End Sub
+
+    ''' <summary>
+    ''' All three lists are filled by the same ordered query, so one index points to the same row
+    ''' in each.
+    ''' </summary>
+    Private Sub FillList()
+        Dim str As String = "Select * from tblJanmAnu order by id asc"
+        Call AddItemsToListBox(str, lstName, "JanmAnuAppName1")
+        Call AddItemsToListBox(str, lstCode, "JanmAnuID")
+        Call AddItemsToListBox(str, lstID, "id")
+    End Sub
+
+    Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
+        Me.Close()
+    End Sub
+
+    Private Sub btnNEw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNEw.Click
+        EditMode = False
+        txtID.Text = CheckTotalRecords("Select * from tblJanmAnu", "tblJanmAnu") + 100000
+        dtRegDAte.Value = Date.Now.Date
+        dtGhatanaDate.Value = Date.Now.Date
+        ' This also moves cmbPlace2 through cmbPlace1_SelectedIndexChanged.
+        cmbPlace1.SelectedIndex = 0
+        cmbGhatana1.SelectedIndex = 0
+        txtAppName1.Text = ""
+        txtAppName2.Text = ""
+        txtAdhar1.Text = ""
+        txtAdhar2.Text = ""
+        btnSave.Enabled = True
+        Panel1.Enabled = True
+    End Sub
+
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+        Call SaveData()
+        ' The fixed fee of 20 is logged on every save, as on the birth and death certificates.
+        Dim varCharge As Double = 20
+        Call AddDakhlaRegister("जन्म/मृत्यू अनुपलब्धता", txtAppName1.Text, dtRegDAte.Value.Date, txtID.Text, varCharge, cmbPlace1.Text, cmbPlace2.Text)
+        MsgBox("दाखला साठविण्यात आला आहे, धन्यवाद !", vbInformation, "ई-ग्रामसेवक संगणक प्रणाली")
+        Call FillList()
+        ' A new row is last in the list. Selecting it reloads it and sets EditMode, so a second save
+        ' updates this row instead of inserting again.
+        If EditMode = False Then
+            lstName.SelectedIndex = lstName.Items.Count - 1
+        End If
+        btnSave.Enabled = False
+        Panel1.Enabled = False
+    End Sub
+
+    Private Sub SaveData()
+        Dim str As String
+        Dim varGram, varTaluka, varDistrict As String
+        varGram = frmSplash.lblGram.Text
+        varTaluka = frmSplash.lblTaluka.Text
+        varDistrict = frmSplash.lblDistrict.Text
+        Dim varGP, varGPTaluka, varGPDistrict As String
+        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
+        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
+        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
+        If EditMode = False Then
+            str = "insert into tblJanmAnu(JanmAnuID,JanmAnuRegDAte,JanmAnuAppName1,JanmAnuAppName2,JanmAnuGhatana1,JanmAnuGhatana2,JanmAnuGhatanaDate,JanmAnuAppAdhar1,JanmAnuAppAdhar2,JanmAnuVillage1,JanmAnuVillage2,JanmAnuGram1,JanmAnuGram2,JanmAnuTaluka1,JanmAnuTaluka2,JanmAnuDist1,JanmAnuDist2)values(@tmpJanmAnuID,@tmpJanmAnuRegDAte,@tmpJanmAnuAppName1,@tmpJanmAnuAppName2,@tmpJanmAnuGhatana1,@tmpJanmAnuGhatana2,@tmpJanmAnuGhatanaDate,@tmpJanmAnuAppAdhar1,@tmpJanmAnuAppAdhar2,@tmpJanmAnuVillage1,@tmpJanmAnuVillage2,@tmpJanmAnuGram1,@tmpJanmAnuGram2,@tmpJanmAnuTaluka1,@tmpJanmAnuTaluka2,@tmpJanmAnuDist1,@tmpJanmAnuDist2)"
+        Else
+            str = "Update tblJanmAnu set JanmAnuID=@tmpJanmAnuID,JanmAnuRegDAte=@tmpJanmAnuRegDAte,JanmAnuAppName1=@tmpJanmAnuAppName1,JanmAnuAppName2=@tmpJanmAnuAppName2,JanmAnuGhatana1=@tmpJanmAnuGhatana1,JanmAnuGhatana2=@tmpJanmAnuGhatana2,JanmAnuGhatanaDate=@tmpJanmAnuGhatanaDate,JanmAnuAppAdhar1=@tmpJanmAnuAppAdhar1,JanmAnuAppAdhar2=@tmpJanmAnuAppAdhar2,JanmAnuVillage1=@tmpJanmAnuVillage1,JanmAnuVillage2=@tmpJanmAnuVillage2,JanmAnuGram1=@tmpJanmAnuGram1,JanmAnuGram2=@tmpJanmAnuGram2,JanmAnuTaluka1=@tmpJanmAnuTaluka1,JanmAnuTaluka2=@tmpJanmAnuTaluka2,JanmAnuDist1=@tmpJanmAnuDist1,JanmAnuDist2=@tmpJanmAnuDist2 where ID=" & CInt(lstID.Text) & ""
+        End If
+        Call ConnectToDatabase()
+        Dim cmd As New OleDb.OleDbCommand(str, cnn)
+        ' OLE DB binds parameters by position, so the insert and the update list their placeholders
+        ' in the same order as these Add calls.
+        With cmd.Parameters
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuID", CInt(txtID.Text)))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuRegDAte", dtRegDAte.Value.Date))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuAppName1", txtAppName1.Text))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuAppName2", txtAppName2.Text))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuGhatana1", cmbGhatana1.Text))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuGhatana2", cmbGhatana2.Text))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuGhatanaDate", dtGhatanaDate.Value.Date))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuAppAdhar1", txtAdhar1.Text))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuAppAdhar2", txtAdhar2.Text))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuVillage1", cmbPlace1.Text))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuVillage2", cmbPlace2.Text))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuGram1", varGram))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuGram2", varGP))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuTaluka1", varTaluka))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuTaluka2", varGPTaluka))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuDist1", varDistrict))
+            .Add(New OleDb.OleDbParameter("@tmpJanmAnuDist2", varGPDistrict))
+        End With
+        cmd.ExecuteNonQuery()
+    End Sub
+
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+        ' frmReport copies the columns by position into dsIndex.tblJanmAnu, so they are
+        ' listed in that table's order. The record printed is the one last picked in lstName.
+        lblSql.Text = "Select ID,JanmAnuID,JanmAnuRegDAte,JanmAnuAppName1,JanmAnuAppName2,JanmAnuGhatana1,JanmAnuGhatana2,JanmAnuGhatanaDate,JanmAnuAppAdhar1,JanmAnuAppAdhar2,JanmAnuVillage1,JanmAnuVillage2,JanmAnuGram1,JanmAnuGram2,JanmAnuTaluka1,JanmAnuTaluka2,JanmAnuDist1,JanmAnuDist2 from tblJanmAnu where ID=" & lblID.Text & ""
+        ReportMode = "JanmAnu"
+        frmReport.MdiParent = MDI
+        frmReport.ControlBox = False
+        frmReport.Dock = DockStyle.Fill
+        frmReport.FormBorderStyle = FormBorderStyle.None
+        frmReport.Show()
+    End Sub
+
+    Private Sub cmbPlace1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbPlace1.SelectedIndexChanged
+        ' Both village lists load in the same order, so the index pairs the Marathi and English names.
+        cmbPlace2.SelectedIndex = cmbPlace1.SelectedIndex
+    End Sub
+
+    Private Sub cmbGhatana1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbGhatana1.SelectedIndexChanged
+        cmbGhatana2.SelectedIndex = cmbGhatana1.SelectedIndex
+    End Sub
+
+    Private Sub SearchData()
+        Panel1.Enabled = True
+        Call ConnectToDatabase()
+        Dim cmd As New OleDb.OleDbCommand("Select * from tblJanmAnu where ID=" & lstID.Text & "", cnn)
+        Dim reader As OleDb.OleDbDataReader = cmd.ExecuteReader
+        While reader.Read
+            txtID.Text = reader("JanmAnuID").ToString
+            dtRegDAte.Value = CDate(reader("JanmAnuRegDAte"))
+            txtAppName1.Text = reader("JanmAnuAppName1").ToString
+            txtAppName2.Text = reader("JanmAnuAppName2").ToString
+            cmbGhatana1.Text = reader("JanmAnuGhatana1").ToString
+            cmbGhatana2.Text = reader("JanmAnuGhatana2").ToString
+            dtGhatanaDate.Value = CDate(reader("JanmAnuGhatanaDate"))
+            txtAdhar1.Text = reader("JanmAnuAppAdhar1").ToString
+            txtAdhar2.Text = reader("JanmAnuAppAdhar2").ToString
+            cmbPlace1.Text = reader("JanmAnuVillage1").ToString
+            cmbPlace2.Text = reader("JanmAnuVillage2").ToString
+            EditMode = True
+            btnSave.Enabled = True
+        End While
+        reader.Close()
+    End Sub
+
+    Private Sub lstName_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstName.SelectedIndexChanged
+        If lstName.Items.Count > 0 Then
+            lstCode.SelectedIndex = lstName.SelectedIndex
+            lstID.SelectedIndex = lstName.SelectedIndex
+            If lstName.Text = "" Then
+                Exit Sub
+            End If
+            lblID.Text = CStr(lstID.Items(lstID.SelectedIndex))
+            Call SearchData()
+        End If
+    End Sub
+
+    Private Sub lstCode_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstCode.SelectedIndexChanged
+        If lstName.Text = "" Then
+            Exit Sub
+        End If
+        If lstCode.Items.Count > 0 Then
+            ' lblID is updated through the lstName handler that this assignment fires.
+            lstName.SelectedIndex = lstCode.SelectedIndex
+        End If
+    End Sub
+End Class
