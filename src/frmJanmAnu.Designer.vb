@@ -61,8 +61,7 @@ Partial Class frmJanmAnu
         '
         'Label2
         '
-        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label2.Location = New System.Drawing.Point(2, 8)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(158, 26)
@@ -72,7 +71,6 @@ Partial Class frmJanmAnu
         'dtRegDAte
         '
         Me.dtRegDAte.CustomFormat = "dd/MM/yyyy"
-        Me.dtRegDAte.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtRegDAte.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtRegDAte.Location = New System.Drawing.Point(165, 8)
         Me.dtRegDAte.Name = "dtRegDAte"
@@ -81,24 +79,22 @@ Partial Class frmJanmAnu
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label3.Location = New System.Drawing.Point(330, 12)
         Me.Label3.Name = "Label3"
         Me.Label3.Text = "ID :"
         '
         'txtID
         '
-        Me.txtID.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.txtID.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtID.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
         Me.txtID.Location = New System.Drawing.Point(364, 8)
         Me.txtID.Name = "txtID"
         Me.txtID.Size = New System.Drawing.Size(118, 26)
         '
         'Label4
         '
-        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label4.Location = New System.Drawing.Point(2, 40)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(158, 26)
@@ -109,7 +105,7 @@ Partial Class frmJanmAnu
         '
         Me.cmbPlace1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPlace1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.cmbPlace1.Font = New System.Drawing.Font("Kruti Dev 016", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbPlace1.Font = New System.Drawing.Font("Kruti Dev 016", 12.0!)
         Me.cmbPlace1.ForeColor = System.Drawing.Color.Navy
         Me.cmbPlace1.FormattingEnabled = True
         Me.cmbPlace1.Location = New System.Drawing.Point(165, 40)
@@ -120,7 +116,7 @@ Partial Class frmJanmAnu
         '
         Me.cmbPlace2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPlace2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.cmbPlace2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbPlace2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!)
         Me.cmbPlace2.ForeColor = System.Drawing.Color.Navy
         Me.cmbPlace2.FormattingEnabled = True
         Me.cmbPlace2.Location = New System.Drawing.Point(328, 40)
@@ -129,8 +125,7 @@ Partial Class frmJanmAnu
         '
         'Label5
         '
-        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label5.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label5.Location = New System.Drawing.Point(2, 74)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(158, 26)
@@ -139,15 +134,14 @@ Partial Class frmJanmAnu
         '
         'txtAppName1
         '
-        Me.txtAppName1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAppName1.Location = New System.Drawing.Point(165, 74)
         Me.txtAppName1.Name = "txtAppName1"
         Me.txtAppName1.Size = New System.Drawing.Size(317, 26)
         '
         'Label6
         '
-        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label6.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label6.Location = New System.Drawing.Point(2, 106)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(158, 26)
@@ -156,15 +150,13 @@ Partial Class frmJanmAnu
         '
         'txtAppName2
         '
-        Me.txtAppName2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAppName2.Location = New System.Drawing.Point(165, 106)
         Me.txtAppName2.Name = "txtAppName2"
         Me.txtAppName2.Size = New System.Drawing.Size(317, 26)
         '
         'Label7
         '
-        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label7.Location = New System.Drawing.Point(2, 142)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(158, 26)
@@ -175,7 +167,7 @@ Partial Class frmJanmAnu
         '
         Me.cmbGhatana1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbGhatana1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.cmbGhatana1.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbGhatana1.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!)
         Me.cmbGhatana1.ForeColor = System.Drawing.Color.Navy
         Me.cmbGhatana1.FormattingEnabled = True
         Me.cmbGhatana1.Items.AddRange(New Object() {"जन्म", "मृत्यू"})
@@ -186,8 +178,8 @@ Partial Class frmJanmAnu
         'Label8
         '
         Me.Label8.AutoSize = True
-        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label8.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label8.Location = New System.Drawing.Point(322, 146)
         Me.Label8.Name = "Label8"
         Me.Label8.Text = "Event :"
@@ -196,7 +188,7 @@ Partial Class frmJanmAnu
         '
         Me.cmbGhatana2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbGhatana2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.cmbGhatana2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbGhatana2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!)
         Me.cmbGhatana2.ForeColor = System.Drawing.Color.Navy
         Me.cmbGhatana2.FormattingEnabled = True
         Me.cmbGhatana2.Items.AddRange(New Object() {"Birth", "Death"})
@@ -206,8 +198,7 @@ Partial Class frmJanmAnu
         '
         'Label9
         '
-        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label9.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label9.Location = New System.Drawing.Point(2, 176)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(158, 26)
@@ -217,7 +208,6 @@ Partial Class frmJanmAnu
         'dtGhatanaDate
         '
         Me.dtGhatanaDate.CustomFormat = "dd/MM/yyyy"
-        Me.dtGhatanaDate.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtGhatanaDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtGhatanaDate.Location = New System.Drawing.Point(165, 176)
         Me.dtGhatanaDate.Name = "dtGhatanaDate"
@@ -225,8 +215,7 @@ Partial Class frmJanmAnu
         '
         'Label10
         '
-        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label10.Location = New System.Drawing.Point(2, 210)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(158, 26)
@@ -235,15 +224,14 @@ Partial Class frmJanmAnu
         '
         'txtAdhar1
         '
-        Me.txtAdhar1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAdhar1.Location = New System.Drawing.Point(165, 210)
         Me.txtAdhar1.Name = "txtAdhar1"
         Me.txtAdhar1.Size = New System.Drawing.Size(317, 26)
         '
         'Label11
         '
-        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label11.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label11.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label11.Location = New System.Drawing.Point(2, 242)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(158, 26)
@@ -252,7 +240,6 @@ Partial Class frmJanmAnu
         '
         'txtAdhar2
         '
-        Me.txtAdhar2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAdhar2.Location = New System.Drawing.Point(165, 242)
         Me.txtAdhar2.Name = "txtAdhar2"
         Me.txtAdhar2.Size = New System.Drawing.Size(317, 26)
@@ -275,6 +262,7 @@ Partial Class frmJanmAnu
         '
         Me.Panel1.BackColor = System.Drawing.Color.Transparent
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
         Me.Panel1.Controls.Add(Me.Label2)
         Me.Panel1.Controls.Add(Me.dtRegDAte)
         Me.Panel1.Controls.Add(Me.Label3)
@@ -304,7 +292,7 @@ Partial Class frmJanmAnu
         '
         'btnNEw
         '
-        Me.btnNEw.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnNEw.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnNEw.ForeColor = System.Drawing.Color.Green
         Me.btnNEw.Location = New System.Drawing.Point(55, 320)
         Me.btnNEw.Name = "btnNEw"
@@ -314,7 +302,7 @@ Partial Class frmJanmAnu
         '
         'btnSave
         '
-        Me.btnSave.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSave.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnSave.ForeColor = System.Drawing.Color.Green
         Me.btnSave.Location = New System.Drawing.Point(156, 320)
         Me.btnSave.Name = "btnSave"
@@ -324,7 +312,7 @@ Partial Class frmJanmAnu
         '
         'btnPrint
         '
-        Me.btnPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnPrint.ForeColor = System.Drawing.Color.Green
         Me.btnPrint.Location = New System.Drawing.Point(257, 320)
         Me.btnPrint.Name = "btnPrint"
@@ -334,7 +322,7 @@ Partial Class frmJanmAnu
         '
         'btnExit
         '
-        Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnExit.ForeColor = System.Drawing.Color.Red
         Me.btnExit.Location = New System.Drawing.Point(358, 320)
         Me.btnExit.Name = "btnExit"
@@ -345,7 +333,7 @@ Partial Class frmJanmAnu
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.Label1.ForeColor = System.Drawing.Color.Navy
         Me.Label1.Location = New System.Drawing.Point(170, 2)
         Me.Label1.Name = "Label1"
@@ -353,8 +341,8 @@ Partial Class frmJanmAnu
         '
         'lblListCode
         '
-        Me.lblListCode.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblListCode.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblListCode.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.lblListCode.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.lblListCode.Location = New System.Drawing.Point(525, 14)
         Me.lblListCode.Name = "lblListCode"
         Me.lblListCode.Size = New System.Drawing.Size(45, 19)
@@ -362,8 +350,8 @@ Partial Class frmJanmAnu
         '
         'lblListName
         '
-        Me.lblListName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblListName.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblListName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.lblListName.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.lblListName.Location = New System.Drawing.Point(573, 14)
         Me.lblListName.Name = "lblListName"
         Me.lblListName.Size = New System.Drawing.Size(195, 19)

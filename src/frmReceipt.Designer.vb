@@ -36,8 +36,8 @@ Partial Class frmReceipt
         '
         'lblListCode
         '
-        Me.lblListCode.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblListCode.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblListCode.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.lblListCode.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.lblListCode.Location = New System.Drawing.Point(12, 40)
         Me.lblListCode.Name = "lblListCode"
         Me.lblListCode.Size = New System.Drawing.Size(90, 19)
@@ -45,8 +45,8 @@ Partial Class frmReceipt
         '
         'lblListName
         '
-        Me.lblListName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblListName.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblListName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.lblListName.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.lblListName.Location = New System.Drawing.Point(105, 40)
         Me.lblListName.Name = "lblListName"
         Me.lblListName.Size = New System.Drawing.Size(260, 19)
@@ -90,7 +90,7 @@ Partial Class frmReceipt
         '
         'btnPrint
         '
-        Me.btnPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnPrint.ForeColor = System.Drawing.Color.Green
         Me.btnPrint.Location = New System.Drawing.Point(165, 492)
         Me.btnPrint.Name = "btnPrint"
@@ -100,7 +100,7 @@ Partial Class frmReceipt
         '
         'btnExit
         '
-        Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnExit.ForeColor = System.Drawing.Color.Red
         Me.btnExit.Location = New System.Drawing.Point(268, 492)
         Me.btnExit.Name = "btnExit"
@@ -111,7 +111,7 @@ Partial Class frmReceipt
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.Label1.ForeColor = System.Drawing.Color.Navy
         Me.Label1.Location = New System.Drawing.Point(140, 6)
         Me.Label1.Name = "Label1"

@@ -85,8 +85,7 @@ Partial Class frmVivah
         '
         'Label2
         '
-        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label2.Location = New System.Drawing.Point(2, 8)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(158, 26)
@@ -96,7 +95,6 @@ Partial Class frmVivah
         'dtRegDAte
         '
         Me.dtRegDAte.CustomFormat = "dd/MM/yyyy"
-        Me.dtRegDAte.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtRegDAte.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtRegDAte.Location = New System.Drawing.Point(165, 8)
         Me.dtRegDAte.Name = "dtRegDAte"
@@ -105,24 +103,22 @@ Partial Class frmVivah
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label3.Location = New System.Drawing.Point(330, 12)
         Me.Label3.Name = "Label3"
         Me.Label3.Text = "ID :"
         '
         'txtID
         '
-        Me.txtID.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.txtID.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtID.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
         Me.txtID.Location = New System.Drawing.Point(364, 8)
         Me.txtID.Name = "txtID"
         Me.txtID.Size = New System.Drawing.Size(118, 26)
         '
         'Label4
         '
-        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label4.Location = New System.Drawing.Point(2, 40)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(158, 26)
@@ -133,7 +129,7 @@ Partial Class frmVivah
         '
         Me.cmbPlace1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPlace1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.cmbPlace1.Font = New System.Drawing.Font("Kruti Dev 016", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbPlace1.Font = New System.Drawing.Font("Kruti Dev 016", 12.0!)
         Me.cmbPlace1.ForeColor = System.Drawing.Color.Navy
         Me.cmbPlace1.FormattingEnabled = True
         Me.cmbPlace1.Location = New System.Drawing.Point(165, 40)
@@ -144,7 +140,7 @@ Partial Class frmVivah
         '
         Me.cmbPlace2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPlace2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.cmbPlace2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbPlace2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!)
         Me.cmbPlace2.ForeColor = System.Drawing.Color.Navy
         Me.cmbPlace2.FormattingEnabled = True
         Me.cmbPlace2.Location = New System.Drawing.Point(328, 40)
@@ -153,8 +149,7 @@ Partial Class frmVivah
         '
         'Label5
         '
-        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label5.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label5.Location = New System.Drawing.Point(2, 74)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(158, 26)
@@ -163,15 +158,14 @@ Partial Class frmVivah
         '
         'txtPatiName1
         '
-        Me.txtPatiName1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatiName1.Location = New System.Drawing.Point(165, 74)
         Me.txtPatiName1.Name = "txtPatiName1"
         Me.txtPatiName1.Size = New System.Drawing.Size(317, 26)
         '
         'Label6
         '
-        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label6.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label6.Location = New System.Drawing.Point(2, 106)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(158, 26)
@@ -180,15 +174,13 @@ Partial Class frmVivah
         '
         'txtPatiName2
         '
-        Me.txtPatiName2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatiName2.Location = New System.Drawing.Point(165, 106)
         Me.txtPatiName2.Name = "txtPatiName2"
         Me.txtPatiName2.Size = New System.Drawing.Size(317, 26)
         '
         'Label7
         '
-        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label7.Location = New System.Drawing.Point(2, 142)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(158, 26)
@@ -197,15 +189,14 @@ Partial Class frmVivah
         '
         'txtPatiAdhar1
         '
-        Me.txtPatiAdhar1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatiAdhar1.Location = New System.Drawing.Point(165, 142)
         Me.txtPatiAdhar1.Name = "txtPatiAdhar1"
         Me.txtPatiAdhar1.Size = New System.Drawing.Size(317, 26)
         '
         'Label8
         '
-        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label8.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label8.Location = New System.Drawing.Point(2, 174)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(158, 26)
@@ -214,15 +205,13 @@ Partial Class frmVivah
         '
         'txtPatiAdhar2
         '
-        Me.txtPatiAdhar2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatiAdhar2.Location = New System.Drawing.Point(165, 174)
         Me.txtPatiAdhar2.Name = "txtPatiAdhar2"
         Me.txtPatiAdhar2.Size = New System.Drawing.Size(317, 26)
         '
         'Label9
         '
-        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label9.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label9.Location = New System.Drawing.Point(2, 210)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(158, 26)
@@ -231,15 +220,14 @@ Partial Class frmVivah
         '
         'txtPatiAddress1
         '
-        Me.txtPatiAddress1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatiAddress1.Location = New System.Drawing.Point(165, 210)
         Me.txtPatiAddress1.Name = "txtPatiAddress1"
         Me.txtPatiAddress1.Size = New System.Drawing.Size(317, 26)
         '
         'Label10
         '
-        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label10.Location = New System.Drawing.Point(2, 242)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(158, 26)
@@ -248,15 +236,13 @@ Partial Class frmVivah
         '
         'txtPatiAddress2
         '
-        Me.txtPatiAddress2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatiAddress2.Location = New System.Drawing.Point(165, 242)
         Me.txtPatiAddress2.Name = "txtPatiAddress2"
         Me.txtPatiAddress2.Size = New System.Drawing.Size(317, 26)
         '
         'Label11
         '
-        Me.Label11.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label11.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label11.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label11.Location = New System.Drawing.Point(2, 278)
         Me.Label11.Name = "Label11"
         Me.Label11.Size = New System.Drawing.Size(158, 26)
@@ -265,15 +251,14 @@ Partial Class frmVivah
         '
         'txtPatniName1
         '
-        Me.txtPatniName1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatniName1.Location = New System.Drawing.Point(165, 278)
         Me.txtPatniName1.Name = "txtPatniName1"
         Me.txtPatniName1.Size = New System.Drawing.Size(317, 26)
         '
         'Label12
         '
-        Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label12.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label12.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label12.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label12.Location = New System.Drawing.Point(2, 310)
         Me.Label12.Name = "Label12"
         Me.Label12.Size = New System.Drawing.Size(158, 26)
@@ -282,15 +267,13 @@ Partial Class frmVivah
         '
         'txtPatniName2
         '
-        Me.txtPatniName2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatniName2.Location = New System.Drawing.Point(165, 310)
         Me.txtPatniName2.Name = "txtPatniName2"
         Me.txtPatniName2.Size = New System.Drawing.Size(317, 26)
         '
         'Label13
         '
-        Me.Label13.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label13.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label13.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label13.Location = New System.Drawing.Point(2, 346)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(158, 26)
@@ -299,15 +282,14 @@ Partial Class frmVivah
         '
         'txtPatniAdhar1
         '
-        Me.txtPatniAdhar1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatniAdhar1.Location = New System.Drawing.Point(165, 346)
         Me.txtPatniAdhar1.Name = "txtPatniAdhar1"
         Me.txtPatniAdhar1.Size = New System.Drawing.Size(317, 26)
         '
         'Label14
         '
-        Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label14.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label14.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label14.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label14.Location = New System.Drawing.Point(2, 378)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(158, 26)
@@ -316,15 +298,13 @@ Partial Class frmVivah
         '
         'txtPatniAdhar2
         '
-        Me.txtPatniAdhar2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatniAdhar2.Location = New System.Drawing.Point(165, 378)
         Me.txtPatniAdhar2.Name = "txtPatniAdhar2"
         Me.txtPatniAdhar2.Size = New System.Drawing.Size(317, 26)
         '
         'Label15
         '
-        Me.Label15.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label15.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label15.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label15.Location = New System.Drawing.Point(2, 414)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(158, 26)
@@ -333,15 +313,14 @@ Partial Class frmVivah
         '
         'txtPatniAddress1
         '
-        Me.txtPatniAddress1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatniAddress1.Location = New System.Drawing.Point(165, 414)
         Me.txtPatniAddress1.Name = "txtPatniAddress1"
         Me.txtPatniAddress1.Size = New System.Drawing.Size(317, 26)
         '
         'Label16
         '
-        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label16.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label16.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label16.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label16.Location = New System.Drawing.Point(2, 446)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(158, 26)
@@ -350,15 +329,13 @@ Partial Class frmVivah
         '
         'txtPatniAddress2
         '
-        Me.txtPatniAddress2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatniAddress2.Location = New System.Drawing.Point(165, 446)
         Me.txtPatniAddress2.Name = "txtPatniAddress2"
         Me.txtPatniAddress2.Size = New System.Drawing.Size(317, 26)
         '
         'Label17
         '
-        Me.Label17.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label17.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label17.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label17.Location = New System.Drawing.Point(2, 482)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(158, 26)
@@ -368,7 +345,6 @@ Partial Class frmVivah
         'dtVivahDate
         '
         Me.dtVivahDate.CustomFormat = "dd/MM/yyyy"
-        Me.dtVivahDate.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtVivahDate.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtVivahDate.Location = New System.Drawing.Point(165, 482)
         Me.dtVivahDate.Name = "dtVivahDate"
@@ -376,8 +352,7 @@ Partial Class frmVivah
         '
         'Label18
         '
-        Me.Label18.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label18.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label18.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label18.Location = New System.Drawing.Point(2, 516)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(158, 26)
@@ -386,15 +361,13 @@ Partial Class frmVivah
         '
         'txtKhandNo
         '
-        Me.txtKhandNo.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtKhandNo.Location = New System.Drawing.Point(165, 516)
         Me.txtKhandNo.Name = "txtKhandNo"
         Me.txtKhandNo.Size = New System.Drawing.Size(151, 26)
         '
         'Label19
         '
-        Me.Label19.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label19.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label19.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label19.Location = New System.Drawing.Point(2, 550)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(158, 26)
@@ -403,15 +376,13 @@ Partial Class frmVivah
         '
         'txtSrNo
         '
-        Me.txtSrNo.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtSrNo.Location = New System.Drawing.Point(165, 550)
         Me.txtSrNo.Name = "txtSrNo"
         Me.txtSrNo.Size = New System.Drawing.Size(151, 26)
         '
         'Label20
         '
-        Me.Label20.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label20.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label20.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label20.Location = New System.Drawing.Point(2, 584)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(158, 26)
@@ -420,15 +391,14 @@ Partial Class frmVivah
         '
         'txtPlace1
         '
-        Me.txtPlace1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPlace1.Location = New System.Drawing.Point(165, 584)
         Me.txtPlace1.Name = "txtPlace1"
         Me.txtPlace1.Size = New System.Drawing.Size(317, 26)
         '
         'Label21
         '
-        Me.Label21.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label21.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label21.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label21.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label21.Location = New System.Drawing.Point(2, 616)
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(158, 26)
@@ -437,15 +407,13 @@ Partial Class frmVivah
         '
         'txtPlace2
         '
-        Me.txtPlace2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPlace2.Location = New System.Drawing.Point(165, 616)
         Me.txtPlace2.Name = "txtPlace2"
         Me.txtPlace2.Size = New System.Drawing.Size(317, 26)
         '
         'Label22
         '
-        Me.Label22.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label22.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label22.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label22.Location = New System.Drawing.Point(2, 652)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(158, 26)
@@ -454,15 +422,14 @@ Partial Class frmVivah
         '
         'txtShera1
         '
-        Me.txtShera1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtShera1.Location = New System.Drawing.Point(165, 652)
         Me.txtShera1.Name = "txtShera1"
         Me.txtShera1.Size = New System.Drawing.Size(317, 26)
         '
         'Label23
         '
-        Me.Label23.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label23.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label23.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label23.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label23.Location = New System.Drawing.Point(2, 684)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(158, 26)
@@ -471,7 +438,6 @@ Partial Class frmVivah
         '
         'txtShera2
         '
-        Me.txtShera2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtShera2.Location = New System.Drawing.Point(165, 684)
         Me.txtShera2.Name = "txtShera2"
         Me.txtShera2.Size = New System.Drawing.Size(317, 26)
@@ -494,6 +460,7 @@ Partial Class frmVivah
         '
         Me.Panel1.BackColor = System.Drawing.Color.Transparent
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
         Me.Panel1.Controls.Add(Me.Label2)
         Me.Panel1.Controls.Add(Me.dtRegDAte)
         Me.Panel1.Controls.Add(Me.Label3)
@@ -547,7 +514,7 @@ Partial Class frmVivah
         '
         'btnNEw
         '
-        Me.btnNEw.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnNEw.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnNEw.ForeColor = System.Drawing.Color.Green
         Me.btnNEw.Location = New System.Drawing.Point(55, 762)
         Me.btnNEw.Name = "btnNEw"
@@ -557,7 +524,7 @@ Partial Class frmVivah
         '
         'btnSave
         '
-        Me.btnSave.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSave.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnSave.ForeColor = System.Drawing.Color.Green
         Me.btnSave.Location = New System.Drawing.Point(156, 762)
         Me.btnSave.Name = "btnSave"
@@ -567,7 +534,7 @@ Partial Class frmVivah
         '
         'btnPrint
         '
-        Me.btnPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnPrint.ForeColor = System.Drawing.Color.Green
         Me.btnPrint.Location = New System.Drawing.Point(257, 762)
         Me.btnPrint.Name = "btnPrint"
@@ -577,7 +544,7 @@ Partial Class frmVivah
         '
         'btnExit
         '
-        Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnExit.ForeColor = System.Drawing.Color.Red
         Me.btnExit.Location = New System.Drawing.Point(358, 762)
         Me.btnExit.Name = "btnExit"
@@ -588,7 +555,7 @@ Partial Class frmVivah
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.Label1.ForeColor = System.Drawing.Color.Navy
         Me.Label1.Location = New System.Drawing.Point(170, 2)
         Me.Label1.Name = "Label1"
@@ -596,8 +563,8 @@ Partial Class frmVivah
         '
         'lblListCode
         '
-        Me.lblListCode.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblListCode.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblListCode.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.lblListCode.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.lblListCode.Location = New System.Drawing.Point(525, 14)
         Me.lblListCode.Name = "lblListCode"
         Me.lblListCode.Size = New System.Drawing.Size(45, 19)
@@ -605,8 +572,8 @@ Partial Class frmVivah
         '
         'lblListName
         '
-        Me.lblListName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblListName.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblListName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.lblListName.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.lblListName.Location = New System.Drawing.Point(573, 14)
         Me.lblListName.Name = "lblListName"
         Me.lblListName.Size = New System.Drawing.Size(195, 19)

@@ -59,8 +59,7 @@ Partial Class frmWidow
         '
         'Label2
         '
-        Me.Label2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label2.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label2.Location = New System.Drawing.Point(2, 8)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(158, 26)
@@ -70,7 +69,6 @@ Partial Class frmWidow
         'dtRegDAte
         '
         Me.dtRegDAte.CustomFormat = "dd/MM/yyyy"
-        Me.dtRegDAte.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dtRegDAte.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.dtRegDAte.Location = New System.Drawing.Point(165, 8)
         Me.dtRegDAte.Name = "dtRegDAte"
@@ -79,24 +77,22 @@ Partial Class frmWidow
         'Label3
         '
         Me.Label3.AutoSize = True
-        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label3.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label3.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label3.Location = New System.Drawing.Point(330, 12)
         Me.Label3.Name = "Label3"
         Me.Label3.Text = "ID :"
         '
         'txtID
         '
-        Me.txtID.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
-        Me.txtID.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtID.BackColor = System.Drawing.Color.FromArgb(255, 255, 192)
         Me.txtID.Location = New System.Drawing.Point(364, 8)
         Me.txtID.Name = "txtID"
         Me.txtID.Size = New System.Drawing.Size(118, 26)
         '
         'Label4
         '
-        Me.Label4.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label4.Location = New System.Drawing.Point(2, 40)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(158, 26)
@@ -107,7 +103,7 @@ Partial Class frmWidow
         '
         Me.cmbPlace1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPlace1.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.cmbPlace1.Font = New System.Drawing.Font("Kruti Dev 016", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbPlace1.Font = New System.Drawing.Font("Kruti Dev 016", 12.0!)
         Me.cmbPlace1.ForeColor = System.Drawing.Color.Navy
         Me.cmbPlace1.FormattingEnabled = True
         Me.cmbPlace1.Location = New System.Drawing.Point(165, 40)
@@ -118,7 +114,7 @@ Partial Class frmWidow
         '
         Me.cmbPlace2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbPlace2.FlatStyle = System.Windows.Forms.FlatStyle.Popup
-        Me.cmbPlace2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cmbPlace2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!)
         Me.cmbPlace2.ForeColor = System.Drawing.Color.Navy
         Me.cmbPlace2.FormattingEnabled = True
         Me.cmbPlace2.Location = New System.Drawing.Point(328, 40)
@@ -127,8 +123,7 @@ Partial Class frmWidow
         '
         'Label5
         '
-        Me.Label5.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label5.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label5.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label5.Location = New System.Drawing.Point(2, 74)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(158, 26)
@@ -137,15 +132,14 @@ Partial Class frmWidow
         '
         'txtAppName1
         '
-        Me.txtAppName1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAppName1.Location = New System.Drawing.Point(165, 74)
         Me.txtAppName1.Name = "txtAppName1"
         Me.txtAppName1.Size = New System.Drawing.Size(317, 26)
         '
         'Label6
         '
-        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label6.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label6.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label6.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label6.Location = New System.Drawing.Point(2, 106)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(158, 26)
@@ -154,15 +148,13 @@ Partial Class frmWidow
         '
         'txtAppName2
         '
-        Me.txtAppName2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAppName2.Location = New System.Drawing.Point(165, 106)
         Me.txtAppName2.Name = "txtAppName2"
         Me.txtAppName2.Size = New System.Drawing.Size(317, 26)
         '
         'Label7
         '
-        Me.Label7.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label7.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label7.Location = New System.Drawing.Point(2, 142)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(158, 26)
@@ -171,15 +163,14 @@ Partial Class frmWidow
         '
         'txtPatiName1
         '
-        Me.txtPatiName1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatiName1.Location = New System.Drawing.Point(165, 142)
         Me.txtPatiName1.Name = "txtPatiName1"
         Me.txtPatiName1.Size = New System.Drawing.Size(317, 26)
         '
         'Label8
         '
-        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label8.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label8.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label8.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label8.Location = New System.Drawing.Point(2, 174)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(158, 26)
@@ -188,15 +179,13 @@ Partial Class frmWidow
         '
         'txtPatiName2
         '
-        Me.txtPatiName2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtPatiName2.Location = New System.Drawing.Point(165, 174)
         Me.txtPatiName2.Name = "txtPatiName2"
         Me.txtPatiName2.Size = New System.Drawing.Size(317, 26)
         '
         'Label9
         '
-        Me.Label9.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label9.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label9.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label9.Location = New System.Drawing.Point(2, 210)
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(158, 26)
@@ -205,15 +194,14 @@ Partial Class frmWidow
         '
         'txtAdhar1
         '
-        Me.txtAdhar1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAdhar1.Location = New System.Drawing.Point(165, 210)
         Me.txtAdhar1.Name = "txtAdhar1"
         Me.txtAdhar1.Size = New System.Drawing.Size(317, 26)
         '
         'Label10
         '
-        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Label10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!)
+        Me.Label10.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.Label10.Location = New System.Drawing.Point(2, 242)
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(158, 26)
@@ -222,7 +210,6 @@ Partial Class frmWidow
         '
         'txtAdhar2
         '
-        Me.txtAdhar2.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAdhar2.Location = New System.Drawing.Point(165, 242)
         Me.txtAdhar2.Name = "txtAdhar2"
         Me.txtAdhar2.Size = New System.Drawing.Size(317, 26)
@@ -245,6 +232,7 @@ Partial Class frmWidow
         '
         Me.Panel1.BackColor = System.Drawing.Color.Transparent
         Me.Panel1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Panel1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!)
         Me.Panel1.Controls.Add(Me.Label2)
         Me.Panel1.Controls.Add(Me.dtRegDAte)
         Me.Panel1.Controls.Add(Me.Label3)
@@ -272,7 +260,7 @@ Partial Class frmWidow
         '
         'btnNEw
         '
-        Me.btnNEw.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnNEw.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnNEw.ForeColor = System.Drawing.Color.Green
         Me.btnNEw.Location = New System.Drawing.Point(55, 320)
         Me.btnNEw.Name = "btnNEw"
@@ -282,7 +270,7 @@ Partial Class frmWidow
         '
         'btnSave
         '
-        Me.btnSave.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSave.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnSave.ForeColor = System.Drawing.Color.Green
         Me.btnSave.Location = New System.Drawing.Point(156, 320)
         Me.btnSave.Name = "btnSave"
@@ -292,7 +280,7 @@ Partial Class frmWidow
         '
         'btnPrint
         '
-        Me.btnPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPrint.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnPrint.ForeColor = System.Drawing.Color.Green
         Me.btnPrint.Location = New System.Drawing.Point(257, 320)
         Me.btnPrint.Name = "btnPrint"
@@ -302,7 +290,7 @@ Partial Class frmWidow
         '
         'btnExit
         '
-        Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnExit.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.btnExit.ForeColor = System.Drawing.Color.Red
         Me.btnExit.Location = New System.Drawing.Point(358, 320)
         Me.btnExit.Name = "btnExit"
@@ -313,7 +301,7 @@ Partial Class frmWidow
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
         Me.Label1.ForeColor = System.Drawing.Color.Navy
         Me.Label1.Location = New System.Drawing.Point(170, 2)
         Me.Label1.Name = "Label1"
@@ -321,8 +309,8 @@ Partial Class frmWidow
         '
         'lblListCode
         '
-        Me.lblListCode.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblListCode.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblListCode.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.lblListCode.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.lblListCode.Location = New System.Drawing.Point(525, 14)
         Me.lblListCode.Name = "lblListCode"
         Me.lblListCode.Size = New System.Drawing.Size(45, 19)
@@ -330,8 +318,8 @@ Partial Class frmWidow
         '
         'lblListName
         '
-        Me.lblListName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblListName.ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.lblListName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Bold)
+        Me.lblListName.ForeColor = System.Drawing.Color.FromArgb(0, 0, 192)
         Me.lblListName.Location = New System.Drawing.Point(573, 14)
         Me.lblListName.Name = "lblListName"
         Me.lblListName.Size = New System.Drawing.Size(195, 19)
