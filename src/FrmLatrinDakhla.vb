@@ -66,18 +66,10 @@ Public Class FrmLatrinDakhla
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblToilet(ToiletID,ToiletRegDAte,ToiletAppName1,ToiletAppName2,ToiletAppAdhar1,ToiletAppAdhar2,ToiletVillage1,ToiletVillage2,ToiletGram1,ToiletGram2,ToiletTaluka1,ToiletTaluka2,ToiletDist1,ToiletDist2)values(@tmpToiletID,@tmpToiletRegDAte,@tmpToiletAppName1,@tmpToiletAppName2,@tmpToiletAppAdhar1,@tmpToiletAppAdhar2,@tmpToiletVillage1,@tmpToiletVillage2,@tmpToiletGram1,@tmpToiletGram2,@tmpToiletTaluka1,@tmpToiletTaluka2,@tmpToiletDist1,@tmpToiletDist2)"
+            str = "insert into tblToilet(ToiletID,ToiletRegDAte,ToiletAppName1,ToiletAppName2,ToiletAppAdhar1,ToiletAppAdhar2,ToiletVillage1,ToiletVillage2)values(@tmpToiletID,@tmpToiletRegDAte,@tmpToiletAppName1,@tmpToiletAppName2,@tmpToiletAppAdhar1,@tmpToiletAppAdhar2,@tmpToiletVillage1,@tmpToiletVillage2)"
         Else
-            str = "Update tblToilet set ToiletID=@tmpToiletID,ToiletRegDAte=@tmpToiletRegDAte,ToiletAppName1=@tmpToiletAppName1,ToiletAppName2=@tmpToiletAppName2,ToiletAppAdhar1=@tmpToiletAppAdhar1,ToiletAppAdhar2=@tmpToiletAppAdhar2,ToiletVillage1=@tmpToiletVillage1,ToiletVillage2=@tmpToiletVillage2,ToiletGram1=@tmpToiletGram1,ToiletGram2=@tmpToiletGram2,ToiletTaluka1=@tmpToiletTaluka1,ToiletTaluka2=@tmpToiletTaluka2,ToiletDist1=@tmpToiletDist1,ToiletDist2=@tmpToiletDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblToilet set ToiletID=@tmpToiletID,ToiletRegDAte=@tmpToiletRegDAte,ToiletAppName1=@tmpToiletAppName1,ToiletAppName2=@tmpToiletAppName2,ToiletAppAdhar1=@tmpToiletAppAdhar1,ToiletAppAdhar2=@tmpToiletAppAdhar2,ToiletVillage1=@tmpToiletVillage1,ToiletVillage2=@tmpToiletVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -92,12 +84,6 @@ Public Class FrmLatrinDakhla
             .Add(New OleDb.OleDbParameter("@tmpToiletAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpToiletVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpToiletVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpToiletGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpToiletGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpToiletTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpToiletTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpToiletDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpToiletDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -105,7 +91,7 @@ Public Class FrmLatrinDakhla
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblToilet (FillToiletDakhla), so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,ToiletID,ToiletRegDAte,ToiletAppName1,ToiletAppName2,ToiletAppAdhar1,ToiletAppAdhar2,ToiletVillage1,ToiletVillage2,ToiletGram1,ToiletGram2,ToiletTaluka1,ToiletTaluka2,ToiletDist1,ToiletDist2 from tblToilet where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,ToiletID,ToiletRegDAte,ToiletAppName1,ToiletAppName2,ToiletAppAdhar1,ToiletAppAdhar2,ToiletVillage1,ToiletVillage2 from tblToilet where ID=" & lblID.Text & ""
         ReportMode = "Toilet"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

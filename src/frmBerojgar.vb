@@ -66,18 +66,10 @@ Public Class frmBerojgar
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblBerojgar(BerojgarID,BerojgarRegDAte,BerojgarAppName1,BerojgarAppName2,BerojgarAppAdhar1,BerojgarAppAdhar2,BerojgarVillage1,BerojgarVillage2,BerojgarGram1,BerojgarGram2,BerojgarTaluka1,BerojgarTaluka2,BerojgarDist1,BerojgarDist2)values(@tmpBerojgarID,@tmpBerojgarRegDAte,@tmpBerojgarAppName1,@tmpBerojgarAppName2,@tmpBerojgarAppAdhar1,@tmpBerojgarAppAdhar2,@tmpBerojgarVillage1,@tmpBerojgarVillage2,@tmpBerojgarGram1,@tmpBerojgarGram2,@tmpBerojgarTaluka1,@tmpBerojgarTaluka2,@tmpBerojgarDist1,@tmpBerojgarDist2)"
+            str = "insert into tblBerojgar(BerojgarID,BerojgarRegDAte,BerojgarAppName1,BerojgarAppName2,BerojgarAppAdhar1,BerojgarAppAdhar2,BerojgarVillage1,BerojgarVillage2)values(@tmpBerojgarID,@tmpBerojgarRegDAte,@tmpBerojgarAppName1,@tmpBerojgarAppName2,@tmpBerojgarAppAdhar1,@tmpBerojgarAppAdhar2,@tmpBerojgarVillage1,@tmpBerojgarVillage2)"
         Else
-            str = "Update tblBerojgar set BerojgarID=@tmpBerojgarID,BerojgarRegDAte=@tmpBerojgarRegDAte,BerojgarAppName1=@tmpBerojgarAppName1,BerojgarAppName2=@tmpBerojgarAppName2,BerojgarAppAdhar1=@tmpBerojgarAppAdhar1,BerojgarAppAdhar2=@tmpBerojgarAppAdhar2,BerojgarVillage1=@tmpBerojgarVillage1,BerojgarVillage2=@tmpBerojgarVillage2,BerojgarGram1=@tmpBerojgarGram1,BerojgarGram2=@tmpBerojgarGram2,BerojgarTaluka1=@tmpBerojgarTaluka1,BerojgarTaluka2=@tmpBerojgarTaluka2,BerojgarDist1=@tmpBerojgarDist1,BerojgarDist2=@tmpBerojgarDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblBerojgar set BerojgarID=@tmpBerojgarID,BerojgarRegDAte=@tmpBerojgarRegDAte,BerojgarAppName1=@tmpBerojgarAppName1,BerojgarAppName2=@tmpBerojgarAppName2,BerojgarAppAdhar1=@tmpBerojgarAppAdhar1,BerojgarAppAdhar2=@tmpBerojgarAppAdhar2,BerojgarVillage1=@tmpBerojgarVillage1,BerojgarVillage2=@tmpBerojgarVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -92,12 +84,6 @@ Public Class frmBerojgar
             .Add(New OleDb.OleDbParameter("@tmpBerojgarAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpBerojgarVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpBerojgarVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpBerojgarGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpBerojgarGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpBerojgarTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpBerojgarTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpBerojgarDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpBerojgarDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -105,7 +91,7 @@ Public Class frmBerojgar
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblBerojgar, so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,BerojgarID,BerojgarRegDAte,BerojgarAppName1,BerojgarAppName2,BerojgarAppAdhar1,BerojgarAppAdhar2,BerojgarVillage1,BerojgarVillage2,BerojgarGram1,BerojgarGram2,BerojgarTaluka1,BerojgarTaluka2,BerojgarDist1,BerojgarDist2 from tblBerojgar where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,BerojgarID,BerojgarRegDAte,BerojgarAppName1,BerojgarAppName2,BerojgarAppAdhar1,BerojgarAppAdhar2,BerojgarVillage1,BerojgarVillage2 from tblBerojgar where ID=" & lblID.Text & ""
         ReportMode = "Berojgar"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

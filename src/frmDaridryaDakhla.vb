@@ -66,18 +66,10 @@ Public Class frmDaridryaDakhla
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblDaridrya(DaridryaID,DaridryaRegDAte,DaridryaAppName1,DaridryaAppName2,DaridryaAppAdhar1,DaridryaAppAdhar2,DaridryaVillage1,DaridryaVillage2,DaridryaGram1,DaridryaGram2,DaridryaTaluka1,DaridryaTaluka2,DaridryaDist1,DaridryaDist2)values(@tmpDaridryaID,@tmpDaridryaRegDAte,@tmpDaridryaAppName1,@tmpDaridryaAppName2,@tmpDaridryaAppAdhar1,@tmpDaridryaAppAdhar2,@tmpDaridryaVillage1,@tmpDaridryaVillage2,@tmpDaridryaGram1,@tmpDaridryaGram2,@tmpDaridryaTaluka1,@tmpDaridryaTaluka2,@tmpDaridryaDist1,@tmpDaridryaDist2)"
+            str = "insert into tblDaridrya(DaridryaID,DaridryaRegDAte,DaridryaAppName1,DaridryaAppName2,DaridryaAppAdhar1,DaridryaAppAdhar2,DaridryaVillage1,DaridryaVillage2)values(@tmpDaridryaID,@tmpDaridryaRegDAte,@tmpDaridryaAppName1,@tmpDaridryaAppName2,@tmpDaridryaAppAdhar1,@tmpDaridryaAppAdhar2,@tmpDaridryaVillage1,@tmpDaridryaVillage2)"
         Else
-            str = "Update tblDaridrya set DaridryaID=@tmpDaridryaID,DaridryaRegDAte=@tmpDaridryaRegDAte,DaridryaAppName1=@tmpDaridryaAppName1,DaridryaAppName2=@tmpDaridryaAppName2,DaridryaAppAdhar1=@tmpDaridryaAppAdhar1,DaridryaAppAdhar2=@tmpDaridryaAppAdhar2,DaridryaVillage1=@tmpDaridryaVillage1,DaridryaVillage2=@tmpDaridryaVillage2,DaridryaGram1=@tmpDaridryaGram1,DaridryaGram2=@tmpDaridryaGram2,DaridryaTaluka1=@tmpDaridryaTaluka1,DaridryaTaluka2=@tmpDaridryaTaluka2,DaridryaDist1=@tmpDaridryaDist1,DaridryaDist2=@tmpDaridryaDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblDaridrya set DaridryaID=@tmpDaridryaID,DaridryaRegDAte=@tmpDaridryaRegDAte,DaridryaAppName1=@tmpDaridryaAppName1,DaridryaAppName2=@tmpDaridryaAppName2,DaridryaAppAdhar1=@tmpDaridryaAppAdhar1,DaridryaAppAdhar2=@tmpDaridryaAppAdhar2,DaridryaVillage1=@tmpDaridryaVillage1,DaridryaVillage2=@tmpDaridryaVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -92,12 +84,6 @@ Public Class frmDaridryaDakhla
             .Add(New OleDb.OleDbParameter("@tmpDaridryaAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpDaridryaVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpDaridryaVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpDaridryaGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpDaridryaGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpDaridryaTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpDaridryaTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpDaridryaDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpDaridryaDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -105,7 +91,7 @@ Public Class frmDaridryaDakhla
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblDaridrya, so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,DaridryaID,DaridryaRegDAte,DaridryaAppName1,DaridryaAppName2,DaridryaAppAdhar1,DaridryaAppAdhar2,DaridryaVillage1,DaridryaVillage2,DaridryaGram1,DaridryaGram2,DaridryaTaluka1,DaridryaTaluka2,DaridryaDist1,DaridryaDist2 from tblDaridrya where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,DaridryaID,DaridryaRegDAte,DaridryaAppName1,DaridryaAppName2,DaridryaAppAdhar1,DaridryaAppAdhar2,DaridryaVillage1,DaridryaVillage2 from tblDaridrya where ID=" & lblID.Text & ""
         ReportMode = "Daridrya"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

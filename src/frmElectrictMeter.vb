@@ -67,18 +67,10 @@ Public Class frmElectrictMeter
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblElectrict(ElectrictID,ElectrictRegDAte,ElectrictAppName1,ElectrictAppName2,ElectrictPropertyNo,ElectrictAppAdhar1,ElectrictAppAdhar2,ElectrictVillage1,ElectrictVillage2,ElectrictGram1,ElectrictGram2,ElectrictTaluka1,ElectrictTaluka2,ElectrictDist1,ElectrictDist2)values(@tmpElectrictID,@tmpElectrictRegDAte,@tmpElectrictAppName1,@tmpElectrictAppName2,@tmpElectrictPropertyNo,@tmpElectrictAppAdhar1,@tmpElectrictAppAdhar2,@tmpElectrictVillage1,@tmpElectrictVillage2,@tmpElectrictGram1,@tmpElectrictGram2,@tmpElectrictTaluka1,@tmpElectrictTaluka2,@tmpElectrictDist1,@tmpElectrictDist2)"
+            str = "insert into tblElectrict(ElectrictID,ElectrictRegDAte,ElectrictAppName1,ElectrictAppName2,ElectrictPropertyNo,ElectrictAppAdhar1,ElectrictAppAdhar2,ElectrictVillage1,ElectrictVillage2)values(@tmpElectrictID,@tmpElectrictRegDAte,@tmpElectrictAppName1,@tmpElectrictAppName2,@tmpElectrictPropertyNo,@tmpElectrictAppAdhar1,@tmpElectrictAppAdhar2,@tmpElectrictVillage1,@tmpElectrictVillage2)"
         Else
-            str = "Update tblElectrict set ElectrictID=@tmpElectrictID,ElectrictRegDAte=@tmpElectrictRegDAte,ElectrictAppName1=@tmpElectrictAppName1,ElectrictAppName2=@tmpElectrictAppName2,ElectrictPropertyNo=@tmpElectrictPropertyNo,ElectrictAppAdhar1=@tmpElectrictAppAdhar1,ElectrictAppAdhar2=@tmpElectrictAppAdhar2,ElectrictVillage1=@tmpElectrictVillage1,ElectrictVillage2=@tmpElectrictVillage2,ElectrictGram1=@tmpElectrictGram1,ElectrictGram2=@tmpElectrictGram2,ElectrictTaluka1=@tmpElectrictTaluka1,ElectrictTaluka2=@tmpElectrictTaluka2,ElectrictDist1=@tmpElectrictDist1,ElectrictDist2=@tmpElectrictDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblElectrict set ElectrictID=@tmpElectrictID,ElectrictRegDAte=@tmpElectrictRegDAte,ElectrictAppName1=@tmpElectrictAppName1,ElectrictAppName2=@tmpElectrictAppName2,ElectrictPropertyNo=@tmpElectrictPropertyNo,ElectrictAppAdhar1=@tmpElectrictAppAdhar1,ElectrictAppAdhar2=@tmpElectrictAppAdhar2,ElectrictVillage1=@tmpElectrictVillage1,ElectrictVillage2=@tmpElectrictVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -94,12 +86,6 @@ Public Class frmElectrictMeter
             .Add(New OleDb.OleDbParameter("@tmpElectrictAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpElectrictVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpElectrictVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpElectrictGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpElectrictGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpElectrictTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpElectrictTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpElectrictDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpElectrictDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -107,7 +93,7 @@ Public Class frmElectrictMeter
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblElectrict, so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,ElectrictID,ElectrictRegDAte,ElectrictAppName1,ElectrictAppName2,ElectrictPropertyNo,ElectrictAppAdhar1,ElectrictAppAdhar2,ElectrictVillage1,ElectrictVillage2,ElectrictGram1,ElectrictGram2,ElectrictTaluka1,ElectrictTaluka2,ElectrictDist1,ElectrictDist2 from tblElectrict where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,ElectrictID,ElectrictRegDAte,ElectrictAppName1,ElectrictAppName2,ElectrictPropertyNo,ElectrictAppAdhar1,ElectrictAppAdhar2,ElectrictVillage1,ElectrictVillage2 from tblElectrict where ID=" & lblID.Text & ""
         ReportMode = "Electrict"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

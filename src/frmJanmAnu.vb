@@ -68,18 +68,10 @@ Public Class frmJanmAnu
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblJanmAnu(JanmAnuID,JanmAnuRegDAte,JanmAnuAppName1,JanmAnuAppName2,JanmAnuGhatana1,JanmAnuGhatana2,JanmAnuGhatanaDate,JanmAnuAppAdhar1,JanmAnuAppAdhar2,JanmAnuVillage1,JanmAnuVillage2,JanmAnuGram1,JanmAnuGram2,JanmAnuTaluka1,JanmAnuTaluka2,JanmAnuDist1,JanmAnuDist2)values(@tmpJanmAnuID,@tmpJanmAnuRegDAte,@tmpJanmAnuAppName1,@tmpJanmAnuAppName2,@tmpJanmAnuGhatana1,@tmpJanmAnuGhatana2,@tmpJanmAnuGhatanaDate,@tmpJanmAnuAppAdhar1,@tmpJanmAnuAppAdhar2,@tmpJanmAnuVillage1,@tmpJanmAnuVillage2,@tmpJanmAnuGram1,@tmpJanmAnuGram2,@tmpJanmAnuTaluka1,@tmpJanmAnuTaluka2,@tmpJanmAnuDist1,@tmpJanmAnuDist2)"
+            str = "insert into tblJanmAnu(JanmAnuID,JanmAnuRegDAte,JanmAnuAppName1,JanmAnuAppName2,JanmAnuGhatana1,JanmAnuGhatana2,JanmAnuGhatanaDate,JanmAnuAppAdhar1,JanmAnuAppAdhar2,JanmAnuVillage1,JanmAnuVillage2)values(@tmpJanmAnuID,@tmpJanmAnuRegDAte,@tmpJanmAnuAppName1,@tmpJanmAnuAppName2,@tmpJanmAnuGhatana1,@tmpJanmAnuGhatana2,@tmpJanmAnuGhatanaDate,@tmpJanmAnuAppAdhar1,@tmpJanmAnuAppAdhar2,@tmpJanmAnuVillage1,@tmpJanmAnuVillage2)"
         Else
-            str = "Update tblJanmAnu set JanmAnuID=@tmpJanmAnuID,JanmAnuRegDAte=@tmpJanmAnuRegDAte,JanmAnuAppName1=@tmpJanmAnuAppName1,JanmAnuAppName2=@tmpJanmAnuAppName2,JanmAnuGhatana1=@tmpJanmAnuGhatana1,JanmAnuGhatana2=@tmpJanmAnuGhatana2,JanmAnuGhatanaDate=@tmpJanmAnuGhatanaDate,JanmAnuAppAdhar1=@tmpJanmAnuAppAdhar1,JanmAnuAppAdhar2=@tmpJanmAnuAppAdhar2,JanmAnuVillage1=@tmpJanmAnuVillage1,JanmAnuVillage2=@tmpJanmAnuVillage2,JanmAnuGram1=@tmpJanmAnuGram1,JanmAnuGram2=@tmpJanmAnuGram2,JanmAnuTaluka1=@tmpJanmAnuTaluka1,JanmAnuTaluka2=@tmpJanmAnuTaluka2,JanmAnuDist1=@tmpJanmAnuDist1,JanmAnuDist2=@tmpJanmAnuDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblJanmAnu set JanmAnuID=@tmpJanmAnuID,JanmAnuRegDAte=@tmpJanmAnuRegDAte,JanmAnuAppName1=@tmpJanmAnuAppName1,JanmAnuAppName2=@tmpJanmAnuAppName2,JanmAnuGhatana1=@tmpJanmAnuGhatana1,JanmAnuGhatana2=@tmpJanmAnuGhatana2,JanmAnuGhatanaDate=@tmpJanmAnuGhatanaDate,JanmAnuAppAdhar1=@tmpJanmAnuAppAdhar1,JanmAnuAppAdhar2=@tmpJanmAnuAppAdhar2,JanmAnuVillage1=@tmpJanmAnuVillage1,JanmAnuVillage2=@tmpJanmAnuVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -97,12 +89,6 @@ Public Class frmJanmAnu
             .Add(New OleDb.OleDbParameter("@tmpJanmAnuAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpJanmAnuVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpJanmAnuVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpJanmAnuGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpJanmAnuGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpJanmAnuTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpJanmAnuTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpJanmAnuDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpJanmAnuDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -110,7 +96,7 @@ Public Class frmJanmAnu
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblJanmAnu, so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,JanmAnuID,JanmAnuRegDAte,JanmAnuAppName1,JanmAnuAppName2,JanmAnuGhatana1,JanmAnuGhatana2,JanmAnuGhatanaDate,JanmAnuAppAdhar1,JanmAnuAppAdhar2,JanmAnuVillage1,JanmAnuVillage2,JanmAnuGram1,JanmAnuGram2,JanmAnuTaluka1,JanmAnuTaluka2,JanmAnuDist1,JanmAnuDist2 from tblJanmAnu where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,JanmAnuID,JanmAnuRegDAte,JanmAnuAppName1,JanmAnuAppName2,JanmAnuGhatana1,JanmAnuGhatana2,JanmAnuGhatanaDate,JanmAnuAppAdhar1,JanmAnuAppAdhar2,JanmAnuVillage1,JanmAnuVillage2 from tblJanmAnu where ID=" & lblID.Text & ""
         ReportMode = "JanmAnu"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

@@ -66,18 +66,10 @@ Public Class frmLivingCert
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblLivingCert(LivingID,LivingRegDAte,LivingAppName1,LivingAppName2,LivingAppAdhar1,LivingAppAdhar2,LivingVillage1,LivingVillage2,LivingGram1,LivingGram2,LivingTaluka1,LivingTaluka2,LivingDist1,LivingDist2)values(@tmpLivingID,@tmpLivingRegDAte,@tmpLivingAppName1,@tmpLivingAppName2,@tmpLivingAppAdhar1,@tmpLivingAppAdhar2,@tmpLivingVillage1,@tmpLivingVillage2,@tmpLivingGram1,@tmpLivingGram2,@tmpLivingTaluka1,@tmpLivingTaluka2,@tmpLivingDist1,@tmpLivingDist2)"
+            str = "insert into tblLivingCert(LivingID,LivingRegDAte,LivingAppName1,LivingAppName2,LivingAppAdhar1,LivingAppAdhar2,LivingVillage1,LivingVillage2)values(@tmpLivingID,@tmpLivingRegDAte,@tmpLivingAppName1,@tmpLivingAppName2,@tmpLivingAppAdhar1,@tmpLivingAppAdhar2,@tmpLivingVillage1,@tmpLivingVillage2)"
         Else
-            str = "Update tblLivingCert set LivingID=@tmpLivingID,LivingRegDAte=@tmpLivingRegDAte,LivingAppName1=@tmpLivingAppName1,LivingAppName2=@tmpLivingAppName2,LivingAppAdhar1=@tmpLivingAppAdhar1,LivingAppAdhar2=@tmpLivingAppAdhar2,LivingVillage1=@tmpLivingVillage1,LivingVillage2=@tmpLivingVillage2,LivingGram1=@tmpLivingGram1,LivingGram2=@tmpLivingGram2,LivingTaluka1=@tmpLivingTaluka1,LivingTaluka2=@tmpLivingTaluka2,LivingDist1=@tmpLivingDist1,LivingDist2=@tmpLivingDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblLivingCert set LivingID=@tmpLivingID,LivingRegDAte=@tmpLivingRegDAte,LivingAppName1=@tmpLivingAppName1,LivingAppName2=@tmpLivingAppName2,LivingAppAdhar1=@tmpLivingAppAdhar1,LivingAppAdhar2=@tmpLivingAppAdhar2,LivingVillage1=@tmpLivingVillage1,LivingVillage2=@tmpLivingVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -92,12 +84,6 @@ Public Class frmLivingCert
             .Add(New OleDb.OleDbParameter("@tmpLivingAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpLivingVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpLivingVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpLivingGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpLivingGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpLivingTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpLivingTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpLivingDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpLivingDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -105,7 +91,7 @@ Public Class frmLivingCert
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblToilet, so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,LivingID,LivingRegDAte,LivingAppName1,LivingAppName2,LivingAppAdhar1,LivingAppAdhar2,LivingVillage1,LivingVillage2,LivingGram1,LivingGram2,LivingTaluka1,LivingTaluka2,LivingDist1,LivingDist2 from tblLivingCert where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,LivingID,LivingRegDAte,LivingAppName1,LivingAppName2,LivingAppAdhar1,LivingAppAdhar2,LivingVillage1,LivingVillage2 from tblLivingCert where ID=" & lblID.Text & ""
         ReportMode = "LivingCert"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

@@ -66,18 +66,10 @@ Public Class frmNiradhar
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblNiradhar(NiradharID,NiradharRegDAte,NiradharAppName1,NiradharAppName2,NiradharAppAdhar1,NiradharAppAdhar2,NiradharVillage1,NiradharVillage2,NiradharGram1,NiradharGram2,NiradharTaluka1,NiradharTaluka2,NiradharDist1,NiradharDist2)values(@tmpNiradharID,@tmpNiradharRegDAte,@tmpNiradharAppName1,@tmpNiradharAppName2,@tmpNiradharAppAdhar1,@tmpNiradharAppAdhar2,@tmpNiradharVillage1,@tmpNiradharVillage2,@tmpNiradharGram1,@tmpNiradharGram2,@tmpNiradharTaluka1,@tmpNiradharTaluka2,@tmpNiradharDist1,@tmpNiradharDist2)"
+            str = "insert into tblNiradhar(NiradharID,NiradharRegDAte,NiradharAppName1,NiradharAppName2,NiradharAppAdhar1,NiradharAppAdhar2,NiradharVillage1,NiradharVillage2)values(@tmpNiradharID,@tmpNiradharRegDAte,@tmpNiradharAppName1,@tmpNiradharAppName2,@tmpNiradharAppAdhar1,@tmpNiradharAppAdhar2,@tmpNiradharVillage1,@tmpNiradharVillage2)"
         Else
-            str = "Update tblNiradhar set NiradharID=@tmpNiradharID,NiradharRegDAte=@tmpNiradharRegDAte,NiradharAppName1=@tmpNiradharAppName1,NiradharAppName2=@tmpNiradharAppName2,NiradharAppAdhar1=@tmpNiradharAppAdhar1,NiradharAppAdhar2=@tmpNiradharAppAdhar2,NiradharVillage1=@tmpNiradharVillage1,NiradharVillage2=@tmpNiradharVillage2,NiradharGram1=@tmpNiradharGram1,NiradharGram2=@tmpNiradharGram2,NiradharTaluka1=@tmpNiradharTaluka1,NiradharTaluka2=@tmpNiradharTaluka2,NiradharDist1=@tmpNiradharDist1,NiradharDist2=@tmpNiradharDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblNiradhar set NiradharID=@tmpNiradharID,NiradharRegDAte=@tmpNiradharRegDAte,NiradharAppName1=@tmpNiradharAppName1,NiradharAppName2=@tmpNiradharAppName2,NiradharAppAdhar1=@tmpNiradharAppAdhar1,NiradharAppAdhar2=@tmpNiradharAppAdhar2,NiradharVillage1=@tmpNiradharVillage1,NiradharVillage2=@tmpNiradharVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -92,12 +84,6 @@ Public Class frmNiradhar
             .Add(New OleDb.OleDbParameter("@tmpNiradharAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpNiradharVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpNiradharVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpNiradharGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpNiradharGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpNiradharTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpNiradharTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpNiradharDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpNiradharDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -105,7 +91,7 @@ Public Class frmNiradhar
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblToilet (FillNiradharDakhla), so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,NiradharID,NiradharRegDAte,NiradharAppName1,NiradharAppName2,NiradharAppAdhar1,NiradharAppAdhar2,NiradharVillage1,NiradharVillage2,NiradharGram1,NiradharGram2,NiradharTaluka1,NiradharTaluka2,NiradharDist1,NiradharDist2 from tblNiradhar where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,NiradharID,NiradharRegDAte,NiradharAppName1,NiradharAppName2,NiradharAppAdhar1,NiradharAppAdhar2,NiradharVillage1,NiradharVillage2 from tblNiradhar where ID=" & lblID.Text & ""
         ReportMode = "Niradhar"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

@@ -66,18 +66,10 @@ Public Class frmNoDues
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblNoDues(NoDuesID,NoDuesRegDAte,NoDuesAppName1,NoDuesAppName2,NoDuesAppAdhar1,NoDuesAppAdhar2,NoDuesVillage1,NoDuesVillage2,NoDuesGram1,NoDuesGram2,NoDuesTaluka1,NoDuesTaluka2,NoDuesDist1,NoDuesDist2)values(@tmpNoDuesID,@tmpNoDuesRegDAte,@tmpNoDuesAppName1,@tmpNoDuesAppName2,@tmpNoDuesAppAdhar1,@tmpNoDuesAppAdhar2,@tmpNoDuesVillage1,@tmpNoDuesVillage2,@tmpNoDuesGram1,@tmpNoDuesGram2,@tmpNoDuesTaluka1,@tmpNoDuesTaluka2,@tmpNoDuesDist1,@tmpNoDuesDist2)"
+            str = "insert into tblNoDues(NoDuesID,NoDuesRegDAte,NoDuesAppName1,NoDuesAppName2,NoDuesAppAdhar1,NoDuesAppAdhar2,NoDuesVillage1,NoDuesVillage2)values(@tmpNoDuesID,@tmpNoDuesRegDAte,@tmpNoDuesAppName1,@tmpNoDuesAppName2,@tmpNoDuesAppAdhar1,@tmpNoDuesAppAdhar2,@tmpNoDuesVillage1,@tmpNoDuesVillage2)"
         Else
-            str = "Update tblNoDues set NoDuesID=@tmpNoDuesID,NoDuesRegDAte=@tmpNoDuesRegDAte,NoDuesAppName1=@tmpNoDuesAppName1,NoDuesAppName2=@tmpNoDuesAppName2,NoDuesAppAdhar1=@tmpNoDuesAppAdhar1,NoDuesAppAdhar2=@tmpNoDuesAppAdhar2,NoDuesVillage1=@tmpNoDuesVillage1,NoDuesVillage2=@tmpNoDuesVillage2,NoDuesGram1=@tmpNoDuesGram1,NoDuesGram2=@tmpNoDuesGram2,NoDuesTaluka1=@tmpNoDuesTaluka1,NoDuesTaluka2=@tmpNoDuesTaluka2,NoDuesDist1=@tmpNoDuesDist1,NoDuesDist2=@tmpNoDuesDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblNoDues set NoDuesID=@tmpNoDuesID,NoDuesRegDAte=@tmpNoDuesRegDAte,NoDuesAppName1=@tmpNoDuesAppName1,NoDuesAppName2=@tmpNoDuesAppName2,NoDuesAppAdhar1=@tmpNoDuesAppAdhar1,NoDuesAppAdhar2=@tmpNoDuesAppAdhar2,NoDuesVillage1=@tmpNoDuesVillage1,NoDuesVillage2=@tmpNoDuesVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -92,12 +84,6 @@ Public Class frmNoDues
             .Add(New OleDb.OleDbParameter("@tmpNoDuesAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpNoDuesVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpNoDuesVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpNoDuesGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpNoDuesGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpNoDuesTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpNoDuesTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpNoDuesDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpNoDuesDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -105,7 +91,7 @@ Public Class frmNoDues
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblToilet (FillNoDuesDakhla), so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,NoDuesID,NoDuesRegDAte,NoDuesAppName1,NoDuesAppName2,NoDuesAppAdhar1,NoDuesAppAdhar2,NoDuesVillage1,NoDuesVillage2,NoDuesGram1,NoDuesGram2,NoDuesTaluka1,NoDuesTaluka2,NoDuesDist1,NoDuesDist2 from tblNoDues where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,NoDuesID,NoDuesRegDAte,NoDuesAppName1,NoDuesAppName2,NoDuesAppAdhar1,NoDuesAppAdhar2,NoDuesVillage1,NoDuesVillage2 from tblNoDues where ID=" & lblID.Text & ""
         ReportMode = "NoDues"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

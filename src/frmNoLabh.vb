@@ -68,18 +68,10 @@ Public Class frmNoLabh
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblLabh(LabhID,LabhRegDAte,LabhAppName1,LabhAppName2,LabhYojana1,LabhYojana2,LabhAppAdhar1,LabhAppAdhar2,LabhVillage1,LabhVillage2,LabhGram1,LabhGram2,LabhTaluka1,LabhTaluka2,LabhDist1,LabhDist2)values(@tmpLabhID,@tmpLabhRegDAte,@tmpLabhAppName1,@tmpLabhAppName2,@tmpLabhYojana1,@tmpLabhYojana2,@tmpLabhAppAdhar1,@tmpLabhAppAdhar2,@tmpLabhVillage1,@tmpLabhVillage2,@tmpLabhGram1,@tmpLabhGram2,@tmpLabhTaluka1,@tmpLabhTaluka2,@tmpLabhDist1,@tmpLabhDist2)"
+            str = "insert into tblLabh(LabhID,LabhRegDAte,LabhAppName1,LabhAppName2,LabhYojana1,LabhYojana2,LabhAppAdhar1,LabhAppAdhar2,LabhVillage1,LabhVillage2)values(@tmpLabhID,@tmpLabhRegDAte,@tmpLabhAppName1,@tmpLabhAppName2,@tmpLabhYojana1,@tmpLabhYojana2,@tmpLabhAppAdhar1,@tmpLabhAppAdhar2,@tmpLabhVillage1,@tmpLabhVillage2)"
         Else
-            str = "Update tblLabh set LabhID=@tmpLabhID,LabhRegDAte=@tmpLabhRegDAte,LabhAppName1=@tmpLabhAppName1,LabhAppName2=@tmpLabhAppName2,LabhYojana1=@tmpLabhYojana1,LabhYojana2=@tmpLabhYojana2,LabhAppAdhar1=@tmpLabhAppAdhar1,LabhAppAdhar2=@tmpLabhAppAdhar2,LabhVillage1=@tmpLabhVillage1,LabhVillage2=@tmpLabhVillage2,LabhGram1=@tmpLabhGram1,LabhGram2=@tmpLabhGram2,LabhTaluka1=@tmpLabhTaluka1,LabhTaluka2=@tmpLabhTaluka2,LabhDist1=@tmpLabhDist1,LabhDist2=@tmpLabhDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblLabh set LabhID=@tmpLabhID,LabhRegDAte=@tmpLabhRegDAte,LabhAppName1=@tmpLabhAppName1,LabhAppName2=@tmpLabhAppName2,LabhYojana1=@tmpLabhYojana1,LabhYojana2=@tmpLabhYojana2,LabhAppAdhar1=@tmpLabhAppAdhar1,LabhAppAdhar2=@tmpLabhAppAdhar2,LabhVillage1=@tmpLabhVillage1,LabhVillage2=@tmpLabhVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -96,12 +88,6 @@ Public Class frmNoLabh
             .Add(New OleDb.OleDbParameter("@tmpLabhAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpLabhVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpLabhVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpLabhGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpLabhGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpLabhTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpLabhTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpLabhDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpLabhDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -109,7 +95,7 @@ Public Class frmNoLabh
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblLabh, so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,LabhID,LabhRegDAte,LabhAppName1,LabhAppName2,LabhYojana1,LabhYojana2,LabhAppAdhar1,LabhAppAdhar2,LabhVillage1,LabhVillage2,LabhGram1,LabhGram2,LabhTaluka1,LabhTaluka2,LabhDist1,LabhDist2 from tblLabh where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,LabhID,LabhRegDAte,LabhAppName1,LabhAppName2,LabhYojana1,LabhYojana2,LabhAppAdhar1,LabhAppAdhar2,LabhVillage1,LabhVillage2 from tblLabh where ID=" & lblID.Text & ""
         ReportMode = "NoLabh"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

@@ -68,18 +68,10 @@ Public Class frmRahiwashiDakhala
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblRahiwashi(RahiwashiID,RahiwashiRegDAte,RahiwashiAppName1,RahiwashiAppName2,RahiwashiAddress1,RahiwashiAddress2,RahiwashiAppAdhar1,RahiwashiAppAdhar2,RahiwashiVillage1,RahiwashiVillage2,RahiwashiGram1,RahiwashiGram2,RahiwashiTaluka1,RahiwashiTaluka2,RahiwashiDist1,RahiwashiDist2)values(@tmpRahiwashiID,@tmpRahiwashiRegDAte,@tmpRahiwashiAppName1,@tmpRahiwashiAppName2,@tmpRahiwashiAddress1,@tmpRahiwashiAddress2,@tmpRahiwashiAppAdhar1,@tmpRahiwashiAppAdhar2,@tmpRahiwashiVillage1,@tmpRahiwashiVillage2,@tmpRahiwashiGram1,@tmpRahiwashiGram2,@tmpRahiwashiTaluka1,@tmpRahiwashiTaluka2,@tmpRahiwashiDist1,@tmpRahiwashiDist2)"
+            str = "insert into tblRahiwashi(RahiwashiID,RahiwashiRegDAte,RahiwashiAppName1,RahiwashiAppName2,RahiwashiAddress1,RahiwashiAddress2,RahiwashiAppAdhar1,RahiwashiAppAdhar2,RahiwashiVillage1,RahiwashiVillage2)values(@tmpRahiwashiID,@tmpRahiwashiRegDAte,@tmpRahiwashiAppName1,@tmpRahiwashiAppName2,@tmpRahiwashiAddress1,@tmpRahiwashiAddress2,@tmpRahiwashiAppAdhar1,@tmpRahiwashiAppAdhar2,@tmpRahiwashiVillage1,@tmpRahiwashiVillage2)"
         Else
-            str = "Update tblRahiwashi set RahiwashiID=@tmpRahiwashiID,RahiwashiRegDAte=@tmpRahiwashiRegDAte,RahiwashiAppName1=@tmpRahiwashiAppName1,RahiwashiAppName2=@tmpRahiwashiAppName2,RahiwashiAddress1=@tmpRahiwashiAddress1,RahiwashiAddress2=@tmpRahiwashiAddress2,RahiwashiAppAdhar1=@tmpRahiwashiAppAdhar1,RahiwashiAppAdhar2=@tmpRahiwashiAppAdhar2,RahiwashiVillage1=@tmpRahiwashiVillage1,RahiwashiVillage2=@tmpRahiwashiVillage2,RahiwashiGram1=@tmpRahiwashiGram1,RahiwashiGram2=@tmpRahiwashiGram2,RahiwashiTaluka1=@tmpRahiwashiTaluka1,RahiwashiTaluka2=@tmpRahiwashiTaluka2,RahiwashiDist1=@tmpRahiwashiDist1,RahiwashiDist2=@tmpRahiwashiDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblRahiwashi set RahiwashiID=@tmpRahiwashiID,RahiwashiRegDAte=@tmpRahiwashiRegDAte,RahiwashiAppName1=@tmpRahiwashiAppName1,RahiwashiAppName2=@tmpRahiwashiAppName2,RahiwashiAddress1=@tmpRahiwashiAddress1,RahiwashiAddress2=@tmpRahiwashiAddress2,RahiwashiAppAdhar1=@tmpRahiwashiAppAdhar1,RahiwashiAppAdhar2=@tmpRahiwashiAppAdhar2,RahiwashiVillage1=@tmpRahiwashiVillage1,RahiwashiVillage2=@tmpRahiwashiVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -96,12 +88,6 @@ Public Class frmRahiwashiDakhala
             .Add(New OleDb.OleDbParameter("@tmpRahiwashiAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpRahiwashiVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpRahiwashiVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpRahiwashiGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpRahiwashiGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpRahiwashiTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpRahiwashiTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpRahiwashiDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpRahiwashiDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -109,7 +95,7 @@ Public Class frmRahiwashiDakhala
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblRahiwashi, so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,RahiwashiID,RahiwashiRegDAte,RahiwashiAppName1,RahiwashiAppName2,RahiwashiAddress1,RahiwashiAddress2,RahiwashiAppAdhar1,RahiwashiAppAdhar2,RahiwashiVillage1,RahiwashiVillage2,RahiwashiGram1,RahiwashiGram2,RahiwashiTaluka1,RahiwashiTaluka2,RahiwashiDist1,RahiwashiDist2 from tblRahiwashi where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,RahiwashiID,RahiwashiRegDAte,RahiwashiAppName1,RahiwashiAppName2,RahiwashiAddress1,RahiwashiAddress2,RahiwashiAppAdhar1,RahiwashiAppAdhar2,RahiwashiVillage1,RahiwashiVillage2 from tblRahiwashi where ID=" & lblID.Text & ""
         ReportMode = "Rahiwashi"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

@@ -66,18 +66,10 @@ Public Class frmVartnuk
 
     Private Sub SaveData()
         Dim str As String
-        Dim varGram, varTaluka, varDistrict As String
-        varGram = frmSplash.lblGram.Text
-        varTaluka = frmSplash.lblTaluka.Text
-        varDistrict = frmSplash.lblDistrict.Text
-        Dim varGP, varGPTaluka, varGPDistrict As String
-        varGP = CheckFieldData("tblDakhlaGP", "DakhlaGP", "")
-        varGPTaluka = CheckFieldData("tblDakhlaGP", "DakhlaTaluka", "")
-        varGPDistrict = CheckFieldData("tblDakhlaGP", "DakhlaDistrict", "")
         If EditMode = False Then
-            str = "insert into tblVartnuk(VartnukID,VartnukRegDAte,VartnukAppName1,VartnukAppName2,VartnukAppAdhar1,VartnukAppAdhar2,VartnukVillage1,VartnukVillage2,VartnukGram1,VartnukGram2,VartnukTaluka1,VartnukTaluka2,VartnukDist1,VartnukDist2)values(@tmpVartnukID,@tmpVartnukRegDAte,@tmpVartnukAppName1,@tmpVartnukAppName2,@tmpVartnukAppAdhar1,@tmpVartnukAppAdhar2,@tmpVartnukVillage1,@tmpVartnukVillage2,@tmpVartnukGram1,@tmpVartnukGram2,@tmpVartnukTaluka1,@tmpVartnukTaluka2,@tmpVartnukDist1,@tmpVartnukDist2)"
+            str = "insert into tblVartnuk(VartnukID,VartnukRegDAte,VartnukAppName1,VartnukAppName2,VartnukAppAdhar1,VartnukAppAdhar2,VartnukVillage1,VartnukVillage2)values(@tmpVartnukID,@tmpVartnukRegDAte,@tmpVartnukAppName1,@tmpVartnukAppName2,@tmpVartnukAppAdhar1,@tmpVartnukAppAdhar2,@tmpVartnukVillage1,@tmpVartnukVillage2)"
         Else
-            str = "Update tblVartnuk set VartnukID=@tmpVartnukID,VartnukRegDAte=@tmpVartnukRegDAte,VartnukAppName1=@tmpVartnukAppName1,VartnukAppName2=@tmpVartnukAppName2,VartnukAppAdhar1=@tmpVartnukAppAdhar1,VartnukAppAdhar2=@tmpVartnukAppAdhar2,VartnukVillage1=@tmpVartnukVillage1,VartnukVillage2=@tmpVartnukVillage2,VartnukGram1=@tmpVartnukGram1,VartnukGram2=@tmpVartnukGram2,VartnukTaluka1=@tmpVartnukTaluka1,VartnukTaluka2=@tmpVartnukTaluka2,VartnukDist1=@tmpVartnukDist1,VartnukDist2=@tmpVartnukDist2 where ID=" & CInt(lstID.Text) & ""
+            str = "Update tblVartnuk set VartnukID=@tmpVartnukID,VartnukRegDAte=@tmpVartnukRegDAte,VartnukAppName1=@tmpVartnukAppName1,VartnukAppName2=@tmpVartnukAppName2,VartnukAppAdhar1=@tmpVartnukAppAdhar1,VartnukAppAdhar2=@tmpVartnukAppAdhar2,VartnukVillage1=@tmpVartnukVillage1,VartnukVillage2=@tmpVartnukVillage2 where ID=" & CInt(lstID.Text) & ""
         End If
         Call ConnectToDatabase()
         Dim cmd As New OleDb.OleDbCommand(str, cnn)
@@ -92,12 +84,6 @@ Public Class frmVartnuk
             .Add(New OleDb.OleDbParameter("@tmpVartnukAppAdhar2", txtAdhar2.Text))
             .Add(New OleDb.OleDbParameter("@tmpVartnukVillage1", cmbPlace1.Text))
             .Add(New OleDb.OleDbParameter("@tmpVartnukVillage2", cmbPlace2.Text))
-            .Add(New OleDb.OleDbParameter("@tmpVartnukGram1", varGram))
-            .Add(New OleDb.OleDbParameter("@tmpVartnukGram2", varGP))
-            .Add(New OleDb.OleDbParameter("@tmpVartnukTaluka1", varTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpVartnukTaluka2", varGPTaluka))
-            .Add(New OleDb.OleDbParameter("@tmpVartnukDist1", varDistrict))
-            .Add(New OleDb.OleDbParameter("@tmpVartnukDist2", varGPDistrict))
         End With
         cmd.ExecuteNonQuery()
     End Sub
@@ -105,7 +91,7 @@ Public Class frmVartnuk
     Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         ' frmReport copies the columns by position into dsIndex.tblToilet (FillVartnukDakhla), so they are
         ' listed in that table's order. The record printed is the one last picked in lstName.
-        lblSql.Text = "Select ID,VartnukID,VartnukRegDAte,VartnukAppName1,VartnukAppName2,VartnukAppAdhar1,VartnukAppAdhar2,VartnukVillage1,VartnukVillage2,VartnukGram1,VartnukGram2,VartnukTaluka1,VartnukTaluka2,VartnukDist1,VartnukDist2 from tblVartnuk where ID=" & lblID.Text & ""
+        lblSql.Text = "Select ID,VartnukID,VartnukRegDAte,VartnukAppName1,VartnukAppName2,VartnukAppAdhar1,VartnukAppAdhar2,VartnukVillage1,VartnukVillage2 from tblVartnuk where ID=" & lblID.Text & ""
         ReportMode = "Vartnuk"
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False

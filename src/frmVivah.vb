@@ -81,6 +81,7 @@ Public Class frmVivah
 
     Private Sub SaveData()
         Dim str As String
+        ' The GP, taluka and district are kept with the row, in Marathi and in English.
         Dim varGram, varTaluka, varDistrict As String
         varGram = frmSplash.lblGram.Text
         varTaluka = frmSplash.lblTaluka.Text
