@@ -1,0 +1,151 @@
+Imports System.Reflection
+
+''' <summary>
+''' The certificates, run as a user runs them: start from frmSplash, MDI › CERTIFICATES, click the
+''' certificate in the side menu, New, type the applicant, Save, Print; the entry must be in its
+''' list and frmReport must show it. One test per family of certificates.
+''' </summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class CertificateTests
+    ' The program's default form instances (My.Forms) and its global module are Friend to it, so
+    ' the tests reach them by reflection.
+    Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmCertificate).Assembly
+    ' Message boxes are modal; this closes each one as soon as it shows. Forms, default instances
+    ' and timers belong to a thread, so each test thread gets its own.
+    <ThreadStatic> Shared closer As Timer
+
+    Shared Function DefaultForm(name As String) As Form
+        Dim forms As Object = App.GetType("EGramsevakPro.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType.GetProperty(name).GetValue(forms), Form)
+    End Function
+
+    Shared Function Module1(name As String, ParamArray args As Object()) As Object
+        Return App.GetType("EGramsevakPro.Module1").GetMethod(name).Invoke(Nothing, args)
+    End Function
+
+    Shared Function Find(f As Control, name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>Starts the program on this test's thread, unless it already runs there.</summary>
+    <SetUp>
+    Public Sub StartProgram()
+        If closer Is Nothing Then
+            closer = New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
+                                            f.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+        End If
+        If DefaultForm("MDI").Visible Then Return
+        ' The database is made beside the program from its SQL, as the build does.
+        Dim db As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppData.accdb")
+        If Not IO.File.Exists(db) Then
+            Dim sql As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/Database/AppData.sql"))
+            Process.Start("sh", "-c ""sqlite3 '" & db & "' < '" & sql & "'""").WaitForExit()
+        End If
+        Dim splash As Form = DefaultForm("frmSplash")
+        splash.Show()
+        ' Two villages with their English names, and the GP's English names, if none are set.
+        Dim gram As String = Module1("EncodeString", Find(splash, "lblGram").Text).ToString
+        If CInt(Module1("CheckTotalRecords", "Select * from tblVillageEnglish", "tblVillageEnglish")) = 0 Then
+            Dim villages = {"सावरगाव", "पिंपरी"}, english = {"Savargaon", "Pimpri"}
+            For i = 0 To 1
+                Module1("ModifyData", "insert into tblVillageMaster(Village_ID,Village_Name,Village_Gram) values (" & i + 1 & ",'" & Module1("EncodeString", villages(i)).ToString.Replace("'", "''") & "','" & gram.Replace("'", "''") & "')")
+                Module1("ModifyData", "insert into tblVillageEnglish(VillageNo,VillageName) values (" & i & ",'" & english(i) & "')")
+            Next
+        End If
+        If Module1("CheckFieldData", "tblDakhlaGP", "DakhlaGP", "").ToString = "" Then
+            Module1("ModifyData", "insert into tblDakhlaGP(DakhlaGP,DakhlaTaluka,DakhlaDistrict) values ('Savargaon','Akola','Akola')")
+        End If
+        CType(Find(splash, "btnStart"), Button).PerformClick()
+    End Sub
+
+    ''' <summary>MDI › CERTIFICATES, then a click on the certificate's label in the side menu.</summary>
+    Shared Function OpenCertificate(label As String, form As String) As Form
+        Dim mdi As Form = DefaultForm("MDI")
+        mdi.Controls.OfType(Of MenuStrip).First.Items.Find("ToolStripMenuItem6", True)(0).PerformClick()
+        Dim item As Control = Find(DefaultForm("frmCertificate"), label)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
+        Dim frm As Form = DefaultForm(form)
+        Assert.That(frm.Visible AndAlso frm.MdiParent Is mdi, form & " opens inside MDI")
+        Return frm
+    End Function
+
+    ''' <summary>Print, then check frmReport is up with a report in its viewer, and close it.</summary>
+    Shared Sub PrintShows(frm As Form, mode As String)
+        CType(Find(frm, "btnPrint"), Button).PerformClick()
+        Assert.That(App.GetType("EGramsevakPro.Module1").GetField("ReportMode").GetValue(Nothing), [Is].EqualTo(mode))
+        Dim report As Form = DefaultForm("frmReport")
+        Try
+            Assert.That(report.Visible, frm.Name & ": frmReport shows")
+            Assert.That(CallByName(Find(report, "CrystalReportViewer1"), "ReportSource", CallType.Get), [Is].Not.Null, frm.Name & ": the viewer has the report")
+        Finally
+            report.Close()
+        End Try
+    End Sub
+
+    ''' <summary>New, type every field, Save: the entry is saved, listed and picked.</summary>
+    Shared Sub NewAndSave(frm As Form, table As String)
+        Dim before As Integer = CInt(Module1("CheckTotalRecords", "Select * from " & table, table))
+        Dim fees As Integer = CInt(Module1("CheckTotalRecords", "Select * from tblDakhlaRegister", "tblDakhlaRegister"))
+        CType(Find(frm, "btnNEw"), Button).PerformClick()
+        For Each tb In Find(frm, "Panel1").Controls.OfType(Of TextBox).Where(Function(t) t.Name <> "txtID")
+            tb.Text = frm.Name & " " & tb.Name
+        Next
+        CType(Find(frm, "btnSave"), Button).PerformClick()
+        Assert.That(CInt(Module1("CheckTotalRecords", "Select * from " & table, table)), [Is].EqualTo(before + 1), frm.Name & " saves a row")
+        Assert.That(CInt(Module1("CheckTotalRecords", "Select * from tblDakhlaRegister", "tblDakhlaRegister")), [Is].EqualTo(fees + 1), frm.Name & " logs its fee in the register")
+        Dim lstName = CType(Find(frm, "lstName"), ListBox)
+        Assert.That(lstName.Items.Count, [Is].EqualTo(before + 1))
+        Assert.That(lstName.SelectedIndex, [Is].EqualTo(before), frm.Name & " picks the new entry")
+        Assert.That(lstName.Text, Does.StartWith(frm.Name))
+    End Sub
+
+    Shared Sub Certificate(label As String, form As String, table As String, mode As String)
+        Dim frm As Form = OpenCertificate(label, form)
+        NewAndSave(frm, table)
+        PrintShows(frm, mode)
+        CType(Find(frm, "btnExit"), Button).PerformClick()
+    End Sub
+
+    <Test>
+    Public Sub PersonCertificatesPrintThroughTheirFillRoutines()
+        Certificate("Label14", "frmWidow", "tblWidow", "Widow")
+        Certificate("Label6", "FrmLatrinDakhla", "tblToilet", "Toilet")
+        Certificate("Label2", "frmNoDues", "tblNoDues", "NoDues")
+        Certificate("Label9", "frmNiradhar", "tblNiradhar", "Niradhar")
+        Certificate("Label10", "frmVartnuk", "tblVartnuk", "Vartnuk")
+    End Sub
+
+    <Test>
+    Public Sub MarriageCertificatePrints()
+        Certificate("Label8", "frmVivah", "tblVivahNondani", "Vivah")
+    End Sub
+
+    <Test>
+    Public Sub CertificatesWithTheirOwnReportPrint()
+        Certificate("lblRahiwashiDakhala", "frmRahiwashiDakhala", "tblRahiwashi", "Rahiwashi")
+        Certificate("Label5", "frmDaridryaDakhla", "tblDaridrya", "Daridrya")
+        Certificate("Label7", "frmElectrictMeter", "tblElectrict", "Electrict")
+        Certificate("Label13", "frmNoLabh", "tblLabh", "NoLabh")
+        Certificate("Label11", "frmLivingCert", "tblLivingCert", "LivingCert")
+        Certificate("Label12", "frmJanmAnu", "tblJanmAnu", "JanmAnu")
+        Certificate("Label16", "frmBerojgar", "tblBerojgar", "Berojgar")
+    End Sub
+
+    <Test>
+    Public Sub ReceiptPrintsTheFeeOfASavedCertificate()
+        Dim frm As Form = OpenCertificate("Label14", "frmWidow")
+        NewAndSave(frm, "tblWidow")
+        CType(Find(frm, "btnExit"), Button).PerformClick()
+        Dim receipt As Form = OpenCertificate("Label17", "frmReceipt")
+        Dim lstName = CType(Find(receipt, "lstName"), ListBox)
+        lstName.SelectedIndex = lstName.Items.Count - 1
+        Assert.That(lstName.Text, [Is].EqualTo("frmWidow txtAppName1"), "the register lists the saved certificate")
+        PrintShows(receipt, "Receipt")
+        CType(Find(receipt, "btnExit"), Button).PerformClick()
+    End Sub
+End Class
