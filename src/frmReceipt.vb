@@ -8,8 +8,8 @@ Public Class frmReceipt
         ' All three lists are filled by the same ordered query, so one index points to the same row
         ' in each.
         Dim str As String = "Select * from tblDakhlaRegister order by id asc"
-        Call AddItemsToListBox(str, lstName, "DakhlaName")
-        Call AddItemsToListBox(str, lstCode, "DakhlaNo")
+        Call AddItemsToListBox(str, lstName, "RegName")
+        Call AddItemsToListBox(str, lstCode, "RegDakhlaNo")
         Call AddItemsToListBox(str, lstID, "id")
     End Sub
 

@@ -7,8 +7,8 @@ Imports System.Reflection
 ''' </summary>
 <TestFixture, Apartment(Threading.ApartmentState.STA)>
 Public Class CertificateTests
-    ' The program's default form instances (My.Forms) and its global module are Friend to it, so
-    ' the tests reach them by reflection.
+    ' The program's default form instances (My.Forms) are Friend to it, so the tests reach them by
+    ' reflection.
     Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmCertificate).Assembly
     ' Message boxes are modal; this closes each one as soon as it shows. Forms, default instances
     ' and timers belong to a thread, so each test thread gets its own.
@@ -17,10 +17,6 @@ Public Class CertificateTests
     Shared Function DefaultForm(name As String) As Form
         Dim forms As Object = App.GetType("EGramsevakPro.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
         Return CType(forms.GetType.GetProperty(name).GetValue(forms), Form)
-    End Function
-
-    Shared Function Module1(name As String, ParamArray args As Object()) As Object
-        Return App.GetType("EGramsevakPro.Module1").GetMethod(name).Invoke(Nothing, args)
     End Function
 
     Shared Function Find(f As Control, name As String) As Control
@@ -40,26 +36,18 @@ Public Class CertificateTests
             closer.Start()
         End If
         If DefaultForm("MDI").Visible Then Return
-        ' The database is made beside the program from its SQL, as the build does.
-        Dim db As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "AppData.accdb")
-        If Not IO.File.Exists(db) Then
-            Dim sql As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../src/Database/AppData.sql"))
-            Process.Start("sh", "-c ""sqlite3 '" & db & "' < '" & sql & "'""").WaitForExit()
-        End If
+        ' Two villages of the panchayat with their English names, and the panchayat's English names,
+        ' as frmAddVillages and frmSetEnglishDetails keep them.
+        Dim dir As String = TestDatabase.Fresh()
+        Dim gram As String = EGramsevakPro.EncodeString(EGramsevakPro.CheckFieldData("tblGPSetting", "GP_Gram", " where ID=1"))
+        Dim villages = {"सावरगाव", "पिंपरी"}, english = {"Savargaon", "Pimpri"}
+        For i = 0 To 1
+            TestDatabase.Exec(dir, "insert into tblVillageMaster(Village_ID,Village_Name,Village_Gram) values (" & i + 1 & ",'" & EGramsevakPro.EncodeString(villages(i)).Replace("'", "''") & "','" & gram.Replace("'", "''") & "')")
+            TestDatabase.Exec(dir, "insert into tblVillageEnglish(VillageNo,VillageName) values (" & i & ",'" & english(i) & "')")
+        Next
+        TestDatabase.Exec(dir, "update tblDakhlaGP set DakhlaGP='Savargaon',DakhlaTaluka='Akola',DakhlaDistrict='Akola'")
         Dim splash As Form = DefaultForm("frmSplash")
         splash.Show()
-        ' Two villages with their English names, and the GP's English names, if none are set.
-        Dim gram As String = Module1("EncodeString", Find(splash, "lblGram").Text).ToString
-        If CInt(Module1("CheckTotalRecords", "Select * from tblVillageEnglish", "tblVillageEnglish")) = 0 Then
-            Dim villages = {"सावरगाव", "पिंपरी"}, english = {"Savargaon", "Pimpri"}
-            For i = 0 To 1
-                Module1("ModifyData", "insert into tblVillageMaster(Village_ID,Village_Name,Village_Gram) values (" & i + 1 & ",'" & Module1("EncodeString", villages(i)).ToString.Replace("'", "''") & "','" & gram.Replace("'", "''") & "')")
-                Module1("ModifyData", "insert into tblVillageEnglish(VillageNo,VillageName) values (" & i & ",'" & english(i) & "')")
-            Next
-        End If
-        If Module1("CheckFieldData", "tblDakhlaGP", "DakhlaGP", "").ToString = "" Then
-            Module1("ModifyData", "insert into tblDakhlaGP(DakhlaGP,DakhlaTaluka,DakhlaDistrict) values ('Savargaon','Akola','Akola')")
-        End If
         CType(Find(splash, "btnStart"), Button).PerformClick()
     End Sub
 
@@ -77,7 +65,7 @@ Public Class CertificateTests
     ''' <summary>Print, then check frmReport is up with a report in its viewer, and close it.</summary>
     Shared Sub PrintShows(frm As Form, mode As String)
         CType(Find(frm, "btnPrint"), Button).PerformClick()
-        Assert.That(App.GetType("EGramsevakPro.Module1").GetField("ReportMode").GetValue(Nothing), [Is].EqualTo(mode))
+        Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo(mode))
         Dim report As Form = DefaultForm("frmReport")
         Try
             Assert.That(report.Visible, frm.Name & ": frmReport shows")
@@ -89,15 +77,15 @@ Public Class CertificateTests
 
     ''' <summary>New, type every field, Save: the entry is saved, listed and picked.</summary>
     Shared Sub NewAndSave(frm As Form, table As String)
-        Dim before As Integer = CInt(Module1("CheckTotalRecords", "Select * from " & table, table))
-        Dim fees As Integer = CInt(Module1("CheckTotalRecords", "Select * from tblDakhlaRegister", "tblDakhlaRegister"))
+        Dim before As Integer = EGramsevakPro.CheckTotalRecords("Select * from " & table, table)
+        Dim fees As Integer = EGramsevakPro.CheckTotalRecords("Select * from tblDakhlaRegister", "tblDakhlaRegister")
         CType(Find(frm, "btnNEw"), Button).PerformClick()
         For Each tb In Find(frm, "Panel1").Controls.OfType(Of TextBox).Where(Function(t) t.Name <> "txtID")
             tb.Text = frm.Name & " " & tb.Name
         Next
         CType(Find(frm, "btnSave"), Button).PerformClick()
-        Assert.That(CInt(Module1("CheckTotalRecords", "Select * from " & table, table)), [Is].EqualTo(before + 1), frm.Name & " saves a row")
-        Assert.That(CInt(Module1("CheckTotalRecords", "Select * from tblDakhlaRegister", "tblDakhlaRegister")), [Is].EqualTo(fees + 1), frm.Name & " logs its fee in the register")
+        Assert.That(EGramsevakPro.CheckTotalRecords("Select * from " & table, table), [Is].EqualTo(before + 1), frm.Name & " saves a row")
+        Assert.That(EGramsevakPro.CheckTotalRecords("Select * from tblDakhlaRegister", "tblDakhlaRegister"), [Is].EqualTo(fees + 1), frm.Name & " logs its fee in the register")
         Dim lstName = CType(Find(frm, "lstName"), ListBox)
         Assert.That(lstName.Items.Count, [Is].EqualTo(before + 1))
         Assert.That(lstName.SelectedIndex, [Is].EqualTo(before), frm.Name & " picks the new entry")
