@@ -326,6 +326,215 @@ CREATE TABLE tblGhasaraMaster (
     Ghasara_Value2              DOUBLE
 );
 
+-- The certificate forms' tables (frmWidow, frmVivah, FrmLatrinDakhla, ... frmJanmAnu).
+-- frmWidow (विधवा असल्याचा दाखला)
+CREATE TABLE tblWidow (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    WidID                       INTEGER,  -- app-assigned certificate number
+    WidRegDAte                  DATETIME,
+    WidAppName1                 TEXT,
+    WidAppName2                 TEXT,
+    WidPatiName1                TEXT,
+    WidPatiName2                TEXT,
+    WidAppAdhar1                TEXT,
+    WidAppAdhar2                TEXT,
+    WidVillage1                 TEXT,
+    WidVillage2                 TEXT,
+    WidGram1                    TEXT,
+    WidGram2                    TEXT,
+    WidTaluka1                  TEXT,
+    WidTaluka2                  TEXT,
+    WidDist1                    TEXT,
+    WidDist2                    TEXT,
+    WidIsDeleted                YESNO NOT NULL DEFAULT 0  -- typed DataSet only
+);
+
+-- FrmLatrinDakhla (शौचालय दाखला)
+CREATE TABLE tblToilet (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    ToiletID                    INTEGER,  -- app-assigned certificate number
+    ToiletRegDAte               DATETIME,
+    ToiletAppName1              TEXT,
+    ToiletAppName2              TEXT,
+    ToiletAppAdhar1             TEXT,
+    ToiletAppAdhar2             TEXT,
+    ToiletVillage1              TEXT,
+    ToiletVillage2              TEXT
+);
+
+-- frmNoDues (थकबाकी नसल्याचा दाखला)
+CREATE TABLE tblNoDues (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    NoDuesID                    INTEGER,  -- app-assigned certificate number
+    NoDuesRegDAte               DATETIME,
+    NoDuesAppName1              TEXT,
+    NoDuesAppName2              TEXT,
+    NoDuesAppAdhar1             TEXT,
+    NoDuesAppAdhar2             TEXT,
+    NoDuesVillage1              TEXT,
+    NoDuesVillage2              TEXT
+);
+
+-- frmNiradhar (निराधार दाखला)
+CREATE TABLE tblNiradhar (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    NiradharID                  INTEGER,  -- app-assigned certificate number
+    NiradharRegDAte             DATETIME,
+    NiradharAppName1            TEXT,
+    NiradharAppName2            TEXT,
+    NiradharAppAdhar1           TEXT,
+    NiradharAppAdhar2           TEXT,
+    NiradharVillage1            TEXT,
+    NiradharVillage2            TEXT
+);
+
+-- frmVartnuk (चांगल्या वर्तणुकीचा दाखला)
+CREATE TABLE tblVartnuk (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    VartnukID                   INTEGER,  -- app-assigned certificate number
+    VartnukRegDAte              DATETIME,
+    VartnukAppName1             TEXT,
+    VartnukAppName2             TEXT,
+    VartnukAppAdhar1            TEXT,
+    VartnukAppAdhar2            TEXT,
+    VartnukVillage1             TEXT,
+    VartnukVillage2             TEXT
+);
+
+-- frmLivingCert (हयातीचा दाखला)
+CREATE TABLE tblLivingCert (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    LivingID                    INTEGER,  -- app-assigned certificate number
+    LivingRegDAte               DATETIME,
+    LivingAppName1              TEXT,
+    LivingAppName2              TEXT,
+    LivingAppAdhar1             TEXT,
+    LivingAppAdhar2             TEXT,
+    LivingVillage1              TEXT,
+    LivingVillage2              TEXT
+);
+
+-- frmBerojgar (बेरोजगाराचा दाखला)
+CREATE TABLE tblBerojgar (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    BerojgarID                  INTEGER,  -- app-assigned certificate number
+    BerojgarRegDAte             DATETIME,
+    BerojgarAppName1            TEXT,
+    BerojgarAppName2            TEXT,
+    BerojgarAppAdhar1           TEXT,
+    BerojgarAppAdhar2           TEXT,
+    BerojgarVillage1            TEXT,
+    BerojgarVillage2            TEXT
+);
+
+-- frmDaridryaDakhla (दारिद्र्य रेषेखालील दाखला)
+CREATE TABLE tblDaridrya (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    DaridryaID                  INTEGER,  -- app-assigned certificate number
+    DaridryaRegDAte             DATETIME,
+    DaridryaAppName1            TEXT,
+    DaridryaAppName2            TEXT,
+    DaridryaAppAdhar1           TEXT,
+    DaridryaAppAdhar2           TEXT,
+    DaridryaVillage1            TEXT,
+    DaridryaVillage2            TEXT
+);
+
+-- frmRahiwashiDakhala (रहिवासी दाखला)
+CREATE TABLE tblRahiwashi (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    RahiwashiID                 INTEGER,  -- app-assigned certificate number
+    RahiwashiRegDAte            DATETIME,
+    RahiwashiAppName1           TEXT,
+    RahiwashiAppName2           TEXT,
+    RahiwashiAddress1           TEXT,
+    RahiwashiAddress2           TEXT,
+    RahiwashiAppAdhar1          TEXT,
+    RahiwashiAppAdhar2          TEXT,
+    RahiwashiVillage1           TEXT,
+    RahiwashiVillage2           TEXT
+);
+
+-- frmElectrictMeter (ना हरकत प्रमाणपत्र)
+CREATE TABLE tblElectrict (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    ElectrictID                 INTEGER,  -- app-assigned certificate number
+    ElectrictRegDAte            DATETIME,
+    ElectrictAppName1           TEXT,
+    ElectrictAppName2           TEXT,
+    ElectrictPropertyNo         TEXT,
+    ElectrictAppAdhar1          TEXT,
+    ElectrictAppAdhar2          TEXT,
+    ElectrictVillage1           TEXT,
+    ElectrictVillage2           TEXT
+);
+
+-- frmNoLabh (लाभ न घेतल्याचे प्रमाणपत्र)
+CREATE TABLE tblLabh (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    LabhID                      INTEGER,  -- app-assigned certificate number
+    LabhRegDAte                 DATETIME,
+    LabhAppName1                TEXT,
+    LabhAppName2                TEXT,
+    LabhYojana1                 TEXT,
+    LabhYojana2                 TEXT,
+    LabhAppAdhar1               TEXT,
+    LabhAppAdhar2               TEXT,
+    LabhVillage1                TEXT,
+    LabhVillage2                TEXT
+);
+
+-- frmJanmAnu (जन्म/मृत्यू अनुपलब्धता)
+CREATE TABLE tblJanmAnu (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    JanmAnuID                   INTEGER,  -- app-assigned certificate number
+    JanmAnuRegDAte              DATETIME,
+    JanmAnuAppName1             TEXT,
+    JanmAnuAppName2             TEXT,
+    JanmAnuGhatana1             TEXT,
+    JanmAnuGhatana2             TEXT,
+    JanmAnuGhatanaDate          DATETIME,
+    JanmAnuAppAdhar1            TEXT,
+    JanmAnuAppAdhar2            TEXT,
+    JanmAnuVillage1             TEXT,
+    JanmAnuVillage2             TEXT
+);
+
+-- frmVivah (विवाहाचा दाखला)
+CREATE TABLE tblVivahNondani (
+    ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
+    VivahID                     INTEGER,  -- app-assigned certificate number
+    VivahRegDate                DATETIME,
+    VivahGao1                   TEXT,
+    VivahGao2                   TEXT,
+    VivahPatiName1              TEXT,
+    VivahPatiName2              TEXT,
+    VivahPatiAdhar1             TEXT,
+    VivahPatiAdhar2             TEXT,
+    VivahPatiAddress1           TEXT,
+    VivahPatiAddress2           TEXT,
+    VivahPAtniName1             TEXT,
+    VivahPAtniName2             TEXT,
+    VivahPatniAdhar1            TEXT,
+    VivahPatniAdhar2            TEXT,
+    VivahPatniAddress1          TEXT,
+    VivahPatniAddress2          TEXT,
+    VivahDate                   DATETIME,
+    VivahKhandNo                TEXT,
+    VivahSrNo                   TEXT,
+    VivahPlace1                 TEXT,
+    VivahPlace2                 TEXT,
+    VivahShera1                 TEXT,
+    VivahShera2                 TEXT,
+    VivahGram                   TEXT,
+    VivahGramEng                TEXT,
+    VivahTaluka                 TEXT,
+    VivahTalukaEng              TEXT,
+    VivahDistrict               TEXT,
+    VivahDistrictEng            TEXT,
+    VivahIsDeleted              YESNO NOT NULL DEFAULT 0  -- typed DataSet only
+);
+
 -- The panchayat's identity that frmSplash shows and frmUpdateGPSetting edits (single row, ID = 1).
 CREATE TABLE tblGPSetting (
     ID                          INTEGER PRIMARY KEY,
