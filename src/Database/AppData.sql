@@ -535,6 +535,21 @@ CREATE TABLE tblVivahNondani (
     VivahIsDeleted              YESNO NOT NULL DEFAULT 0  -- typed DataSet only
 );
 
+-- Ownership transfers (frmFerfar), listed by frmFerfarRegister.
+CREATE TABLE tblFerfar (
+    Ferfar_ID                   INTEGER,   -- app-assigned: row count + 1
+    Ferfar_Date                 DATETIME,
+    Ferfar_AppID                INTEGER,   -- tblApplicationNew.id
+    Ferfar_Village              TEXT,
+    Ferfar_SrNo                 TEXT,
+    Ferfar_PropertyNo           TEXT,
+    Ferfar_OldName              TEXT,
+    Ferfar_OldWifeName          TEXT,
+    Ferfar_NewName              TEXT,
+    Ferfar_NewWifeName          TEXT,
+    Ferfar_Reason               TEXT
+);
+
 -- The panchayat's identity that frmSplash shows and frmUpdateGPSetting edits (single row, ID = 1).
 CREATE TABLE tblGPSetting (
     ID                          INTEGER PRIMARY KEY,
