@@ -171,7 +171,7 @@ Partial Public Class MDI
             Exit Sub
         Else
             If cmbNamunaType.SelectedIndex = 1 Then
-                SqlForDirect = "Select App_SrNo,App_Name,App_7,App_PendingGharpatti,App_17_Total1,App_TotalGharpatti,App_PendingDiwabatti,App_18_Total1,App_TotalDiwabatti,App_PendingHelthTax,App_19_Total1,App_TotalHelthTax,App_PendingPanipatti,App_19_Total1,App_TotalPanipatti,App_TotalGrossTax from tblApplicationNEw where App_Village=@varVillage order by App_SrNo asc"
+                SqlForDirect = "Select App_SrNo,App_Name,App_7,App_PendingGharpatti,App_17_Total1,App_TotalGharpatti,App_PendingDiwabatti,App_18_Total1,App_TotalDiwabatti,App_PendingHelthTax,App_19_Total1,App_TotalHelthTax,App_PendingPanipatti,App_20_Total1,App_TotalPanipatti,App_TotalGrossTax from tblApplicationNEw where App_Village=@varVillage order by App_SrNo asc"
                 ReportMode = "Namuna9 D"
                 frmReport.MdiParent = Me
                 frmReport.Dock = DockStyle.Fill
@@ -305,7 +305,7 @@ Partial Public Class MDI
             Exit Sub
         Else
             If cmbNamunaType.SelectedIndex = 1 Then
-                SqlForDirect = "Select App_SrNo,App_Name,App_7,App_PendingGharpatti,App_17_Total1,App_TotalGharpatti,App_PendingDiwabatti,App_18_Total1,App_TotalDiwabatti,App_PendingHelthTax,App_19_Total1,App_TotalHelthTax,App_PendingPanipatti,App_19_Total1,App_TotalPanipatti,App_TotalGrossTax from tblApplicationNEw where App_Name like '%" & Replace(txtSerch.Text, "'", "''") & "%' and App_Gram='" & Replace(varGram, "'", "''") & "' order by App_SrNo asc"
+                SqlForDirect = "Select App_SrNo,App_Name,App_7,App_PendingGharpatti,App_17_Total1,App_TotalGharpatti,App_PendingDiwabatti,App_18_Total1,App_TotalDiwabatti,App_PendingHelthTax,App_19_Total1,App_TotalHelthTax,App_PendingPanipatti,App_20_Total1,App_TotalPanipatti,App_TotalGrossTax from tblApplicationNEw where App_Name like '%" & Replace(txtSerch.Text, "'", "''") & "%' and App_Gram='" & Replace(varGram, "'", "''") & "' order by App_SrNo asc"
                 ReportMode = "Namuna9 D"
                 frmReport.MdiParent = Me
                 frmReport.Dock = DockStyle.Fill
@@ -358,8 +358,8 @@ Partial Public Class MDI
     End Sub
 
     Private Sub REPORTSToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles REPORTSToolStripMenuItem.Click
-
-
+        ' The quick view of Namuna 8/9/9-K (pnlSearch) opens and closes with the REPORTS menu.
+        pnlSearch.Visible = Not pnlSearch.Visible
     End Sub
 
     Private Sub इडकसयदToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles इडकसयदToolStripMenuItem.Click
