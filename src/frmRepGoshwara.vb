@@ -80,10 +80,10 @@ Public Class frmRepGoshwara
         dg1.Columns("App_21_total1").HeaderText = "एकूण कर"
         Dim Total As Double = 0
         For Each row As DataGridViewRow In dg1.Rows
-            ' Index 6 is App_20_total1_1, the special water tax, by its place in strSQL1's select
-            ' list. Reordering those columns changes what gets summed. Example: three rows of 100,
+            ' Index 8 is App_21_total1, the total tax, by its place in strSQL1's select list.
+            ' Reordering those columns changes what gets summed. Example: three rows of 100,
             ' 0 and 250 give 350.
-            Total += row.Cells(6).Value
+            Total += row.Cells(8).Value
         Next
         txtTotal.Text = Total
         dg1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
