@@ -33,11 +33,17 @@ Public Class frmburndata
             ' (0-59) of the current time.
             CDNAme1 = DateTime.Now.Day & DateTime.Now.Month & DateTime.Now.Year & " " & DateTime.Now.TimeOfDay.Seconds.ToString
         End If
-        ' Relative path, so the folder lands under the current working directory; an existing
-        ' folder is left as is.
-        Directory.CreateDirectory("DataBurning\" & CDNAme1)
+        ' The data goes to the folder EGRAMSEVAK_BURN_DIR names on this machine, or else to
+        ' DataBurning\<name> beside the program; an existing folder is left as is.
+        Dim BurnDir As String = Environment.GetEnvironmentVariable("EGRAMSEVAK_BURN_DIR")
+        If BurnDir = "" Then BurnDir = Path.Combine(Application.StartupPath, "DataBurning", CDNAme1)
+        Directory.CreateDirectory(BurnDir)
 
-        FileCopy("AppData.accdb", "c:\abc.accdb")
+        ' The database is copied closed, from where the program keeps it (|DataDirectory|).
+        DisconnectDatabase()
+        Dim DataDir As String = CStr(AppDomain.CurrentDomain.GetData("DataDirectory"))
+        If DataDir = "" Then DataDir = Application.StartupPath
+        FileCopy(Path.Combine(DataDir, "AppData.accdb"), Path.Combine(BurnDir, "abc.accdb"))
 
 
         MsgBox(" ")
