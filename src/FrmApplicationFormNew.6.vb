@@ -634,7 +634,7 @@ Partial Public Class FrmApplicationFormNew
     ''' Starts a new entry: clears the form, restores defaults, enables Save and image saving, and
     ''' puts focus on the name box.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         lstCode.SelectedIndex = -1
         cmbsr.SelectedIndex = -1
         cmbList.SelectedIndex = -1
