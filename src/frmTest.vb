@@ -1,0 +1,3 @@
+Public Class frmTest
+
+End Class
