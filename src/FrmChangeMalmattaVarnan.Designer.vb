@@ -43,6 +43,7 @@ Partial Class FrmChangeMalmattaVarnan
         '
         'Label2
         '
+        Me.Label2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(12, 52)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(140, 24)
@@ -61,6 +62,7 @@ Partial Class FrmChangeMalmattaVarnan
         '
         'Label3
         '
+        Me.Label3.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(12, 92)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(140, 24)
@@ -77,6 +79,7 @@ Partial Class FrmChangeMalmattaVarnan
         '
         'btnChange
         '
+        Me.btnChange.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnChange.Location = New System.Drawing.Point(160, 140)
         Me.btnChange.Name = "btnChange"
         Me.btnChange.Size = New System.Drawing.Size(110, 36)
@@ -85,6 +88,7 @@ Partial Class FrmChangeMalmattaVarnan
         '
         'btnClose
         '
+        Me.btnClose.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(280, 140)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(110, 36)
@@ -95,7 +99,6 @@ Partial Class FrmChangeMalmattaVarnan
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(460, 220)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)

@@ -42,7 +42,7 @@ Public Class FrmChangeMalmattaVarnan
                 End If
             Next
             cmd = New OleDbCommand("Update tblApplicationNew set App_7=? where id=?", cnn)
-            cmd.Parameters.AddWithValue("@App_7", Join(lines, vbNewLine))
+            cmd.Parameters.AddWithValue("@App_7", String.Join(vbNewLine, lines))
             cmd.Parameters.AddWithValue("@tmpID", row("id"))
             cmd.ExecuteNonQuery()
         Next

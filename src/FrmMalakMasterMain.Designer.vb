@@ -53,6 +53,7 @@ Partial Class FrmMalakMasterMain
         '
         'Label2
         '
+        Me.Label2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(12, 52)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(130, 24)
@@ -61,6 +62,7 @@ Partial Class FrmMalakMasterMain
         '
         'cmbVillage
         '
+        Me.cmbVillage.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbVillage.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbVillage.FormattingEnabled = True
         Me.cmbVillage.Location = New System.Drawing.Point(150, 49)
@@ -70,6 +72,7 @@ Partial Class FrmMalakMasterMain
         '
         'lstCode
         '
+        Me.lstCode.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lstCode.FormattingEnabled = True
         Me.lstCode.Location = New System.Drawing.Point(12, 90)
         Me.lstCode.Name = "lstCode"
@@ -78,6 +81,7 @@ Partial Class FrmMalakMasterMain
         '
         'lstName
         '
+        Me.lstName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lstName.FormattingEnabled = True
         Me.lstName.Location = New System.Drawing.Point(74, 90)
         Me.lstName.Name = "lstName"
@@ -86,6 +90,7 @@ Partial Class FrmMalakMasterMain
         '
         'lstID
         '
+        Me.lstID.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lstID.FormattingEnabled = True
         Me.lstID.Visible = False
         Me.lstID.Location = New System.Drawing.Point(316, 90)
@@ -95,6 +100,7 @@ Partial Class FrmMalakMasterMain
         '
         'Label3
         '
+        Me.Label3.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(340, 94)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(200, 24)
@@ -103,6 +109,7 @@ Partial Class FrmMalakMasterMain
         '
         'txtMalakID
         '
+        Me.txtMalakID.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtMalakID.Location = New System.Drawing.Point(340, 120)
         Me.txtMalakID.Name = "txtMalakID"
         Me.txtMalakID.Size = New System.Drawing.Size(280, 28)
@@ -110,6 +117,7 @@ Partial Class FrmMalakMasterMain
         '
         'Label4
         '
+        Me.Label4.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Location = New System.Drawing.Point(340, 156)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(200, 24)
@@ -118,6 +126,7 @@ Partial Class FrmMalakMasterMain
         '
         'txtName
         '
+        Me.txtName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtName.Location = New System.Drawing.Point(340, 182)
         Me.txtName.Name = "txtName"
         Me.txtName.Size = New System.Drawing.Size(280, 28)
@@ -125,6 +134,7 @@ Partial Class FrmMalakMasterMain
         '
         'Label5
         '
+        Me.Label5.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Location = New System.Drawing.Point(340, 218)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(200, 24)
@@ -133,6 +143,7 @@ Partial Class FrmMalakMasterMain
         '
         'txtWifeName
         '
+        Me.txtWifeName.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtWifeName.Location = New System.Drawing.Point(340, 244)
         Me.txtWifeName.Name = "txtWifeName"
         Me.txtWifeName.Size = New System.Drawing.Size(280, 28)
@@ -140,6 +151,7 @@ Partial Class FrmMalakMasterMain
         '
         'Label6
         '
+        Me.Label6.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.Location = New System.Drawing.Point(340, 280)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(200, 24)
@@ -148,6 +160,7 @@ Partial Class FrmMalakMasterMain
         '
         'txtMobileNumber
         '
+        Me.txtMobileNumber.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtMobileNumber.Location = New System.Drawing.Point(340, 306)
         Me.txtMobileNumber.Name = "txtMobileNumber"
         Me.txtMobileNumber.Size = New System.Drawing.Size(280, 28)
@@ -155,6 +168,7 @@ Partial Class FrmMalakMasterMain
         '
         'btnNew
         '
+        Me.btnNew.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnNew.Location = New System.Drawing.Point(340, 352)
         Me.btnNew.Name = "btnNew"
         Me.btnNew.Size = New System.Drawing.Size(90, 36)
@@ -163,6 +177,7 @@ Partial Class FrmMalakMasterMain
         '
         'btnSave
         '
+        Me.btnSave.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSave.Location = New System.Drawing.Point(435, 352)
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Size = New System.Drawing.Size(90, 36)
@@ -171,6 +186,7 @@ Partial Class FrmMalakMasterMain
         '
         'btnClose
         '
+        Me.btnClose.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(530, 352)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(90, 36)
@@ -181,7 +197,6 @@ Partial Class FrmMalakMasterMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(640, 410)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)

@@ -48,6 +48,7 @@ Partial Class FrmSyncData
         '
         'lblStatus
         '
+        Me.lblStatus.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblStatus.Location = New System.Drawing.Point(12, 84)
         Me.lblStatus.Name = "lblStatus"
         Me.lblStatus.Size = New System.Drawing.Size(390, 24)
@@ -56,6 +57,7 @@ Partial Class FrmSyncData
         '
         'btnStart
         '
+        Me.btnStart.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnStart.Location = New System.Drawing.Point(150, 120)
         Me.btnStart.Name = "btnStart"
         Me.btnStart.Size = New System.Drawing.Size(130, 36)
@@ -64,6 +66,7 @@ Partial Class FrmSyncData
         '
         'btnClose
         '
+        Me.btnClose.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(290, 120)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(110, 36)
@@ -74,7 +77,6 @@ Partial Class FrmSyncData
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(420, 180)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.ProgressBar1)

@@ -39,6 +39,7 @@ Partial Class frmHelp
         '
         'lblVersion
         '
+        Me.lblVersion.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblVersion.Location = New System.Drawing.Point(12, 52)
         Me.lblVersion.Name = "lblVersion"
         Me.lblVersion.Size = New System.Drawing.Size(330, 24)
@@ -47,6 +48,7 @@ Partial Class frmHelp
         '
         'btnOK
         '
+        Me.btnOK.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnOK.Location = New System.Drawing.Point(232, 90)
         Me.btnOK.Name = "btnOK"
         Me.btnOK.Size = New System.Drawing.Size(110, 36)
@@ -57,7 +59,6 @@ Partial Class frmHelp
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
         Me.ClientSize = New System.Drawing.Size(360, 140)
         Me.Controls.Add(Me.Label1)

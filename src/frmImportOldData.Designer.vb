@@ -40,6 +40,7 @@ Partial Class frmImportOldData
         '
         'lblStatus
         '
+        Me.lblStatus.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblStatus.Location = New System.Drawing.Point(12, 52)
         Me.lblStatus.Name = "lblStatus"
         Me.lblStatus.Size = New System.Drawing.Size(390, 24)
@@ -48,6 +49,7 @@ Partial Class frmImportOldData
         '
         'btnImport
         '
+        Me.btnImport.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnImport.Location = New System.Drawing.Point(150, 90)
         Me.btnImport.Name = "btnImport"
         Me.btnImport.Size = New System.Drawing.Size(130, 36)
@@ -56,6 +58,7 @@ Partial Class frmImportOldData
         '
         'btnClose
         '
+        Me.btnClose.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(290, 90)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(110, 36)
@@ -66,7 +69,6 @@ Partial Class frmImportOldData
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(420, 150)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.lblStatus)

@@ -44,6 +44,7 @@ Partial Class frmModifyData
         '
         'Label2
         '
+        Me.Label2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(12, 52)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(130, 24)
@@ -52,6 +53,7 @@ Partial Class frmModifyData
         '
         'cmbVillage
         '
+        Me.cmbVillage.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbVillage.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbVillage.FormattingEnabled = True
         Me.cmbVillage.Location = New System.Drawing.Point(150, 49)
@@ -61,6 +63,7 @@ Partial Class frmModifyData
         '
         'btnShow
         '
+        Me.btnShow.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnShow.Location = New System.Drawing.Point(400, 46)
         Me.btnShow.Name = "btnShow"
         Me.btnShow.Size = New System.Drawing.Size(130, 36)
@@ -69,6 +72,7 @@ Partial Class frmModifyData
         '
         'btnSave
         '
+        Me.btnSave.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSave.Location = New System.Drawing.Point(540, 46)
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Size = New System.Drawing.Size(110, 36)
@@ -77,6 +81,7 @@ Partial Class frmModifyData
         '
         'btnClose
         '
+        Me.btnClose.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(660, 46)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(110, 36)
@@ -85,6 +90,7 @@ Partial Class frmModifyData
         '
         'dg1
         '
+        Me.dg1.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dg1.AllowUserToAddRows = False
         Me.dg1.AllowUserToDeleteRows = False
         Me.dg1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -99,7 +105,6 @@ Partial Class frmModifyData
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(900, 560)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)

@@ -31,7 +31,9 @@ Public Class frmModifyData
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         If table Is Nothing Then Exit Sub
+        ' Ends the edit of the cell and of its row, so the row's changes are in the table.
         dg1.EndEdit()
+        Me.BindingContext(table).EndCurrentEdit()
         Dim changed As Integer = 0
         ConnectToDatabase()
         For Each row As DataRow In table.Rows

@@ -42,6 +42,7 @@ Partial Class frmSerilizeData
         '
         'Label2
         '
+        Me.Label2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(12, 52)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(130, 24)
@@ -50,6 +51,7 @@ Partial Class frmSerilizeData
         '
         'cmbVillage
         '
+        Me.cmbVillage.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbVillage.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbVillage.FormattingEnabled = True
         Me.cmbVillage.Location = New System.Drawing.Point(150, 49)
@@ -59,6 +61,7 @@ Partial Class frmSerilizeData
         '
         'lblStatus
         '
+        Me.lblStatus.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblStatus.Location = New System.Drawing.Point(12, 90)
         Me.lblStatus.Name = "lblStatus"
         Me.lblStatus.Size = New System.Drawing.Size(390, 24)
@@ -67,6 +70,7 @@ Partial Class frmSerilizeData
         '
         'btnStart
         '
+        Me.btnStart.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnStart.Location = New System.Drawing.Point(150, 130)
         Me.btnStart.Name = "btnStart"
         Me.btnStart.Size = New System.Drawing.Size(130, 36)
@@ -75,6 +79,7 @@ Partial Class frmSerilizeData
         '
         'btnClose
         '
+        Me.btnClose.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(290, 130)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(110, 36)
@@ -85,7 +90,6 @@ Partial Class frmSerilizeData
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(420, 190)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)

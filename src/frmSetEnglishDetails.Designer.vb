@@ -49,6 +49,7 @@ Partial Class frmSetEnglishDetails
         '
         'dg
         '
+        Me.dg.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dg.AllowUserToAddRows = False
         Me.dg.AllowUserToDeleteRows = False
         Me.dg.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -73,6 +74,7 @@ Partial Class frmSetEnglishDetails
         '
         'Label2
         '
+        Me.Label2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(12, 316)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(200, 24)
@@ -81,6 +83,7 @@ Partial Class frmSetEnglishDetails
         '
         'txtGP
         '
+        Me.txtGP.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtGP.Location = New System.Drawing.Point(220, 313)
         Me.txtGP.Name = "txtGP"
         Me.txtGP.Size = New System.Drawing.Size(328, 28)
@@ -88,6 +91,7 @@ Partial Class frmSetEnglishDetails
         '
         'Label3
         '
+        Me.Label3.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(12, 350)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(200, 24)
@@ -96,6 +100,7 @@ Partial Class frmSetEnglishDetails
         '
         'txtTaluka
         '
+        Me.txtTaluka.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtTaluka.Location = New System.Drawing.Point(220, 347)
         Me.txtTaluka.Name = "txtTaluka"
         Me.txtTaluka.Size = New System.Drawing.Size(328, 28)
@@ -103,6 +108,7 @@ Partial Class frmSetEnglishDetails
         '
         'Label4
         '
+        Me.Label4.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Location = New System.Drawing.Point(12, 384)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(200, 24)
@@ -111,6 +117,7 @@ Partial Class frmSetEnglishDetails
         '
         'txtDistrict
         '
+        Me.txtDistrict.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtDistrict.Location = New System.Drawing.Point(220, 381)
         Me.txtDistrict.Name = "txtDistrict"
         Me.txtDistrict.Size = New System.Drawing.Size(328, 28)
@@ -118,6 +125,7 @@ Partial Class frmSetEnglishDetails
         '
         'btnSave
         '
+        Me.btnSave.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSave.Location = New System.Drawing.Point(220, 430)
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Size = New System.Drawing.Size(110, 36)
@@ -126,6 +134,7 @@ Partial Class frmSetEnglishDetails
         '
         'btnClose
         '
+        Me.btnClose.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(340, 430)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(110, 36)
@@ -136,7 +145,6 @@ Partial Class frmSetEnglishDetails
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(560, 500)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.dg)

@@ -9,7 +9,7 @@ Public Class frmSetEnglishDetails
         dg.Rows.Clear()
         ConnectToDatabase()
         Dim cmd As New OleDbCommand("Select * from tblVillageMaster where Village_Gram=@VarGram", cnn)
-        cmd.Parameters.AddWithValue("@VarGram", EncodeString(frmSplash.lblGram.Text))
+        cmd.Parameters.AddWithValue("@VarGram", EncodeString(DecodeString(varGram)))
         Dim rs As OleDbDataReader = cmd.ExecuteReader()
         Do While rs.Read()
             dg.Rows.Add(DecodeString(CStr(rs("Village_Name"))), "")

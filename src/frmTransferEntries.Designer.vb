@@ -46,6 +46,7 @@ Partial Class frmTransferEntries
         '
         'Label2
         '
+        Me.Label2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(12, 52)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(100, 24)
@@ -54,6 +55,7 @@ Partial Class frmTransferEntries
         '
         'cmbFromVillage
         '
+        Me.cmbFromVillage.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbFromVillage.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbFromVillage.FormattingEnabled = True
         Me.cmbFromVillage.Location = New System.Drawing.Point(115, 49)
@@ -63,6 +65,7 @@ Partial Class frmTransferEntries
         '
         'btnShow
         '
+        Me.btnShow.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnShow.Location = New System.Drawing.Point(325, 46)
         Me.btnShow.Name = "btnShow"
         Me.btnShow.Size = New System.Drawing.Size(130, 36)
@@ -71,6 +74,7 @@ Partial Class frmTransferEntries
         '
         'Label3
         '
+        Me.Label3.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(470, 52)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(90, 24)
@@ -79,6 +83,7 @@ Partial Class frmTransferEntries
         '
         'cmbToVillage
         '
+        Me.cmbToVillage.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbToVillage.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbToVillage.FormattingEnabled = True
         Me.cmbToVillage.Location = New System.Drawing.Point(560, 49)
@@ -88,6 +93,7 @@ Partial Class frmTransferEntries
         '
         'btnTransfer
         '
+        Me.btnTransfer.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnTransfer.Location = New System.Drawing.Point(560, 86)
         Me.btnTransfer.Name = "btnTransfer"
         Me.btnTransfer.Size = New System.Drawing.Size(130, 36)
@@ -96,6 +102,7 @@ Partial Class frmTransferEntries
         '
         'btnClose
         '
+        Me.btnClose.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(700, 86)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(110, 36)
@@ -104,6 +111,7 @@ Partial Class frmTransferEntries
         '
         'dg1
         '
+        Me.dg1.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.dg1.AllowUserToAddRows = False
         Me.dg1.AllowUserToDeleteRows = False
         Me.dg1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -118,7 +126,6 @@ Partial Class frmTransferEntries
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(900, 560)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)

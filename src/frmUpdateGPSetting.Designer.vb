@@ -53,6 +53,7 @@ Partial Class frmUpdateGPSetting
         '
         'Label2
         '
+        Me.Label2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(12, 52)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(150, 24)
@@ -61,6 +62,7 @@ Partial Class frmUpdateGPSetting
         '
         'lblGPID
         '
+        Me.lblGPID.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblGPID.Location = New System.Drawing.Point(170, 52)
         Me.lblGPID.Name = "lblGPID"
         Me.lblGPID.Size = New System.Drawing.Size(270, 24)
@@ -69,6 +71,7 @@ Partial Class frmUpdateGPSetting
         '
         'Label3
         '
+        Me.Label3.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(12, 86)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(150, 24)
@@ -77,6 +80,7 @@ Partial Class frmUpdateGPSetting
         '
         'txtGram
         '
+        Me.txtGram.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtGram.Location = New System.Drawing.Point(170, 83)
         Me.txtGram.Name = "txtGram"
         Me.txtGram.Size = New System.Drawing.Size(270, 28)
@@ -84,6 +88,7 @@ Partial Class frmUpdateGPSetting
         '
         'Label4
         '
+        Me.Label4.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label4.Location = New System.Drawing.Point(12, 120)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(150, 24)
@@ -92,6 +97,7 @@ Partial Class frmUpdateGPSetting
         '
         'txtTaluka
         '
+        Me.txtTaluka.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtTaluka.Location = New System.Drawing.Point(170, 117)
         Me.txtTaluka.Name = "txtTaluka"
         Me.txtTaluka.Size = New System.Drawing.Size(270, 28)
@@ -99,6 +105,7 @@ Partial Class frmUpdateGPSetting
         '
         'Label5
         '
+        Me.Label5.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label5.Location = New System.Drawing.Point(12, 154)
         Me.Label5.Name = "Label5"
         Me.Label5.Size = New System.Drawing.Size(150, 24)
@@ -107,6 +114,7 @@ Partial Class frmUpdateGPSetting
         '
         'txtDistrict
         '
+        Me.txtDistrict.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtDistrict.Location = New System.Drawing.Point(170, 151)
         Me.txtDistrict.Name = "txtDistrict"
         Me.txtDistrict.Size = New System.Drawing.Size(270, 28)
@@ -114,6 +122,7 @@ Partial Class frmUpdateGPSetting
         '
         'Label6
         '
+        Me.Label6.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label6.Location = New System.Drawing.Point(12, 188)
         Me.Label6.Name = "Label6"
         Me.Label6.Size = New System.Drawing.Size(150, 24)
@@ -122,6 +131,7 @@ Partial Class frmUpdateGPSetting
         '
         'txtSun1
         '
+        Me.txtSun1.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtSun1.Mask = "0000-0000"
         Me.txtSun1.Location = New System.Drawing.Point(170, 185)
         Me.txtSun1.Name = "txtSun1"
@@ -130,6 +140,7 @@ Partial Class frmUpdateGPSetting
         '
         'txtSun2
         '
+        Me.txtSun2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtSun2.Mask = "0000-0000"
         Me.txtSun2.Location = New System.Drawing.Point(310, 185)
         Me.txtSun2.Name = "txtSun2"
@@ -138,6 +149,7 @@ Partial Class frmUpdateGPSetting
         '
         'Label7
         '
+        Me.Label7.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label7.Location = New System.Drawing.Point(12, 222)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(150, 24)
@@ -146,6 +158,7 @@ Partial Class frmUpdateGPSetting
         '
         'txtMobile
         '
+        Me.txtMobile.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtMobile.Location = New System.Drawing.Point(170, 219)
         Me.txtMobile.Name = "txtMobile"
         Me.txtMobile.Size = New System.Drawing.Size(270, 28)
@@ -153,6 +166,7 @@ Partial Class frmUpdateGPSetting
         '
         'cbOTPLogin
         '
+        Me.cbOTPLogin.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cbOTPLogin.Location = New System.Drawing.Point(170, 255)
         Me.cbOTPLogin.Name = "cbOTPLogin"
         Me.cbOTPLogin.Size = New System.Drawing.Size(270, 28)
@@ -161,6 +175,7 @@ Partial Class frmUpdateGPSetting
         '
         'btnSave
         '
+        Me.btnSave.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnSave.Location = New System.Drawing.Point(170, 300)
         Me.btnSave.Name = "btnSave"
         Me.btnSave.Size = New System.Drawing.Size(110, 36)
@@ -169,6 +184,7 @@ Partial Class frmUpdateGPSetting
         '
         'btnClose
         '
+        Me.btnClose.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(290, 300)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(110, 36)
@@ -179,7 +195,6 @@ Partial Class frmUpdateGPSetting
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(460, 350)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)

@@ -43,6 +43,7 @@ Partial Class frmUploadData
         '
         'Label2
         '
+        Me.Label2.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label2.Location = New System.Drawing.Point(12, 52)
         Me.Label2.Name = "Label2"
         Me.Label2.Size = New System.Drawing.Size(130, 24)
@@ -51,6 +52,7 @@ Partial Class frmUploadData
         '
         'cmbSal
         '
+        Me.cmbSal.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmbSal.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmbSal.FormattingEnabled = True
         Me.cmbSal.Location = New System.Drawing.Point(150, 49)
@@ -60,6 +62,7 @@ Partial Class frmUploadData
         '
         'Label3
         '
+        Me.Label3.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Label3.Location = New System.Drawing.Point(12, 86)
         Me.Label3.Name = "Label3"
         Me.Label3.Size = New System.Drawing.Size(130, 24)
@@ -68,6 +71,7 @@ Partial Class frmUploadData
         '
         'lstVillage
         '
+        Me.lstVillage.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lstVillage.FormattingEnabled = True
         Me.lstVillage.Location = New System.Drawing.Point(150, 86)
         Me.lstVillage.Name = "lstVillage"
@@ -76,6 +80,7 @@ Partial Class frmUploadData
         '
         'btnUpload
         '
+        Me.btnUpload.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnUpload.Location = New System.Drawing.Point(150, 256)
         Me.btnUpload.Name = "btnUpload"
         Me.btnUpload.Size = New System.Drawing.Size(130, 36)
@@ -84,6 +89,7 @@ Partial Class frmUploadData
         '
         'btnClose
         '
+        Me.btnClose.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnClose.Location = New System.Drawing.Point(290, 256)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(110, 36)
@@ -94,7 +100,6 @@ Partial Class frmUploadData
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Font = New System.Drawing.Font("Arial Unicode MS", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClientSize = New System.Drawing.Size(420, 305)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Label2)
