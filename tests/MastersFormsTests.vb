@@ -1,0 +1,408 @@
+Imports System.IO
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+Imports EGramsevakPro
+
+''' <summary>
+''' The MASTER, Utility and Help forms, opened from MDI's menu as a user would: the program is
+''' started through frmSplash, each test clicks a menu item, works the form's controls and reads
+''' the database the job changed. Message and input boxes are answered by DialogAnswerer.
+''' </summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class MastersFormsTests
+
+    Private Const Gram As String = "नांदगाव"
+    Private Const Taluka As String = "अचलपूर"
+    Private Const District As String = "अमरावती"
+    Private Const Village1 As String = "नांदगाव"
+    Private Const Village2 As String = "खंडेश्वर"
+
+    Private dir As String
+    Private Shared mdiForm As Form
+
+    <SetUp>
+    Public Sub StartWithFreshDatabase()
+        dir = TestDatabase.Fresh()
+        Exec("Update tblGPSetting set GP_ID='123456', GP_Gram='" & Gram & "', GP_Taluka='" & Taluka & "', GP_District='" & District & "', GP_Sun1='2024-2025', GP_Sun2='2025-2026', GP_Mobile='9999999999' where ID=1")
+        Dim i As Integer = 1
+        For Each v As String In {Village1, Village2}
+            Exec("Insert into tblVillageMaster (Village_ID,Village_Name,Village_Gram,Village_Taluka,Village_District) values (" & i & ",'" & EncodeString(v) & "','" & EncodeString(Gram) & "','" & EncodeString(Taluka) & "','" & EncodeString(District) & "')")
+            i = i + 1
+        Next
+        If mdiForm Is Nothing Then
+            ' The program's start: the splash shows the panchayat and its Start button opens MDI.
+            Dim splash As Form = DefaultForm("frmSplash")
+            splash.Show()
+            Click(splash, "btnStart")
+            mdiForm = DefaultForm("MDI")
+        End If
+        ' The session as the start leaves it (a test may have changed the panchayat's names).
+        Dim s As Form = DefaultForm("frmSplash")
+        Ctl(s, "lblGram").Text = Gram
+        Ctl(s, "lblTaluka").Text = Taluka
+        Ctl(s, "lblDistrict").Text = District
+        varGram = EncodeString(Gram)
+        VarTaluka = EncodeString(Taluka)
+        VarDist = EncodeString(District)
+        ISOTPLogin = False
+        ISLoggedOTP = False
+    End Sub
+
+    <TearDown>
+    Public Sub CloseForms()
+        ' MDI stays open: closing it ends the program.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f IsNot mdiForm AndAlso f IsNot DefaultForm("frmSplash") Then f.Close()
+        Next
+        DisconnectDatabase()
+    End Sub
+
+    <Test>
+    Public Sub MalakMasterMain_AddsAndChangesAHolderOfTheVillage()
+        Dim f As Form = OpenFromMenu("मलमततधरकमसटरToolStripMenuItem", "FrmMalakMasterMain")
+        Assert.AreEqual(Village1, Ctl(f, "cmbVillage").Text)
+        Assert.AreEqual("1", Ctl(f, "txtMalakID").Text)
+        Ctl(f, "txtName").Text = "रामराव पाटील"
+        Ctl(f, "txtWifeName").Text = "सीताबाई"
+        Ctl(f, "txtMobileNumber").Text = "9876543210"
+        Using New DialogAnswerer("")
+            Click(f, "btnSave")
+        End Using
+        Assert.AreEqual("1|रामराव पाटील|सीताबाई|9876543210", Row("Select Malak_ID,Malak_Name,Malak_WifeName,Malak_MobileNumber from tblMalakMaster where Malak_VillageName='" & Village1 & "'"))
+
+        Dim lstName As ListBox = Ctl(f, "lstName")
+        Assert.AreEqual(1, lstName.Items.Count)
+        lstName.SelectedIndex = 0
+        Assert.AreEqual("सीताबाई", Ctl(f, "txtWifeName").Text)
+        Ctl(f, "txtMobileNumber").Text = "9000000000"
+        Using New DialogAnswerer("")
+            Click(f, "btnSave")
+        End Using
+        Assert.AreEqual("1", Row("Select count(*) from tblMalakMaster"))
+        Assert.AreEqual("9000000000", Row("Select Malak_MobileNumber from tblMalakMaster"))
+    End Sub
+
+    <Test>
+    Public Sub ResetPWD_Opens()
+        Dim f As Form = OpenFromMenu("ChangePasswordToolStripMenuItem", "frmResetPWD")
+        Assert.IsTrue(f.Visible)
+        Assert.AreSame(mdiForm, f.MdiParent)
+    End Sub
+
+    <Test>
+    Public Sub Help_ShowsTheProgramsVersion()
+        Dim f As Form = OpenFromMenu("AboutToolStripMenuItem1", "frmHelp")
+        StringAssert.Contains(GetType(Module1).Assembly.GetName().Version.ToString, Ctl(f, "lblVersion").Text)
+        Click(f, "btnOK")
+        Assert.IsFalse(IsOpen("frmHelp"))
+    End Sub
+
+    <Test>
+    Public Sub SerilizeData_NumbersTheVillagesEntriesAgainInOrder()
+        Exec("Insert into tblApplicationNew (id,App_SrNo,App_1,App_Name,App_Village) values (1,3,'3','अ','" & Village1 & "'),(2,7,'7','ब','" & Village1 & "'),(3,5,'5','क','" & Village2 & "'),(4,10,'10','ड','" & Village1 & "')")
+        Exec("Insert into tblConstDetails (Const_AppID,Const_AppName,C_ID) values ('10','ड',4)")
+        Dim f As Form = OpenFromMenu("SERIALIZEDATAToolStripMenuItem", "frmSerilizeData")
+        Assert.AreEqual(Village1, Ctl(f, "cmbVillage").Text)
+        Using New DialogAnswerer("")
+            Click(f, "btnStart")
+        End Using
+        Assert.AreEqual("1|1,2|2,3|5,4|3", Rows("Select id,App_SrNo from tblApplicationNew order by id"))
+        Assert.AreEqual("3|3", Row("Select App_1,App_SRID from tblApplicationNew where id=4"))
+        Assert.AreEqual("3", Row("Select Const_AppID from tblConstDetails where C_ID=4"))
+    End Sub
+
+    <Test>
+    Public Sub ModifyData_WritesBackTheChangedEntries()
+        Exec("Insert into tblApplicationNew (id,App_SrNo,App_PropertyNo,App_Name,App_5,App_Village) values (1,1,'11','अ','अ','" & Village1 & "'),(2,2,'12','ब','ब','" & Village1 & "')")
+        ' ENTRY › MODIFY ENTRY is hidden in the designer.
+        Dim f As Form = OpenFromMenu("MODIFYENTRYToolStripMenuItem", "frmModifyData")
+        Click(f, "btnShow")
+        Dim dg1 As DataGridView = Ctl(f, "dg1")
+        Assert.AreEqual(2, dg1.Rows.Count)
+        dg1.Rows(1).Cells("App_Name").Value = "बबन शिंदे"
+        dg1.Rows(1).Cells("App_PropertyNo").Value = "12/अ"
+        Using New DialogAnswerer("")
+            Click(f, "btnSave")
+        End Using
+        Assert.AreEqual("बबन शिंदे|12/अ|बबन शिंदे|12/अ", Row("Select App_Name,App_PropertyNo,App_5,App_4 from tblApplicationNew where id=2"))
+        Assert.AreEqual("अ|11", Row("Select App_Name,App_PropertyNo from tblApplicationNew where id=1"))
+    End Sub
+
+    <Test>
+    Public Sub TransferEntries_MovesTheTickedEntryToTheOtherVillage()
+        Exec("Insert into tblApplicationNew (id,App_SrNo,App_Name,App_Village) values (1,1,'अ','" & Village1 & "'),(2,2,'ब','" & Village1 & "'),(3,1,'क','" & Village2 & "')")
+        Exec("Insert into tblNamuna9YrWise (N9_ID,N9_VILLAGENAME,N9_FYR,N9_N8ID) values ('1','" & Village1 & "','2024-2025',2)")
+        Dim f As Form = OpenFromMenu("ToolStripMenuItem10", "frmTransferEntries")
+        Click(f, "btnShow")
+        Dim dg1 As DataGridView = Ctl(f, "dg1")
+        Assert.AreEqual(2, dg1.Rows.Count)
+        dg1.Rows(1).Cells("chk").Value = True
+        CType(Ctl(f, "cmbToVillage"), ComboBox).SelectedIndex = 1
+        Using New DialogAnswerer("")
+            Click(f, "btnTransfer")
+        End Using
+        Assert.AreEqual(Village2 & "|2|2", Row("Select App_Village,App_SrNo,App_1 from tblApplicationNew where id=2"))
+        Assert.AreEqual(Village1, Row("Select App_Village from tblApplicationNew where id=1"))
+        Assert.AreEqual(Village2, Row("Select N9_VILLAGENAME from tblNamuna9YrWise where N9_N8ID=2"))
+        Assert.AreEqual(1, dg1.Rows.Count)
+    End Sub
+
+    <Test>
+    Public Sub ImportOldData_CopiesTheOldEntriesOnce()
+        Exec("Insert into tblApplication (App_SrNo,App_Name,App_PropertyNo,App_Bhogwatdar,App_Village,App_IsDeleted) values (1,'अ','101','भ','" & Village1 & "',0),(2,'ब','102','','" & Village1 & "',0),(3,'क','103','','" & Village1 & "',1)")
+        ' Utility › IMPORT DATA is hidden in the designer.
+        Dim f As Form = OpenFromMenu("IMPORTDATAToolStripMenuItem", "frmImportOldData")
+        Using New DialogAnswerer("")
+            Click(f, "btnImport")
+        End Using
+        Assert.AreEqual("1|अ|101|भ|" & Village1 & ",2|ब|102||" & Village1, Rows("Select App_SrNo,App_Name,App_PropertyNo,App_BhogwatdarName,App_Village from tblApplicationNew order by App_SrNo"))
+        Using New DialogAnswerer("")
+            Click(f, "btnImport")
+        End Using
+        Assert.AreEqual("2", Row("Select count(*) from tblApplicationNew"))
+    End Sub
+
+    <Test>
+    Public Sub Test_Opens()
+        ' ENTRY › test is hidden in the designer and opens its form outside MDI.
+        Dim f As Form = OpenFromMenu("TestToolStripMenuItem1", "frmTest")
+        Assert.IsTrue(f.Visible)
+        Assert.IsNull(f.MdiParent)
+    End Sub
+
+    <Test>
+    Public Sub UpdateGPSetting_SavesThePanchayatAndTheSessionSeesIt()
+        Dim f As Form = OpenFromMenu("UPDATEGPSETTINGToolStripMenuItem", "frmUpdateGPSetting")
+        Assert.AreEqual("123456", Ctl(f, "lblGPID").Text)
+        Assert.AreEqual(Gram, Ctl(f, "txtGram").Text)
+        Assert.AreEqual("2024-2025", Ctl(f, "txtSun1").Text)
+        Ctl(f, "txtGram").Text = "नवे नांदगाव"
+        Ctl(f, "txtSun1").Text = "2025-2026"
+        Ctl(f, "txtSun2").Text = "2026-2027"
+        Ctl(f, "txtMobile").Text = "8888888888"
+        CType(Ctl(f, "cbOTPLogin"), CheckBox).Checked = True
+        Using New DialogAnswerer("")
+            Click(f, "btnSave")
+        End Using
+        Assert.AreEqual("123456|नवे नांदगाव|" & Taluka & "|2025-2026|2026-2027|8888888888|1", Row("Select GP_ID,GP_Gram,GP_Taluka,GP_Sun1,GP_Sun2,GP_Mobile,GP_OTPLogin from tblGPSetting where ID=1"))
+        Dim splash As Form = DefaultForm("frmSplash")
+        Assert.AreEqual("नवे नांदगाव", Ctl(splash, "lblGram").Text)
+        Assert.AreEqual("2025-2026", Ctl(splash, "txtSun1").Text)
+        Assert.AreEqual("नवे नांदगाव", DecodeString(varGram))
+        Assert.AreEqual("8888888888", GPMobile)
+    End Sub
+
+    <Test>
+    Public Sub UpdateGPSetting_KeepsTheOTPOfARestrictedSession()
+        ' OTP login on and not confirmed: MDI shuts MASTER; the OTP's mobile stays as it is.
+        ISOTPLogin = True
+        ISLoggedOTP = False
+        Dim f As Form = OpenFromMenu("UPDATEGPSETTINGToolStripMenuItem", "frmUpdateGPSetting")
+        Assert.IsFalse(Ctl(f, "txtMobile").Enabled)
+        Assert.IsFalse(Ctl(f, "cbOTPLogin").Enabled)
+        Assert.IsTrue(Ctl(f, "txtGram").Enabled)
+    End Sub
+
+    <Test>
+    Public Sub ModifyVillage_OpensOnlyWithTheHourlyCode_AndRenamesOrRemovesAVillage()
+        Exec("Insert into tblApplicationNew (id,App_SrNo,App_Name,App_Village) values (1,1,'अ','" & Village2 & "')")
+        Exec("Insert into tblNamuna9YrWise (N9_ID,N9_VILLAGENAME,N9_FYR,N9_N8ID) values ('1','" & Village2 & "','2024-2025',1)")
+        Using d As New DialogAnswerer("1")
+            ClickMenu("ToolStripMenuItem9")
+            StringAssert.Contains("चुकीचा संकेतांक", d.Messages)
+        End Using
+        Assert.IsFalse(IsOpen("frmModifyVillage"))
+
+        Dim code As Integer = (DateTime.Now.TimeOfDay.Hours + DateTime.Now.Day + 99) * 8
+        Dim f As Form = OpenFromMenu("ToolStripMenuItem9", "frmModifyVillage", code.ToString)
+        Dim lstVillage As ListBox = Ctl(f, "lstVillage")
+        Assert.AreEqual(New String() {Village1, Village2}, lstVillage.Items.Cast(Of String).ToArray)
+        lstVillage.SelectedIndex = 1
+        Ctl(f, "txtVillage").Text = "खंडेश्वर बु."
+        Using New DialogAnswerer("")
+            Click(f, "btnUpdate")
+        End Using
+        Assert.AreEqual(EncodeString("खंडेश्वर बु."), Row("Select Village_Name from tblVillageMaster where Village_ID=2"))
+        Assert.AreEqual("खंडेश्वर बु.", Row("Select App_Village from tblApplicationNew where id=1"))
+        Assert.AreEqual("खंडेश्वर बु.", Row("Select N9_VILLAGENAME from tblNamuna9YrWise where N9_N8ID=1"))
+
+        ' A village with entries stays; one without goes.
+        lstVillage.SelectedIndex = 1
+        Using d As New DialogAnswerer("")
+            Click(f, "btnDelete")
+            StringAssert.Contains("नोंदी आहेत", d.Messages)
+        End Using
+        lstVillage.SelectedIndex = 0
+        Using New DialogAnswerer("")
+            Click(f, "btnDelete")
+        End Using
+        Assert.AreEqual(EncodeString("खंडेश्वर बु."), Rows("Select Village_Name from tblVillageMaster"))
+    End Sub
+
+    <Test>
+    Public Sub SetEnglishDetails_SavesTheCertificatesEnglishNames()
+        Dim f As Form = OpenFromMenu("mnuAddEnglishVillages", "frmSetEnglishDetails")
+        Dim dg As DataGridView = Ctl(f, "dg")
+        Assert.AreEqual(2, dg.Rows.Count)
+        Assert.AreEqual(Village1, dg.Rows(0).Cells(0).Value)
+        Assert.AreEqual(Village2, dg.Rows(1).Cells(0).Value)
+        dg.Rows(0).Cells(1).Value = "Nandgaon"
+        dg.Rows(1).Cells(1).Value = "Khandeshwar"
+        Ctl(f, "txtGP").Text = "Nandgaon"
+        Ctl(f, "txtTaluka").Text = "Achalpur"
+        Ctl(f, "txtDistrict").Text = "Amravati"
+        Using New DialogAnswerer("")
+            Click(f, "btnSave")
+        End Using
+        Assert.AreEqual("0|Nandgaon,1|Khandeshwar", Rows("Select VillageNo,VillageName from tblVillageEnglish order by VillageNo"))
+        Assert.AreEqual("Nandgaon|Achalpur|Amravati", Rows("Select DakhlaGP,DakhlaTaluka,DakhlaDistrict from tblDakhlaGP"))
+        ' What a certificate form looks up for its second village.
+        Assert.AreEqual("Khandeshwar", CheckFieldData("tblVillageEnglish", "VillageName", " where VillageNo=1"))
+    End Sub
+
+    <Test>
+    Public Sub ChangeMalmattaVarnan_ChangesTheDescriptionAndItsCopies()
+        Exec("Insert into tblConstDetails (Const_Type,Const_TmpConstType,Const_AppName,C_ID) values ('dPps ?kj','dPps ?kj','अ',1)")
+        Exec("Insert into tblApplicationNew (id,App_SrNo,App_Name,App_Village,App_7) values (1,1,'अ','" & Village1 & "','dPps ?kj-' || char(13) || char(10) || '[kkyh tkxk-')")
+        Dim f As Form = OpenFromMenu("ChangeMalmtttaVarnanToolStripMenuItem", "FrmChangeMalmattaVarnan")
+        Dim cmbOldVarnan As ComboBox = Ctl(f, "cmbOldVarnan")
+        cmbOldVarnan.SelectedIndex = cmbOldVarnan.Items.IndexOf("dPps ?kj")
+        Ctl(f, "txtNewVarnan").Text = "dPps ?kj ¼tquk½"
+        Using New DialogAnswerer("")
+            Click(f, "btnChange")
+        End Using
+        Assert.AreEqual("1", Row("Select Rate_ID from tblConstructionRate where Rate_PropertyDescription='dPps ?kj ¼tquk½'"))
+        Assert.AreEqual("0", Row("Select count(*) from tblConstructionRate where Rate_PropertyDescription='dPps ?kj'"))
+        Assert.AreEqual("dPps ?kj ¼tquk½|dPps ?kj ¼tquk½", Row("Select Const_Type,Const_TmpConstType from tblConstDetails where C_ID=1"))
+        Assert.AreEqual("dPps ?kj ¼tquk½-" & vbCrLf & "[kkyh tkxk-", Row("Select App_7 from tblApplicationNew where id=1"))
+    End Sub
+
+    ' ---------------------------------------------------------------------------------------------
+
+    ''' <summary>The program's default instance of a form (what MDI and the forms use).</summary>
+    Private Shared Function DefaultForm(ByVal name As String) As Form
+        Dim myProject As Type = GetType(Module1).Assembly.GetType("EGramsevakPro.My.MyProject")
+        Dim forms As Object = myProject.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing, Nothing)
+        Return CType(forms.GetType().GetProperty(name).GetValue(forms, Nothing), Form)
+    End Function
+
+    Private Shared Function IsOpen(ByVal typeName As String) As Boolean
+        Return Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = typeName AndAlso f.Visible)
+    End Function
+
+    Private Shared Function Ctl(ByVal f As Form, ByVal name As String) As Object
+        Dim found() As Control = f.Controls.Find(name, True)
+        Assert.AreEqual(1, found.Length, name & " on " & f.Name)
+        Return found(0)
+    End Function
+
+    Private Shared Sub Click(ByVal f As Form, ByVal buttonName As String)
+        CType(Ctl(f, buttonName), Button).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Clicks an item of MDI's menu (a hidden or disabled item too).</summary>
+    Private Shared Sub ClickMenu(ByVal itemName As String)
+        Dim item As ToolStripItem = Nothing
+        For Each strip As ToolStrip In mdiForm.Controls.OfType(Of ToolStrip)()
+            item = FindItem(strip.Items, itemName)
+            If item IsNot Nothing Then Exit For
+        Next
+        Assert.IsNotNull(item, itemName)
+        item.Enabled = True
+        item.PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Function FindItem(ByVal items As ToolStripItemCollection, ByVal name As String) As ToolStripItem
+        For Each item As ToolStripItem In items
+            If item.Name = name Then Return item
+            If TypeOf item Is ToolStripMenuItem Then
+                Dim inner As ToolStripItem = FindItem(CType(item, ToolStripMenuItem).DropDownItems, name)
+                If inner IsNot Nothing Then Return inner
+            End If
+        Next
+        Return Nothing
+    End Function
+
+    Private Shared Function OpenFromMenu(ByVal itemName As String, ByVal formName As String, Optional ByVal inputAnswer As String = "") As Form
+        Using New DialogAnswerer(inputAnswer)
+            ClickMenu(itemName)
+        End Using
+        Assert.IsTrue(IsOpen(formName), formName & " is not open")
+        Return Application.OpenForms.Cast(Of Form)().First(Function(f) f.GetType().Name = formName AndAlso f.Visible)
+    End Function
+
+    ' The program's shared connection is closed first, so it holds no lock on the file (its code
+    ' connects again whenever it needs to).
+    Private Sub Exec(ByVal sql As String)
+        DisconnectDatabase()
+        TestDatabase.Exec(dir, sql)
+    End Sub
+
+    ''' <summary>The rows of a query, fields joined with "|" and rows with ",".</summary>
+    Private Function Rows(ByVal sql As String) As String
+        Dim lines As New List(Of String)
+        DisconnectDatabase()
+        Using con As New SqliteConnection("Data Source=" & Path.Combine(dir, "AppData.accdb"))
+            con.Open()
+            Using cmd As New SqliteCommand(sql, con)
+                Using rd As SqliteDataReader = cmd.ExecuteReader()
+                    Do While rd.Read()
+                        Dim fields As New List(Of String)
+                        For i As Integer = 0 To rd.FieldCount - 1
+                            Dim v As Object = rd.GetValue(i)
+                            If TypeOf v Is Boolean Then v = If(CBool(v), 1, 0)
+                            fields.Add(If(IsDBNull(v), "", Convert.ToString(v)))
+                        Next
+                        lines.Add(String.Join("|", fields))
+                    Loop
+                End Using
+            End Using
+        End Using
+        Return String.Join(",", lines)
+    End Function
+
+    Private Function Row(ByVal sql As String) As String
+        Return Rows(sql)
+    End Function
+
+    ''' <summary>
+    ''' While in use, closes each message box (keeping its text in Messages) and answers each input
+    ''' box with the given text; both are plain forms under Mono, found among the open forms.
+    ''' </summary>
+    Private Class DialogAnswerer
+        Implements IDisposable
+        Private ReadOnly timer As New Timer With {.Interval = 100}
+        Private ReadOnly answer As String
+        Public Messages As String = ""
+
+        Public Sub New(ByVal inputAnswer As String)
+            answer = inputAnswer
+            AddHandler timer.Tick, AddressOf Answer_Tick
+            timer.Start()
+        End Sub
+
+        Private Sub Answer_Tick(ByVal sender As Object, ByVal e As EventArgs)
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If f.GetType().Name.Contains("MessageBox") Then
+                    Dim text As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                    If text IsNot Nothing Then Messages &= CStr(text.GetValue(f)) & vbLf
+                    f.Close()
+                ElseIf f.GetType() Is GetType(Form) AndAlso f.Visible Then
+                    Dim box As TextBox = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+                    Dim ok As Button = f.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Text = "OK")
+                    If box IsNot Nothing AndAlso ok IsNot Nothing Then
+                        box.Text = answer
+                        ok.PerformClick()
+                    End If
+                End If
+            Next
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            timer.Stop()
+            timer.Dispose()
+        End Sub
+    End Class
+End Class
