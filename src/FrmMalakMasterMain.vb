@@ -39,8 +39,12 @@ Public Class FrmMalakMasterMain
     Private Sub btnNew_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNew.Click
         EditMode = False
         lstName.SelectedIndex = -1
-        ' The next holder number of the village.
-        txtMalakID.Text = lstName.Items.Count + 1
+        ' The next holder number of the village (lstCode is in number order).
+        If lstCode.Items.Count > 0 Then
+            txtMalakID.Text = Val(lstCode.Items(lstCode.Items.Count - 1)) + 1
+        Else
+            txtMalakID.Text = 1
+        End If
         txtName.Text = ""
         txtWifeName.Text = ""
         txtMobileNumber.Text = ""

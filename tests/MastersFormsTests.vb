@@ -72,6 +72,7 @@ Public Class MastersFormsTests
 
         Dim lstName As ListBox = Ctl(f, "lstName")
         Assert.AreEqual(1, lstName.Items.Count)
+        Assert.AreEqual("2", Ctl(f, "txtMalakID").Text)
         lstName.SelectedIndex = 0
         Assert.AreEqual("सीताबाई", Ctl(f, "txtWifeName").Text)
         Ctl(f, "txtMobileNumber").Text = "9000000000"
