@@ -1,7 +1,9 @@
 ' Stand-in for the Access (Jet/ACE) SQL dialect: turns the Access SQL the program sends into SQLite
 ' SQL, keeping what Jet does with it. Only the constructs the program's statements use are handled.
-Imports System.Globalization
 Imports Mono.Data.Sqlite
+Imports System.Collections.Generic
+Imports System.Globalization
+Imports System.Linq
 
 Namespace Global.System.Data.OleDb
 
@@ -17,9 +19,9 @@ Namespace Global.System.Data.OleDb
         Public ChangesSchema As Boolean
     End Class
 
-    Friend Module AccessSql
+    Friend NotInheritable Class AccessSql
 
-        Public Function Translate(sql As String) As AccessStatement
+        Public Shared Function Translate(sql As String) As AccessStatement
             Dim st As New AccessStatement
             Dim t As List(Of SqlToken) = SqlTokenizer.Tokenize(sql, True)
             While t.Count > 0 AndAlso (t(t.Count - 1).Kind = SqlTokenKind.Space OrElse t(t.Count - 1).IsPunct(";"))
@@ -53,7 +55,7 @@ Namespace Global.System.Data.OleDb
         ''' new place, and an @name takes a place at its first use (a name used again is the same
         ''' value). Each place becomes @p(n); #date# literals become @d(n).
         ''' </summary>
-        Private Sub BindByPosition(t As List(Of SqlToken), st As AccessStatement)
+        Private Shared Sub BindByPosition(t As List(Of SqlToken), st As AccessStatement)
             Dim names As New Dictionary(Of String, Integer)(StringComparer.OrdinalIgnoreCase)
             For Each tk In t
                 If tk.Kind = SqlTokenKind.Param Then
@@ -77,7 +79,7 @@ Namespace Global.System.Data.OleDb
         ''' The program writes #date# literals from a Date in the machine's own format (and Jet's
         ''' US format when that is the machine's).
         ''' </summary>
-        Private Function DateLiteral(text As String) As Date
+        Private Shared Function DateLiteral(text As String) As Date
             Dim d As Date
             If Date.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
             If Date.TryParse(text, CultureInfo.InvariantCulture, DateTimeStyles.AllowWhiteSpaces, d) Then Return d
@@ -88,7 +90,7 @@ Namespace Global.System.Data.OleDb
         ''' Yes/No/True/False, + on strings, IsNull(x). Val() and Format() are functions
         ''' registered with SQLite (AccessFunctions).
         ''' </summary>
-        Private Sub TranslateExpressions(t As List(Of SqlToken))
+        Private Shared Sub TranslateExpressions(t As List(Of SqlToken))
             For i = 0 To t.Count - 1
                 Dim tk = t(i)
                 Dim prev As Integer = SqlTokenizer.PrevSolid(t, i)
@@ -115,7 +117,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ''' <summary>a &amp; b: joins the two as text, a Null counting as empty text.</summary>
-        Private Sub JoinText(t As List(Of SqlToken))
+        Private Shared Sub JoinText(t As List(Of SqlToken))
             For i = t.Count - 1 To 0 Step -1
                 If Not t(i).IsPunct("&") Then Continue For
                 Dim rightStart As Integer = SqlTokenizer.NextSolid(t, i)
@@ -134,7 +136,7 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ''' <summary>First token of the operand that ends at index last: a name (a.b), a literal, a call or a parenthesis.</summary>
-        Private Function OperandStart(t As List(Of SqlToken), last As Integer) As Integer
+        Private Shared Function OperandStart(t As List(Of SqlToken), last As Integer) As Integer
             Dim start As Integer = last
             If t(last).IsPunct(")") Then
                 Dim depth As Integer = 0
@@ -156,7 +158,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>Last token of the operand that starts at index first.</summary>
-        Private Function OperandEnd(t As List(Of SqlToken), first As Integer) As Integer
+        Private Shared Function OperandEnd(t As List(Of SqlToken), first As Integer) As Integer
             Dim last As Integer = first
             While last + 2 < t.Count AndAlso t(last + 1).IsPunct(".")
                 last += 2
@@ -175,7 +177,7 @@ Namespace Global.System.Data.OleDb
         ''' checked. ALTER TABLE t ADD [COLUMN] a type, b type: one ADD COLUMN each, with the Access
         ''' types made SQLite's.
         ''' </summary>
-        Private Function AlterTable(t As List(Of SqlToken), first As Integer) As List(Of SqlToken)
+        Private Shared Function AlterTable(t As List(Of SqlToken), first As Integer) As List(Of SqlToken)
             Dim tbl As Integer = SqlTokenizer.NextSolid(t, first)
             If tbl < 0 OrElse Not t(tbl).IsWord("TABLE") Then Return t
             Dim name As Integer = SqlTokenizer.NextSolid(t, tbl)
@@ -208,7 +210,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>CREATE TABLE t (...): the Access column types made SQLite's.</summary>
-        Private Sub CreateTable(t As List(Of SqlToken), first As Integer)
+        Private Shared Sub CreateTable(t As List(Of SqlToken), first As Integer)
             Dim tbl As Integer = SqlTokenizer.NextSolid(t, first)
             If tbl < 0 OrElse Not t(tbl).IsWord("TABLE") Then Return
             Dim open As Integer = t.FindIndex(tbl, Function(x) x.IsPunct("("))
@@ -233,7 +235,7 @@ Namespace Global.System.Data.OleDb
         ''' One column: MEMO is TEXT; COUNTER / AUTOINCREMENT the autonumber key; a Yes/No column is
         ''' never Null in Access (False unless given a default).
         ''' </summary>
-        Private Function ColumnDefinition(column As List(Of SqlToken)) As List(Of SqlToken)
+        Private Shared Function ColumnDefinition(column As List(Of SqlToken)) As List(Of SqlToken)
             Dim typ As Integer = SqlTokenizer.NextSolid(column, 0)
             If typ < 0 Then Return column
             Dim text As String = SqlTokenizer.Join(column).ToUpperInvariant()
@@ -255,7 +257,7 @@ Namespace Global.System.Data.OleDb
         ''' UPDATE a AS x INNER JOIN b AS y ON cond SET x.c = ... [WHERE w]
         ''' -> UPDATE a AS x SET c = ... FROM b AS y WHERE (cond) [AND (w)]
         ''' </summary>
-        Private Function UpdateJoin(t As List(Of SqlToken), first As Integer) As List(Of SqlToken)
+        Private Shared Function UpdateJoin(t As List(Of SqlToken), first As Integer) As List(Of SqlToken)
             Dim setAt As Integer = SqlTokenizer.FindWordAtDepth(t, first + 1, "SET")
             Dim innerAt As Integer = SqlTokenizer.FindWordAtDepth(t, first + 1, "INNER")
             If setAt < 0 OrElse innerAt < 0 OrElse innerAt > setAt Then Return t
@@ -293,7 +295,7 @@ Namespace Global.System.Data.OleDb
         ''' In every SELECT: TOP n becomes LIMIT n, and a name given with AS earlier in the same
         ''' select list stands for its expression later in the list, as Jet allows.
         ''' </summary>
-        Private Sub RewriteSelects(t As List(Of SqlToken))
+        Private Shared Sub RewriteSelects(t As List(Of SqlToken))
             For i = t.Count - 1 To 0 Step -1
                 If Not t(i).IsWord("SELECT") Then Continue For
                 Dim selectEnd As Integer = ScopeEnd(t, i)
@@ -320,13 +322,13 @@ Namespace Global.System.Data.OleDb
             Next
         End Sub
 
-        Private Sub Blank(tk As SqlToken)
+        Private Shared Sub Blank(tk As SqlToken)
             tk.Kind = SqlTokenKind.Space
             tk.Text = ""
         End Sub
 
         ''' <summary>Where the SELECT at index i ends: the parenthesis around it, or the end.</summary>
-        Private Function ScopeEnd(t As List(Of SqlToken), i As Integer) As Integer
+        Private Shared Function ScopeEnd(t As List(Of SqlToken), i As Integer) As Integer
             Dim depth As Integer = 0
             For j = i + 1 To t.Count - 1
                 If t(j).IsPunct("(") Then depth += 1
@@ -339,7 +341,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>The select list with earlier aliases replaced by their expressions; Nothing when none is used.</summary>
-        Private Function ReuseAliases(items As List(Of List(Of SqlToken))) As List(Of SqlToken)
+        Private Shared Function ReuseAliases(items As List(Of List(Of SqlToken))) As List(Of SqlToken)
             Dim aliases As New Dictionary(Of String, List(Of SqlToken))(StringComparer.OrdinalIgnoreCase)
             Dim used As Boolean = False
             Dim result As New List(Of SqlToken)
@@ -377,7 +379,7 @@ Namespace Global.System.Data.OleDb
         ''' The column a placeholder is compared with (col = @p, col BETWEEN @p AND @q) or assigned
         ''' to (SET col = @p): Jet reads text given there as a date when the column holds dates.
         ''' </summary>
-        Private Sub FindSlotColumns(t As List(Of SqlToken), st As AccessStatement)
+        Private Shared Sub FindSlotColumns(t As List(Of SqlToken), st As AccessStatement)
             For i = 0 To t.Count - 1
                 If t(i).Kind <> SqlTokenKind.Param OrElse t(i).Slot < 0 Then Continue For
                 Dim op As Integer = SqlTokenizer.PrevSolid(t, i)
@@ -399,15 +401,15 @@ Namespace Global.System.Data.OleDb
         End Sub
 
         ''' <summary>Text that Jet, on the day/month/year Windows the program is made for, reads as a date.</summary>
-        Public Function TextAsDate(text As String, ByRef value As Date) As Boolean
+        Public Shared Function TextAsDate(text As String, ByRef value As Date) As Boolean
             Return Date.TryParseExact(text.Trim(), {"dd/MM/yyyy", "d/M/yyyy", "dd/MM/yyyy HH:mm:ss"}, CultureInfo.CurrentCulture, DateTimeStyles.None, value) _
                 OrElse Date.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.None, value)
         End Function
-    End Module
+    End Class
 
     ''' <summary>Access's Val(): the number at the start of the text (Null stays Null).</summary>
     <SqliteFunction(Name:="Val", Arguments:=1, FuncType:=FunctionType.Scalar)>
-    Public Class AccessValFunction
+    Friend Class AccessValFunction
         Inherits SqliteFunction
 
         Public Overrides Function Invoke(args() As Object) As Object
@@ -422,7 +424,7 @@ Namespace Global.System.Data.OleDb
     ''' turned into text first, as Access does ("0").
     ''' </summary>
     <SqliteFunction(Name:="Format", Arguments:=2, FuncType:=FunctionType.Scalar)>
-    Public Class AccessFormatFunction
+    Friend Class AccessFormatFunction
         Inherits SqliteFunction
 
         Public Overrides Function Invoke(args() As Object) As Object

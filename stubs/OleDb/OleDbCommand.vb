@@ -141,15 +141,13 @@ Namespace Global.System.Data.OleDb
         End Function
 
         Public Shadows Function ExecuteReader(behavior As CommandBehavior) As OleDbDataReader
-            Dim command As SqliteCommand = ToSqlite()
-            Dim reader As SqliteDataReader
-            Try
-                reader = command.ExecuteReader(behavior And Not CommandBehavior.CloseConnection)
-            Catch ex As SqliteException
-                command.Dispose()
-                Throw New OleDbException(ex.Message, ex)
-            End Try
-            Return New OleDbDataReader(reader, command, _connection, (behavior And CommandBehavior.CloseConnection) <> 0)
+            Using command As SqliteCommand = ToSqlite()
+                Try
+                    Return New OleDbDataReader(command.ExecuteReader())
+                Catch ex As SqliteException
+                    Throw New OleDbException(ex.Message, ex)
+                End Try
+            End Using
         End Function
 
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As DbDataReader
@@ -184,27 +182,12 @@ Namespace Global.System.Data.OleDb
         End Function
     End Class
 
-    ''' <summary>Rows from the Access stand-in; closed with its connection, as OleDb's are.</summary>
+    ''' <summary>Rows from the Access stand-in.</summary>
     Public NotInheritable Class OleDbDataReader
         Inherits SqliteBackedReader
 
-        Private ReadOnly _connection As OleDbConnection
-        Private ReadOnly _closeConnection As Boolean
-
-        Friend Sub New(inner As SqliteDataReader, command As SqliteCommand, connection As OleDbConnection, closeConnection As Boolean)
-            MyBase.New(inner, command)
-            _connection = connection
-            _closeConnection = closeConnection
-            connection.Track(Me)
-        End Sub
-
-        Protected Overrides Function EngineError(ex As Exception) As Exception
-            Return New OleDbException(ex.Message, ex)
-        End Function
-
-        Protected Overrides Sub OnClosed()
-            _connection.Untrack(Me)
-            If _closeConnection Then _connection.Close()
+        Friend Sub New(inner As SqliteDataReader)
+            MyBase.New(inner)
         End Sub
     End Class
 

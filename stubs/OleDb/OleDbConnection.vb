@@ -2,9 +2,11 @@
 ' which Mono does not implement: the connection opens the Data Source file as a SQLite database
 ' through Mono.Data.Sqlite. |DataDirectory| is AppDomain data "DataDirectory" when set, else the
 ' program's folder; a database password is not used.
+Imports Mono.Data.Sqlite
+Imports System.Collections.Generic
 Imports System.Data.Common
 Imports System.IO
-Imports Mono.Data.Sqlite
+Imports System.Linq
 
 Namespace Global.System.Data.OleDb
 
@@ -13,7 +15,6 @@ Namespace Global.System.Data.OleDb
 
         Private _connectionString As String = ""
         Private _inner As SqliteConnection
-        Private ReadOnly _readers As New List(Of OleDbDataReader)
         Private _dateColumns As HashSet(Of String)
 
         Public Sub New()
@@ -84,12 +85,7 @@ Namespace Global.System.Data.OleDb
             _dateColumns = Nothing
         End Sub
 
-        ''' <summary>Closes the readers still open on the connection, then the file.</summary>
         Public Overrides Sub Close()
-            For Each reader In _readers.ToArray()
-                reader.Close()
-            Next
-            _readers.Clear()
             If _inner IsNot Nothing Then
                 _inner.Dispose()
                 _inner = Nothing
@@ -148,14 +144,6 @@ Namespace Global.System.Data.OleDb
                 Return _inner
             End Get
         End Property
-
-        Friend Sub Track(reader As OleDbDataReader)
-            _readers.Add(reader)
-        End Sub
-
-        Friend Sub Untrack(reader As OleDbDataReader)
-            _readers.Remove(reader)
-        End Sub
 
         ''' <summary>Whether a column of that name holds dates (declared DATETIME/DATE).</summary>
         Friend Function IsDateColumn(name As String) As Boolean

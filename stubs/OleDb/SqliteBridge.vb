@@ -1,10 +1,12 @@
 ' Stand-in plumbing shared by the OleDb (Access) and SqlClient (SQL Server) stand-ins: both hand their
 ' work to SQLite through Mono.Data.Sqlite. Here: the SQL tokenizer both translators use, opening a
 ' SQLite file, and the data reader, parameter and parameter collection both build on.
+Imports Mono.Data.Sqlite
+Imports System.Collections
+Imports System.Collections.Generic
 Imports System.Data.Common
 Imports System.IO
 Imports System.Text
-Imports Mono.Data.Sqlite
 
 Namespace Global.System.Data.OleDb
 
@@ -44,9 +46,9 @@ Namespace Global.System.Data.OleDb
     End Class
 
     ''' <summary>Splits SQL text into tokens without ever looking inside string literals.</summary>
-    Friend Module SqlTokenizer
+    Friend NotInheritable Class SqlTokenizer
 
-        Public Function Tokenize(sql As String, accessDialect As Boolean) As List(Of SqlToken)
+        Public Shared Function Tokenize(sql As String, accessDialect As Boolean) As List(Of SqlToken)
             Dim list As New List(Of SqlToken)
             Dim i As Integer = 0
             Dim n As Integer = sql.Length
@@ -103,11 +105,11 @@ Namespace Global.System.Data.OleDb
             Return list
         End Function
 
-        Private Function IsNameChar(c As Char) As Boolean
+        Private Shared Function IsNameChar(c As Char) As Boolean
             Return Char.IsLetterOrDigit(c) OrElse c = "_"c
         End Function
 
-        Public Function Join(tokens As IEnumerable(Of SqlToken)) As String
+        Public Shared Function Join(tokens As IEnumerable(Of SqlToken)) As String
             Dim sb As New StringBuilder
             For Each t In tokens
                 sb.Append(t.Text)
@@ -116,7 +118,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>Index of the next non-space token after i, or -1.</summary>
-        Public Function NextSolid(tokens As List(Of SqlToken), i As Integer) As Integer
+        Public Shared Function NextSolid(tokens As List(Of SqlToken), i As Integer) As Integer
             For j = i + 1 To tokens.Count - 1
                 If tokens(j).Kind <> SqlTokenKind.Space Then Return j
             Next
@@ -124,7 +126,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>Index of the previous non-space token before i, or -1.</summary>
-        Public Function PrevSolid(tokens As List(Of SqlToken), i As Integer) As Integer
+        Public Shared Function PrevSolid(tokens As List(Of SqlToken), i As Integer) As Integer
             For j = i - 1 To 0 Step -1
                 If tokens(j).Kind <> SqlTokenKind.Space Then Return j
             Next
@@ -132,7 +134,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>Index of the parenthesis closing the one opened at index open.</summary>
-        Public Function MatchingParen(tokens As List(Of SqlToken), open As Integer) As Integer
+        Public Shared Function MatchingParen(tokens As List(Of SqlToken), open As Integer) As Integer
             Dim depth As Integer = 0
             For j = open To tokens.Count - 1
                 If tokens(j).IsPunct("(") Then depth += 1
@@ -145,7 +147,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>Index of the first word (one of words) at the paren depth of index from, searching from there; -1 if none.</summary>
-        Public Function FindWordAtDepth(tokens As List(Of SqlToken), from As Integer, ParamArray words() As String) As Integer
+        Public Shared Function FindWordAtDepth(tokens As List(Of SqlToken), from As Integer, ParamArray words() As String) As Integer
             Dim depth As Integer = 0
             For j = from To tokens.Count - 1
                 If tokens(j).IsPunct("(") Then depth += 1
@@ -159,7 +161,7 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ''' <summary>Splits tokens(from..upto-1) at commas of the top level.</summary>
-        Public Function SplitTopLevel(tokens As List(Of SqlToken), from As Integer, upto As Integer) As List(Of List(Of SqlToken))
+        Public Shared Function SplitTopLevel(tokens As List(Of SqlToken), from As Integer, upto As Integer) As List(Of List(Of SqlToken))
             Dim parts As New List(Of List(Of SqlToken))
             Dim current As New List(Of SqlToken)
             Dim depth As Integer = 0
@@ -178,7 +180,7 @@ Namespace Global.System.Data.OleDb
             Return parts
         End Function
 
-        Public Function Trimmed(part As List(Of SqlToken)) As List(Of SqlToken)
+        Public Shared Function Trimmed(part As List(Of SqlToken)) As List(Of SqlToken)
             Dim a As Integer = 0
             Dim b As Integer = part.Count - 1
             While a <= b AndAlso part(a).Kind = SqlTokenKind.Space : a += 1 : End While
@@ -186,21 +188,21 @@ Namespace Global.System.Data.OleDb
             Return part.GetRange(a, b - a + 1)
         End Function
 
-        Public Function Tok(kind As SqlTokenKind, text As String) As SqlToken
+        Public Shared Function Tok(kind As SqlTokenKind, text As String) As SqlToken
             Return New SqlToken(kind, text)
         End Function
 
-    End Module
+    End Class
 
     ''' <summary>Opens the SQLite file behind a stand-in connection.</summary>
-    Friend Module SqliteFiles
+    Friend NotInheritable Class SqliteFiles
 
         ''' <summary>
         ''' A backslash path as Windows code writes it, on this machine's file system: separators
         ''' turned round and, when the exact name is not there, a file whose name differs only in
         ''' case (native SQLite does not see MONO_IOMAP).
         ''' </summary>
-        Public Function LocalPath(path As String) As String
+        Public Shared Function LocalPath(path As String) As String
             If IO.Path.DirectorySeparatorChar = "/"c Then path = path.Replace("\"c, "/"c)
             If Not File.Exists(path) Then
                 Dim dir As String = IO.Path.GetDirectoryName(IO.Path.GetFullPath(path))
@@ -213,7 +215,7 @@ Namespace Global.System.Data.OleDb
             Return path
         End Function
 
-        Public Function Open(path As String) As SqliteConnection
+        Public Shared Function Open(path As String) As SqliteConnection
             Dim builder As New SqliteConnectionStringBuilder()
             builder.DataSource = path
             builder.FailIfMissing = True
@@ -223,191 +225,221 @@ Namespace Global.System.Data.OleDb
             connection.Open()
             Return connection
         End Function
-    End Module
+    End Class
 
     ''' <summary>
-    ''' The data reader of both stand-ins: Mono's SQLite reader underneath, the values typed from the
-    ''' declared column types (YESNO/BIT Boolean, DATETIME DateTime, CURRENCY/MONEY Decimal).
-    ''' Closing it also ends the command underneath and, when asked, the connection.
+    ''' The data reader of both stand-ins: the rows of Mono's SQLite reader, typed from the declared
+    ''' column types (YESNO/BIT Boolean, DATETIME DateTime, CURRENCY/MONEY Decimal). They are read in
+    ''' full when the command runs, so a reader the program leaves open holds no lock on the file
+    ''' (Access lets other connections write meanwhile).
     ''' </summary>
     Public MustInherit Class SqliteBackedReader
         Inherits DbDataReader
 
-        Private ReadOnly _inner As SqliteDataReader
-        Private ReadOnly _command As SqliteCommand
+        Private ReadOnly _names() As String
+        Private ReadOnly _types() As Type
+        Private ReadOnly _typeNames() As String
+        Private ReadOnly _rows As New List(Of Object())
+        Private ReadOnly _recordsAffected As Integer
+        Private _position As Integer = -1
+        Private _closed As Boolean
 
-        Friend Sub New(inner As SqliteDataReader, command As SqliteCommand)
-            _inner = inner
-            _command = command
-        End Sub
-
-        ''' <summary>How the stand-in reports an engine error to the program.</summary>
-        Protected MustOverride Function EngineError(ex As Exception) As Exception
-
-        ''' <summary>Called once the reader is closed.</summary>
-        Protected Overridable Sub OnClosed()
+        Friend Sub New(inner As SqliteDataReader)
+            Try
+                Dim count As Integer = inner.FieldCount
+                ReDim _names(count - 1)
+                ReDim _types(count - 1)
+                ReDim _typeNames(count - 1)
+                For i = 0 To count - 1
+                    _names(i) = inner.GetName(i)
+                    _types(i) = inner.GetFieldType(i)
+                    _typeNames(i) = inner.GetDataTypeName(i)
+                Next
+                While inner.Read()
+                    Dim values(count - 1) As Object
+                    inner.GetValues(values)
+                    _rows.Add(values)
+                End While
+                _recordsAffected = inner.RecordsAffected
+            Finally
+                inner.Close()
+            End Try
         End Sub
 
         Public Overrides Function Read() As Boolean
-            Try
-                Return _inner.Read()
-            Catch ex As SqliteException
-                Throw EngineError(ex)
-            End Try
+            If _position < _rows.Count Then _position += 1
+            Return _position < _rows.Count
         End Function
 
         Public Overrides Function NextResult() As Boolean
-            Try
-                Return _inner.NextResult()
-            Catch ex As SqliteException
-                Throw EngineError(ex)
-            End Try
+            Return False
         End Function
 
         Public Overrides Sub Close()
-            If _inner.IsClosed Then Return
-            _inner.Close()
-            _command.Dispose()
-            OnClosed()
-        End Sub
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then Close()
-            MyBase.Dispose(disposing)
+            _closed = True
         End Sub
 
         Public Overrides ReadOnly Property IsClosed As Boolean
             Get
-                Return _inner.IsClosed
+                Return _closed
             End Get
         End Property
 
         Default Public Overrides ReadOnly Property Item(ordinal As Integer) As Object
             Get
-                Return _inner.GetValue(ordinal)
+                Return GetValue(ordinal)
             End Get
         End Property
 
         Default Public Overrides ReadOnly Property Item(name As String) As Object
             Get
-                Return _inner.GetValue(_inner.GetOrdinal(name))
+                Return GetValue(GetOrdinal(name))
             End Get
         End Property
 
         Public Overrides ReadOnly Property Depth As Integer
             Get
-                Return _inner.Depth
+                Return 0
             End Get
         End Property
 
         Public Overrides ReadOnly Property FieldCount As Integer
             Get
-                Return _inner.FieldCount
+                Return _names.Length
             End Get
         End Property
 
         Public Overrides ReadOnly Property HasRows As Boolean
             Get
-                Return _inner.HasRows
+                Return _rows.Count > 0
             End Get
         End Property
 
         Public Overrides ReadOnly Property RecordsAffected As Integer
             Get
-                Return _inner.RecordsAffected
+                Return _recordsAffected
             End Get
         End Property
 
-        Public Overrides Function GetBoolean(ordinal As Integer) As Boolean
-            Return _inner.GetBoolean(ordinal)
+        Public Overrides Function GetName(ordinal As Integer) As String
+            Return _names(ordinal)
         End Function
 
-        Public Overrides Function GetByte(ordinal As Integer) As Byte
-            Return _inner.GetByte(ordinal)
+        Public Overrides Function GetOrdinal(name As String) As Integer
+            Dim i As Integer = Array.IndexOf(_names, name)
+            If i < 0 Then i = Array.FindIndex(_names, Function(n) String.Equals(n, name, StringComparison.OrdinalIgnoreCase))
+            If i < 0 Then Throw New IndexOutOfRangeException(name)
+            Return i
         End Function
 
-        Public Overrides Function GetBytes(ordinal As Integer, dataOffset As Long, buffer() As Byte, bufferOffset As Integer, length As Integer) As Long
-            Return _inner.GetBytes(ordinal, dataOffset, buffer, bufferOffset, length)
-        End Function
-
-        Public Overrides Function GetChar(ordinal As Integer) As Char
-            Return _inner.GetChar(ordinal)
-        End Function
-
-        Public Overrides Function GetChars(ordinal As Integer, dataOffset As Long, buffer() As Char, bufferOffset As Integer, length As Integer) As Long
-            Return _inner.GetChars(ordinal, dataOffset, buffer, bufferOffset, length)
+        Public Overrides Function GetFieldType(ordinal As Integer) As Type
+            Return _types(ordinal)
         End Function
 
         Public Overrides Function GetDataTypeName(ordinal As Integer) As String
-            Return _inner.GetDataTypeName(ordinal)
+            Return _typeNames(ordinal)
+        End Function
+
+        Public Overrides Function GetValue(ordinal As Integer) As Object
+            If _position < 0 OrElse _position >= _rows.Count Then Throw New InvalidOperationException("No data exists for the row/column.")
+            Return _rows(_position)(ordinal)
+        End Function
+
+        Public Overrides Function GetValues(values() As Object) As Integer
+            Dim n As Integer = Math.Min(values.Length, _names.Length)
+            For i = 0 To n - 1
+                values(i) = GetValue(i)
+            Next
+            Return n
+        End Function
+
+        Public Overrides Function IsDBNull(ordinal As Integer) As Boolean
+            Return TypeOf GetValue(ordinal) Is DBNull
+        End Function
+
+        Public Overrides Function GetBoolean(ordinal As Integer) As Boolean
+            Return Convert.ToBoolean(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetByte(ordinal As Integer) As Byte
+            Return Convert.ToByte(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetBytes(ordinal As Integer, dataOffset As Long, buffer() As Byte, bufferOffset As Integer, length As Integer) As Long
+            Dim data() As Byte = DirectCast(GetValue(ordinal), Byte())
+            If buffer Is Nothing Then Return data.Length
+            Dim n As Integer = CInt(Math.Max(0, Math.Min(length, data.Length - dataOffset)))
+            Array.Copy(data, dataOffset, buffer, bufferOffset, n)
+            Return n
+        End Function
+
+        Public Overrides Function GetChar(ordinal As Integer) As Char
+            Return Convert.ToChar(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetChars(ordinal As Integer, dataOffset As Long, buffer() As Char, bufferOffset As Integer, length As Integer) As Long
+            Dim data As String = GetString(ordinal)
+            If buffer Is Nothing Then Return data.Length
+            Dim n As Integer = CInt(Math.Max(0, Math.Min(length, data.Length - dataOffset)))
+            data.CopyTo(CInt(dataOffset), buffer, bufferOffset, n)
+            Return n
         End Function
 
         Public Overrides Function GetDateTime(ordinal As Integer) As Date
-            Return _inner.GetDateTime(ordinal)
+            Return Convert.ToDateTime(GetValue(ordinal))
         End Function
 
         Public Overrides Function GetDecimal(ordinal As Integer) As Decimal
-            Return _inner.GetDecimal(ordinal)
+            Return Convert.ToDecimal(GetValue(ordinal))
         End Function
 
         Public Overrides Function GetDouble(ordinal As Integer) As Double
-            Return _inner.GetDouble(ordinal)
+            Return Convert.ToDouble(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetFloat(ordinal As Integer) As Single
+            Return Convert.ToSingle(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetGuid(ordinal As Integer) As Guid
+            Dim value As Object = GetValue(ordinal)
+            Return If(TypeOf value Is Guid, DirectCast(value, Guid), New Guid(value.ToString()))
+        End Function
+
+        Public Overrides Function GetInt16(ordinal As Integer) As Short
+            Return Convert.ToInt16(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetInt32(ordinal As Integer) As Integer
+            Return Convert.ToInt32(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetInt64(ordinal As Integer) As Long
+            Return Convert.ToInt64(GetValue(ordinal))
+        End Function
+
+        Public Overrides Function GetString(ordinal As Integer) As String
+            Return Convert.ToString(GetValue(ordinal))
         End Function
 
         Public Overrides Function GetEnumerator() As IEnumerator
             Return New DbEnumerator(Me)
         End Function
 
-        Public Overrides Function GetFieldType(ordinal As Integer) As Type
-            Return _inner.GetFieldType(ordinal)
-        End Function
-
-        Public Overrides Function GetFloat(ordinal As Integer) As Single
-            Return _inner.GetFloat(ordinal)
-        End Function
-
-        Public Overrides Function GetGuid(ordinal As Integer) As Guid
-            Return _inner.GetGuid(ordinal)
-        End Function
-
-        Public Overrides Function GetInt16(ordinal As Integer) As Short
-            Return _inner.GetInt16(ordinal)
-        End Function
-
-        Public Overrides Function GetInt32(ordinal As Integer) As Integer
-            Return _inner.GetInt32(ordinal)
-        End Function
-
-        Public Overrides Function GetInt64(ordinal As Integer) As Long
-            Return _inner.GetInt64(ordinal)
-        End Function
-
-        Public Overrides Function GetName(ordinal As Integer) As String
-            Return _inner.GetName(ordinal)
-        End Function
-
-        Public Overrides Function GetOrdinal(name As String) As Integer
-            Return _inner.GetOrdinal(name)
-        End Function
-
+        ''' <summary>Name, position and type of each column (no keys are told), for DataTable.Load.</summary>
         Public Overrides Function GetSchemaTable() As DataTable
-            Return _inner.GetSchemaTable()
-        End Function
-
-        Public Overrides Function GetString(ordinal As Integer) As String
-            Return _inner.GetString(ordinal)
-        End Function
-
-        Public Overrides Function GetValue(ordinal As Integer) As Object
-            Return _inner.GetValue(ordinal)
-        End Function
-
-        Public Overrides Function GetValues(values() As Object) As Integer
-            Return _inner.GetValues(values)
-        End Function
-
-        Public Overrides Function IsDBNull(ordinal As Integer) As Boolean
-            Return _inner.IsDBNull(ordinal)
+            Dim table As New DataTable("SchemaTable")
+            table.Columns.Add(SchemaTableColumn.ColumnName, GetType(String))
+            table.Columns.Add(SchemaTableColumn.ColumnOrdinal, GetType(Integer))
+            table.Columns.Add(SchemaTableColumn.ColumnSize, GetType(Integer))
+            table.Columns.Add(SchemaTableColumn.DataType, GetType(Type))
+            table.Columns.Add(SchemaTableColumn.AllowDBNull, GetType(Boolean))
+            table.Columns.Add(SchemaTableColumn.IsKey, GetType(Boolean))
+            table.Columns.Add(SchemaTableColumn.IsUnique, GetType(Boolean))
+            For i = 0 To _names.Length - 1
+                table.Rows.Add(_names(i), i, -1, _types(i), True, False, False)
+            Next
+            Return table
         End Function
     End Class
 
