@@ -50,6 +50,7 @@ Public Class MastersFormsTests
 
     <TearDown>
     Public Sub CloseForms()
+        Environment.SetEnvironmentVariable("EGRAMSEVAK_ONLINE_DB_DIR", Nothing)
         ' MDI stays open: closing it ends the program.
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If f IsNot mdiForm AndAlso f IsNot DefaultForm("frmSplash") Then f.Close()
@@ -278,6 +279,41 @@ Public Class MastersFormsTests
         Assert.AreEqual("dPps ?kj ¼tquk½-" & vbCrLf & "[kkyh tkxk-", Row("Select App_7 from tblApplicationNew where id=1"))
     End Sub
 
+    <Test>
+    Public Sub UploadData_SendsEveryVillagesEntriesAndTaxesOnline()
+        Dim online As String = OnlineFolder()
+        Exec("Insert into tblApplicationNew (id,App_SrNo,App_PropertyNo,App_Name,App_MobileNumber,App_Village) values (1,1,'11','अ','9876543210','" & Village1 & "'),(2,1,'21','ब','','" & Village2 & "')")
+        Dim f As Form = OpenFromMenu("BACKUPDATAOnlinToolStripMenuItem", "frmUploadData")
+        Assert.AreEqual(2, CType(Ctl(f, "lstVillage"), ListBox).Items.Count)
+        Dim year As String = Ctl(f, "cmbSal").Text
+        Assert.AreNotEqual("", year)
+        Exec("Insert into tblNamuna9YrWise (N9_ID,N9_VILLAGENAME,N9_FYR,N9_N8ID,N9_TOTALGHAR,N9_AllTotal) values ('1','" & Village1 & "','" & year & "',1,100,150)")
+        Using New DialogAnswerer("")
+            Click(f, "btnUpload")
+        End Using
+        Assert.AreEqual("123456|1|1|अ|9876543210,123456|2|2|ब|", OnlineRows(online, "Select PROP_GPREGID,PROP_LOCALDBID,PROP_VILLAGEID,PROP_OWNERNAME,PROP_MOBNO from TblPropertyMaster order by PROP_LOCALDBID"))
+        Assert.AreEqual("1|" & year & "|100|150,2|" & year & "|0|0", OnlineRows(online, "Select TAX_LOCALDBID,TAX_YEAR,TAX_EKUNGHAR,TAX_ALLTAXTOTAL from tblTaxInformationDetails order by TAX_LOCALDBID"))
+        Assert.AreEqual("1,1", Rows("Select App_UpdatedOnline from tblApplicationNew order by id"))
+    End Sub
+
+    <Test>
+    Public Sub SyncData_CopiesThePanchayatsOnlineReceipts()
+        Dim online As String = OnlineFolder()
+        ConnectToOnlineDB()
+        DisconnectToOnlineDB()
+        OnlineExec(online, "Insert into tblDebitedPaymentDetails (PAYMENT_ID,PAYMENT_GPID,PAYMENT_IS_SHRINKED,PAYMENT_RECEIPTNO,PAYMENT_FYR,PAYMENT_LOCALDBID,PAYMENT_ALLTOTAL,PAYMENT_ISDELETED,PAYMENT_ISONLINE) values (7,'123456',0,1,'2024-2025',1,150,0,1),(8,'123456',0,2,'2024-2025',2,80,0,1),(9,'999999',0,3,'2024-2025',3,60,0,1)")
+        ' ENTRY › Sync Data Online is disabled in the designer.
+        Dim f As Form = OpenFromMenu("SYNCHRONISEToolStripMenuItem", "FrmSyncData")
+        Using d As New DialogAnswerer("")
+            Click(f, "btnStart")
+            StringAssert.Contains("धन्यवाद", d.Messages)
+        End Using
+        Assert.AreEqual("1|7|150,2|8|80", Rows("Select Vasuli_ID,Vasuli_OnlineTblID,Vasuli_AllTotal from tblVasuliReceipt order by Vasuli_ID"))
+        Assert.AreEqual("7|1,8|1,9|0", OnlineRows(online, "Select PAYMENT_ID,PAYMENT_IS_SHRINKED from tblDebitedPaymentDetails order by PAYMENT_ID"))
+        Assert.AreEqual(2, CType(Ctl(f, "ProgressBar1"), ProgressBar).Value)
+        Assert.AreEqual("2 / 2", Ctl(f, "lblStatus").Text)
+    End Sub
+
     ' ---------------------------------------------------------------------------------------------
 
     ''' <summary>The program's default instance of a form (what MDI and the forms use).</summary>
@@ -341,11 +377,35 @@ Public Class MastersFormsTests
         TestDatabase.Exec(dir, sql)
     End Sub
 
+    ''' <summary>A folder of its own for the online server's catalog files.</summary>
+    Private Function OnlineFolder() As String
+        Dim online As String = Path.Combine(dir, "OnlineDB")
+        Environment.SetEnvironmentVariable("EGRAMSEVAK_ONLINE_DB_DIR", online)
+        Return online
+    End Function
+
+    Private Function OnlineDbFile(ByVal online As String) As String
+        Return Path.Combine(online, "dalriLin.db")
+    End Function
+
+    Private Sub OnlineExec(ByVal online As String, ByVal sql As String)
+        Using con As New SqliteConnection("Data Source=" & OnlineDbFile(online))
+            con.Open()
+            Using cmd As New SqliteCommand(sql, con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Function OnlineRows(ByVal online As String, ByVal sql As String) As String
+        Return Rows(sql, OnlineDbFile(online))
+    End Function
+
     ''' <summary>The rows of a query, fields joined with "|" and rows with ",".</summary>
-    Private Function Rows(ByVal sql As String) As String
+    Private Function Rows(ByVal sql As String, Optional ByVal dbFile As String = Nothing) As String
         Dim lines As New List(Of String)
         DisconnectDatabase()
-        Using con As New SqliteConnection("Data Source=" & Path.Combine(dir, "AppData.accdb"))
+        Using con As New SqliteConnection("Data Source=" & If(dbFile, Path.Combine(dir, "AppData.accdb")))
             con.Open()
             Using cmd As New SqliteCommand(sql, con)
                 Using rd As SqliteDataReader = cmd.ExecuteReader()
