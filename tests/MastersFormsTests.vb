@@ -38,9 +38,13 @@ Public Class MastersFormsTests
         End If
         ' The session as the start leaves it (a test may have changed the panchayat's names).
         Dim s As Form = DefaultForm("frmSplash")
+        Ctl(s, "lblGPID").Text = "123456"
         Ctl(s, "lblGram").Text = Gram
         Ctl(s, "lblTaluka").Text = Taluka
         Ctl(s, "lblDistrict").Text = District
+        Dim cmbGao As ComboBox = Ctl(s, "cmbGao")
+        cmbGao.Items.Clear()
+        cmbGao.Items.AddRange(New Object() {Village1, Village2})
         varGram = EncodeString(Gram)
         VarTaluka = EncodeString(Taluka)
         VarDist = EncodeString(District)
