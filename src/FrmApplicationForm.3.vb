@@ -395,7 +395,7 @@ Partial Public Class FrmApplicationForm
     ''' This starts a new entry: the form is cleared and saving is allowed again. Selecting an
     ''' existing record turns saving off.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs)
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         clearallcontrolsWithCMB()
         btnSave.Enabled = True
     End Sub
@@ -432,7 +432,7 @@ Partial Public Class FrmApplicationForm
     ''' This relies on the three lists being parallel. A SelectedIndex of -1 here also clears the
     ''' selection in the side lists.
     ''' </summary>
-    Private Sub lstConstructionType1_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lstConstructionType1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lstConstructionType1.SelectedIndexChanged
         lstConstructionTypeSide1.SelectedIndex = lstConstructionType1.SelectedIndex
         lstConstructionTypeSide2.SelectedIndex = lstConstructionType1.SelectedIndex
     End Sub
@@ -503,7 +503,7 @@ Partial Public Class FrmApplicationForm
 
     End Sub
 
-    Private Sub Button4_Click(sender As Object, e As EventArgs)
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
         Dim Query As String = ""
         Dim sGram As String = cmbGram.Text
         Dim sName As String = cmbList.Text

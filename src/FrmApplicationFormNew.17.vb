@@ -212,7 +212,7 @@ Partial Public Class FrmApplicationFormNew
     ''' <summary>
     ''' The total is recalculated after the row is added so the area box matches the list.
     ''' </summary>
-    Private Sub btnAddItemsImg_Click(sender As Object, e As EventArgs)
+    Private Sub btnAddItemsImg_Click(sender As Object, e As EventArgs) Handles btnAddItemsImg.Click
         Call btnAddItems_Click(sender, e)
         Call btnCalcTotal_Click(sender, e)
     End Sub

@@ -10,7 +10,7 @@ Partial Public Class FrmApplicationForm
 
     End Sub
 
-    Private Sub BTNEXIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BTNEXIT_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BTNEXIT.Click
         Me.Close()
     End Sub
 
@@ -18,7 +18,7 @@ Partial Public Class FrmApplicationForm
 
     End Sub
 
-    Private Sub FrmApplicationForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FrmApplicationForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The third argument names the column whose values fill the list. It must match a column
         ' returned by the query.
@@ -44,7 +44,7 @@ Partial Public Class FrmApplicationForm
     ''' aligned by index only because each Enter adds to all three, so any removal must take the
     ''' same index from each. Empty text still adds a row.
     ''' </summary>
-    Private Sub txtConstructionTypeSide2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtConstructionTypeSide2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtConstructionTypeSide2.KeyPress
         If e.KeyChar = ChrW(13) Then
             lstConstructionType1.Items.Add(cmbConstructionType.Text)
             lstConstructionTypeSide1.Items.Add(txtConstructionTypeSide1.Text)
@@ -60,7 +60,7 @@ Partial Public Class FrmApplicationForm
     End Sub
 
 
-    Private Sub btnBuildTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBuildTable_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBuildTable.Click
 
         BuildTable()
         SetOption()
