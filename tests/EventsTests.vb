@@ -1,0 +1,248 @@
+Imports System.Reflection
+
+''' <summary>
+''' The entry forms, run as a user runs them from MDI's menu on data typed into them: Namuna 8
+''' (FrmApplicationFormNew), the old application form (FrmApplicationForm) and Namuna 9
+''' (frmNamuna9). One test per job.
+''' </summary>
+<TestFixture, Apartment(Threading.ApartmentState.STA)>
+Public Class EventsTests
+    Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmNamuna9).Assembly
+    <ThreadStatic> Shared closer As Timer
+
+    Const Gram As String = "सावरगाव"
+    Const Taluka As String = "अकोला"
+    Const District As String = "अकोला"
+    Shared ReadOnly Villages As String() = {"सावरगाव", "पिंपरी"}
+
+    Shared Function DefaultForm(name As String) As Form
+        Dim forms As Object = App.GetType("EGramsevakPro.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Return CType(forms.GetType.GetProperty(name).GetValue(forms), Form)
+    End Function
+
+    Shared Function Find(f As Control, name As String) As Control
+        Return f.Controls.Find(name, True)(0)
+    End Function
+
+    ''' <summary>A click as the user gives it, also on picture boxes and hidden buttons.</summary>
+    Shared Sub Click(f As Control, name As String)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(f, name), {EventArgs.Empty})
+    End Sub
+
+    Shared Sub Menu(item As String)
+        Dim mdi As Form = DefaultForm("MDI")
+        Dim mi = mdi.Controls.OfType(Of MenuStrip).First.Items.Find(item, True)(0)
+        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mi, {EventArgs.Empty})
+    End Sub
+
+    Shared Function Count(sql As String) As Integer
+        Return EGramsevakPro.CheckTotalRecords(sql, "t")
+    End Function
+
+    Shared Function Value(table As String, field As String, where As String) As String
+        Return EGramsevakPro.CheckFieldData(table, field, where)
+    End Function
+
+    ''' <summary>
+    ''' A fresh database with the panchayat, its location masters and two villages, then the
+    ''' program started (or restarted) from frmSplash.
+    ''' </summary>
+    <SetUp>
+    Public Sub StartProgram()
+        If closer Is Nothing Then
+            closer = New Timer With {.Interval = 200}
+            AddHandler closer.Tick, Sub()
+                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
+                                            f.Close()
+                                        Next
+                                    End Sub
+            closer.Start()
+        End If
+        Dim dir As String = TestDatabase.Fresh()
+        TestDatabase.Exec(dir, "update tblGPSetting set GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2027-2028'")
+        TestDatabase.Exec(dir, "insert into tblDistrictMaster(District_ID,District_Name) values (1,'" & District & "')")
+        TestDatabase.Exec(dir, "insert into tblTalukaMaster(Taluka_ID,Taluka_Name,Taluka_District) values (1,'" & Taluka & "','" & District & "')")
+        TestDatabase.Exec(dir, "insert into tblGram(Gram_ID,Gram_Name,Gram_Taluka,Gram_District) values (1,'" & Gram & "','" & Taluka & "','" & District & "')")
+        For i = 0 To Villages.Length - 1
+            TestDatabase.Exec(dir, "insert into tblVillageMaster(Village_ID,Village_Name,Village_Gram,Village_Taluka,Village_District) values (" & i + 1 & ",'" & EGramsevakPro.EncodeString(Villages(i)) & "','" & EGramsevakPro.EncodeString(Gram) & "','" & EGramsevakPro.EncodeString(Taluka) & "','" & EGramsevakPro.EncodeString(District) & "')")
+        Next
+        ' A house rate, so the tax table has something to work out.
+        TestDatabase.Exec(dir, "update tblConstructionRate set Rate_ConstructionRate=2, Rate_Kimat=1000 where Rate_ID=1")
+
+        Dim splash As Form = DefaultForm("frmSplash")
+        splash.Show()
+        ' The splash form may already be loaded by an earlier test; it shows this database's panchayat.
+        Find(splash, "lblGram").Text = Gram
+        Find(splash, "lblTaluka").Text = Taluka
+        Find(splash, "lblDistrict").Text = District
+        Find(splash, "txtSun1").Text = "2024-2025"
+        Find(splash, "txtSun2").Text = "2027-2028"
+        CType(Find(splash, "btnStart"), Button).PerformClick()
+    End Sub
+
+    ''' <summary>Namuna 8 entry: New, one construction row, Save; the row and its tax are stored.</summary>
+    Shared Function EnterNamuna8(frm As Form, name As String) As Integer
+        Click(frm, "btnNewImg")
+        Find(frm, "txtNAme").Text = name
+        CType(Find(frm, "cmbConstructionType"), ComboBox).SelectedIndex = 0
+        Find(frm, "txtConstructionTypeSide1").Text = "10"
+        Find(frm, "txtConstructionTypeSide2").Text = "20"
+        Find(frm, "txtConYear").Text = "2015"
+        Click(frm, "btnAddItemsImg")
+        Assert.That(CType(Find(frm, "lstConstructionType1"), ListBox).Items.Count, [Is].EqualTo(1), "the construction row is added")
+        Click(frm, "btnSaveImg")
+        Return CInt(Val(Value("tblApplicationNew", "id", " where App_Name='" & name & "'")))
+    End Function
+
+    <Test>
+    Public Sub Namuna8EntrySaveSearchUpdateDelete()
+        Menu("APPLICATIONFORMNEWToolStripMenuItem")
+        Dim frm As Form = DefaultForm("FrmApplicationFormNew")
+        Assert.That(frm.Visible AndAlso frm.MdiParent Is DefaultForm("MDI"), "Namuna 8 opens inside MDI")
+        Dim cmbVillage1 = CType(Find(frm, "cmbVillage1"), ComboBox)
+        Assert.That(cmbVillage1.Items.Cast(Of Object).Select(Function(x) x.ToString), [Is].EqualTo(Villages), "the panchayat's villages are listed")
+
+        Dim id As Integer = EnterNamuna8(frm, "रामराव पाटील")
+        Assert.That(id, [Is].GreaterThan(0), "the entry is saved")
+        Assert.That(Value("tblApplicationNew", "App_Village", " where id=" & id), [Is].EqualTo(Villages(0)))
+        Assert.That(Count("Select * from tblConstDetails where Const_AppName='रामराव पाटील'"), [Is].EqualTo(1), "its construction row is saved")
+        Dim tax As Double = Val(Value("tblApplicationNew", "App_TotalGrossTax", " where id=" & id))
+        Assert.That(tax, [Is].GreaterThan(0), "the tax table gives a tax")
+        Assert.That(tax, [Is].EqualTo(Val(Find(frm, "lblGhgarpattiTotal").Text) + Val(Find(frm, "lblDiwabattiTotal").Text) + Val(Find(frm, "lblArogyakarTotal").Text) + Val(Find(frm, "lblPanipattiTotal").Text) + Val(Find(frm, "lblSafaiKarTotal").Text) + Val(Find(frm, "lblToiletTotal").Text)).Within(0.01))
+
+        ' Search: the village's entries are listed; picking one loads it.
+        Click(frm, "btnNewImg")
+        Click(frm, "btnSearchImg")
+        Dim cmbList = CType(Find(frm, "cmbList"), ListBox)
+        Assert.That(cmbList.Items.Count, [Is].EqualTo(1))
+        cmbList.SelectedIndex = 0
+        Assert.That(Find(frm, "txtNAme").Text, [Is].EqualTo("रामराव पाटील"), "picking the entry loads it")
+        Assert.That(CType(Find(frm, "lstConstructionType1"), ListBox).Items.Count, [Is].EqualTo(1))
+
+        ' Update
+        Find(frm, "txtWifeName").Text = "सीता"
+        Click(frm, "btnUpdateImg")
+        Assert.That(Value("tblApplicationNew", "App_WifeName", " where id=" & id), [Is].EqualTo("सीता"), "Update writes the change")
+
+        ' Delete
+        cmbList.SelectedIndex = 0
+        Click(frm, "btnDeleteImg")
+        Assert.That(Value("tblApplicationNew", "App_IsDeleted", " where id=" & id), [Is].EqualTo("True"), "Delete marks the entry")
+        Click(frm, "btnSearchImg")
+        Assert.That(cmbList.Items.Count, [Is].EqualTo(0), "a deleted entry is not listed")
+
+        Click(frm, "btnExitImg")
+        Assert.That(frm.Visible, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub OldApplicationFormSaveSearchUpdateDelete()
+        Menu("APPLICATIONFORMToolStripMenuItem")
+        Dim frm As Form = DefaultForm("FrmApplicationForm")
+        Assert.That(frm.Visible AndAlso frm.MdiParent Is DefaultForm("MDI"), "the old form opens inside MDI")
+        Assert.That(CType(Find(frm, "cmbDistrict1"), ComboBox).Items.Count, [Is].EqualTo(1), "Load lists the districts")
+
+        CType(Find(frm, "Button1"), Button).PerformClick()
+        Find(frm, "cmbDistrict").Text = District
+        Find(frm, "cmbTaluka").Text = Taluka
+        Find(frm, "cmbGram").Text = Gram
+        Find(frm, "cmbVillage").Text = Villages(1)
+        Find(frm, "txtSrNo").Text = "7"
+        Find(frm, "txtName").Text = "dey"
+        For Each side In {"txtPlotSide1", "txtPlotSide2", "txtPlotSide3", "txtPlotSide4", "txtPlotTotalCountSide1", "txtPlotTotalCountSide2", "txtPlotTotalCountSide3", "txtPlotTotalCountSide4"}
+            Find(frm, side).Text = "10"
+        Next
+        ' A construction row goes in with Enter in its second side.
+        Find(frm, "cmbConstructionType").Text = Value("tblConstructionRate", "Rate_PropertyDescription", " where Rate_ID=1")
+        Find(frm, "txtConstructionTypeSide1").Text = "10"
+        Dim side2 As Control = Find(frm, "txtConstructionTypeSide2")
+        side2.Text = "12"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(side2, {New KeyPressEventArgs(ChrW(13))})
+        Assert.That(CType(Find(frm, "lstConstructionType1"), ListBox).Items.Count, [Is].EqualTo(1))
+        CType(Find(frm, "btnSave"), Button).PerformClick()
+        Assert.That(Count("Select * from tblApplication where App_Name='dey' and App_Village='" & Villages(1) & "' and App_SrNo=7"), [Is].EqualTo(1), "Save writes the entry")
+        Assert.That(Value("tblApplication", "App_ConstructionTypeSide2_1", " where App_Name='dey'"), [Is].EqualTo("12"))
+
+        ' Search panel: district, taluka, gram, village, Search, pick.
+        CType(Find(frm, "Button1"), Button).PerformClick()
+        CType(Find(frm, "cmbDistrict1"), ComboBox).SelectedIndex = 0
+        CType(Find(frm, "cmbTaluka1"), ComboBox).SelectedIndex = 0
+        CType(Find(frm, "cmbGram1"), ComboBox).SelectedIndex = 0
+        Dim cmbVillage1 = CType(Find(frm, "cmbVillage1"), ComboBox)
+        cmbVillage1.SelectedIndex = Array.IndexOf(Villages, Villages(1))
+        CType(Find(frm, "btnSearch"), Button).PerformClick()
+        Dim cmbList = CType(Find(frm, "cmbList"), ListBox)
+        Assert.That(cmbList.Items.Count, [Is].EqualTo(1))
+        cmbList.SelectedIndex = 0
+        Assert.That(Find(frm, "txtName").Text, [Is].EqualTo("dey"), "picking the entry loads it")
+        Assert.That(CType(Find(frm, "cmbsr"), ListBox).SelectedIndex, [Is].EqualTo(0))
+
+        Find(frm, "txtWifeName").Text = "lhrk"
+        CType(Find(frm, "BTNUPDATE"), Button).PerformClick()
+        Assert.That(Value("tblApplication", "App_WifeName", " where App_Name='dey'"), [Is].EqualTo("lhrk"), "Update writes the change")
+
+        CType(Find(frm, "Button4"), Button).PerformClick()
+        Assert.That(Value("tblApplication", "App_IsDeleted", " where App_Name='dey'"), [Is].EqualTo("True"), "Delete marks the entry")
+
+        CType(Find(frm, "BTNEXIT"), Button).PerformClick()
+        Assert.That(frm.Visible, [Is].False)
+    End Sub
+
+    <Test>
+    Public Sub Namuna9MakeSaveAddYearPrint()
+        Menu("APPLICATIONFORMNEWToolStripMenuItem")
+        Dim n8 As Form = DefaultForm("FrmApplicationFormNew")
+        Dim id1 As Integer = EnterNamuna8(n8, "रामराव पाटील")
+        Dim id2 As Integer = EnterNamuna8(n8, "सीता जाधव")
+        Assert.That(id2, [Is].GreaterThan(id1))
+        Click(n8, "btnExitImg")
+
+        Menu("Namuna9ToolStripMenuItem")
+        Dim frm As Form = DefaultForm("frmNamuna9")
+        Assert.That(frm.Visible AndAlso frm.MdiParent Is DefaultForm("MDI"), "Namuna 9 opens inside MDI")
+
+        ' Add new year: the panel, village, year, where the figures come from, Make and save.
+        Click(frm, "btnAddNewNamuna9")
+        Assert.That(Find(frm, "pnlNamuna9").Visible)
+        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 0
+        Dim cmbSalAdd = CType(Find(frm, "cmbSalAdd"), ComboBox)
+        cmbSalAdd.SelectedIndex = cmbSalAdd.Items.IndexOf("2024-2025")
+        CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = 1
+        Click(frm, "btnMakeAndSaveN9")
+        Assert.That(Count("Select * from tblNamuna9YrWise where N9_VILLAGENAME='" & Villages(0) & "' and N9_FYR='2024-2025'"), [Is].EqualTo(2), "a row per Namuna 8 entry")
+        Dim cmbSal = CType(Find(frm, "cmbSal"), ComboBox)
+        Assert.That(cmbSal.Items.Cast(Of Object).Select(Function(x) x.ToString), Does.Contain("2024-2025"), "the new year is offered")
+
+        ' Show the year, change a pending amount, Save.
+        cmbSal.SelectedIndex = cmbSal.Items.IndexOf("2024-2025")
+        Click(frm, "btnShowImg")
+        Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
+        Assert.That(dg1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(2))
+        dg1.Rows(0).Cells(9).Value = 150
+        Click(frm, "btnUpdateImg")
+        Assert.That(Val(Value("tblNamuna9YrWise", "N9_PENDINGGHAR", " where N9_N8ID=" & id1 & " and N9_FYR='2024-2025'")), [Is].EqualTo(150), "Save writes the grid")
+
+        ' A second year: close the panel (it forgets its choices), open it again.
+        Click(frm, "btnHidePnlNamuna9")
+        Assert.That(Find(frm, "pnlNamuna9").Visible, [Is].False)
+        Click(frm, "btnAddNewNamuna9")
+        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 0
+        cmbSalAdd.SelectedIndex = cmbSalAdd.Items.IndexOf("2025-2026")
+        CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = 1
+        Click(frm, "btnMakeAndSaveN9")
+        Assert.That(Count("Select * from tblNamuna9YrWise where N9_VILLAGENAME='" & Villages(0) & "' and N9_FYR='2025-2026'"), [Is].EqualTo(2))
+
+        ' Print: the register with its totals worked out.
+        cmbSal.SelectedIndex = cmbSal.Items.IndexOf("2024-2025")
+        Click(frm, "PictureBox1")
+        Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna92020"))
+        Dim chalu As Double = Val(Value("tblNamuna9YrWise", "N9_CHALUGHAR", " where N9_N8ID=" & id1 & " and N9_FYR='2024-2025'"))
+        Assert.That(Val(Value("tblNamuna9YrWise", "N9_TOTALGHAR", " where N9_N8ID=" & id1 & " and N9_FYR='2024-2025'")), [Is].EqualTo(150 + chalu).Within(0.01), "total = pending + current")
+        Dim report As Form = DefaultForm("frmReport")
+        Try
+            Assert.That(report.Visible, "frmReport shows")
+        Finally
+            report.Close()
+        End Try
+    End Sub
+End Class
