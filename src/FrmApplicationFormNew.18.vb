@@ -492,7 +492,7 @@ Partial Public Class FrmApplicationFormNew
 
     End Function
 
-    Private Sub cmbConstructionType_TextChanged(sender As Object, e As EventArgs)
+    Private Sub cmbConstructionType_TextChanged(sender As Object, e As EventArgs) Handles cmbConstructionType.SelectionChangeCommitted
 
         txtConstructionTypeSide1.Text = ""
         txtConstructionTypeSide2.Text = ""

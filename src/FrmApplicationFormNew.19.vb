@@ -36,6 +36,12 @@ Partial Public Class FrmApplicationFormNew
 
         tmpStartingNumber = Val(CheckFieldData("tblConfig", "Setting_StartingNumber", " where Setting_ID=1"))
         tmpcuryr = Year(Date.Now)
+        ' Construction years, this year first (the entry code picks item 0); a short entry is
+        ' taken as an age (txtConYear_LostFocus).
+        txtConYear.Items.Clear()
+        For y As Integer = tmpcuryr To tmpcuryr - 100 Step -1
+            txtConYear.Items.Add(y)
+        Next
 
         Call Button1_Click(sender, e)
     End Sub

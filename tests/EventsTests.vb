@@ -31,7 +31,8 @@ Public Class EventsTests
 
     Shared Sub Menu(item As String)
         Dim mdi As Form = DefaultForm("MDI")
-        Dim mi = mdi.Controls.OfType(Of MenuStrip).First.Items.Find(item, True)(0)
+        ' The menu items are Friend WithEvents properties of MDI.
+        Dim mi As ToolStripItem = CType(mdi.GetType.GetProperty(item, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(mdi), ToolStripItem)
         GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mi, {EventArgs.Empty})
     End Sub
 
@@ -45,7 +46,8 @@ Public Class EventsTests
 
     ''' <summary>
     ''' A fresh database with the panchayat, its location masters and two villages, then the
-    ''' program started (or restarted) from frmSplash.
+    ''' program started from frmSplash, once per test thread (MDI's start-up brings the database
+    ''' up to date, so the tests share it and keep to their own villages and tables).
     ''' </summary>
     <SetUp>
     Public Sub StartProgram()
@@ -58,6 +60,7 @@ Public Class EventsTests
                                     End Sub
             closer.Start()
         End If
+        If DefaultForm("MDI").Visible Then Return
         Dim dir As String = TestDatabase.Fresh()
         TestDatabase.Exec(dir, "update tblGPSetting set GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2027-2028'")
         TestDatabase.Exec(dir, "insert into tblDistrictMaster(District_ID,District_Name) values (1,'" & District & "')")
@@ -71,20 +74,18 @@ Public Class EventsTests
 
         Dim splash As Form = DefaultForm("frmSplash")
         splash.Show()
-        ' The splash form may already be loaded by an earlier test; it shows this database's panchayat.
-        Find(splash, "lblGram").Text = Gram
-        Find(splash, "lblTaluka").Text = Taluka
-        Find(splash, "lblDistrict").Text = District
-        Find(splash, "txtSun1").Text = "2024-2025"
-        Find(splash, "txtSun2").Text = "2027-2028"
         CType(Find(splash, "btnStart"), Button).PerformClick()
     End Sub
 
     ''' <summary>Namuna 8 entry: New, one construction row, Save; the row and its tax are stored.</summary>
-    Shared Function EnterNamuna8(frm As Form, name As String) As Integer
+    Shared Function EnterNamuna8(frm As Form, name As String, village As Integer) As Integer
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = village
         Click(frm, "btnNewImg")
         Find(frm, "txtNAme").Text = name
-        CType(Find(frm, "cmbConstructionType"), ComboBox).SelectedIndex = 0
+        ' The user picks the construction kind from the list.
+        Dim kind = CType(Find(frm, "cmbConstructionType"), ComboBox)
+        kind.SelectedIndex = 0
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kind, {EventArgs.Empty})
         Find(frm, "txtConstructionTypeSide1").Text = "10"
         Find(frm, "txtConstructionTypeSide2").Text = "20"
         Find(frm, "txtConYear").Text = "2015"
@@ -102,7 +103,7 @@ Public Class EventsTests
         Dim cmbVillage1 = CType(Find(frm, "cmbVillage1"), ComboBox)
         Assert.That(cmbVillage1.Items.Cast(Of Object).Select(Function(x) x.ToString), [Is].EqualTo(Villages), "the panchayat's villages are listed")
 
-        Dim id As Integer = EnterNamuna8(frm, "रामराव पाटील")
+        Dim id As Integer = EnterNamuna8(frm, "रामराव पाटील", 0)
         Assert.That(id, [Is].GreaterThan(0), "the entry is saved")
         Assert.That(Value("tblApplicationNew", "App_Village", " where id=" & id), [Is].EqualTo(Villages(0)))
         Assert.That(Count("Select * from tblConstDetails where Const_AppName='रामराव पाटील'"), [Is].EqualTo(1), "its construction row is saved")
@@ -192,8 +193,8 @@ Public Class EventsTests
     Public Sub Namuna9MakeSaveAddYearPrint()
         Menu("APPLICATIONFORMNEWToolStripMenuItem")
         Dim n8 As Form = DefaultForm("FrmApplicationFormNew")
-        Dim id1 As Integer = EnterNamuna8(n8, "रामराव पाटील")
-        Dim id2 As Integer = EnterNamuna8(n8, "सीता जाधव")
+        Dim id1 As Integer = EnterNamuna8(n8, "गणपत शिंदे", 1)
+        Dim id2 As Integer = EnterNamuna8(n8, "सीता जाधव", 1)
         Assert.That(id2, [Is].GreaterThan(id1))
         Click(n8, "btnExitImg")
 
@@ -201,15 +202,16 @@ Public Class EventsTests
         Dim frm As Form = DefaultForm("frmNamuna9")
         Assert.That(frm.Visible AndAlso frm.MdiParent Is DefaultForm("MDI"), "Namuna 9 opens inside MDI")
 
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 1
         ' Add new year: the panel, village, year, where the figures come from, Make and save.
         Click(frm, "btnAddNewNamuna9")
         Assert.That(Find(frm, "pnlNamuna9").Visible)
-        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 0
+        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 1
         Dim cmbSalAdd = CType(Find(frm, "cmbSalAdd"), ComboBox)
         cmbSalAdd.SelectedIndex = cmbSalAdd.Items.IndexOf("2024-2025")
         CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = 1
         Click(frm, "btnMakeAndSaveN9")
-        Assert.That(Count("Select * from tblNamuna9YrWise where N9_VILLAGENAME='" & Villages(0) & "' and N9_FYR='2024-2025'"), [Is].EqualTo(2), "a row per Namuna 8 entry")
+        Assert.That(Count("Select * from tblNamuna9YrWise where N9_VILLAGENAME='" & Villages(1) & "' and N9_FYR='2024-2025'"), [Is].EqualTo(2), "a row per Namuna 8 entry")
         Dim cmbSal = CType(Find(frm, "cmbSal"), ComboBox)
         Assert.That(cmbSal.Items.Cast(Of Object).Select(Function(x) x.ToString), Does.Contain("2024-2025"), "the new year is offered")
 
@@ -218,7 +220,11 @@ Public Class EventsTests
         Click(frm, "btnShowImg")
         Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
         Assert.That(dg1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(2))
+        dg1.CurrentCell = dg1.Rows(0).Cells(9)
         dg1.Rows(0).Cells(9).Value = 150
+        ' Leaving the grid for the Save picture ends the edit.
+        dg1.EndEdit()
+        frm.BindingContext(dg1.DataSource).EndCurrentEdit()
         Click(frm, "btnUpdateImg")
         Assert.That(Val(Value("tblNamuna9YrWise", "N9_PENDINGGHAR", " where N9_N8ID=" & id1 & " and N9_FYR='2024-2025'")), [Is].EqualTo(150), "Save writes the grid")
 
@@ -226,11 +232,11 @@ Public Class EventsTests
         Click(frm, "btnHidePnlNamuna9")
         Assert.That(Find(frm, "pnlNamuna9").Visible, [Is].False)
         Click(frm, "btnAddNewNamuna9")
-        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 0
+        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 1
         cmbSalAdd.SelectedIndex = cmbSalAdd.Items.IndexOf("2025-2026")
         CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = 1
         Click(frm, "btnMakeAndSaveN9")
-        Assert.That(Count("Select * from tblNamuna9YrWise where N9_VILLAGENAME='" & Villages(0) & "' and N9_FYR='2025-2026'"), [Is].EqualTo(2))
+        Assert.That(Count("Select * from tblNamuna9YrWise where N9_VILLAGENAME='" & Villages(1) & "' and N9_FYR='2025-2026'"), [Is].EqualTo(2))
 
         ' Print: the register with its totals worked out.
         cmbSal.SelectedIndex = cmbSal.Items.IndexOf("2024-2025")
