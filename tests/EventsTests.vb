@@ -189,6 +189,56 @@ Public Class EventsTests
         Assert.That(frm.Visible, [Is].False)
     End Sub
 
+    '''<summary>Namuna 9 › नमुना ९ नवीन: the year made from Namuna 8 for the village.</summary>
+    Shared Sub MakeYear(frm As Form, village As Integer, year As String)
+        Click(frm, "btnHidePnlNamuna9")
+        Click(frm, "btnAddNewNamuna9")
+        Assert.That(Find(frm, "pnlNamuna9").Visible)
+        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = village
+        Dim cmbSalAdd = CType(Find(frm, "cmbSalAdd"), ComboBox)
+        cmbSalAdd.SelectedIndex = cmbSalAdd.Items.IndexOf(year)
+        CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = 1
+        Click(frm, "btnMakeAndSaveN9")
+    End Sub
+
+    '''<summary>A collection typed under a property's demand is saved as a receipt, taken off the dues and printed.</summary>
+    <Test>
+    Public Sub Namuna9CollectionSavedAndPrinted()
+        Menu("APPLICATIONFORMNEWToolStripMenuItem")
+        Dim n8 As Form = DefaultForm("FrmApplicationFormNew")
+        Dim id As Integer = EnterNamuna8(n8, "दत्तू पवार", 0)
+        Click(n8, "btnExitImg")
+
+        Menu("Namuna9ToolStripMenuItem")
+        Dim frm As Form = DefaultForm("frmNamuna9")
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 0
+        MakeYear(frm, 0, "2023-2024")
+        Dim cmbSal = CType(Find(frm, "cmbSal"), ComboBox)
+        cmbSal.SelectedIndex = cmbSal.Items.IndexOf("2023-2024")
+        Click(frm, "btnShowImg")
+        Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
+        Dim row As Integer = dg1.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = id).Index
+        Dim chalu As Double = Val(dg1.Rows(row).Cells(11).Value)
+        Assert.That(chalu, [Is].GreaterThan(0))
+
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dg1, {New DataGridViewCellEventArgs(4, row)})
+        Dim dgNamuna10 = CType(Find(frm, "dgNamuna10"), DataGridView)
+        Assert.That(dgNamuna10.Rows.Count, [Is].EqualTo(2), "the demand row and the collection row")
+        dgNamuna10.Rows(1).Cells(5).Value = chalu
+        Find(frm, "txtPavtiBookNo").Text = "12"
+        Click(frm, "btnSaveVasuliData")
+        Assert.That(Count("Select * from tblVasuliReceipt where Vasuli_N8DBID=" & id & " and Vasuli_FYR='2023-2024'"), [Is].EqualTo(1), "the receipt is saved")
+        Assert.That(Val(Value("tblVasuliReceipt", "Vasuli_ChaluGhar", " where Vasuli_N8DBID=" & id)), [Is].EqualTo(chalu).Within(0.01))
+        Assert.That(Val(Value("tblNamuna9YrWise", "N9_CHALUGHAR", " where N9_N8ID=" & id & " and N9_FYR='2023-2024'")), [Is].EqualTo(0).Within(0.01), "the current house tax is paid")
+
+        Click(frm, "btnPrintGharImg")
+        Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna10Receipt2020"))
+        DefaultForm("frmReport").Close()
+        Click(frm, "btnPrint9AllVasuli")
+        Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna9AllVasuli"))
+        DefaultForm("frmReport").Close()
+    End Sub
+
     <Test>
     Public Sub Namuna9MakeSaveAddYearPrint()
         Menu("APPLICATIONFORMNEWToolStripMenuItem")
@@ -204,13 +254,7 @@ Public Class EventsTests
 
         CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 1
         ' Add new year: the panel, village, year, where the figures come from, Make and save.
-        Click(frm, "btnAddNewNamuna9")
-        Assert.That(Find(frm, "pnlNamuna9").Visible)
-        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 1
-        Dim cmbSalAdd = CType(Find(frm, "cmbSalAdd"), ComboBox)
-        cmbSalAdd.SelectedIndex = cmbSalAdd.Items.IndexOf("2024-2025")
-        CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = 1
-        Click(frm, "btnMakeAndSaveN9")
+        MakeYear(frm, 1, "2024-2025")
         Assert.That(Count("Select * from tblNamuna9YrWise where N9_VILLAGENAME='" & Villages(1) & "' and N9_FYR='2024-2025'"), [Is].EqualTo(2), "a row per Namuna 8 entry")
         Dim cmbSal = CType(Find(frm, "cmbSal"), ComboBox)
         Assert.That(cmbSal.Items.Cast(Of Object).Select(Function(x) x.ToString), Does.Contain("2024-2025"), "the new year is offered")
@@ -228,14 +272,8 @@ Public Class EventsTests
         Click(frm, "btnUpdateImg")
         Assert.That(Val(Value("tblNamuna9YrWise", "N9_PENDINGGHAR", " where N9_N8ID=" & id1 & " and N9_FYR='2024-2025'")), [Is].EqualTo(150), "Save writes the grid")
 
-        ' A second year: close the panel (it forgets its choices), open it again.
-        Click(frm, "btnHidePnlNamuna9")
-        Assert.That(Find(frm, "pnlNamuna9").Visible, [Is].False)
-        Click(frm, "btnAddNewNamuna9")
-        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 1
-        cmbSalAdd.SelectedIndex = cmbSalAdd.Items.IndexOf("2025-2026")
-        CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = 1
-        Click(frm, "btnMakeAndSaveN9")
+        ' A second year (the panel is closed first, so it forgets its choices).
+        MakeYear(frm, 1, "2025-2026")
         Assert.That(Count("Select * from tblNamuna9YrWise where N9_VILLAGENAME='" & Villages(1) & "' and N9_FYR='2025-2026'"), [Is].EqualTo(2))
 
         ' Print: the register with its totals worked out.
