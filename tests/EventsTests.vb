@@ -3,9 +3,10 @@ Imports System.Reflection
 ''' <summary>
 ''' The entry forms, run as a user runs them from MDI's menu on data typed into them: Namuna 8
 ''' (FrmApplicationFormNew), the old application form (FrmApplicationForm) and Namuna 9
-''' (frmNamuna9). One test per job.
+''' (frmNamuna9). One test per job. The fixture has a thread of its own, so the program it starts
+''' (default forms are per thread) is not the one other fixtures find running.
 ''' </summary>
-<TestFixture, Apartment(Threading.ApartmentState.STA)>
+<TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class EventsTests
     Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmNamuna9).Assembly
     <ThreadStatic> Shared closer As Timer
