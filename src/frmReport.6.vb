@@ -191,7 +191,7 @@ Partial Public Class frmReport
         DisconnectDatabase()
     End Sub
 
-    Private Sub btnSaveMarjinImg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSaveMarjinImg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveMarjinImg.Click
         Dim tmpPageName As String = ""
         tmpPageName = GetReportName()
         SaveMarjinSetting(tmpPageName)

@@ -1,0 +1,127 @@
+Partial Public Class frmReport
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The calling form has set ReportMode (and the query it reads) before Show, so the report is
+    ''' filled once here. The margins panel stays hidden until the margins button asks for it.
+    ''' </summary>
+    Private Sub frmReport_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ReportFormIsOpen = True
+        pnlSearch.Visible = False
+        btnMargins.Visible = True
+        FillReport()
+    End Sub
+
+    ''' <summary>
+    ''' Runs the Fill/Make routine for the current ReportMode. A mode with no routine leaves the
+    ''' viewer empty.
+    ''' </summary>
+    Private Sub FillReport()
+        Select Case ReportMode
+            Case "Summery Report"
+                FillSummeryReport2023()
+            Case "Namuna8 D", "Summery New 2023"
+                FillSummeryNew2024()
+            Case "Namuna10Receipt"
+                FillNamuna10Receipt()
+            Case "Namuna10ReceiptWithPani"
+                FillNamuna10ReceiptPani()
+            Case "DRegister"
+                FillDakhlaRegistar()
+            Case "Toilet"
+                FillToiletDakhla()
+            Case "NoDues"
+                FillNoDuesDakhla()
+            Case "Widow"
+                FillWidowCertificate()
+            Case "Receipt"
+                FillReceipt()
+            Case "Niradhar"
+                FillNiradharDakhla()
+            Case "Vivah"
+                FillVivahDakhla()
+            Case "Vartnuk"
+                FillVartnukDakhla()
+            Case "Report1"
+                MakeReport1()
+            Case "RepTax"
+                MakeRepTax()
+        End Select
+    End Sub
+
+    Private Sub frmReport_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ReportFormIsOpen = False
+    End Sub
+
+    ''' <summary>
+    ''' Prints the report in the viewer to the printer chosen in dlgPrint. The report is late
+    ''' bound, as in FillSummeryReport2023.
+    ''' </summary>
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If CrystalReportViewer1.ReportSource Is Nothing Then Exit Sub
+        If dlgPrint.ShowDialog = DialogResult.OK Then
+            Dim rpt As Object = CrystalReportViewer1.ReportSource
+            rpt.PrintOptions.PrinterName = dlgPrint.PrinterSettings.PrinterName
+            rpt.PrintToPrinter(dlgPrint.PrinterSettings.Copies, dlgPrint.PrinterSettings.Collate, dlgPrint.PrinterSettings.FromPage, dlgPrint.PrinterSettings.ToPage)
+        End If
+    End Sub
+
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Opens the margins panel with the report's own margins, or the ones saved for it.
+    ''' </summary>
+    Private Sub btnMargins_Click(sender As Object, e As EventArgs) Handles btnMargins.Click
+        GetPageMarjins()
+        GetPageMArjinsFromTable()
+        lblMsg.Text = "--"
+        pnlSearch.Visible = True
+        pnlSearch.BringToFront()
+        btnMargins.Visible = False
+    End Sub
+
+    Private Sub btnExitSearch_Click(sender As Object, e As EventArgs) Handles btnExitSearch.Click
+        pnlSearch.Visible = False
+        btnMargins.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Fills the report again with the margins typed in the boxes.
+    ''' </summary>
+    Private Sub btnSet_Click(sender As Object, e As EventArgs) Handles btnSet.Click
+        tmpMargin = True
+        FillReport()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the report again with its designed margins and shows them in the boxes.
+    ''' </summary>
+    Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
+        tmpMargin = False
+        FillReport()
+        GetPageMarjins()
+    End Sub
+
+    Private Sub btnPrintImg_Click(sender As Object, e As EventArgs) Handles btnPrintImg.Click
+        Button1_Click(sender, e)
+    End Sub
+
+    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
+        btnClose_Click(sender, e)
+    End Sub
+
+    Private Sub btnSetImg_Click(sender As Object, e As EventArgs) Handles btnSetImg.Click
+        btnSet_Click(sender, e)
+    End Sub
+
+    Private Sub btnResetImg_Click(sender As Object, e As EventArgs) Handles btnResetImg.Click
+        btnReset_Click(sender, e)
+    End Sub
+
+    Private Sub btnExitSearchImg_Click(sender As Object, e As EventArgs) Handles btnExitSearchImg.Click
+        btnExitSearch_Click(sender, e)
+    End Sub
+
+End Class
