@@ -46,6 +46,12 @@ Partial Public Class frmReport
                 MakeReport1()
             Case "RepTax"
                 MakeRepTax()
+            Case "Index"
+                FillIndex()
+            Case "Ferfar"
+                FillFerfar()
+            Case "FerfarRegister"
+                FillFerfarRegister()
         End Select
     End Sub
 
