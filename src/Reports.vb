@@ -914,3 +914,73 @@ Public Class rptWidow
         End Get
     End Property
 End Class
+
+Public Class rptRahiwashi
+    Inherits ReportClass
+
+    Public Overrides ReadOnly Property ResourceName() As String
+        Get
+            Return "rptRahiwashi.rpt"
+        End Get
+    End Property
+End Class
+
+Public Class rptDaridrya
+    Inherits ReportClass
+
+    Public Overrides ReadOnly Property ResourceName() As String
+        Get
+            Return "rptDaridrya.rpt"
+        End Get
+    End Property
+End Class
+
+Public Class rptElectrictMeter
+    Inherits ReportClass
+
+    Public Overrides ReadOnly Property ResourceName() As String
+        Get
+            Return "rptElectrictMeter.rpt"
+        End Get
+    End Property
+End Class
+
+Public Class rptNoLabh
+    Inherits ReportClass
+
+    Public Overrides ReadOnly Property ResourceName() As String
+        Get
+            Return "rptNoLabh.rpt"
+        End Get
+    End Property
+End Class
+
+Public Class rptLivingCert
+    Inherits ReportClass
+
+    Public Overrides ReadOnly Property ResourceName() As String
+        Get
+            Return "rptLivingCert.rpt"
+        End Get
+    End Property
+End Class
+
+Public Class rptJanmAnu
+    Inherits ReportClass
+
+    Public Overrides ReadOnly Property ResourceName() As String
+        Get
+            Return "rptJanmAnu.rpt"
+        End Get
+    End Property
+End Class
+
+Public Class rptBerojgar
+    Inherits ReportClass
+
+    Public Overrides ReadOnly Property ResourceName() As String
+        Get
+            Return "rptBerojgar.rpt"
+        End Get
+    End Property
+End Class

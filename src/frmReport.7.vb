@@ -47,9 +47,23 @@ Partial Public Class frmReport
             Case "RepTax"
                 MakeRepTax()
             Case "Index"
-                FillIndex()
+                FillFromQuery(frmRepIndexNew.lblSqlQuery.Text, "tblApplicationNew", New RptIndexNew)
             Case "Ferfar"
-                FillFerfar()
+                FillFromQuery(frmFerfar.lblSql.Text, "tblFerfar", New rptFerfar)
+            Case "Rahiwashi"
+                FillFromQuery(frmRahiwashiDakhala.lblSql.Text, "tblRahiwashi", New rptRahiwashi)
+            Case "Daridrya"
+                FillFromQuery(frmDaridryaDakhla.lblSql.Text, "tblDaridrya", New rptDaridrya)
+            Case "Electrict"
+                FillFromQuery(frmElectrictMeter.lblSql.Text, "tblElectrict", New rptElectrictMeter)
+            Case "NoLabh"
+                FillFromQuery(frmNoLabh.lblSql.Text, "tblLabh", New rptNoLabh)
+            Case "LivingCert"
+                FillFromQuery(frmLivingCert.lblSql.Text, "tblLivingCert", New rptLivingCert)
+            Case "JanmAnu"
+                FillFromQuery(frmJanmAnu.lblSql.Text, "tblJanmAnu", New rptJanmAnu)
+            Case "Berojgar"
+                FillFromQuery(frmBerojgar.lblSql.Text, "tblBerojgar", New rptBerojgar)
             Case "FerfarRegister"
                 FillFerfarRegister()
         End Select

@@ -4,32 +4,17 @@ Partial Public Class frmReport
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Loads the property index picked on frmRepIndexNew and shows RptIndexNew. The query is
-    ''' complete text (values written in), so no parameters are bound.
+    ''' Loads the rows of a form's query by column name into the typed table its layout is bound
+    ''' to and shows the report. The query is complete text (values written in), so no parameters
+    ''' are bound. Used for the property index, the transfer entry, and the certificates that have
+    ''' no Fill routine of their own.
     ''' </summary>
-    Private Sub FillIndex()
+    Private Sub FillFromQuery(ByVal strSql As String, ByVal tableName As String, ByVal rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument)
         Dim ds As New dsIndex
         ConnectToDatabase()
-        Dim da As New OleDbDataAdapter(frmRepIndexNew.lblSqlQuery.Text, cnn)
-        ' Filled by column name into the typed table the index layout is bound to.
-        da.Fill(ds, "tblApplicationNew")
+        Dim da As New OleDbDataAdapter(strSql, cnn)
+        da.Fill(ds, tableName)
 
-        Dim rpt As New RptIndexNew
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
-        rpt.SetDataSource(ds)
-        CrystalReportViewer1.ReportSource = rpt
-    End Sub
-
-    ''' <summary>
-    ''' Loads the transfer entry saved on frmFerfar and shows rptFerfar.
-    ''' </summary>
-    Private Sub FillFerfar()
-        Dim ds As New dsIndex
-        ConnectToDatabase()
-        Dim da As New OleDbDataAdapter(frmFerfar.lblSql.Text, cnn)
-        da.Fill(ds, "tblFerfar")
-
-        Dim rpt As New rptFerfar
         If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
         rpt.SetDataSource(ds)
         CrystalReportViewer1.ReportSource = rpt

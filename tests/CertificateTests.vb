@@ -5,7 +5,7 @@ Imports System.Reflection
 ''' certificate in the side menu, New, type the applicant, Save, Print; the entry must be in its
 ''' list and frmReport must show it. One test per family of certificates.
 ''' </summary>
-<TestFixture, Apartment(Threading.ApartmentState.STA)>
+<TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class CertificateTests
     ' The program's default form instances (My.Forms) are Friend to it, so the tests reach them by
     ' reflection.

@@ -8,7 +8,7 @@ Imports EGramsevakPro
 ''' started through frmSplash, each test clicks a menu item, works the form's controls and reads
 ''' the database the job changed. Message and input boxes are answered by DialogAnswerer.
 ''' </summary>
-<TestFixture, Apartment(Threading.ApartmentState.STA)>
+<TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class MastersFormsTests
 
     Private Const Gram As String = "नांदगाव"

@@ -6,7 +6,7 @@ Imports CrystalDecisions.CrystalReports.Engine
 ''' its print sets ReportMode (and the query frmReport reads) and shows frmReport, whose Load fills
 ''' the viewer. One test per report family frmReport fills, and one for its own buttons.
 ''' </summary>
-<TestFixture, Apartment(Threading.ApartmentState.STA)>
+<TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class ReportTests
     ' The program's default form instances (My.Forms) are Friend to it, so they are reached by
     ' reflection, as in CertificateTests.

@@ -5,7 +5,7 @@ Imports System.Reflection
 ''' form from its MDI menu (from Namuna 8 for the transfer), Show/Print; frmReport must show the
 ''' rows of the Namuna 8 entries in its viewer. One test per job.
 ''' </summary>
-<TestFixture, Apartment(Threading.ApartmentState.STA)>
+<TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class ReportsTests
     ' The program's default form instances (My.Forms) are Friend to it, so they are reached by
     ' reflection, as in CertificateTests.

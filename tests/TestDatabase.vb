@@ -24,13 +24,8 @@ Public Module TestDatabase
         Return dir
     End Function
 
-    ''' <summary>Runs a statement straight on the fresh database, outside the program's code.</summary>
+    ''' <summary>Runs a statement on the fresh database through the program's own connection.</summary>
     Public Sub Exec(ByVal dir As String, ByVal sql As String)
-        Using con As New SqliteConnection("Data Source=" & Path.Combine(dir, "AppData.accdb"))
-            con.Open()
-            Using cmd As New SqliteCommand(sql, con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        EGramsevakPro.ModifyData(sql)
     End Sub
 End Module
