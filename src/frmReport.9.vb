@@ -84,51 +84,6 @@ Partial Public Class frmReport
     End Sub
 
     ''' <summary>
-    ''' Loads the birth certificate picked on frmJanmachaDakhla and shows it.
-    ''' </summary>
-    Private Sub FillJanmDakhla()
-        Dim ds As New dsIndex
-        ConnectToDatabase()
-        Dim da As New OleDbDataAdapter(frmJanmachaDakhla.lblSql.Text, cnn)
-        da.Fill(ds, "tblJanmDakhla")
-
-        Dim rpt As New rptJanmDakhla
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
-        rpt.SetDataSource(ds)
-        CrystalReportViewer1.ReportSource = rpt
-    End Sub
-
-    ''' <summary>
-    ''' Loads the death certificate picked on frmMrutyuchaDakhla and shows it.
-    ''' </summary>
-    Private Sub FillMrutyuDakhla()
-        Dim ds As New dsIndex
-        ConnectToDatabase()
-        Dim da As New OleDbDataAdapter(frmMrutyuchaDakhla.lblSql.Text, cnn)
-        da.Fill(ds, "tblMrutyuDakhla")
-
-        Dim rpt As New rptMrutyuDakhla
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
-        rpt.SetDataSource(ds)
-        CrystalReportViewer1.ReportSource = rpt
-    End Sub
-
-    ''' <summary>
-    ''' Loads every birth entry (frmCertificate's query) and shows the birth register.
-    ''' </summary>
-    Private Sub FillJanmRegistar()
-        Dim ds As New dsIndex
-        ConnectToDatabase()
-        Dim da As New OleDbDataAdapter(frmCertificate.LblSql.Text, cnn)
-        da.Fill(ds, "tblJanmDakhla")
-
-        Dim rpt As New rptJanmRegister
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
-        rpt.SetDataSource(ds)
-        CrystalReportViewer1.ReportSource = rpt
-    End Sub
-
-    ''' <summary>
     ''' The quick view of MDI: the village's Namuna 9 ("Namuna9 D") or one holder's 9-K bill
     ''' ("Namuna9k D") from the query MDI left in SqlForDirect.
     ''' </summary>
