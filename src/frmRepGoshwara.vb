@@ -77,7 +77,7 @@ Public Class frmRepGoshwara
         dg1.Columns("App_20_total1").HeaderText = "सां.पाणी कर"
         dg1.Columns("App_20_total1_1").HeaderText = "वि.पाणी कर"
         dg1.Columns("App_SafaiKarEkun").HeaderText = "सफाई कर"
-        dg1.Columns("App_21_total1").HeaderText = "एकूण कर"
+        dg1.Columns("App_21_Total1").HeaderText = "एकूण कर"
         Dim Total As Double = 0
         For Each row As DataGridViewRow In dg1.Rows
             ' Index 8 is App_21_total1, the total tax, by its place in strSQL1's select list.
