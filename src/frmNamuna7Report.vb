@@ -18,7 +18,7 @@ Public Class frmNamuna7Report
         If cnn.State = ConnectionState.Closed Then
             Call ConnectToDatabase()
         End If
-        strSQL = "Select Case (SELECT COUNT(*) From tblN7Receipt As t2 Where t2.N7_ID <= t1.N7_ID) As SerialNumber,t1.N7_DATE,t1.N7_NO," _
+        strSQL = "Select (SELECT COUNT(*) From tblN7Receipt As t2 Where t2.N7_ID <= t1.N7_ID) As SerialNumber,t1.N7_DATE,t1.N7_NO," _
             & "  t1.N7_BOOKNO,t1.N7_NAME,t1.N7_REASON,t1.N7_AMT " _
             & " From tblN7Receipt As t1 where (t1.N7_ISDELETED=@tmpPavtiIsDeleted) and (t1.N7_DATE between @tmpStartDate and @tmpEndDate) " _
             & " Order By t1.N7_ID"
