@@ -148,6 +148,13 @@ Public Class FrmDataImportFromExcel
 
         Dim transfercount As Integer = 0
 
+        ' Each entry is typed into Namuna 8 and its New button pressed, so Namuna 8 is open (and
+        ' loaded) while the entries are made.
+        If Not FrmApplicationFormNew.Visible Then
+            FrmApplicationFormNew.MdiParent = MDI
+            FrmApplicationFormNew.Show()
+        End If
+
         For Each dataGridViewRow As DataGridViewRow In dgDataNames.Rows
 
             Dim EntryTransfered As Boolean = False
@@ -306,6 +313,9 @@ Public Class FrmDataImportFromExcel
 
 
             FrmApplicationFormNew.cmbConstructionType.Text = Trim(tmpVarnaName) ' Namunaa8
+            ' Namuna 8 takes the kind's category when a user picks the kind from its list; set in code,
+            ' the kind gets it here.
+            FrmApplicationFormNew.txtConstructionTypeCatagery.Text = CheckFieldData("tblConstructionRate", "Rate_Type", " where Rate_PropertyDescription='" & Replace(Trim(tmpVarnaName), "'", "''") & "'")
 
             ' With no usable dimensions the item goes in as 1 × TotalSqrft, e.g. sides 1 and 250,
             ' so the form's side1 × side2 product still equals the stored area.
