@@ -3,7 +3,7 @@ Imports System.Data.OleDb
 Partial Public Class frmRateMaster
     Inherits System.Windows.Forms.Form
 
-    Private Sub frmRateMaster_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub frmRateMaster_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Call DisplayData()
 
         Call DisplayConstDeatilsInDG()
