@@ -50,6 +50,8 @@ Public Class Jobs1Tests
         Return frm
     End Function
 
+    Shared dir As String
+
     Shared Function Count(sql As String) As Integer
         Return EGramsevakPro.CheckTotalRecords(sql, "t")
     End Function
@@ -93,7 +95,7 @@ Public Class Jobs1Tests
         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.IsMdiChild).ToList
             f.Close()
         Next
-        Dim dir As String = TestDatabase.Fresh()
+        dir = TestDatabase.Fresh()
         TestDatabase.Exec(dir, "update tblGPSetting set GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2027-2028'")
         TestDatabase.Exec(dir, "insert into tblDistrictMaster(District_ID,District_Name) values (1,'" & District & "')")
         TestDatabase.Exec(dir, "insert into tblTalukaMaster(Taluka_ID,Taluka_Name,Taluka_District) values (1,'" & Taluka & "','" & District & "')")
@@ -116,6 +118,19 @@ Public Class Jobs1Tests
         ' running does it again for this fresh database, as a restart would.
         If started Then mdi.GetType.GetMethod("MDI_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mdi, {mdi, EventArgs.Empty})
     End Sub
+
+    ''' <summary>
+    ''' A Namuna 8 entry with the columns Namuna 8's Save writes that these jobs read (house, light,
+    ''' health and water tax, their total); gives its id.
+    ''' </summary>
+    Shared Function Namuna8Entry(srNo As Integer, name As String, village As Integer, ghar As Double, diwa As Double, arogya As Double, pani As Double, Optional water As String = "") As Integer
+        Dim total As Double = ghar + diwa + arogya + pani
+        EGramsevakPro.ModifyData("insert into tblApplicationNew(App_SrNo,App_Sun1,App_Sun2,App_District,App_Taluka,App_Gram,App_Village,App_PropertyNo,App_Name,App_BhogwatdarName,App_WifeName," &
+            "App_17_Total1,App_18_Total1,App_19_total1,App_20_total1,App_20_total1_1,App_21_Total1,App_21,App_TotalGrossTax,App_SafaiKarChalu,App_SafaiKarEkun,App_LatrinKarChalu,App_LatrinKarEkun,App_WaterConnection,App_MalakID) values (" &
+            srNo & ",'2024-2025','2027-2028','" & District & "','" & Taluka & "','" & Gram & "','" & Villages(village) & "','" & (village + 1) * 100 + srNo & "','" & name & "','" & name & "','-','" &
+            ghar & "','" & diwa & "','" & arogya & "','" & pani & "','0','" & total & "','" & total & "','" & total & "',0,0,0,0,'" & water & "',0)")
+        Return CInt(Value("tblApplicationNew", "max(id)", ""))
+    End Function
 
     ''' <summary>J1: MASTER › दर चार्ट shows the stored rates and settings; Save writes the changes.</summary>
     <Test>
@@ -165,5 +180,49 @@ Public Class Jobs1Tests
         cmbScheme.SelectedIndex = cmbScheme.Items.IndexOf("अभय योजना")
         Assert.That(Find(frm, "TxtSchemeDiscount").Text, [Is].EqualTo("10"), "a listed scheme shows its details")
         Click(frm, "btnExitImg")
+    End Sub
+
+    ''' <summary>
+    ''' J4: MASTER › नमुना ८ मधील नावे घेणे: Show lists the village's entries, Set numbers the holders
+    ''' (one number for one name), Save writes the numbers to Namuna 8 and the holder master.
+    ''' </summary>
+    <Test>
+    Public Sub HolderNumbersFromNamuna8Names()
+        Dim a1 As Integer = Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Dim b As Integer = Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 50)
+        Dim a2 As Integer = Namuna8Entry(3, "रामराव पाटील", 0, 150, 20, 10, 0)
+        Namuna8Entry(1, "हरी पवार", 1, 300, 30, 15, 0)
+        Dim frm As Form = OpenFromMenu("मलमततधरकToolStripMenuItem", "FrmMalakMaster")
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 0
+        Click(frm, "btnShowImg")
+        Assert.That(CType(Find(frm, "dg"), DataGridView).Rows.Count, [Is].EqualTo(3), "the village's three entries")
+        Click(frm, "btnSetImg")
+        Click(frm, "btnSaveImg")
+        Assert.That(Value("tblApplicationNew", "App_MalakID", " where id=" & a1), [Is].EqualTo("1"))
+        Assert.That(Value("tblApplicationNew", "App_MalakID", " where id=" & a2), [Is].EqualTo("1"), "one holder, one number")
+        Assert.That(Value("tblApplicationNew", "App_MalakID", " where id=" & b), [Is].EqualTo("2"))
+        Assert.That(Value("tblMalakMaster", "Malak_Name", " where Malak_ID=2"), [Is].EqualTo("सीता जाधव"))
+        Click(frm, "btnCloseImg")
+    End Sub
+
+    ''' <summary>
+    ''' J56: Utility › Add Village opens frmAddVillages only for the hour's code; behind it, the name
+    ''' typed is added to the panchayat's villages and offered wherever a village is chosen.
+    ''' </summary>
+    <Test>
+    Public Sub AddVillageAddsItToThePanchayat()
+        Dim frm As Form = DefaultForm("frmAddVillages")
+        frm.MdiParent = DefaultForm("MDI")
+        frm.Show()
+        Dim lst = CType(Find(frm, "lstVillage"), ListBox)
+        Assert.That(lst.Items.Cast(Of Object).Select(Function(x) x.ToString), [Is].EqualTo(Villages), "Load lists the villages")
+        Find(frm, "txtVillage").Text = "वडगाव"
+        Click(frm, "btnShowImg")
+        Assert.That(lst.Items.Count, [Is].EqualTo(3))
+        Assert.That(Count("Select * from tblVillageMaster where Village_Name='" & EGramsevakPro.EncodeString("वडगाव") & "' and Village_Gram='" & EGramsevakPro.EncodeString(Gram) & "'"), [Is].EqualTo(1))
+        frm.Close()
+        Dim n8 As Form = OpenFromMenu("APPLICATIONFORMNEWToolStripMenuItem", "FrmApplicationFormNew")
+        Assert.That(CType(Find(n8, "cmbVillage"), ComboBox).Items.Cast(Of Object).Select(Function(x) x.ToString), Does.Contain("वडगाव"), "Namuna 8 offers the new village")
+        Click(n8, "btnExitImg")
     End Sub
 End Class
