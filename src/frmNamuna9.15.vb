@@ -213,7 +213,7 @@ Partial Public Class frmNamuna9
         Dim tmpRow(34) As Object
 
         For tmpI As Integer = 0 To 34
-            dgNamuna9Total.Columns.Add("Col" & tmpI, "Col" & tmpI)
+            dgNamuna9Total.Columns.Add("col" & tmpI, "Col" & tmpI)
             ' The placeholder row holds each cell's own index. Every visible cell is overwritten
             ' later (4 gets the label, 9 to 27 and 31 to 34 get sums), so only hidden cells keep
             ' these numbers.
@@ -222,8 +222,7 @@ Partial Public Class frmNamuna9
 
         dgNamuna9Total.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
 
-        ' Column names are added as "Col" & n but looked up as "col" & n; DataGridView name lookup
-        ' ignores case.
+        ' Column names are added and looked up as "col" & n (Mono's name lookup minds case).
         dgNamuna9Total.Columns("col0").Visible = False
         dgNamuna9Total.Columns("col1").Visible = False
         dgNamuna9Total.Columns("col2").Visible = False

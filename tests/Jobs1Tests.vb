@@ -12,6 +12,8 @@ Public Class Jobs1Tests
     ' reflection, as in CertificateTests.
     Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmRateMaster).Assembly
     <ThreadStatic> Shared closer As Timer
+    ''' <summary>The texts of the message boxes shown, in order.</summary>
+    Shared ReadOnly Messages As New List(Of String)
 
     Const Gram As String = "सावरगाव", Taluka As String = "अकोला", District As String = "अकोला"
     Shared ReadOnly Villages As String() = {"सावरगाव", "पिंपरी"}
@@ -87,6 +89,7 @@ Public Class Jobs1Tests
             closer = New Timer With {.Interval = 200}
             AddHandler closer.Tick, Sub()
                                         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
+                                            Messages.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
                                             f.Close()
                                         Next
                                     End Sub
@@ -224,5 +227,117 @@ Public Class Jobs1Tests
         Dim n8 As Form = OpenFromMenu("APPLICATIONFORMNEWToolStripMenuItem", "FrmApplicationFormNew")
         Assert.That(CType(Find(n8, "cmbVillage"), ComboBox).Items.Cast(Of Object).Select(Function(x) x.ToString), Does.Contain("वडगाव"), "Namuna 8 offers the new village")
         Click(n8, "btnExitImg")
+    End Sub
+
+    ''' <summary>
+    ''' J11: ENTRY › नमुना ८ एकत्रित बदल करा: Show lists the village's entries; for the ticked entry
+    ''' the chosen water tax is set and light and health tax taken off, and its total is worked out
+    ''' again; the other entry is left as it was.
+    ''' </summary>
+    <Test>
+    Public Sub BulkChangeSetsTheTickedEntriesTaxes()
+        Dim a As Integer = Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Dim b As Integer = Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 50)
+        Dim frm As Form = OpenFromMenu("ModifyBulkNamua9ToolStripMenuItem", "frmModifyNamuna8")
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 0
+        Click(frm, "btnShowData")
+        Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
+        Assert.That(dg1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(2))
+        dg1.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("id").Value) = a).Cells("chk").Value = True
+        CType(Find(frm, "cbWater1"), CheckBox).Checked = True
+        CType(Find(frm, "cmbWaterConnection"), ComboBox).SelectedIndex = 1
+        Dim rate As Double = Val(Value("tblWaterTax", "Water_SpecialTax", " where Water_ID=1"))
+        Assert.That(Val(Find(frm, "lblPanikar1").Text), [Is].EqualTo(rate), "the chosen water tax's rate")
+        CType(Find(frm, "cbDiwakarEnable"), CheckBox).Checked = True
+        CType(Find(frm, "cbDiwakar"), CheckBox).Checked = True
+        Click(frm, "btnSave")
+        Assert.That(Value("tblApplicationNew", "App_WaterConnection", " where id=" & a), [Is].EqualTo("घरघुती नळ"))
+        Assert.That(Val(Value("tblApplicationNew", "App_20_total1", " where id=" & a)), [Is].EqualTo(rate))
+        Assert.That(Val(Value("tblApplicationNew", "App_18_Total1", " where id=" & a)), [Is].EqualTo(0))
+        Assert.That(Val(Value("tblApplicationNew", "App_TotalGrossTax", " where id=" & a)), [Is].EqualTo(100 + rate), "the total is worked out again")
+        Assert.That(Val(Value("tblApplicationNew", "App_21_Total1", " where id=" & a)), [Is].EqualTo(100 + rate))
+        Assert.That(Val(Value("tblApplicationNew", "App_TotalGrossTax", " where id=" & b)), [Is].EqualTo(280), "an entry not ticked keeps its taxes")
+        Click(frm, "btnClose")
+    End Sub
+
+    ''' <summary>MASTER › दर चार्ट: the penalty (percent), notice and warrant fees, Save.</summary>
+    Shared Sub SetRates(penalty As Integer, notice As Integer, warrant As Integer)
+        Dim frm As Form = OpenFromMenu("RATECHARTToolStripMenuItem", "frmRateMaster")
+        Find(frm, "txtPenoltiCharges").Text = penalty
+        Find(frm, "txtNoteceFees").Text = notice
+        Find(frm, "txtWarantFees").Text = warrant
+        Click(frm, "btnSaveImg")
+        Click(frm, "btnExitImg")
+    End Sub
+
+    ''' <summary>
+    ''' ENTRY › नमुना ९, Add new year: the village, the year, from Namuna 8's current taxes, Make
+    ''' and save; then the year is shown in the register.
+    ''' </summary>
+    Shared Function Namuna9Year(year As String) As Form
+        Dim frm As Form = DefaultForm("frmNamuna9")
+        If Not frm.Visible Then frm = OpenFromMenu("Namuna9ToolStripMenuItem", "frmNamuna9")
+        Click(frm, "btnAddNewNamuna9")
+        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 0
+        Dim cmbSalAdd = CType(Find(frm, "cmbSalAdd"), ComboBox)
+        cmbSalAdd.SelectedIndex = cmbSalAdd.Items.IndexOf(year)
+        CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = 1
+        Click(frm, "btnMakeAndSaveN9")
+        Click(frm, "btnHidePnlNamuna9")
+        ShowYear(frm, year)
+        Return frm
+    End Function
+
+    Shared Sub ShowYear(frm As Form, year As String)
+        Dim cmbSal = CType(Find(frm, "cmbSal"), ComboBox)
+        cmbSal.SelectedIndex = cmbSal.Items.IndexOf(year)
+        Click(frm, "btnShowImg")
+    End Sub
+
+    Shared Function N9(n8id As Integer, year As String, field As String) As Double
+        Return Val(Value("tblNamuna9YrWise", field, " where N9_N8ID=" & n8id & " and N9_FYR='" & year & "'"))
+    End Function
+
+    ''' <summary>
+    ''' J13: Namuna 9's penalty on the pending house tax, notice and warrant fees for the year, and
+    ''' the year's dues carried forward as the next year's arrears.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna9PenaltyFeesAndCarryForward()
+        SetRates(5, 25, 40)
+        Dim a As Integer = Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Dim b As Integer = Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 0)
+        Dim frm As Form = Namuna9Year("2024-2025")
+        Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
+        Assert.That(dg1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(2))
+        ' The pending house tax of the first holder, saved.
+        dg1.Rows(0).Cells(9).Value = 1000
+        dg1.CurrentCell = dg1.Rows(1).Cells(9)
+        Click(frm, "btnUpdateImg")
+        Assert.That(N9(a, "2024-2025", "N9_PENDINGGHAR"), [Is].EqualTo(1000))
+
+        CType(Find(frm, "cbDand"), CheckBox).Checked = True
+        Assert.That(CDbl(dg1.Rows(0).Cells(10).Value), [Is].EqualTo(50), "5% of the pending house tax")
+        CType(Find(frm, "cbNoticeFees"), CheckBox).Checked = True
+        CType(Find(frm, "cbWarantFees"), CheckBox).Checked = True
+        Click(frm, "btnUpdateImg")
+        Assert.That(N9(a, "2024-2025", "N9_DANDGHAR"), [Is].EqualTo(50))
+        Assert.That(N9(b, "2024-2025", "N9_NoticeFee"), [Is].EqualTo(25))
+        Assert.That(N9(b, "2024-2025", "N9_WarantFee"), [Is].EqualTo(40))
+        Dim total As Double = N9(a, "2024-2025", "N9_TOTALGHAR")
+        Assert.That(total, [Is].EqualTo(1000 + 50 + 100), "the year's house total: pending, penalty, current")
+
+        ' Next year, its arrears from this year's totals.
+        Namuna9Year("2025-2026")
+        Click(frm, "btnAddNewNamuna9")
+        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 0
+        Dim cmbFromSal = CType(Find(frm, "cmbFromSal"), ComboBox), cmbToSal = CType(Find(frm, "cmbToSal"), ComboBox)
+        cmbFromSal.SelectedIndex = cmbFromSal.Items.IndexOf("2024-2025")
+        cmbToSal.SelectedIndex = cmbToSal.Items.IndexOf("2025-2026")
+        CType(Find(frm, "cbMagilEkun"), RadioButton).Checked = True
+        Click(frm, "PictureBox7")
+        Assert.That(N9(a, "2025-2026", "N9_PENDINGGHAR"), [Is].EqualTo(total))
+        Assert.That(N9(b, "2025-2026", "N9_PENDINGDIWA"), [Is].EqualTo(N9(b, "2024-2025", "N9_TOTALDIWA")))
+        Assert.That(N9(a, "2025-2026", "N9_CHALUGHAR"), [Is].EqualTo(100), "the year's own tax stays")
     End Sub
 End Class
