@@ -261,14 +261,13 @@ Partial Public Class frmNamuna9
         Next
 
         Dim SQL As String = ""
+        VarVillage = cmbVillage.Text
         If cnn.State = ConnectionState.Closed Then ConnectToDatabase()
 
         SQL = "Update tblNamuna9YrWise set N9_WarantFee=? where N9_VILLAGENAME=? and N9_FYR=?"
 
         Using cmd As New OleDbCommand(SQL, cnn)
             cmd.Parameters.AddWithValue("@N9_WarantFee", dbValueWarranrtFess)
-            ' This uses VarVillage, not cmbVillage.Text, so the year-wise update applies to
-            ' whatever village VarVillage holds when the box is ticked.
             cmd.Parameters.AddWithValue("@N9_VILLAGENAME", VarVillage)
             cmd.Parameters.AddWithValue("@N9_FYR", cmbSal.Text)
             cmd.ExecuteNonQuery()
@@ -298,6 +297,7 @@ Partial Public Class frmNamuna9
         Next
 
         Dim SQL As String = ""
+        VarVillage = cmbVillage.Text
         If cnn.State = ConnectionState.Closed Then ConnectToDatabase()
 
         SQL = "Update tblNamuna9YrWise set N9_NoticeFee=? where N9_VILLAGENAME=? and N9_FYR=?"
@@ -348,6 +348,7 @@ Partial Public Class frmNamuna9
         ' * 0.05 = 50.
         Dim dbValueDand As Double = dand / 100
 
+        VarVillage = cmbVillage.Text
         If cnn.State = ConnectionState.Closed Then ConnectToDatabase()
 
         SQL = "Update tblNamuna9YrWise set N9_DANDGHAR=format(N9_PENDINGGHAR*(" & dbValueDand & "),0) where N9_VILLAGENAME=? and N9_FYR=?"
@@ -381,6 +382,7 @@ Partial Public Class frmNamuna9
 
         Next
 
+        VarVillage = cmbVillage.Text
         If cnn.State = ConnectionState.Closed Then ConnectToDatabase()
 
         ' This clears interest and the scheme for every record of the village and year in cmbSal,

@@ -340,4 +340,38 @@ Public Class Jobs1Tests
         Assert.That(N9(b, "2025-2026", "N9_PENDINGDIWA"), [Is].EqualTo(N9(b, "2024-2025", "N9_TOTALDIWA")))
         Assert.That(N9(a, "2025-2026", "N9_CHALUGHAR"), [Is].EqualTo(100), "the year's own tax stays")
     End Sub
+
+    ''' <summary>
+    ''' J14: a scheme of the scheme master applied in Namuna 9 (सूट लावा): the discount is the
+    ''' scheme's percent of the year's current taxes of the ticked holders; सूट काढा takes it off.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna9SchemeDiscountAppliedAndRemoved()
+        Dim rm As Form = OpenFromMenu("RATECHARTToolStripMenuItem", "frmRateMaster")
+        Click(rm, "btnNewScheme")
+        Find(rm, "cmbScheme").Text = "अभय योजना"
+        Find(rm, "TxtSchemeDiscount").Text = "10"
+        Click(rm, "btnSaveScheme")
+        Click(rm, "btnExitImg")
+        Dim a As Integer = Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Dim b As Integer = Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 0)
+        Dim frm As Form = Namuna9Year("2024-2025")
+
+        LinkClick(frm, "lblSutLava")
+        Assert.That(Find(frm, "pnlApplyScheme").Visible)
+        Dim cmbScheme = CType(Find(frm, "cmbScheme"), ComboBox)
+        cmbScheme.SelectedIndex = cmbScheme.Items.IndexOf("अभय योजना")
+        Assert.That(Find(frm, "txtDiscount").Text, [Is].EqualTo("10"))
+        Click(frm, "btnSearchScheme")
+        Click(frm, "btnApplyScheme")
+        Assert.That(N9(a, "2024-2025", "N9_Sut"), [Is].EqualTo(18), "10% of 100 + 20 + 10 + 50")
+        Assert.That(N9(b, "2024-2025", "N9_Sut"), [Is].EqualTo(23))
+        Click(frm, "btnHideSutPanel")
+        Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
+        Assert.That(CDbl(dg1.Rows(0).Cells(34).Value), [Is].EqualTo(180 - 18), "the register's total less the discount")
+
+        LinkClick(frm, "lblRemoveSut")
+        Assert.That(N9(a, "2024-2025", "N9_Sut"), [Is].EqualTo(0))
+        Assert.That(N9(b, "2024-2025", "N9_Sut"), [Is].EqualTo(0))
+    End Sub
 End Class
