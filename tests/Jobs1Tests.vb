@@ -374,4 +374,82 @@ Public Class Jobs1Tests
         Assert.That(N9(a, "2024-2025", "N9_Sut"), [Is].EqualTo(0))
         Assert.That(N9(b, "2024-2025", "N9_Sut"), [Is].EqualTo(0))
     End Sub
+
+    ''' <summary>
+    ''' J15: Namuna 9's column setting (Show/Hide Column): a column unticked and saved stays hidden
+    ''' when the register is shown again; the print setting panel opens.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna9ColumnAndPrintSettings()
+        Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Dim frm As Form = Namuna9Year("2024-2025")
+        Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
+        Assert.That(dg1.Columns("N9_DANDGHAR").Visible)
+        Click(frm, "LblShowHide")
+        Assert.That(Find(frm, "pnlNamuna9ColumnSetting").Visible)
+        Dim dgColumnSetting = CType(Find(frm, "dgColumnSetting"), DataGridView)
+        Dim row As DataGridViewRow = dgColumnSetting.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells("COL_NAME").Value) = "N9_DANDGHAR")
+        row.Cells("COL_VISIBLE").Value = False
+        dgColumnSetting.CurrentCell = dgColumnSetting.Rows(If(row.Index = 0, 1, 0)).Cells("Col_Heading")
+        Click(frm, "btnSaveColumnSetting")
+        Assert.That(Value("tblN9ColumnSetting", "COL_VISIBLE", " where COL_NAME='N9_DANDGHAR'"), [Is].EqualTo("False"))
+        Click(frm, "btnCloseColumnSetting")
+        Click(frm, "btnShowImg")
+        Assert.That(dg1.Columns("N9_DANDGHAR").Visible, [Is].False, "the column stays hidden")
+        Assert.That(dg1.Columns("N9_CHALUGHAR").Visible)
+
+        Click(frm, "btnOpenPrintSettingImg")
+        Assert.That(Find(frm, "pnlPrintSetting").Visible)
+        Click(frm, "btnPnlPrintHide")
+        Assert.That(Find(frm, "pnlPrintSetting").Visible, [Is].False)
+    End Sub
+
+    ''' <summary>A click on a grid cell, as the user gives it.</summary>
+    Shared Sub CellClick(grid As DataGridView, row As Integer, col As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
+    End Sub
+
+    ''' <summary>
+    ''' J16: Namuna 9's register prints from the print panel: the register (general and water tax)
+    ''' with the village's entries for the year, and its second page.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna9RegisterPrints()
+        Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 0)
+        Namuna8Entry(1, "हरी पवार", 1, 300, 30, 15, 0)
+        Dim frm As Form = Namuna9Year("2024-2025")
+        Click(frm, "btnOpenPrintSettingImg")
+        Click(frm, "btnPrint9Gen")
+        Assert.That(ReportShows("Namuna9Gen2020")("tblNamuna9New"), [Is].EqualTo(2), "the village's two entries")
+        Click(frm, "btnPrint9Pani")
+        Assert.That(ReportShows("Namuna9W2020")("tblNamuna9New"), [Is].EqualTo(2))
+        Click(frm, "btnPrint9AllParola")
+        Assert.That(ReportShows("Namuna92020Parola")("tblNamuna9New"), [Is].EqualTo(2))
+        Click(frm, "btnPrintAllPG2Big")
+        Assert.That(ReportShows("Namuna9p2Big")("tblMagniLekh"), [Is].EqualTo(2), "page 2 lists the same entries")
+    End Sub
+
+    ''' <summary>
+    ''' J17: the demand bill (9-K) of the holder picked in the register, or of all with पूर्ण
+    ''' प्रिंट; the demand notice (मागणी लेख) of all.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna9DemandBillAndNotice()
+        Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Dim b As Integer = Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 0)
+        Dim frm As Form = Namuna9Year("2024-2025")
+        Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
+        CellClick(dg1, 1, 3)
+        Click(frm, "btnOpenPrintSettingImg")
+        CType(Find(frm, "cbSelAll"), CheckBox).Checked = False
+        Click(frm, "btnPrint9KImg")
+        Assert.That(ReportShows("Namuna9k2020")("tblNamuna9New"), [Is].EqualTo(1), "the picked holder's bill")
+        Assert.That(CType(Find(frm, "lblSql"), Label).Text, Does.Contain("N9_N8ID=" & b))
+        CType(Find(frm, "cbSelAll"), CheckBox).Checked = True
+        Click(frm, "btnPrint9KImg")
+        Assert.That(ReportShows("Namuna9k2020")("tblNamuna9New"), [Is].EqualTo(2), "every holder's bill")
+        Click(frm, "PictureBox9")
+        Assert.That(ReportShows("MagniLekh2020")("tblNamuna9New"), [Is].EqualTo(2))
+    End Sub
 End Class
