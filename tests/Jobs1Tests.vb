@@ -116,6 +116,8 @@ Public Class Jobs1Tests
         Find(splash, "lblDistrict").Text = District
         Find(splash, "txtSun1").Text = "2024-2025"
         Find(splash, "txtSun2").Text = "2027-2028"
+        ' The working year.
+        Find(splash, "ComboBox1").Text = "2024-2025"
         CType(Find(splash, "btnStart"), Button).PerformClick()
         ' MDI's Load brings a database up to date (columns it adds itself); a program already
         ' running does it again for this fresh database, as a restart would.
@@ -451,5 +453,92 @@ Public Class Jobs1Tests
         Assert.That(ReportShows("Namuna9k2020")("tblNamuna9New"), [Is].EqualTo(2), "every holder's bill")
         Click(frm, "PictureBox9")
         Assert.That(ReportShows("MagniLekh2020")("tblNamuna9New"), [Is].EqualTo(2))
+    End Sub
+
+    ''' <summary>
+    ''' The collection panel of Namuna 9: the holder picked in the register, the amounts paid typed
+    ''' in its second row, Save; gives the receipt number.
+    ''' </summary>
+    Shared Function CollectInNamuna9(frm As Form, row As Integer, pendingGhar As Double, chaluGhar As Double, chaluDiwa As Double) As String
+        CellClick(CType(Find(frm, "dg1"), DataGridView), row, 3)
+        Click(frm, "pnlMinimize")
+        Assert.That(Find(frm, "pnlVasuli").Enabled, "the collection panel takes the picked holder")
+        Dim dgNamuna10 = CType(Find(frm, "dgNamuna10"), DataGridView)
+        dgNamuna10.Rows(1).Cells(3).Value = pendingGhar
+        dgNamuna10.Rows(1).Cells(5).Value = chaluGhar
+        dgNamuna10.Rows(1).Cells(8).Value = chaluDiwa
+        Find(frm, "txtPavtiBookNo").Text = "12"
+        Dim no As String = Find(frm, "txtVasuliPavtiNo").Text
+        Click(frm, "btnSaveVasuliData")
+        Return no
+    End Function
+
+    ''' <summary>
+    ''' J18: a collection taken in Namuna 9: the receipt is saved and the holder's dues for the year
+    ''' go down by it; the receipt prints; it is in the receipt history and the collection register.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna9CollectionReceipt()
+        Dim a As Integer = Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 0)
+        Dim frm As Form = Namuna9Year("2024-2025")
+        Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
+        dg1.Rows(0).Cells(9).Value = 300
+        dg1.CurrentCell = dg1.Rows(1).Cells(9)
+        Click(frm, "btnUpdateImg")
+
+        Dim no As String = CollectInNamuna9(frm, 0, 300, 100, 20)
+        Assert.That(no, [Is].EqualTo("1"))
+        Assert.That(Val(Value("tblVasuliReceipt", "Vasuli_AllTotal", " where Vasuli_ID=1 and Vasuli_FYR='2024-2025'")), [Is].EqualTo(420), "the receipt's total")
+        Assert.That(Value("tblVasuliReceipt", "Vasuli_N8DBID", " where Vasuli_ID=1"), [Is].EqualTo(CStr(a)))
+        Assert.That(N9(a, "2024-2025", "N9_PENDINGGHAR"), [Is].EqualTo(0), "the arrears are paid")
+        Assert.That(N9(a, "2024-2025", "N9_CHALUGHAR"), [Is].EqualTo(0))
+        Assert.That(N9(a, "2024-2025", "N9_CHALUDIWA"), [Is].EqualTo(0))
+        Assert.That(N9(a, "2024-2025", "N9_CHALUHELTH"), [Is].EqualTo(10), "what was not paid is still due")
+
+        Click(frm, "btnPrintGharImg")
+        Assert.That(ReportShows("Namuna10Receipt2020")("tblNamuna10Vasuli"), [Is].EqualTo(1), "the receipt prints")
+
+        ' The receipt history of the year, a receipt picked and printed again.
+        CellClick(dg1, 0, 3)
+        Click(frm, "btnPaymentHistory")
+        Dim dgPavti = CType(Find(frm, "dgPavti"), DataGridView)
+        Assert.That(dgPavti.Rows.Count, [Is].EqualTo(1), "today's receipt is listed")
+        CellClick(dgPavti, 0, 1)
+        Assert.That(Find(frm, "txtPavtiNo1").Text, [Is].EqualTo("1"))
+        Click(frm, "btnPrintPavti1")
+        Assert.That(ReportShows("Namuna10Receipt2020")("tblNamuna10Vasuli"), [Is].EqualTo(1))
+        Click(frm, "imgClosePavti1")
+
+        ' The year's collection register.
+        Click(frm, "btnOpenPrintSettingImg")
+        Click(frm, "btnPrint9GenPG2Vasuli")
+        Assert.That(ReportShows("Namuna9AllVasuliGen")("tblVasuliReport"), [Is].EqualTo(1), "the holder who paid")
+    End Sub
+
+    ''' <summary>
+    ''' ENTRY › MODIFY N10 PAVTI (switched off in the menu): the village's receipts of the year between two dates are listed.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna10ReceiptsFoundByDate()
+        Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Dim frm As Form = Namuna9Year("2024-2025")
+        CollectInNamuna9(frm, 0, 0, 100, 20)
+        Click(frm, "btnPrintGharImg")
+        ReportShows("Namuna10Receipt2020")
+        ' The receipts of the village last worked on (VarVillage) and of the working year (chosen at
+        ' start) are the ones listed.
+        ' The menu item is switched off in the designer; its handler is what a click would run.
+        Dim mdi As Form = DefaultForm("MDI")
+        mdi.GetType.GetMethod("MODIFYN10PAVTIToolStripMenuItem_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mdi, {mdi, EventArgs.Empty})
+        Dim edit As Form = DefaultForm("frmNamuna10VasuliPavtiEdit")
+        Assert.That(edit.Visible AndAlso edit.MdiParent Is mdi)
+        CType(Find(edit, "dtStartDate"), DateTimePicker).Value = Date.Today.AddDays(-1)
+        CType(Find(edit, "dtEndDate"), DateTimePicker).Value = Date.Today
+        Click(edit, "btnPavtiShodha")
+        Dim dgPavti = CType(Find(edit, "dgPavti"), DataGridView)
+        Assert.That(dgPavti.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(1))
+        Assert.That(CStr(dgPavti.Rows(0).Cells(33).Value), [Is].EqualTo("रामराव पाटील"))
+        Assert.That(CDbl(dgPavti.Rows(0).Cells(26).Value), [Is].EqualTo(120))
     End Sub
 End Class
