@@ -222,7 +222,8 @@ Partial Public Class frmNamuna9
 
         dgNamuna9Total.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
 
-        ' Column names are added and looked up as "col" & n (Mono's name lookup minds case).
+        ' Column names are added and looked up as "col" & n (Mono's DataGridView name lookup minds
+        ' case).
         dgNamuna9Total.Columns("col0").Visible = False
         dgNamuna9Total.Columns("col1").Visible = False
         dgNamuna9Total.Columns("col2").Visible = False
