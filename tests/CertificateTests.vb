@@ -7,34 +7,11 @@ Imports System.Reflection
 ''' </summary>
 <TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class CertificateTests
-    ' The program's default form instances (My.Forms) are Friend to it, so the tests reach them by
-    ' reflection.
-    Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmCertificate).Assembly
-    ' Message boxes are modal; this closes each one as soon as it shows. Forms, default instances
-    ' and timers belong to a thread, so each test thread gets its own.
-    <ThreadStatic> Shared closer As Timer
-
-    Shared Function DefaultForm(name As String) As Form
-        Dim forms As Object = App.GetType("EGramsevakPro.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType.GetProperty(name).GetValue(forms), Form)
-    End Function
-
-    Shared Function Find(f As Control, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
 
     ''' <summary>Starts the program on this test's thread, unless it already runs there.</summary>
     <SetUp>
     Public Sub StartProgram()
-        If closer Is Nothing Then
-            closer = New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
-                                            f.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
-        End If
+        CloseMessageBoxes()
         If DefaultForm("MDI").Visible Then Return
         ' Two villages of the panchayat with their English names, and the panchayat's English names,
         ' as frmAddVillages and frmSetEnglishDetails keep them.

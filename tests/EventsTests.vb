@@ -8,27 +8,11 @@ Imports System.Reflection
 ''' </summary>
 <TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class EventsTests
-    Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmNamuna9).Assembly
-    <ThreadStatic> Shared closer As Timer
 
     Const Gram As String = "सावरगाव"
     Const Taluka As String = "अकोला"
     Const District As String = "अकोला"
     Shared ReadOnly Villages As String() = {"सावरगाव", "पिंपरी"}
-
-    Shared Function DefaultForm(name As String) As Form
-        Dim forms As Object = App.GetType("EGramsevakPro.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType.GetProperty(name).GetValue(forms), Form)
-    End Function
-
-    Shared Function Find(f As Control, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>A click as the user gives it, also on picture boxes and hidden buttons.</summary>
-    Shared Sub Click(f As Control, name As String)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(f, name), {EventArgs.Empty})
-    End Sub
 
     Shared Sub Menu(item As String)
         Dim mdi As Form = DefaultForm("MDI")
@@ -52,15 +36,7 @@ Public Class EventsTests
     ''' </summary>
     <SetUp>
     Public Sub StartProgram()
-        If closer Is Nothing Then
-            closer = New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
-                                            f.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
-        End If
+        CloseMessageBoxes()
         If DefaultForm("MDI").Visible Then Return
         Dim dir As String = TestDatabase.Fresh()
         TestDatabase.Exec(dir, "update tblGPSetting set GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2027-2028'")

@@ -320,13 +320,6 @@ Public Class MastersFormsTests
 
     ' ---------------------------------------------------------------------------------------------
 
-    ''' <summary>The program's default instance of a form (what MDI and the forms use).</summary>
-    Private Shared Function DefaultForm(ByVal name As String) As Form
-        Dim myProject As Type = GetType(Module1).Assembly.GetType("EGramsevakPro.My.MyProject")
-        Dim forms As Object = myProject.GetProperty("Forms", BindingFlags.Static Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(Nothing, Nothing)
-        Return CType(forms.GetType().GetProperty(name).GetValue(forms, Nothing), Form)
-    End Function
-
     Private Shared Function IsOpen(ByVal typeName As String) As Boolean
         Return Application.OpenForms.Cast(Of Form)().Any(Function(f) f.GetType().Name = typeName AndAlso f.Visible)
     End Function

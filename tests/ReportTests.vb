@@ -8,27 +8,9 @@ Imports CrystalDecisions.CrystalReports.Engine
 ''' </summary>
 <TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class ReportTests
-    ' The program's default form instances (My.Forms) are Friend to it, so they are reached by
-    ' reflection, as in CertificateTests.
-    Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmReport).Assembly
-    <ThreadStatic> Shared closer As Timer
 
     ' A village of these tests' own, so rows other tests leave in a shared database do not count.
     Const Village As String = "चिखली"
-
-    Shared Function DefaultForm(name As String) As Form
-        Dim forms As Object = App.GetType("EGramsevakPro.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType.GetProperty(name).GetValue(forms), Form)
-    End Function
-
-    Shared Function Find(f As Control, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>A click on a button or picture, shown or hidden: what its Click handlers run.</summary>
-    Shared Sub Press(f As Control, name As String)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(f, name), {EventArgs.Empty})
-    End Sub
 
     ''' <summary>Every item of the menu, submenus included.</summary>
     Shared Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
@@ -37,20 +19,12 @@ Public Class ReportTests
 
     <SetUp>
     Public Sub StartProgram()
-        If closer Is Nothing Then
-            closer = New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
-                                            f.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
-        End If
+        CloseMessageBoxes()
         If DefaultForm("MDI").Visible Then Return
         TestDatabase.Fresh()
         Dim splash As Form = DefaultForm("frmSplash")
         splash.Show()
-        Press(splash, "btnStart")
+        Click(splash, "btnStart")
     End Sub
 
     <TearDown>
@@ -85,12 +59,12 @@ Public Class ReportTests
     Shared Function PrintDakhlaRegister(fromDate As Date, toDate As Date) As Form
         Dim mdi As Form = DefaultForm("MDI")
         mdi.Controls.OfType(Of MenuStrip).First.Items.Find("ToolStripMenuItem6", True)(0).PerformClick()
-        Press(DefaultForm("frmCertificate"), "Label18")
+        Click(DefaultForm("frmCertificate"), "Label18")
         Dim frm As Form = DefaultForm("frmDakhlaRegister")
         Assert.That(frm.Visible, "frmDakhlaRegister opens")
         CType(Find(frm, "dtFromDate"), DateTimePicker).Value = fromDate
         CType(Find(frm, "dtToDate"), DateTimePicker).Value = toDate
-        Press(frm, "btnPrint")
+        Click(frm, "btnPrint")
         Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("DRegister"))
         Return frm
     End Function
@@ -109,7 +83,7 @@ Public Class ReportTests
         Assert.That(Texts()("txtTitle"), Does.Contain(Find(DefaultForm("frmSplash"), "lblGram").Text))
         Assert.That(Find(Report(), "pnlSearch").Visible, [Is].False, "the margins panel waits for its button")
         Assert.That(EGramsevakPro.ReportFormIsOpen)
-        Press(frm, "btnExit")
+        Click(frm, "btnExit")
     End Sub
 
     <Test>
@@ -123,14 +97,14 @@ Public Class ReportTests
         Assert.That(frm.Visible, "frm8ARegister opens")
         Dim cmbVillage = CType(Find(frm, "cmbVillage"), ComboBox)
         cmbVillage.SelectedIndex = cmbVillage.Items.IndexOf(Village)
-        Press(frm, "btnReg1")
+        Click(frm, "btnReg1")
         Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Summery Report"))
 
         Assert.That(ReportSource(), [Is].InstanceOf(Of EGramsevakPro.rptSummeryReport), "layout 1")
         Dim t As DataTable = Rows("tblApplicationNew")
         Assert.That(t.Rows.Cast(Of DataRow).Select(Function(r) r("App_Name").ToString), [Is].EqualTo({"रामराव पाटील", "सीता जाधव"}), "the village's entries by serial number")
         Assert.That(Texts()("txtSun1"), [Is].EqualTo(Find(DefaultForm("frmSplash"), "txtSun1").Text))
-        Press(frm, "btnClose")
+        Click(frm, "btnClose")
     End Sub
 
     <Test>
@@ -148,7 +122,7 @@ Public Class ReportTests
         Find(frm, "txtChaluGhar1").Text = "50"
         Find(frm, "txtTotalGhar1").Text = "150"
         Find(frm, "txtTotalDiwa1").Text = "20"
-        Press(frm, "btnPrintGharImg")
+        Click(frm, "btnPrintGharImg")
         Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna10Receipt"))
         Assert.That(ReportSource(), [Is].InstanceOf(Of EGramsevakPro.rptNamuna10Pavti))
         Dim t = Texts()
@@ -159,7 +133,7 @@ Public Class ReportTests
 
         Find(frm, "txtChaluPani1").Text = "40"
         Find(frm, "txtTotalPani1").Text = "40"
-        Press(frm, "btnPrintPaniImg")
+        Click(frm, "btnPrintPaniImg")
         Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna10ReceiptWithPani"))
         Assert.That(ReportSource(), [Is].InstanceOf(Of EGramsevakPro.rptNamuna10PavtiPani))
         Assert.That(Texts()("TotalPani1"), [Is].EqualTo("40"))
@@ -173,34 +147,34 @@ Public Class ReportTests
         Dim frm As Form = PrintDakhlaRegister(New Date(2032, 5, 1), New Date(2032, 5, 31))
         Dim rep As Form = Report()
 
-        Press(rep, "btnMargins")
+        Click(rep, "btnMargins")
         Assert.That(Find(rep, "pnlSearch").Visible)
         Assert.That(Find(rep, "txtLeft").Text, [Is].EqualTo("0"), "the report's own margins")
         Find(rep, "txtLeft").Text = "0.5"
         Find(rep, "txtTop").Text = "1"
-        Press(rep, "btnSetImg")
+        Click(rep, "btnSetImg")
         Assert.That(ReportSource().PrintOptions.PageMargins.leftMargin, [Is].EqualTo(720))
         Assert.That(ReportSource().PrintOptions.PageMargins.topMargin, [Is].EqualTo(1440))
         Assert.That(Rows("tblDakhlaRegistar").Rows.Count, [Is].EqualTo(1), "filled again with its rows")
 
-        Press(rep, "btnSaveMarjinImg")
+        Click(rep, "btnSaveMarjinImg")
         Dim name As String = ReportSource().ToString
         Assert.That(EGramsevakPro.CheckFieldData("tblPrintMarjinSetting", "PRINT_LEFT", " where PRINT_PAGENAME='" & name & "'"), [Is].EqualTo("0.5"))
 
-        Press(rep, "btnResetImg")
+        Click(rep, "btnResetImg")
         Assert.That(ReportSource().PrintOptions.PageMargins.leftMargin, [Is].EqualTo(0))
         Assert.That(Find(rep, "txtLeft").Text, [Is].EqualTo("0"))
 
-        Press(rep, "btnExitSearchImg")
+        Click(rep, "btnExitSearchImg")
         Assert.That(Find(rep, "pnlSearch").Visible, [Is].False)
         ' Opened again, the panel offers the saved margins.
-        Press(rep, "btnMargins")
+        Click(rep, "btnMargins")
         Assert.That(Find(rep, "txtLeft").Text, [Is].EqualTo("0.5"))
 
-        Press(rep, "btnExit")
+        Click(rep, "btnExit")
         Assert.That(rep.IsDisposed)
         Assert.That(EGramsevakPro.ReportFormIsOpen, [Is].False)
-        Press(frm, "btnExit")
+        Click(frm, "btnExit")
     End Sub
 
 End Class

@@ -7,27 +7,10 @@ Imports System.Reflection
 ''' </summary>
 <TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class ReportsTests
-    ' The program's default form instances (My.Forms) are Friend to it, so they are reached by
-    ' reflection, as in CertificateTests.
-    Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmRep1).Assembly
-    <ThreadStatic> Shared closer As Timer
     Shared dir As String
 
     Const Gram As String = "सावरगाव", Taluka As String = "अकोला", District As String = "अकोला"
     Shared ReadOnly Villages As String() = {"सावरगाव", "पिंपरी"}
-
-    Shared Function DefaultForm(name As String) As Form
-        Dim forms As Object = App.GetType("EGramsevakPro.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType.GetProperty(name).GetValue(forms), Form)
-    End Function
-
-    Shared Function Find(f As Control, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
-    Shared Sub Click(f As Control, button As String)
-        CType(Find(f, button), Button).PerformClick()
-    End Sub
 
     ''' <summary>
     ''' A fresh database with the panchayat, its two villages and three Namuna 8 entries (the
@@ -35,15 +18,7 @@ Public Class ReportsTests
     ''' </summary>
     <SetUp>
     Public Sub StartProgram()
-        If closer Is Nothing Then
-            closer = New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
-                                            f.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
-        End If
+        CloseMessageBoxes()
         If DefaultForm("MDI").Visible Then Return
         dir = TestDatabase.Fresh()
         TestDatabase.Exec(dir, "update tblGPSetting set GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2025-2026' where ID=1")
