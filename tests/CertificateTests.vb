@@ -47,6 +47,9 @@ Public Class CertificateTests
         Try
             Assert.That(report.Visible, frm.Name & ": frmReport shows")
             Assert.That(CallByName(Find(report, "CrystalReportViewer1"), "ReportSource", CallType.Get), [Is].Not.Null, frm.Name & ": the viewer has the report")
+            ' The saved entry is among the rows the viewer shows.
+            Dim tabs As TabControl = Find(report, "CrystalReportViewer1").Controls.OfType(Of TabControl).First
+            Assert.That(tabs.TabPages.Cast(Of TabPage).Sum(Function(p) CType(p.Controls.OfType(Of DataGridView).First.DataSource, DataTable).Rows.Count), [Is].GreaterThan(0), frm.Name & ": the viewer shows the entry")
         Finally
             report.Close()
         End Try
