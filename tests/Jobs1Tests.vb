@@ -6,35 +6,19 @@ Imports System.Reflection
 ''' enter the data, Save/Show/Print; the rows must be saved, the totals worked out, the report in
 ''' frmReport's viewer. One test per job.
 ''' </summary>
-<TestFixture, Apartment(Threading.ApartmentState.STA)>
+<TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class Jobs1Tests
-    ' The program's default form instances (My.Forms) are Friend to it, so they are reached by
-    ' reflection, as in CertificateTests.
-    Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmRateMaster).Assembly
-    <ThreadStatic> Shared closer As Timer
-    ''' <summary>The texts of the message boxes shown, in order.</summary>
-    Shared ReadOnly Messages As New List(Of String)
-
     Const Gram As String = "सावरगाव", Taluka As String = "अकोला", District As String = "अकोला"
     Shared ReadOnly Villages As String() = {"सावरगाव", "पिंपरी"}
-
-    Shared Function DefaultForm(name As String) As Form
-        Dim forms As Object = App.GetType("EGramsevakPro.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType.GetProperty(name).GetValue(forms), Form)
-    End Function
-
-    Shared Function Find(f As Control, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
-    ''' <summary>A click as the user gives it, also on picture boxes, labels and hidden buttons.</summary>
-    Shared Sub Click(f As Control, name As String)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(f, name), {EventArgs.Empty})
-    End Sub
 
     Shared Sub LinkClick(f As Control, name As String)
         Dim link = CType(Find(f, name), LinkLabel)
         GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    ''' <summary>A click on a grid cell, as the user gives it.</summary>
+    Shared Sub CellClick(grid As DataGridView, row As Integer, col As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
     End Sub
 
     ''' <summary>Every item of the menu, submenus included.</summary>
@@ -51,8 +35,6 @@ Public Class Jobs1Tests
         Assert.That(frm.Visible AndAlso frm.MdiParent Is mdi, form & " opens inside MDI")
         Return frm
     End Function
-
-    Shared dir As String
 
     Shared Function Count(sql As String) As Integer
         Return EGramsevakPro.CheckTotalRecords(sql, "t")
@@ -80,25 +62,17 @@ Public Class Jobs1Tests
     End Function
 
     ''' <summary>
-    ''' A fresh database with the panchayat, its location masters and two villages, then the
-    ''' program started from frmSplash.
+    ''' Each test on a fresh database with the panchayat, its location masters, two villages and a
+    ''' house rate, and the program started from frmSplash on the fixture's thread (once; later
+    ''' tests close its forms and run MDI's start-up again on their database, as a restart would).
     ''' </summary>
     <SetUp>
     Public Sub StartProgram()
-        If closer Is Nothing Then
-            closer = New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
-                                            Messages.Add(CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f)))
-                                            f.Close()
-                                        Next
-                                    End Sub
-            closer.Start()
-        End If
+        CloseMessageBoxes()
         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.IsMdiChild).ToList
             f.Close()
         Next
-        dir = TestDatabase.Fresh()
+        Dim dir As String = TestDatabase.Fresh()
         TestDatabase.Exec(dir, "update tblGPSetting set GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2027-2028'")
         TestDatabase.Exec(dir, "insert into tblDistrictMaster(District_ID,District_Name) values (1,'" & District & "')")
         TestDatabase.Exec(dir, "insert into tblTalukaMaster(Taluka_ID,Taluka_Name,Taluka_District) values (1,'" & Taluka & "','" & District & "')")
@@ -106,6 +80,8 @@ Public Class Jobs1Tests
         For i = 0 To Villages.Length - 1
             TestDatabase.Exec(dir, "insert into tblVillageMaster(Village_ID,Village_Name,Village_Gram,Village_Taluka,Village_District) values (" & i + 1 & ",'" & EGramsevakPro.EncodeString(Villages(i)) & "','" & EGramsevakPro.EncodeString(Gram) & "','" & EGramsevakPro.EncodeString(Taluka) & "','" & EGramsevakPro.EncodeString(District) & "')")
         Next
+        ' A house rate, so Namuna 8's tax table has something to work out.
+        TestDatabase.Exec(dir, "update tblConstructionRate set Rate_ConstructionRate=2, Rate_Kimat=1000 where Rate_ID=1")
         Dim mdi As Form = DefaultForm("MDI")
         Dim started As Boolean = mdi.Visible
         Dim splash As Form = DefaultForm("frmSplash")
@@ -125,16 +101,31 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' A Namuna 8 entry with the columns Namuna 8's Save writes that these jobs read (house, light,
-    ''' health and water tax, their total); gives its id.
+    ''' ENTRY › नमुना ८: New, the village, the holder, one construction row, the total area, Save
+    ''' (as EventsTests enters one); gives the entry's id.
     ''' </summary>
-    Shared Function Namuna8Entry(srNo As Integer, name As String, village As Integer, ghar As Double, diwa As Double, arogya As Double, pani As Double, Optional water As String = "") As Integer
-        Dim total As Double = ghar + diwa + arogya + pani
-        EGramsevakPro.ModifyData("insert into tblApplicationNew(App_SrNo,App_Sun1,App_Sun2,App_District,App_Taluka,App_Gram,App_Village,App_PropertyNo,App_Name,App_BhogwatdarName,App_WifeName," &
-            "App_17_Total1,App_18_Total1,App_19_total1,App_20_total1,App_20_total1_1,App_21_Total1,App_21,App_TotalGrossTax,App_SafaiKarChalu,App_SafaiKarEkun,App_LatrinKarChalu,App_LatrinKarEkun,App_WaterConnection,App_MalakID) values (" &
-            srNo & ",'2024-2025','2027-2028','" & District & "','" & Taluka & "','" & Gram & "','" & Villages(village) & "','" & (village + 1) * 100 + srNo & "','" & name & "','" & name & "','-','" &
-            ghar & "','" & diwa & "','" & arogya & "','" & pani & "','0','" & total & "','" & total & "','" & total & "',0,0,0,0,'" & water & "',0)")
-        Return CInt(Value("tblApplicationNew", "max(id)", ""))
+    Shared Function Namuna8Entry(name As String, village As Integer) As Integer
+        Dim frm As Form = DefaultForm("FrmApplicationFormNew")
+        If Not frm.Visible Then frm = OpenFromMenu("APPLICATIONFORMNEWToolStripMenuItem", "FrmApplicationFormNew")
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = village
+        Click(frm, "btnNewImg")
+        Find(frm, "txtNAme").Text = name
+        Dim kind = CType(Find(frm, "cmbConstructionType"), ComboBox)
+        kind.SelectedIndex = 0
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kind, {EventArgs.Empty})
+        Find(frm, "txtConstructionTypeSide1").Text = "10"
+        Find(frm, "txtConstructionTypeSide2").Text = "20"
+        Find(frm, "txtConYear").Text = "2015"
+        Click(frm, "btnAddItemsImg")
+        Find(frm, "txtTotalArea").Text = "200"
+        Click(frm, "btnSaveImg")
+        Dim id As Integer = CInt(Val(Value("tblApplicationNew", "max(id)", " where App_Name='" & name & "'")))
+        Assert.That(id, [Is].GreaterThan(0), name & ": Namuna 8 saves the entry")
+        Return id
+    End Function
+
+    Shared Function N8(id As Integer, field As String) As Double
+        Return Val(Value("tblApplicationNew", field, " where id=" & id))
     End Function
 
     ''' <summary>J1: MASTER › दर चार्ट shows the stored rates and settings; Save writes the changes.</summary>
@@ -193,10 +184,10 @@ Public Class Jobs1Tests
     ''' </summary>
     <Test>
     Public Sub HolderNumbersFromNamuna8Names()
-        Dim a1 As Integer = Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
-        Dim b As Integer = Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 50)
-        Dim a2 As Integer = Namuna8Entry(3, "रामराव पाटील", 0, 150, 20, 10, 0)
-        Namuna8Entry(1, "हरी पवार", 1, 300, 30, 15, 0)
+        Dim a1 As Integer = Namuna8Entry("रामराव पाटील", 0)
+        Dim b As Integer = Namuna8Entry("सीता जाधव", 0)
+        Dim a2 As Integer = Namuna8Entry("रामराव पाटील", 0)
+        Namuna8Entry("हरी पवार", 1)
         Dim frm As Form = OpenFromMenu("मलमततधरकToolStripMenuItem", "FrmMalakMaster")
         CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 0
         Click(frm, "btnShowImg")
@@ -238,8 +229,11 @@ Public Class Jobs1Tests
     ''' </summary>
     <Test>
     Public Sub BulkChangeSetsTheTickedEntriesTaxes()
-        Dim a As Integer = Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
-        Dim b As Integer = Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 50)
+        SetRates(0, 0, 0)
+        Dim a As Integer = Namuna8Entry("रामराव पाटील", 0)
+        Dim b As Integer = Namuna8Entry("सीता जाधव", 0)
+        Dim ghar As Double = N8(a, "App_17_Total1"), grossB As Double = N8(b, "App_TotalGrossTax")
+        Assert.That(N8(a, "App_18_Total1"), [Is].GreaterThan(0), "Namuna 8 worked out a light tax")
         Dim frm As Form = OpenFromMenu("ModifyBulkNamua9ToolStripMenuItem", "frmModifyNamuna8")
         CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 0
         Click(frm, "btnShowData")
@@ -254,20 +248,27 @@ Public Class Jobs1Tests
         CType(Find(frm, "cbDiwakar"), CheckBox).Checked = True
         Click(frm, "btnSave")
         Assert.That(Value("tblApplicationNew", "App_WaterConnection", " where id=" & a), [Is].EqualTo("घरघुती नळ"))
-        Assert.That(Val(Value("tblApplicationNew", "App_20_total1", " where id=" & a)), [Is].EqualTo(rate))
-        Assert.That(Val(Value("tblApplicationNew", "App_18_Total1", " where id=" & a)), [Is].EqualTo(0))
-        Assert.That(Val(Value("tblApplicationNew", "App_TotalGrossTax", " where id=" & a)), [Is].EqualTo(100 + rate), "the total is worked out again")
-        Assert.That(Val(Value("tblApplicationNew", "App_21_Total1", " where id=" & a)), [Is].EqualTo(100 + rate))
-        Assert.That(Val(Value("tblApplicationNew", "App_TotalGrossTax", " where id=" & b)), [Is].EqualTo(280), "an entry not ticked keeps its taxes")
+        Assert.That(N8(a, "App_20_total1"), [Is].EqualTo(rate))
+        Assert.That(N8(a, "App_18_Total1"), [Is].EqualTo(0))
+        Assert.That(N8(a, "App_19_total1"), [Is].EqualTo(0))
+        Dim gross As Double = ghar + rate + N8(a, "App_20_total1_1") + N8(a, "App_LatrinKarEkun") + N8(a, "App_SafaiKarEkun")
+        Assert.That(N8(a, "App_TotalGrossTax"), [Is].EqualTo(gross), "the total is worked out again")
+        Assert.That(N8(a, "App_21_Total1"), [Is].EqualTo(gross))
+        Assert.That(N8(b, "App_TotalGrossTax"), [Is].EqualTo(grossB), "an entry not ticked keeps its taxes")
         Click(frm, "btnClose")
     End Sub
 
-    ''' <summary>MASTER › दर चार्ट: the penalty (percent), notice and warrant fees, Save.</summary>
-    Shared Sub SetRates(penalty As Integer, notice As Integer, warrant As Integer)
+    ''' <summary>
+    ''' MASTER › दर चार्ट: the penalty (percent), notice and warrant fees, the light and health tax
+    ''' of the smallest band, Save.
+    ''' </summary>
+    Shared Sub SetRates(penalty As Integer, notice As Integer, warrant As Integer, Optional light As Integer = 15, Optional health As Integer = 10)
         Dim frm As Form = OpenFromMenu("RATECHARTToolStripMenuItem", "frmRateMaster")
         Find(frm, "txtPenoltiCharges").Text = penalty
         Find(frm, "txtNoteceFees").Text = notice
         Find(frm, "txtWarantFees").Text = warrant
+        Find(frm, "txtElect1").Text = light
+        Find(frm, "txtHealth1").Text = health
         Click(frm, "btnSaveImg")
         Click(frm, "btnExitImg")
     End Sub
@@ -307,8 +308,8 @@ Public Class Jobs1Tests
     <Test>
     Public Sub Namuna9PenaltyFeesAndCarryForward()
         SetRates(5, 25, 40)
-        Dim a As Integer = Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
-        Dim b As Integer = Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 0)
+        Dim a As Integer = Namuna8Entry("रामराव पाटील", 0)
+        Dim b As Integer = Namuna8Entry("सीता जाधव", 0)
         Dim frm As Form = Namuna9Year("2024-2025")
         Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
         Assert.That(dg1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(2))
@@ -327,7 +328,7 @@ Public Class Jobs1Tests
         Assert.That(N9(b, "2024-2025", "N9_NoticeFee"), [Is].EqualTo(25))
         Assert.That(N9(b, "2024-2025", "N9_WarantFee"), [Is].EqualTo(40))
         Dim total As Double = N9(a, "2024-2025", "N9_TOTALGHAR")
-        Assert.That(total, [Is].EqualTo(1000 + 50 + 100), "the year's house total: pending, penalty, current")
+        Assert.That(total, [Is].EqualTo(1000 + 50 + N8(a, "App_17_Total1")), "the year's house total: pending, penalty, current")
 
         ' Next year, its arrears from this year's totals.
         Namuna9Year("2025-2026")
@@ -340,7 +341,7 @@ Public Class Jobs1Tests
         Click(frm, "PictureBox7")
         Assert.That(N9(a, "2025-2026", "N9_PENDINGGHAR"), [Is].EqualTo(total))
         Assert.That(N9(b, "2025-2026", "N9_PENDINGDIWA"), [Is].EqualTo(N9(b, "2024-2025", "N9_TOTALDIWA")))
-        Assert.That(N9(a, "2025-2026", "N9_CHALUGHAR"), [Is].EqualTo(100), "the year's own tax stays")
+        Assert.That(N9(a, "2025-2026", "N9_CHALUGHAR"), [Is].EqualTo(N8(a, "App_17_Total1")), "the year's own tax stays")
     End Sub
 
     ''' <summary>
@@ -355,8 +356,8 @@ Public Class Jobs1Tests
         Find(rm, "TxtSchemeDiscount").Text = "10"
         Click(rm, "btnSaveScheme")
         Click(rm, "btnExitImg")
-        Dim a As Integer = Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
-        Dim b As Integer = Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 0)
+        Dim a As Integer = Namuna8Entry("रामराव पाटील", 0)
+        Dim b As Integer = Namuna8Entry("सीता जाधव", 0)
         Dim frm As Form = Namuna9Year("2024-2025")
 
         LinkClick(frm, "lblSutLava")
@@ -366,11 +367,16 @@ Public Class Jobs1Tests
         Assert.That(Find(frm, "txtDiscount").Text, [Is].EqualTo("10"))
         Click(frm, "btnSearchScheme")
         Click(frm, "btnApplyScheme")
-        Assert.That(N9(a, "2024-2025", "N9_Sut"), [Is].EqualTo(18), "10% of 100 + 20 + 10 + 50")
-        Assert.That(N9(b, "2024-2025", "N9_Sut"), [Is].EqualTo(23))
+        For Each id In {a, b}
+            Dim chalu As Double = N9(id, "2024-2025", "N9_CHALUGHAR") + N9(id, "2024-2025", "N9_CHALUDIWA") + N9(id, "2024-2025", "N9_CHALUHELTH") + N9(id, "2024-2025", "N9_CHALUWater") + N9(id, "2024-2025", "N9_CHALUSafail") + N9(id, "2024-2025", "N9_CHALUToilet")
+            Assert.That(chalu, [Is].GreaterThan(0))
+            Assert.That(N9(id, "2024-2025", "N9_Sut"), [Is].EqualTo(Math.Round(chalu * 0.1, MidpointRounding.AwayFromZero)), "10% of the year's current taxes, in whole rupees")
+        Next
         Click(frm, "btnHideSutPanel")
         Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
-        Assert.That(CDbl(dg1.Rows(0).Cells(34).Value), [Is].EqualTo(180 - 18), "the register's total less the discount")
+        Dim r As DataGridViewRow = dg1.Rows(0)
+        Dim dues As Double = {12, 15, 18, 21, 24, 27, 30, 31, 32}.Sum(Function(c) CDbl(r.Cells(c).Value))
+        Assert.That(CDbl(r.Cells(34).Value), [Is].EqualTo(dues - N9(a, "2024-2025", "N9_Sut")).Within(0.01), "the register's total less the discount")
 
         LinkClick(frm, "lblRemoveSut")
         Assert.That(N9(a, "2024-2025", "N9_Sut"), [Is].EqualTo(0))
@@ -383,7 +389,7 @@ Public Class Jobs1Tests
     ''' </summary>
     <Test>
     Public Sub Namuna9ColumnAndPrintSettings()
-        Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Namuna8Entry("रामराव पाटील", 0)
         Dim frm As Form = Namuna9Year("2024-2025")
         Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
         Assert.That(dg1.Columns("N9_DANDGHAR").Visible)
@@ -406,20 +412,15 @@ Public Class Jobs1Tests
         Assert.That(Find(frm, "pnlPrintSetting").Visible, [Is].False)
     End Sub
 
-    ''' <summary>A click on a grid cell, as the user gives it.</summary>
-    Shared Sub CellClick(grid As DataGridView, row As Integer, col As Integer)
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
-    End Sub
-
     ''' <summary>
     ''' J16: Namuna 9's register prints from the print panel: the register (general and water tax)
     ''' with the village's entries for the year, and its second page.
     ''' </summary>
     <Test>
     Public Sub Namuna9RegisterPrints()
-        Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
-        Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 0)
-        Namuna8Entry(1, "हरी पवार", 1, 300, 30, 15, 0)
+        Namuna8Entry("रामराव पाटील", 0)
+        Namuna8Entry("सीता जाधव", 0)
+        Namuna8Entry("हरी पवार", 1)
         Dim frm As Form = Namuna9Year("2024-2025")
         Click(frm, "btnOpenPrintSettingImg")
         Click(frm, "btnPrint9Gen")
@@ -438,8 +439,8 @@ Public Class Jobs1Tests
     ''' </summary>
     <Test>
     Public Sub Namuna9DemandBillAndNotice()
-        Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
-        Dim b As Integer = Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 0)
+        Namuna8Entry("रामराव पाटील", 0)
+        Dim b As Integer = Namuna8Entry("सीता जाधव", 0)
         Dim frm As Form = Namuna9Year("2024-2025")
         Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
         CellClick(dg1, 1, 3)
@@ -479,22 +480,26 @@ Public Class Jobs1Tests
     ''' </summary>
     <Test>
     Public Sub Namuna9CollectionReceipt()
-        Dim a As Integer = Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
-        Namuna8Entry(2, "सीता जाधव", 0, 200, 20, 10, 0)
+        SetRates(0, 0, 0)
+        Dim a As Integer = Namuna8Entry("रामराव पाटील", 0)
+        Namuna8Entry("सीता जाधव", 0)
         Dim frm As Form = Namuna9Year("2024-2025")
         Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
         dg1.Rows(0).Cells(9).Value = 300
         dg1.CurrentCell = dg1.Rows(1).Cells(9)
         Click(frm, "btnUpdateImg")
 
-        Dim no As String = CollectInNamuna9(frm, 0, 300, 100, 20)
+        ' The arrears, the year's house and light tax paid; the health tax left.
+        Dim ghar As Double = N9(a, "2024-2025", "N9_CHALUGHAR"), diwa As Double = N9(a, "2024-2025", "N9_CHALUDIWA"), arogya As Double = N9(a, "2024-2025", "N9_CHALUHELTH")
+        Assert.That(arogya, [Is].GreaterThan(0))
+        Dim no As String = CollectInNamuna9(frm, 0, 300, ghar, diwa)
         Assert.That(no, [Is].EqualTo("1"))
-        Assert.That(Val(Value("tblVasuliReceipt", "Vasuli_AllTotal", " where Vasuli_ID=1 and Vasuli_FYR='2024-2025'")), [Is].EqualTo(420), "the receipt's total")
+        Assert.That(Val(Value("tblVasuliReceipt", "Vasuli_AllTotal", " where Vasuli_ID=1 and Vasuli_FYR='2024-2025'")), [Is].EqualTo(300 + ghar + diwa), "the receipt's total")
         Assert.That(Value("tblVasuliReceipt", "Vasuli_N8DBID", " where Vasuli_ID=1"), [Is].EqualTo(CStr(a)))
         Assert.That(N9(a, "2024-2025", "N9_PENDINGGHAR"), [Is].EqualTo(0), "the arrears are paid")
         Assert.That(N9(a, "2024-2025", "N9_CHALUGHAR"), [Is].EqualTo(0))
         Assert.That(N9(a, "2024-2025", "N9_CHALUDIWA"), [Is].EqualTo(0))
-        Assert.That(N9(a, "2024-2025", "N9_CHALUHELTH"), [Is].EqualTo(10), "what was not paid is still due")
+        Assert.That(N9(a, "2024-2025", "N9_CHALUHELTH"), [Is].EqualTo(arogya), "what was not paid is still due")
 
         Click(frm, "btnPrintGharImg")
         Assert.That(ReportShows("Namuna10Receipt2020")("tblNamuna10Vasuli"), [Is].EqualTo(1), "the receipt prints")
@@ -521,9 +526,10 @@ Public Class Jobs1Tests
     ''' </summary>
     <Test>
     Public Sub Namuna10ReceiptsFoundByDate()
-        Namuna8Entry(1, "रामराव पाटील", 0, 100, 20, 10, 50)
+        Namuna8Entry("रामराव पाटील", 0)
         Dim frm As Form = Namuna9Year("2024-2025")
         CollectInNamuna9(frm, 0, 0, 100, 20)
+        Dim paid As Double = Val(Value("tblVasuliReceipt", "Vasuli_AllTotal", " where Vasuli_ID=1"))
         Click(frm, "btnPrintGharImg")
         ReportShows("Namuna10Receipt2020")
         ' The receipts of the village last worked on (VarVillage) and of the working year (chosen at
@@ -539,6 +545,6 @@ Public Class Jobs1Tests
         Dim dgPavti = CType(Find(edit, "dgPavti"), DataGridView)
         Assert.That(dgPavti.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(1))
         Assert.That(CStr(dgPavti.Rows(0).Cells(33).Value), [Is].EqualTo("रामराव पाटील"))
-        Assert.That(CDbl(dgPavti.Rows(0).Cells(26).Value), [Is].EqualTo(120))
+        Assert.That(CDbl(dgPavti.Rows(0).Cells(26).Value), [Is].EqualTo(paid).Within(0.01))
     End Sub
 End Class
