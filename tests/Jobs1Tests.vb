@@ -547,4 +547,71 @@ Public Class Jobs1Tests
         Assert.That(CStr(dgPavti.Rows(0).Cells(33).Value), [Is].EqualTo("रामराव पाटील"))
         Assert.That(CDbl(dgPavti.Rows(0).Cells(26).Value), [Is].EqualTo(paid).Within(0.01))
     End Sub
+
+    ''' <summary>
+    ''' Runs the action and answers Yes to the question it asks; the message-box closer (Driver)
+    ''' waits meanwhile, as it would answer No.
+    ''' </summary>
+    Shared Sub AnswerYes(action As Action)
+        Dim closer As Timer = CType(GetType(Driver).GetField("closer", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer)
+        closer.Stop()
+        Dim yes As New Timer With {.Interval = 50}
+        AddHandler yes.Tick, Sub()
+                                 For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
+                                     f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick()
+                                 Next
+                             End Sub
+        yes.Start()
+        Try
+            action()
+        Finally
+            yes.Dispose()
+            closer.Start()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' J21: ENTRY › नमुना ७ पावती: New numbers the receipt; the village's holder picked, the reason
+    ''' and amount, Save; the receipts of the day are listed, one opened, changed and saved again,
+    ''' printed, and deleted.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna7ReceiptSaveListEditPrintDelete()
+        Dim a As Integer = Namuna8Entry("रामराव पाटील", 0)
+        Dim frm As Form = OpenFromMenu("mnuNamuna7Pavti", "FrmNamuna7Pavti")
+        Click(frm, "btnNewImg")
+        Assert.That(Find(frm, "txtReceiptNo").Text, [Is].EqualTo("1"))
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 0
+        Dim txtName = CType(Find(frm, "txtName"), ComboBox)
+        txtName.SelectedIndex = txtName.Items.IndexOf("रामराव पाटील")
+        Assert.That(Find(frm, "txtPropNo").Text, [Is].EqualTo(Value("tblApplicationNew", "App_PropertyNo", " where id=" & a)), "the holder's property number")
+        Find(frm, "cmbPaymentReason").Text = "बांधकाम परवानगी फी"
+        Find(frm, "txtAmount").Text = "500"
+        Find(frm, "txtBookNo").Text = "3"
+        Click(frm, "btnSaveGharImg")
+        Assert.That(Count("Select * from tblN7Receipt where N7_NO=1 and N7_N8DBID=" & a & " and N7_AMT=500 and N7_VILLAGE='" & Villages(0) & "'"), [Is].EqualTo(1), "the receipt is saved")
+
+        CType(Find(frm, "dtFromDate"), DateTimePicker).Value = Date.Today
+        CType(Find(frm, "dtToDate"), DateTimePicker).Value = Date.Today
+        Click(frm, "btnShow")
+        Dim dgReceipts = CType(Find(frm, "dgReceipts"), DataGridView)
+        Assert.That(dgReceipts.Rows.Count, [Is].EqualTo(1), "today's receipt is listed")
+        CellClick(dgReceipts, 0, 4)
+        Assert.That(Find(frm, "txtAmount").Text, [Is].EqualTo("500"))
+        Find(frm, "txtAmount").Text = "600"
+        Click(frm, "btnSaveGharImg")
+        Assert.That(Value("tblN7Receipt", "N7_AMT", " where N7_NO=1"), [Is].EqualTo("600"), "the change is saved on the same receipt")
+        Assert.That(Count("Select * from tblN7Receipt"), [Is].EqualTo(1))
+
+        Click(frm, "btnPrintGharImg")
+        Assert.That(ReportShows("N7 PAVTI")("tblN7Receipt"), [Is].EqualTo(1), "the receipt prints")
+
+        Click(frm, "btnShowAll")
+        CellClick(dgReceipts, 0, 4)
+        AnswerYes(Sub() Click(frm, "btnDeleteImg"))
+        Assert.That(Value("tblN7Receipt", "N7_ISDELETED", " where N7_NO=1"), [Is].EqualTo("True"), "the receipt is marked deleted")
+        Click(frm, "btnShowAll")
+        Assert.That(dgReceipts.Rows.Count, [Is].EqualTo(0), "a deleted receipt is not listed")
+        Click(frm, "btnExitImg")
+    End Sub
 End Class
