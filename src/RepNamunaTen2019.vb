@@ -206,8 +206,11 @@ Public Class RepNamunaTen2019
         dg1.Columns(5).Width = 50
         dg1.Columns(6).Width = 50
         dg1.Columns(7).Width = 50
-        dg1.Columns(8).Width = 50
-        dg1.Columns(9).Width = 50
+        ' The water tax receipts have eight columns (0 to 7).
+        If cmbKarPrakar.SelectedIndex = 0 Then
+            dg1.Columns(8).Width = 50
+            dg1.Columns(9).Width = 50
+        End If
 
         dg2.RowTemplate.Height = 50
 

@@ -40,6 +40,9 @@ Partial Public Class frmNamuna9
         & " where ((App_Village=@tmpVillage and App_Gram=@tmpGram" _
         & " and App_Taluka=@tmpTaluka)) order by App_SrNo asc"
 
+        ' The designer's columns (the 2023 layout) are cleared first, so the indexes below are this
+        ' query's columns, as the 2023 loader clears them.
+        dg1.Columns.Clear()
         AttachDataGridWithParameter(dg1, stSql2, "tblApplicationNew")
 
 

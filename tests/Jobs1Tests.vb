@@ -614,4 +614,71 @@ Public Class Jobs1Tests
         Assert.That(dgReceipts.Rows.Count, [Is].EqualTo(0), "a deleted receipt is not listed")
         Click(frm, "btnExitImg")
     End Sub
+
+    ''' <summary>A box typed in and left (Tab), as the user does.</summary>
+    Shared Sub TypeAndLeave(f As Control, name As String, text As String)
+        Dim box As Control = Find(f, name)
+        box.Text = text
+        GetType(Control).GetMethod("OnLostFocus", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>
+    ''' J19: the older Namuna 10 receipt, from Namuna 9's older register (its buttons are hidden;
+    ''' their handlers are what a click runs): the holder picked, the amounts paid, Save house and
+    ''' water tax; the register row goes down by them; the receipt prints. REPORTS › नमुना १० हिशोब
+    ''' then lists the day's receipts and prints the account.
+    ''' </summary>
+    <Test>
+    Public Sub OlderNamuna10ReceiptAndAccount()
+        SetRates(0, 0, 0)
+        Dim a As Integer = Namuna8Entry("रामराव पाटील", 0)
+        Dim n9 As Form = OpenFromMenu("Namuna9ToolStripMenuItem", "frmNamuna9")
+        Click(n9, "btnShow")
+        Dim dg1 = CType(Find(n9, "dg1"), DataGridView)
+        Assert.That(dg1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(1))
+        ' The arrears and totals this register keeps are typed in where Namuna 8 left them empty.
+        For c = 3 To 21
+            If IsDBNull(dg1.Rows(0).Cells(c).Value) Then dg1.Rows(0).Cells(c).Value = 0
+        Next
+        CellClick(dg1, 0, 2)
+        Click(n9, "btnNamuna10")
+        Dim frm As Form = DefaultForm("frmNamuna10Receipt")
+        Assert.That(frm.Visible AndAlso frm.MdiParent Is DefaultForm("MDI"))
+        Assert.That(Find(frm, "txtName").Text, [Is].EqualTo("रामराव पाटील"), "the picked holder")
+        Dim ghar As Double = N8(a, "App_17_Total1"), diwa As Double = N8(a, "App_18_Total1")
+        TypeAndLeave(frm, "txtPendingGhar1", "0")
+        TypeAndLeave(frm, "txtDand1", "0")
+        TypeAndLeave(frm, "txtChaluGhar1", CStr(ghar))
+        TypeAndLeave(frm, "txtPendingDiwa1", "0")
+        TypeAndLeave(frm, "txtChaluDiwa1", CStr(diwa))
+        TypeAndLeave(frm, "txtPendingArogya1", "0")
+        Find(frm, "txtChaluArogya1").Text = "0"
+        Assert.That(Val(Find(frm, "txtTotalGhar1").Text), [Is].EqualTo(ghar), "the house total is worked out")
+        Click(frm, "btnSaveGharImg")
+        Assert.That(Count("Select * from tblNamuna10Receipt where Receipt_Name='रामराव पाटील' and Receipt_VillageName='" & Villages(0) & "'"), [Is].EqualTo(1), "the receipt is saved")
+        Assert.That(Val(Value("tblNamuna10Receipt", "Receipt_TotalGhar", " where Receipt_Name='रामराव पाटील'")), [Is].EqualTo(ghar))
+        Assert.That(CDbl(dg1.Rows(0).Cells(5).Value), [Is].EqualTo(0), "the register's current house tax goes down by it")
+        TypeAndLeave(frm, "txtPendingPani1", "0")
+        TypeAndLeave(frm, "txtChaluPani1", "25")
+        Click(frm, "btnSavePaniImg")
+        Assert.That(Val(Value("tblNamuna10WaterReceipt", "Receipt_TotalPani", " where Receipt_Name='रामराव पाटील'")), [Is].EqualTo(25))
+        Click(frm, "btnPrintGharImg")
+        ReportShows("Namuna10Receipt")
+        Click(frm, "btnExitImg")
+
+        Dim acc As Form = OpenFromMenu("AToolStripMenuItem", "RepNamunaTen2019")
+        CType(Find(acc, "dt1"), DateTimePicker).Value = Date.Today
+        CType(Find(acc, "dt2"), DateTimePicker).Value = Date.Today
+        CType(Find(acc, "cmbKarPrakar"), ComboBox).SelectedIndex = 0
+        Click(acc, "btnShowImg")
+        Assert.That(CType(Find(acc, "dg1"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(1), "the day's receipt")
+        Assert.That(CDbl(CType(Find(acc, "dg2"), DataGridView).Rows(0).Cells(9).Value), [Is].EqualTo(ghar + diwa), "the account's total")
+        Click(acc, "btnPrintImg")
+        Assert.That(ReportShows("NonPani")("tblNamuna10Report"), [Is].EqualTo(1))
+        CType(Find(acc, "cmbKarPrakar"), ComboBox).SelectedIndex = 1
+        Click(acc, "btnShowImg")
+        Click(acc, "btnPrintImg")
+        Assert.That(ReportShows("WithPani")("tblNamuna10Pani"), [Is].EqualTo(1))
+        Click(acc, "btnCloseImg")
+    End Sub
 End Class
