@@ -290,7 +290,7 @@ Partial Public Class frmNamuna9
         frmReport.Dock = DockStyle.Fill
         frmReport.FormBorderStyle = FormBorderStyle.None
         VarVillage = Me.cmbVillage.Text
-        Me.lblSql.Text = "Select App_SrNo,App_Name,App_7,App_PendingGharpatti,App_17_Total1,App_TotalGharpatti,App_PendingDiwabatti,App_18_Total1,App_TotalDiwabatti,App_PendingHelthTax,App_19_Total1,App_TotalHelthTax,App_PendingPanipatti,App_19_Total1,App_TotalPanipatti,App_TotalGrossTax,App_NoticeFees,App_WarrantFees" & _
+        Me.lblSql.Text = "Select App_SrNo,App_Name,App_7,App_PendingGharpatti,App_17_Total1,App_TotalGharpatti,App_PendingDiwabatti,App_18_Total1,App_TotalDiwabatti,App_PendingHelthTax,App_19_Total1,App_TotalHelthTax,App_PendingPanipatti,App_20_Total1,App_TotalPanipatti,App_TotalGrossTax,App_NoticeFees,App_WarrantFees" & _
                    " from tblApplicationNEw where App_Village=@VarVillage order by App_MalakID asc,App_SrNo asc"
         ReportMode = "Namuna9p2Safai"
         frmReport.Show()
@@ -303,7 +303,7 @@ Partial Public Class frmNamuna9
         frmReport.FormBorderStyle = FormBorderStyle.None
         VarVillage = Me.cmbVillage.Text
 
-        Me.lblSql.Text = "Select App_SrNo,App_Name,App_7,App_PendingGharpatti,App_17_Total1,App_TotalGharpatti,App_PendingDiwabatti,App_18_Total1,App_TotalDiwabatti,App_PendingHelthTax,App_19_Total1,App_TotalHelthTax,App_PendingPanipatti,App_19_Total1,App_TotalPanipatti,App_TotalGrossTax,App_NoticeFees,App_WarrantFees" & _
+        Me.lblSql.Text = "Select App_SrNo,App_Name,App_7,App_PendingGharpatti,App_17_Total1,App_TotalGharpatti,App_PendingDiwabatti,App_18_Total1,App_TotalDiwabatti,App_PendingHelthTax,App_19_Total1,App_TotalHelthTax,App_PendingPanipatti,App_20_Total1,App_TotalPanipatti,App_TotalGrossTax,App_NoticeFees,App_WarrantFees" & _
                    " from tblApplicationNEw where App_Village=@VarVillage order by App_MalakID asc,App_SrNo asc"
         ReportMode = "Namuna9p2VisheshPani"
         frmReport.Show()

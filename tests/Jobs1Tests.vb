@@ -49,13 +49,18 @@ Public Class Jobs1Tests
     ''' title to row count) and closes frmReport.
     ''' </summary>
     Shared Function ReportShows(mode As String) As Dictionary(Of String, Integer)
+        Return ReportTables(mode).ToDictionary(Function(t) t.TableName, Function(t) t.Rows.Count)
+    End Function
+
+    ''' <summary>As ReportShows, with the viewer's data tables themselves.</summary>
+    Shared Function ReportTables(mode As String) As List(Of DataTable)
         Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo(mode))
         Dim report As Form = DefaultForm("frmReport")
         Try
             Assert.That(report.Visible, mode & ": frmReport shows")
             Dim viewer As Control = Find(report, "CrystalReportViewer1")
             Assert.That(CallByName(viewer, "ReportSource", CallType.Get), [Is].Not.Null, mode & ": the viewer has the report")
-            Return viewer.Controls.OfType(Of TabControl).First.TabPages.Cast(Of TabPage).ToDictionary(Function(p) p.Text.Split(" "c)(0), Function(p) p.Controls.OfType(Of DataGridView).First.Rows.Count)
+            Return viewer.Controls.OfType(Of TabControl).First.TabPages.Cast(Of TabPage).Select(Function(p) CType(p.Controls.OfType(Of DataGridView).First.DataSource, DataTable)).ToList
         Finally
             report.Close()
         End Try
@@ -418,7 +423,7 @@ Public Class Jobs1Tests
     ''' </summary>
     <Test>
     Public Sub Namuna9RegisterPrints()
-        Namuna8Entry("रामराव पाटील", 0)
+        Dim a As Integer = Namuna8Entry("रामराव पाटील", 0)
         Namuna8Entry("सीता जाधव", 0)
         Namuna8Entry("हरी पवार", 1)
         Dim frm As Form = Namuna9Year("2024-2025")
@@ -430,7 +435,10 @@ Public Class Jobs1Tests
         Click(frm, "btnPrint9AllParola")
         Assert.That(ReportShows("Namuna92020Parola")("tblNamuna9New"), [Is].EqualTo(2))
         Click(frm, "btnPrintAllPG2Big")
-        Assert.That(ReportShows("Namuna9p2Big")("tblMagniLekh"), [Is].EqualTo(2), "page 2 lists the same entries")
+        Dim page2 As DataTable = ReportTables("Namuna9p2Big").First(Function(t) t.TableName = "tblMagniLekh")
+        Assert.That(page2.Rows.Count, [Is].EqualTo(2), "page 2 lists the same entries")
+        Assert.That(page2.Rows(0)("App_20_Total1"), [Is].Not.EqualTo(DBNull.Value), "page 2 has the water tax")
+        Assert.That(CDbl(page2.Rows(0)("App_20_Total1")), [Is].EqualTo(N8(a, "App_20_total1")))
     End Sub
 
     ''' <summary>
