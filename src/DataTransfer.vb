@@ -90,6 +90,7 @@ Public Class DataTransfer
                                 Else
                                     'insert query
                                     oleDbCommand.CommandText = oleDbAddQuery
+                                    oleDbCommand.Parameters.Clear()
                                     AddParametersToOleDbCommand(oleDbCommand, sqlDataReader)
                                     oleDbCommand.ExecuteNonQuery()
 
