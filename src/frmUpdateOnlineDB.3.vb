@@ -152,6 +152,8 @@ Partial Public Class frmUpdateOnlineDB
                     End If
                     onlinerdr.Close()
                     cmd.Dispose()
+                    ' The property update set up above, run once its ID has been read.
+                    command.ExecuteNonQuery()
                 End If
 
                 Dim rdr As OleDbCommand = Nothing
