@@ -25,7 +25,9 @@ Partial Public Class frmUpdateOnlineDB
         Dim tmpPaymentIsDeleted As Boolean = False
 
         Dim tmpServer As String = "sql.example"
-        Dim ConString As String = "Data Source=" & tmpServer & ";Initial Catalog=PaymentDB;Persist Security Info=True;User ID=<db-user>;Password=<db-password>"
+        ' The payments are read from the online database the confirm below writes to (OnlineCNN),
+        ' where the uploaded TblPropertyMaster rows they join are.
+        Dim ConString As String = CnnOnlineConnectionString
 
         Dim strQuery As String = ""
         ' Only payments for this office that are neither confirmed nor deleted are listed, so a
