@@ -9,10 +9,11 @@ Imports Mono.Data.Sqlite
 ''' form from its MDI menu, fill it in, click; the data must be in the online tables, the local
 ''' receipts or the gateway. One test per job.
 ''' </summary>
-<TestFixture, Apartment(Threading.ApartmentState.STA)>
+<TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class OnlineTests
     ' The program's default form instances (My.Forms) are Friend to it, so they are reached by
-    ' reflection, as in CertificateTests.
+    ' reflection, as in CertificateTests. They are per thread, and the fixture has a thread of its
+    ' own, so the program it starts is not the one other fixtures find running.
     Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmUpdateOnlineDB).Assembly
     <ThreadStatic> Shared closer As Timer
     Shared onlineDir As String
@@ -20,7 +21,9 @@ Public Class OnlineTests
     Shared savedOnlineDir As String, savedSmsUrl As String
 
     Const GPID As String = "102030", Gram As String = "सावरगाव", Taluka As String = "अकोला", District As String = "अकोला"
-    Shared ReadOnly Villages As String() = {"सावरगाव", "पिंपरी"}
+    ' The third village is kept for the Namuna 8 entry saved by a test.
+    Shared ReadOnly Villages As String() = {"सावरगाव", "पिंपरी", "नांदगाव"}
+    Const GPMobile As String = "9822012345", OtpText As String = "EGramsevakPro OTP: "
     ' The financial year frmSplash selects, which the Namuna 9 rows below are for.
     Shared ReadOnly Year As String = If(Now.Month >= 4, Now.Year, Now.Year - 1) & "-" & (If(Now.Month >= 4, Now.Year, Now.Year - 1) + 1)
 
@@ -93,7 +96,7 @@ Public Class OnlineTests
         Environment.SetEnvironmentVariable("EGRAMSEVAK_ONLINE_DB_DIR", onlineDir)
         EGramsevakPro.ConnectToOnlineDB()
         EGramsevakPro.DisconnectToOnlineDB()
-        OnlineExec("insert into tblGPRegistrationDetails(Reg_GPID,Reg_SMSAcUserID,Reg_GPContactName,Reg_GPContactNumber) values ('" & GPID & "','SMSKEY-77','सुरेश ग्रामसेवक','9822012345')")
+        OnlineExec("insert into tblGPRegistrationDetails(Reg_GPID,Reg_SMSAcUserID,Reg_GPContactName,Reg_GPContactNumber) values ('" & GPID & "','SMSKEY-77','सुरेश ग्रामसेवक','" & GPMobile & "')")
 
         Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         probe.Start()
@@ -107,14 +110,17 @@ Public Class OnlineTests
     <OneTimeTearDown>
     Public Sub StopServers()
         gateway.Dispose()
+        EGramsevakPro.DisconnectToOnlineDB()
+        Directory.Delete(onlineDir, True)
         Environment.SetEnvironmentVariable("EGRAMSEVAK_ONLINE_DB_DIR", savedOnlineDir)
         Environment.SetEnvironmentVariable("EGRAMSEVAK_SMS_URL", savedSmsUrl)
     End Sub
 
     ''' <summary>
-    ''' A fresh database with the panchayat (its online registration ID), two villages, three
-    ''' Namuna 8 entries with their owners' mobile numbers and their Namuna 9 dues for the year,
-    ''' then the program from frmSplash.
+    ''' A fresh database with the panchayat (its online registration ID, its mobile, OTP login on),
+    ''' its location masters and three villages, three Namuna 8 entries with their owners' mobile
+    ''' numbers and their Namuna 9 dues for the year, then the program from frmSplash: the OTP
+    ''' reaches the gateway and is typed into the box that asks for it.
     ''' </summary>
     <SetUp>
     Public Sub StartProgram()
@@ -124,14 +130,24 @@ Public Class OnlineTests
                                         For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
                                             f.Close()
                                         Next
+                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Text = "OTP" AndAlso x.AcceptButton IsNot Nothing).ToList
+                                            Dim otp = gateway.Messages.Last(Function(m) m.Mobile = GPMobile AndAlso m.Text.StartsWith(OtpText))
+                                            f.Controls.OfType(Of TextBox).First.Text = otp.Text.Substring(OtpText.Length)
+                                            f.AcceptButton.PerformClick()
+                                        Next
                                     End Sub
             closer.Start()
         End If
         If DefaultForm("MDI").Visible Then Return
         Dim dir As String = TestDatabase.Fresh()
-        TestDatabase.Exec(dir, "update tblGPSetting set GP_ID='" & GPID & "',GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2025-2026',GP_Mobile='9822012345' where ID=1")
-        For i = 0 To 1
-            TestDatabase.Exec(dir, "insert into tblVillageMaster(Village_ID,Village_Name,Village_Gram) values (" & i + 1 & ",'" & EGramsevakPro.EncodeString(Villages(i)) & "','" & EGramsevakPro.EncodeString(Gram) & "')")
+        TestDatabase.Exec(dir, "update tblGPSetting set GP_ID='" & GPID & "',GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2025-2026',GP_Mobile='" & GPMobile & "',GP_OTPLogin=1 where ID=1")
+        TestDatabase.Exec(dir, "insert into tblDistrictMaster(District_ID,District_Name) values (1,'" & District & "')")
+        TestDatabase.Exec(dir, "insert into tblTalukaMaster(Taluka_ID,Taluka_Name,Taluka_District) values (1,'" & Taluka & "','" & District & "')")
+        TestDatabase.Exec(dir, "insert into tblGram(Gram_ID,Gram_Name,Gram_Taluka,Gram_District) values (1,'" & Gram & "','" & Taluka & "','" & District & "')")
+        ' A house rate, so Namuna 8's tax table has something to work out.
+        TestDatabase.Exec(dir, "update tblConstructionRate set Rate_ConstructionRate=2, Rate_Kimat=1000 where Rate_ID=1")
+        For i = 0 To Villages.Length - 1
+            TestDatabase.Exec(dir, "insert into tblVillageMaster(Village_ID,Village_Name,Village_Gram,Village_Taluka,Village_District) values (" & i + 1 & ",'" & EGramsevakPro.EncodeString(Villages(i)) & "','" & EGramsevakPro.EncodeString(Gram) & "','" & EGramsevakPro.EncodeString(Taluka) & "','" & EGramsevakPro.EncodeString(District) & "')")
         Next
         TestDatabase.Exec(dir, "insert into tblApplicationNew(App_SrNo,App_Village,App_PropertyNo,App_Name,App_WifeName,App_BhogwatdarName,App_MobileNumber,App_21_Total1) values " &
             "(1,'" & Villages(0) & "','101','रामराव पाटील','सीता','रामराव पाटील','9876543210','185')," &
@@ -160,6 +176,7 @@ Public Class OnlineTests
         tabs.SelectedTab = CType(Find(frm, "tbGPDetails"), TabPage)
         Assert.That(Find(frm, "txtContactPersonNAme").Text, [Is].EqualTo("सुरेश ग्रामसेवक"), "the contact comes from the online registration")
         Find(frm, "txtContactPersonNAme").Text = "सुरेश पाटील"
+        Assert.That(Find(frm, "txtMobileNumber").Text, [Is].EqualTo(GPMobile))
         Find(frm, "txtMobileNumber").Text = "9822098220"
         Find(frm, "txtUPIID").Text = "savargaon@upi"
         Find(frm, "txtAcDetails").Text = "SBI 000123456789 IFSC SBIN0000123"
@@ -269,8 +286,9 @@ Public Class OnlineTests
     End Sub
 
     ''' <summary>
-    ''' Payments debited online (tblDebitedPaymentDetails) are copied by DataTransfer into
-    ''' tblVasuliReceipt and marked shrinked online; a second run copies nothing twice.
+    ''' Payments debited online (tblDebitedPaymentDetails): ENTRY › Sync Data Online, Start;
+    ''' DataTransfer copies this panchayat's into tblVasuliReceipt and marks them taken online; a
+    ''' second run copies nothing twice.
     ''' </summary>
     <Test>
     Public Sub DebitedPaymentsTransferIntoTheLocalReceipts()
@@ -279,10 +297,13 @@ Public Class OnlineTests
                    "PAYMENT_PENDINGGHAR,PAYMENT_DAND,PAYMENT_CHALUGHAR,PAYMENT_TOTAL,PAYMENT_CHALUDIWA,PAYMENT_TOTALDIWA,PAYMENT_CHALUHEALTH,PAYMENT_TOTALHEALTH,PAYMENT_CHALUWATER,PAYMENT_TOTALWATER,PAYMENT_CHALUSAFAIKAR,PAYMENT_TOTALSAFAIKAR,PAYMENT_ALLTOTAL,PAYMENT_ISDELETED,PAYMENT_RECEIPTBOOKNO,PAYMENT_DISCOUNT,PAYMENT_ISONLINE) " &
                    "values (5001,'" & GPID & "',0,91,'" & Date.Today.ToString("yyyy-MM-dd") & "','" & Year & "'," & id & ",'PAY-5001',0,0,200,200,20,20,10,10,50,50,5,5,285,0,'B-3','0',1)," &
                    "(5002,'OTHERGP',0,92,'" & Date.Today.ToString("yyyy-MM-dd") & "','" & Year & "',1,'PAY-5002',0,0,1,1,0,0,0,0,0,0,0,0,1,0,'B-9','0',1)")
-        Dim progress As New List(Of String)
-        Dim transfer As New EGramsevakPro.DataTransfer()
-        transfer.TransferData(Sub(done, total) progress.Add(done & "/" & total))
-        Assert.That(progress, [Is].EqualTo({"1/1"}), "only this panchayat's payment is transferred")
+        ' The menu item is disabled in the designer (a click does nothing), so its handler is run.
+        Dim mdi As Form = DefaultForm("MDI")
+        mdi.GetType.GetMethod("SYNCHRONISEToolStripMenuItem_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mdi, {Nothing, EventArgs.Empty})
+        Dim frm As Form = DefaultForm("FrmSyncData")
+        Assert.That(frm.Visible AndAlso frm.MdiParent Is mdi, "FrmSyncData opens inside MDI")
+        Click(frm, "btnStart")
+        Assert.That(Find(frm, "lblStatus").Text, [Is].EqualTo("1 / 1"), "only this panchayat's payment is transferred")
         Dim where As String = " where Vasuli_OnlineTblID=5001"
         Assert.That(EGramsevakPro.CheckFieldData("tblVasuliReceipt", "Vasuli_N8DBID", where), [Is].EqualTo(CStr(id)))
         Assert.That(EGramsevakPro.CheckFieldData("tblVasuliReceipt", "Vasuli_ID", where), [Is].EqualTo("91"))
@@ -296,10 +317,10 @@ Public Class OnlineTests
 
         ' Put back as not taken (as after a failed run): the receipt is only flagged, not copied twice.
         OnlineExec("update tblDebitedPaymentDetails set PAYMENT_IS_SHRINKED=0 where PAYMENT_ID=5001")
-        Call New EGramsevakPro.DataTransfer().TransferData(Sub(done, total)
-                                                           End Sub)
+        Click(frm, "btnStart")
         Assert.That(EGramsevakPro.CheckTotalRecords("Select * from tblVasuliReceipt where Vasuli_OnlineTblID=5001", "tblVasuliReceipt"), [Is].EqualTo(1))
         Assert.That(EGramsevakPro.CheckFieldData("tblVasuliReceipt", "Vasuli_IS_SHRINKED", where), [Is].EqualTo("True"))
+        Click(frm, "btnClose")
     End Sub
 
     ''' <summary>
@@ -336,5 +357,53 @@ Public Class OnlineTests
         Assert.That(sent(1).Mobile, [Is].EqualTo("9876543210"))
         Assert.That(sent(1).Text, [Is].EqualTo("ग्रामसभा रविवारी सकाळी १० वाजता आहे."))
         ClickControl(frm, "btnCloseImg")
+    End Sub
+    ''' <summary>
+    ''' With OTP login on and the OTP typed in at the start, ENTRY › नमुना ८: a new entry saved, then
+    ''' updated, each sends an SMS to the panchayat's mobile with the entry's number and tax.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna8SaveAndUpdateSendSmsAfterOtpLogin()
+        Assert.That(EGramsevakPro.ISOTPLogin AndAlso EGramsevakPro.ISLoggedOTP, "OTP login, with the OTP the gateway got typed in")
+        Assert.That(gateway.Messages.First.Mobile, [Is].EqualTo(GPMobile))
+        Assert.That(gateway.Messages.First.Text, Does.Match("^" & OtpText & "[0-9]{4}$"))
+        Dim before As Integer = gateway.Messages.Count
+        Dim frm As Form = OpenFromMenu("APPLICATIONFORMNEWToolStripMenuItem", "FrmApplicationFormNew")
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 2
+        ClickControl(frm, "btnNewImg")
+        Find(frm, "txtNAme").Text = "गणपत शिंदे"
+        Dim kind = CType(Find(frm, "cmbConstructionType"), ComboBox)
+        kind.SelectedIndex = 0
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(kind, {EventArgs.Empty})
+        Find(frm, "txtConstructionTypeSide1").Text = "10"
+        Find(frm, "txtConstructionTypeSide2").Text = "20"
+        Find(frm, "txtConYear").Text = "2015"
+        ClickControl(frm, "btnAddItemsImg")
+        ClickControl(frm, "btnSaveImg")
+        Dim id As String = EGramsevakPro.CheckFieldData("tblApplicationNew", "id", " where App_Name='गणपत शिंदे'")
+        Assert.That(id, [Is].Not.Empty, "the entry is saved")
+        Dim sr As String = Find(frm, "txtSrNo").Text, tax As String = Find(frm, "lblTotalTotal").Text
+        Assert.That(Val(tax), [Is].GreaterThan(0))
+        Dim sent = gateway.Messages.Skip(before).ToList
+        Assert.That(sent.Count, [Is].EqualTo(1))
+        Assert.That(sent(0).Mobile, [Is].EqualTo(GPMobile))
+        Assert.That(sent(0).Sender, [Is].EqualTo("NORRAVO"))
+        Assert.That(sent(0).Text, [Is].EqualTo("New namuna 8 entry added at no " & sr & " tax amt " & tax & " Team(NORRAVO)"))
+
+        ' Search, pick the entry, Update.
+        ClickControl(frm, "btnNewImg")
+        CType(Find(frm, "cmbVillage1"), ComboBox).SelectedItem = Villages(2)
+        ClickControl(frm, "btnSearchImg")
+        Dim cmbList = CType(Find(frm, "cmbList"), ListBox)
+        Assert.That(cmbList.Items.Count, [Is].EqualTo(1))
+        cmbList.SelectedIndex = 0
+        Find(frm, "txtWifeName").Text = "पार्वती"
+        ClickControl(frm, "btnUpdateImg")
+        Assert.That(EGramsevakPro.CheckFieldData("tblApplicationNew", "App_WifeName", " where id=" & id), [Is].EqualTo("पार्वती"))
+        sent = gateway.Messages.Skip(before).ToList
+        Assert.That(sent.Count, [Is].EqualTo(2))
+        Assert.That(sent(1).Mobile, [Is].EqualTo(GPMobile))
+        Assert.That(sent(1).Text, [Is].EqualTo("Entry no " & sr & " updated Old Tax " & FormatNumber(tax, 0) & " New Tax " & FormatNumber(tax, 0) & "Team(SoftTeam)"))
+        ClickControl(frm, "btnExitImg")
     End Sub
 End Class
