@@ -1,5 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Class frmNoDues
+Partial Class frmPersonDakhla
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -266,7 +266,7 @@ Partial Class frmNoDues
         Me.Label1.ForeColor = System.Drawing.Color.Navy
         Me.Label1.Location = New System.Drawing.Point(170, 2)
         Me.Label1.Name = "Label1"
-        Me.Label1.Text = "थकबाकी नसल्याचा दाखला"
+        Me.Label1.Text = ""
         '
         'lblListCode
         '
@@ -308,7 +308,7 @@ Partial Class frmNoDues
         Me.lstID.Size = New System.Drawing.Size(10, 446)
         Me.lstID.Visible = False
         '
-        'frmNoDues
+        'frmPersonDakhla
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
@@ -327,8 +327,8 @@ Partial Class frmNoDues
         Me.Controls.Add(Me.lstCode)
         Me.Controls.Add(Me.lstName)
         Me.Controls.Add(Me.lstID)
-        Me.Name = "frmNoDues"
-        Me.Text = "थकबाकी नसल्याचा दाखला"
+        Me.Name = "frmPersonDakhla"
+        Me.Text = ""
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()
         Me.ResumeLayout(False)
