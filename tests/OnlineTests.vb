@@ -11,11 +11,6 @@ Imports Mono.Data.Sqlite
 ''' </summary>
 <TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class OnlineTests
-    ' The program's default form instances (My.Forms) are Friend to it, so they are reached by
-    ' reflection, as in CertificateTests. They are per thread, and the fixture has a thread of its
-    ' own, so the program it starts is not the one other fixtures find running.
-    Shared ReadOnly App As Assembly = GetType(EGramsevakPro.frmUpdateOnlineDB).Assembly
-    <ThreadStatic> Shared closer As Timer
     Shared onlineDir As String
     Shared gateway As SmsGateway
     Shared savedOnlineDir As String, savedSmsUrl As String
@@ -26,24 +21,6 @@ Public Class OnlineTests
     Const GPMobile As String = "9822012345", OtpText As String = "EGramsevakPro OTP: "
     ' The financial year frmSplash selects, which the Namuna 9 rows below are for.
     Shared ReadOnly Year As String = If(Now.Month >= 4, Now.Year, Now.Year - 1) & "-" & (If(Now.Month >= 4, Now.Year, Now.Year - 1) + 1)
-
-    Shared Function DefaultForm(name As String) As Form
-        Dim forms As Object = App.GetType("EGramsevakPro.My.MyProject").GetProperty("Forms", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
-        Return CType(forms.GetType.GetProperty(name).GetValue(forms), Form)
-    End Function
-
-    Shared Function Find(f As Control, name As String) As Control
-        Return f.Controls.Find(name, True)(0)
-    End Function
-
-    Shared Sub Click(f As Control, button As String)
-        CType(Find(f, button), Button).PerformClick()
-    End Sub
-
-    ''' <summary>A click on a control that is not a Button (the picture-box buttons).</summary>
-    Shared Sub ClickControl(f As Control, name As String)
-        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Find(f, name), {EventArgs.Empty})
-    End Sub
 
     ''' <summary>Every item of the menu, submenus included.</summary>
     Shared Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
@@ -124,20 +101,7 @@ Public Class OnlineTests
     ''' </summary>
     <SetUp>
     Public Sub StartProgram()
-        If closer Is Nothing Then
-            closer = New Timer With {.Interval = 200}
-            AddHandler closer.Tick, Sub()
-                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
-                                            f.Close()
-                                        Next
-                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Text = "OTP" AndAlso x.AcceptButton IsNot Nothing).ToList
-                                            Dim otp = gateway.Messages.Last(Function(m) m.Mobile = GPMobile AndAlso m.Text.StartsWith(OtpText))
-                                            f.Controls.OfType(Of TextBox).First.Text = otp.Text.Substring(OtpText.Length)
-                                            f.AcceptButton.PerformClick()
-                                        Next
-                                    End Sub
-            closer.Start()
-        End If
+        CloseMessageBoxes()
         If DefaultForm("MDI").Visible Then Return
         Dim dir As String = TestDatabase.Fresh()
         TestDatabase.Exec(dir, "update tblGPSetting set GP_ID='" & GPID & "',GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2025-2026',GP_Mobile='" & GPMobile & "',GP_OTPLogin=1 where ID=1")
@@ -158,9 +122,18 @@ Public Class OnlineTests
             TestDatabase.Exec(dir, "insert into tblNamuna9YrWise(N9_N8ID,N9_FYR,N9_CHALUGHAR,N9_TOTALGHAR,N9_CHALUDIWA,N9_TOTALDIWA,N9_CHALUHELTH,N9_TOTALHELTH,N9_CHALUWater,N9_TOTALWater,N9_CHALUSafail,N9_TOTALSafai,N9_AllTotal) " &
                 "select id,'" & Year & "'," & d(1) & "," & d(1) & "," & d(2) & "," & d(2) & "," & d(3) & "," & d(3) & "," & d(4) & "," & d(4) & "," & d(5) & "," & d(5) & "," & d(6) & " from tblApplicationNew where App_PropertyNo='" & d(0) & "'")
         Next
-        Dim splash As Form = DefaultForm("frmSplash")
-        splash.Show()
-        Click(splash, "btnStart")
+        ' The OTP box is modal; this types into it the OTP the gateway got.
+        Dim otpTyper As New Timer With {.Interval = 200}
+        AddHandler otpTyper.Tick, Sub()
+                                      For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Text = "OTP" AndAlso x.AcceptButton IsNot Nothing).ToList
+                                          Dim otp = gateway.Messages.Last(Function(m) m.Mobile = GPMobile AndAlso m.Text.StartsWith(OtpText))
+                                          f.Controls.OfType(Of TextBox).First.Text = otp.Text.Substring(OtpText.Length)
+                                          f.AcceptButton.PerformClick()
+                                      Next
+                                  End Sub
+        otpTyper.Start()
+        Driver.StartProgram()
+        otpTyper.Stop()
     End Sub
 
     ''' <summary>
@@ -203,7 +176,7 @@ Public Class OnlineTests
         tabs.SelectedTab = CType(Find(frm, "tblPropDetails"), TabPage)
         CType(Find(frm, "cmbVillage"), ComboBox).SelectedItem = Villages(0)
         CType(Find(frm, "cmbSal"), ComboBox).SelectedItem = Year
-        ClickControl(frm, "btnShowImg")
+        Click(frm, "btnShowImg")
         Assert.That(CType(Find(frm, "dgData"), DataGridView).Rows.Count, [Is].EqualTo(2), "the village's two entries are listed")
         Click(frm, "btnUpload")
 
@@ -231,7 +204,7 @@ Public Class OnlineTests
 
         ' A change of owner, uploaded again: the same online property is updated.
         EGramsevakPro.ModifyData("update tblApplicationNew set App_Name='रामराव देशमुख' where App_PropertyNo='101'")
-        ClickControl(frm, "btnShowImg")
+        Click(frm, "btnShowImg")
         Click(frm, "btnUpload")
         props = Online("select * from TblPropertyMaster where PROP_LOCALDBID in (" & ids & ") order by PROP_LOCALDBSRNO")
         Assert.That(props.Rows.Count, [Is].EqualTo(2))
@@ -333,12 +306,12 @@ Public Class OnlineTests
         Dim before As Integer = gateway.Messages.Count
         Dim frm As Form = OpenFromMenu("एसएमएसअलरटToolStripMenuItem", "frmSMSAlert")
         CType(Find(frm, "cmbVillage"), ComboBox).SelectedItem = Villages(0)
-        ClickControl(frm, "btnShowImg")
+        Click(frm, "btnShowImg")
         Dim dg = CType(Find(frm, "dg"), DataGridView)
         Assert.That(dg.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(2))
         CType(Find(frm, "rdTaxSuchna"), RadioButton).Checked = True
-        ClickControl(frm, "btnAddSMSImg")
-        ClickControl(frm, "btnSendSMSImg")
+        Click(frm, "btnAddSMSImg")
+        Click(frm, "btnSendSMSImg")
 
         Dim sent = gateway.Messages.Skip(before).ToList
         Assert.That(sent.Count, [Is].EqualTo(1), "one message for the one valid mobile number")
@@ -350,13 +323,13 @@ Public Class OnlineTests
         ' A message of the user's own, to the same owners.
         CType(Find(frm, "rdOtherSMS"), RadioButton).Checked = True
         Find(frm, "txtSMSBody").Text = "ग्रामसभा रविवारी सकाळी १० वाजता आहे."
-        ClickControl(frm, "btnAddSMSImg")
-        ClickControl(frm, "btnSendSMSImg")
+        Click(frm, "btnAddSMSImg")
+        Click(frm, "btnSendSMSImg")
         sent = gateway.Messages.Skip(before).ToList
         Assert.That(sent.Count, [Is].EqualTo(2))
         Assert.That(sent(1).Mobile, [Is].EqualTo("9876543210"))
         Assert.That(sent(1).Text, [Is].EqualTo("ग्रामसभा रविवारी सकाळी १० वाजता आहे."))
-        ClickControl(frm, "btnCloseImg")
+        Click(frm, "btnCloseImg")
     End Sub
     ''' <summary>
     ''' With OTP login on and the OTP typed in at the start, ENTRY › नमुना ८: a new entry saved, then
@@ -370,7 +343,7 @@ Public Class OnlineTests
         Dim before As Integer = gateway.Messages.Count
         Dim frm As Form = OpenFromMenu("APPLICATIONFORMNEWToolStripMenuItem", "FrmApplicationFormNew")
         CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 2
-        ClickControl(frm, "btnNewImg")
+        Click(frm, "btnNewImg")
         Find(frm, "txtNAme").Text = "गणपत शिंदे"
         Dim kind = CType(Find(frm, "cmbConstructionType"), ComboBox)
         kind.SelectedIndex = 0
@@ -378,8 +351,8 @@ Public Class OnlineTests
         Find(frm, "txtConstructionTypeSide1").Text = "10"
         Find(frm, "txtConstructionTypeSide2").Text = "20"
         Find(frm, "txtConYear").Text = "2015"
-        ClickControl(frm, "btnAddItemsImg")
-        ClickControl(frm, "btnSaveImg")
+        Click(frm, "btnAddItemsImg")
+        Click(frm, "btnSaveImg")
         Dim id As String = EGramsevakPro.CheckFieldData("tblApplicationNew", "id", " where App_Name='गणपत शिंदे'")
         Assert.That(id, [Is].Not.Empty, "the entry is saved")
         Dim sr As String = Find(frm, "txtSrNo").Text, tax As String = Find(frm, "lblTotalTotal").Text
@@ -391,19 +364,19 @@ Public Class OnlineTests
         Assert.That(sent(0).Text, [Is].EqualTo("New namuna 8 entry added at no " & sr & " tax amt " & tax & " Team(NORRAVO)"))
 
         ' Search, pick the entry, Update.
-        ClickControl(frm, "btnNewImg")
+        Click(frm, "btnNewImg")
         CType(Find(frm, "cmbVillage1"), ComboBox).SelectedItem = Villages(2)
-        ClickControl(frm, "btnSearchImg")
+        Click(frm, "btnSearchImg")
         Dim cmbList = CType(Find(frm, "cmbList"), ListBox)
         Assert.That(cmbList.Items.Count, [Is].EqualTo(1))
         cmbList.SelectedIndex = 0
         Find(frm, "txtWifeName").Text = "पार्वती"
-        ClickControl(frm, "btnUpdateImg")
+        Click(frm, "btnUpdateImg")
         Assert.That(EGramsevakPro.CheckFieldData("tblApplicationNew", "App_WifeName", " where id=" & id), [Is].EqualTo("पार्वती"))
         sent = gateway.Messages.Skip(before).ToList
         Assert.That(sent.Count, [Is].EqualTo(2))
         Assert.That(sent(1).Mobile, [Is].EqualTo(GPMobile))
         Assert.That(sent(1).Text, [Is].EqualTo("Entry no " & sr & " updated Old Tax " & FormatNumber(tax, 0) & " New Tax " & FormatNumber(tax, 0) & "Team(SoftTeam)"))
-        ClickControl(frm, "btnExitImg")
+        Click(frm, "btnExitImg")
     End Sub
 End Class
