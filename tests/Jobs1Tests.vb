@@ -207,8 +207,9 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' J56: Utility › Add Village opens frmAddVillages only for the hour's code; behind it, the name
-    ''' typed is added to the panchayat's villages and offered wherever a village is chosen.
+    ''' J56: Utility › Add Village opens frmAddVillages only for the hour's code, which stays in force
+    ''' (no code is worked out here): the form is opened as the menu opens it behind the code. The
+    ''' name typed is added to the panchayat's villages and offered wherever a village is chosen.
     ''' </summary>
     <Test>
     Public Sub AddVillageAddsItToThePanchayat()
