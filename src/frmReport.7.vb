@@ -66,6 +66,18 @@ Partial Public Class frmReport
                 FillFromQuery(frmBerojgar.lblSql.Text, "tblBerojgar", New rptBerojgar)
             Case "FerfarRegister"
                 FillFerfarRegister()
+            Case "Namuna92020", "Namuna92020Big", "Namuna92020PagewiseTotal", "Namuna92020Sut", "Namuna9Gen2020", "Namuna9Gen2020Sut", "Namuna9W2020", "Namuna9W2020Sut", "Namuna92020Parola", "Namuna9Gen2020Parola", "Namuna9W2020Parola", "Namuna9W2020ParolaPG2", "Namuna92020ParolaWithSafai", "Namuna92020ParolaWithSafaiBig", "Namuna9k2020", "Namuna9k22020", "Namuna9kColor", "Namuna9k1Thete2020", "MagniLekh2020", "Namuna9k2020Parola", "Namuna9k2020ParolaSafai", "Namuna9k22020VisheshPaniWithSafai", "Namuna9k22020VisheshPaniWithSafaiWoSafai", "Namuna9k2020Sut", "MagniLekh2020Sut"
+                FillNamuna92020()
+            Case "Namuna9p2Big", "Namuna9p2Safai", "Namuna9p2VisheshPani", "Namuna9Genp2VisheshPani", "Namuna92020ParolaWithSafaiBigPG2"
+                FillNamuna9Page2()
+            Case "Namuna9AllVasuliGen", "Namuna9AllVasuliPani", "Namuna9AllVasuliGenVishesh", "Namuna9AllVasuliVisheshPanikar", "Namuna9AllVasuliVisheshPanikarSafai"
+                FillNamuna9Vasuli()
+            Case "Namuna10Receipt2020"
+                FillNamuna10Receipt2020()
+            Case "N7 PAVTI"
+                FillNamuna7Pavti()
+            Case "NonPani", "WithPani"
+                FillNamuna10Statement()
         End Select
     End Sub
 
