@@ -99,7 +99,7 @@ Partial Public Class frmNamuna9
     End Sub
 
     Private Sub btnPrint9AllVasuli_Click(sender As Object, e As EventArgs) Handles btnPrint9AllVasuli.Click
-        PrintVasuliPages("Namuna9AllVasuli")
+        PrintVasuliPages("Namuna9AllVasuliGen")
     End Sub
 
     ''' <summary>

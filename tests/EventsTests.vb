@@ -212,7 +212,7 @@ Public Class EventsTests
         Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna10Receipt2020"))
         DefaultForm("frmReport").Close()
         Click(frm, "btnPrint9AllVasuli")
-        Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna9AllVasuli"))
+        Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna9AllVasuliGen"))
         DefaultForm("frmReport").Close()
     End Sub
 
