@@ -78,6 +78,20 @@ Partial Public Class frmReport
                 FillNamuna7Pavti()
             Case "NonPani", "WithPani"
                 FillNamuna10Statement()
+            Case "Goshwara", "Goshwara1", "GoshwaraVishesh", "Goshwara1Vishesh"
+                FillGoshwara()
+            Case "LogReport"
+                FillLogReport()
+            Case "FillNamuna7VasuliReport"
+                FillNamuna7VasuliReport()
+            Case "Namuna9 D", "Namuna9k D"
+                FillNamuna9D()
+            Case "Janm"
+                FillFromQuery(frmJanmachaDakhla.lblSql.Text, "tblJanmDakhla", New rptJanmDakhla)
+            Case "Mrutyu"
+                FillFromQuery(frmMrutyuchaDakhla.lblSql.Text, "tblMrutyuDakhla", New rptMrutyuDakhla)
+            Case "JanmRegistar"
+                FillFromQuery(frmCertificate.LblSql.Text, "tblJanmDakhla", New rptJanmRegister)
         End Select
     End Sub
 
