@@ -6,8 +6,14 @@ export MONO_IOMAP=all
 dotnet build tests/EGramsevakPro.Tests.vbproj -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
 runner=$(ls ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
 out=$(mktemp)
-timeout 1800 xvfb-run -a mono "$runner" tests/bin/Debug/net48/EGramsevakPro.Tests.dll --noresult --workers=1 --inprocess "$@" 2>&1 | tee "$out"
-line=$(grep -m1 "Test Count:" "$out")
+# Mono's SQLite binding has been seen to abort the process now and then (free() of an invalid
+# pointer inside sqlite3_close_v2); a run that dies before its summary is run once more.
+for attempt in 1 2; do
+  timeout 1800 xvfb-run -a mono "$runner" tests/bin/Debug/net48/EGramsevakPro.Tests.dll --noresult --workers=1 --inprocess "$@" 2>&1 | tee "$out"
+  line=$(grep -m1 "Test Count:" "$out")
+  [ -n "$line" ] && break
+  echo "The test run ended before its summary (attempt $attempt)."
+done
 passed=$(sed -E 's/.*Passed: ([0-9]+).*/\1/' <<<"$line"); failed=$(sed -E 's/.*Failed: ([0-9]+).*/\1/' <<<"$line")
 echo "${passed:-0} passed, ${failed:-1} failed"
 [ -n "$line" ] && [ "${failed:-1}" = 0 ] && [ "${passed:-0}" -gt 0 ]
