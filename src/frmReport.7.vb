@@ -103,7 +103,7 @@ Partial Public Class frmReport
     ''' Prints the report in the viewer to the printer chosen in dlgPrint. The report is late
     ''' bound, as in FillSummeryReport2023.
     ''' </summary>
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click, btnPrintImg.Click
         If CrystalReportViewer1.ReportSource Is Nothing Then Exit Sub
         If dlgPrint.ShowDialog = DialogResult.OK Then
             Dim rpt As Object = CrystalReportViewer1.ReportSource
@@ -112,7 +112,7 @@ Partial Public Class frmReport
         End If
     End Sub
 
-    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(sender As Object, e As EventArgs) Handles btnClose.Click, btnExit.Click
         Me.Close()
     End Sub
 
@@ -128,7 +128,7 @@ Partial Public Class frmReport
         btnMargins.Visible = False
     End Sub
 
-    Private Sub btnExitSearch_Click(sender As Object, e As EventArgs) Handles btnExitSearch.Click
+    Private Sub btnExitSearch_Click(sender As Object, e As EventArgs) Handles btnExitSearch.Click, btnExitSearchImg.Click
         pnlSearch.Visible = False
         btnMargins.Visible = True
     End Sub
@@ -136,7 +136,7 @@ Partial Public Class frmReport
     ''' <summary>
     ''' Fills the report again with the margins typed in the boxes.
     ''' </summary>
-    Private Sub btnSet_Click(sender As Object, e As EventArgs) Handles btnSet.Click
+    Private Sub btnSet_Click(sender As Object, e As EventArgs) Handles btnSet.Click, btnSetImg.Click
         tmpMargin = True
         FillReport()
     End Sub
@@ -144,30 +144,10 @@ Partial Public Class frmReport
     ''' <summary>
     ''' Fills the report again with its designed margins and shows them in the boxes.
     ''' </summary>
-    Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click
+    Private Sub btnReset_Click(sender As Object, e As EventArgs) Handles btnReset.Click, btnResetImg.Click
         tmpMargin = False
         FillReport()
         GetPageMarjins()
-    End Sub
-
-    Private Sub btnPrintImg_Click(sender As Object, e As EventArgs) Handles btnPrintImg.Click
-        Button1_Click(sender, e)
-    End Sub
-
-    Private Sub btnExit_Click(sender As Object, e As EventArgs) Handles btnExit.Click
-        btnClose_Click(sender, e)
-    End Sub
-
-    Private Sub btnSetImg_Click(sender As Object, e As EventArgs) Handles btnSetImg.Click
-        btnSet_Click(sender, e)
-    End Sub
-
-    Private Sub btnResetImg_Click(sender As Object, e As EventArgs) Handles btnResetImg.Click
-        btnReset_Click(sender, e)
-    End Sub
-
-    Private Sub btnExitSearchImg_Click(sender As Object, e As EventArgs) Handles btnExitSearchImg.Click
-        btnExitSearch_Click(sender, e)
     End Sub
 
 End Class
