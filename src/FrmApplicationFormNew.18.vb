@@ -32,7 +32,7 @@ Partial Public Class FrmApplicationFormNew
     Private Sub txtChatrusima4_TextChanged(sender As Object, e As EventArgs)
     End Sub
 
-    Private Sub btnPrint1Img_Click(sender As Object, e As EventArgs)
+    Private Sub btnPrint1Img_Click(sender As Object, e As EventArgs) Handles btnPrint1Img.Click
 
 
         ReportMode = "Summery New Parola"
@@ -40,7 +40,7 @@ Partial Public Class FrmApplicationFormNew
         btnPrint_Click(sender, e)
     End Sub
 
-    Private Sub btnShowPrintPanel_Click(sender As Object, e As EventArgs)
+    Private Sub btnShowPrintPanel_Click(sender As Object, e As EventArgs) Handles btnShowPrintPanel.Click
         pnlPrintSetting.Show()
     End Sub
 
@@ -541,7 +541,7 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub btnPrintRangeImgVisheshPani_Click(sender As Object, e As EventArgs)
+    Private Sub btnPrintRangeImgVisheshPani_Click(sender As Object, e As EventArgs) Handles btnPrintRangeImgVisheshPani.Click
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False
         frmReport.Dock = DockStyle.Fill
@@ -614,7 +614,7 @@ Partial Public Class FrmApplicationFormNew
         End Try
     End Sub
 
-    Private Sub btnPrintCadImg_Click(sender As Object, e As EventArgs)
+    Private Sub btnPrintCadImg_Click(sender As Object, e As EventArgs) Handles btnPrintCadImg.Click
 
         Dim srNo As Double
         ' A serial number that is not numeric stops the print before the report opens.
@@ -642,7 +642,7 @@ Partial Public Class FrmApplicationFormNew
         frmReport.Show()
     End Sub
 
-    Private Sub btnPrintRangeImgVisheshPaniCad_Click(sender As Object, e As EventArgs)
+    Private Sub btnPrintRangeImgVisheshPaniCad_Click(sender As Object, e As EventArgs) Handles btnPrintRangeImgVisheshPaniCad.Click
 
         ReportMode = "Summery New Cad"
         frmReport.MdiParent = MDI

@@ -191,7 +191,7 @@ Partial Public Class FrmApplicationFormNew
 
 #Region "Report"
 
-    Private Sub btnPrint_Click(sender As Object, e As EventArgs)
+    Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
 
         ' The report form and its inputs (VarVillage, lblSql, ReportMode, tmpPrintName) are all
         ' set before Show.

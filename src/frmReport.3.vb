@@ -26,7 +26,7 @@ Partial Public Class frmReport
         ' placeholder in the query.
         da.SelectCommand.Parameters.AddWithValue("@VarVillage", VarVillage)
         Try
-            ' If the fill fails, the message is shown and the loops run over no rows, reporting 0.
+            ' If the fill fails, the message is shown and the report shows no rows.
             da.Fill(dsFill, "tblApplicationNew2023")
 
 
@@ -36,7 +36,6 @@ Partial Public Class frmReport
         If cnn.State = ConnectionState.Open Then
             cnn.Close()
         End If
-        Dim li As New List(Of String)
         For Each r As dsIndex.tblApplicationNew2023Row In dsFill.tblApplicationNew2023
 
             Dim hh As Byte() = Nothing
@@ -54,8 +53,10 @@ Partial Public Class frmReport
 
             Dim App_10_total1 As String = r("App_10_total1").ToString
 
-            Dim n As String = "tHIS IS qr cODE"
-            li.Add(n)
+            ' The row's QR code carries the values read above, one to a line.
+            Dim n As String = id & vbCrLf & App_SrNo & vbCrLf & App_Name & vbCrLf & App_PropertyNo & vbCrLf & App_21 & vbCrLf & App_9_Total & vbCrLf & App_12_total2 & vbCrLf & App_10_total1
+            hh = GenerateQRCode(n)
+            r.App_QRCode = hh
 
             n = ""
             hh = Nothing
@@ -64,16 +65,22 @@ Partial Public Class frmReport
 
         Next r
 
-        For i As Integer = 0 To li.Count - 1
+        Dim RptDoc As New RptSummeryNew2023
+        If tmpMargin Then
+            RptDoc.PrintOptions.ApplyPageMargins(New PageMargins(ConvertInchesToTwips(CDbl(txtLeft.Text)), ConvertInchesToTwips(CDbl(txtTop.Text)), ConvertInchesToTwips(CDbl(txtRight.Text)), ConvertInchesToTwips(CDbl(txtBottom.Text))))
+        End If
 
-            Dim t As String = li.Item(i)
-            Dim g As New GenQRCoder
-            Dim bmp As New Bitmap(g.QRCodeGen2023(t))
+        RptDoc.SetDataSource(dsFill)
+        Try
+            ' Layouts without "My Parameter" skip the rounding setting.
+            Dim DbName00 As String = GetSettingRoundNumberValue()
+            RptDoc.SetParameterValue("My Parameter", DbName00)
+        Catch ex As Exception
 
-        Next
+        End Try
 
-        MsgBox("Data Processing Completed!" + li.Count.ToString)
-        Exit Sub
+        CrystalReportViewer1.ReportSource = RptDoc
+        CrystalReportViewer1.Zoom(75)
 
     End Sub
 End Class

@@ -22,6 +22,18 @@ Partial Public Class frmReport
                 FillSummeryReport2023()
             Case "Namuna8 D", "Summery New 2023"
                 FillSummeryNew2024()
+            Case "Summery New 1"
+                FillFromQuery(FrmApplicationFormNew.lblSql.Text, "tblApplicationNew", rpts1)
+            Case "Summery New 2"
+                FillFromQuery(FrmApplicationFormNew.lblSql.Text, "tblApplicationNew", New RptSummeryNewPart1)
+            Case "Ferkar"
+                FillFromQuery(FrmApplicationFormNew.lblSql.Text, "tblApplicationNew", New RptFerakarni)
+            Case "Summery New Parola"
+                FillFromQuery(FrmApplicationFormNew.lblSql.Text, "tblApplicationNew", New RptSummeryNewVisheshPani)
+            Case "Summery New Cad"
+                FillFromQuery(FrmApplicationFormNew.lblSql.Text, "tblApplicationNew", New RptSummeryNewVisheshPaniColor)
+            Case "Summery"
+                FillFromQuery(SqlForDirect, "tblApplication", New RptSummery)
             Case "Namuna10Receipt"
                 FillNamuna10Receipt()
             Case "Namuna10ReceiptWithPani"

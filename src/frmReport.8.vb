@@ -5,14 +5,16 @@ Partial Public Class frmReport
 
     ''' <summary>
     ''' Loads the rows of a form's query by column name into the typed table its layout is bound
-    ''' to and shows the report. The query is complete text (values written in), so no parameters
-    ''' are bound. Used for the property index, the transfer entry, and the certificates that have
-    ''' no Fill routine of their own.
+    ''' to and shows the report. The query is complete text (values written in), but for the
+    ''' village of a Namuna 8 query, bound from VarVillage where the query names @VarVillage. Used
+    ''' for the property index, the transfer entry, the Namuna 8 prints, and the certificates that
+    ''' have no Fill routine of their own.
     ''' </summary>
     Private Sub FillFromQuery(ByVal strSql As String, ByVal tableName As String, ByVal rpt As CrystalDecisions.CrystalReports.Engine.ReportDocument)
         Dim ds As New dsIndex
         ConnectToDatabase()
         Dim da As New OleDbDataAdapter(strSql, cnn)
+        If InStr(strSql, "@VarVillage") > 0 Then da.SelectCommand.Parameters.AddWithValue("@VarVillage", VarVillage)
         da.Fill(ds, tableName)
 
         If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))

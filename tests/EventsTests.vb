@@ -155,6 +155,12 @@ Public Class EventsTests
         Assert.That(Find(frm, "txtName").Text, [Is].EqualTo("dey"), "picking the entry loads it")
         Assert.That(CType(Find(frm, "cmbsr"), ListBox).SelectedIndex, [Is].EqualTo(0))
 
+        ' Print Range: the village's entries from serial 7 to 7.
+        Find(frm, "txtFrom").Text = "7"
+        Find(frm, "txtTo").Text = "7"
+        Click(frm, "btnPrintRange")
+        Assert.That(Jobs1Tests.ReportShows("Summery")("tblApplication"), [Is].EqualTo(1))
+
         Find(frm, "txtWifeName").Text = "lhrk"
         CType(Find(frm, "BTNUPDATE"), Button).PerformClick()
         Assert.That(Value("tblApplication", "App_WifeName", " where App_Name='dey'"), [Is].EqualTo("lhrk"), "Update writes the change")

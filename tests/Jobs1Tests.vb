@@ -265,6 +265,37 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
+    ''' J7: ENTRY › नमुना ८, a saved entry picked, the print panel opened: the 2023 extract of the
+    ''' village with a QR code of each row's values, the transfer form of the entry with its
+    ''' construction rows, the Parola extract of the village.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna8PrintsShowTheirReports()
+        Dim a As Integer = Namuna8Entry("रामराव पाटील", 0)
+        Namuna8Entry("सीता जाधव", 0)
+        Dim frm As Form = DefaultForm("FrmApplicationFormNew")
+        Click(frm, "btnSearchImg")
+        CType(Find(frm, "cmbList"), ListBox).SelectedIndex = 0
+        Click(frm, "btnShowPrintPanel")
+        Assert.That(Find(frm, "pnlPrintSetting").Visible)
+        Dim shows = Function(button As String, mode As String, rpt As String) As DataTable
+                        Click(frm, button)
+                        Assert.That(CallByName(Find(DefaultForm("frmReport"), "CrystalReportViewer1"), "ReportSource", CallType.Get).GetType.Name, [Is].EqualTo(rpt))
+                        Return ReportTables(mode).Single
+                    End Function
+        Dim t As DataTable = shows("btnPrintRangeImg", "Summery New 2023", "RptSummeryNew2023")
+        Assert.That(t.Rows.Count, [Is].EqualTo(2), "the village's entries")
+        For Each r As DataRow In t.Rows
+            Dim text As String = String.Join(vbCrLf, {r("id"), r("App_SrNo"), r("App_Name"), r("App_PropertyNo"), r("App_21"), CStr(CDbl(r("App_9_Total")) / 10.76391041670972), r("App_12_total2"), r("App_10_total1")})
+            Assert.That(r("App_QRCode"), [Is].EqualTo(CallByName(DefaultForm("frmReport"), "GenerateQRCode", CallType.Method, text)), "the row's QR code")
+        Next
+        t = shows("btnPrintFormImg", "Ferkar", "RptFerakarni")
+        Assert.That(t.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("id"))), [Is].EqualTo({a}), "the entry")
+        Assert.That(t.Rows(0)("App_FerBandhkamPrakar").ToString, Does.StartWith(CType(Find(frm, "lstConstructionType1"), ListBox).Items(0)))
+        Assert.That(shows("btnPrintRangeImgVisheshPani", "Summery New Parola", "RptSummeryNewVisheshPani").Rows.Count, [Is].EqualTo(2))
+    End Sub
+
+    ''' <summary>
     ''' MASTER › दर चार्ट: the penalty (percent), notice and warrant fees, the light and health tax
     ''' of the smallest band, Save.
     ''' </summary>
