@@ -116,13 +116,16 @@ Partial Public Class frmRateMaster
         SchemeDiscount = TxtSchemeDiscount.Text
 
         Dim schemeIDresult As Boolean = False
-        ' A row counts as existing only when both the ID and the name match. An insert query is
-        ' built only when no such row exists.
+        ' A row counts as existing only when both the ID and the name match; such a row is updated,
+        ' any other scheme is inserted. The update names @SchemeID and @SchemeName again in its
+        ' WHERE: Jet gives a name used again the value of its first place, so the six parameters
+        ' below serve both queries.
         schemeIDresult = SchemeIDExists(SchemeID, SchemeName)
         Dim query As String = ""
         If schemeIDresult = False Then
             query = "INSERT INTO TblSchemeMaster (SCHEME_ID, SCHEME_NAME, SCHEME_DESCRIPTION, SCHEME_DISCOUNT,SCHEME_ISDELETED,SCHEME_LASTUPDATED) VALUES (@SchemeID, @SchemeName, @SchemeDescription, @SchemeDiscount, @SCHEMEISDELETED, @SCHEMELASTUPDATED);"
         ElseIf schemeIDresult = True Then
+            query = "UPDATE TblSchemeMaster SET SCHEME_ID = @SchemeID, SCHEME_NAME = @SchemeName, SCHEME_DESCRIPTION = @SchemeDescription, SCHEME_DISCOUNT = @SchemeDiscount, SCHEME_ISDELETED = @SCHEMEISDELETED, SCHEME_LASTUPDATED = @SCHEMELASTUPDATED WHERE SCHEME_ID = @SchemeID AND SCHEME_NAME = @SchemeName;"
         End If
 
         Using cmd As New OleDb.OleDbCommand(query, cnn)

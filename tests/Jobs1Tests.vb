@@ -162,7 +162,7 @@ Public Class Jobs1Tests
         Click(frm, "btnExitImg")
     End Sub
 
-    ''' <summary>J2: the scheme tab of the rate chart: New proposes the next number, Save stores the scheme, it is listed.</summary>
+    ''' <summary>J2: the scheme tab of the rate chart: New proposes the next number, Save stores the scheme, it is listed; a listed one saved again is changed.</summary>
     <Test>
     Public Sub SchemeMasterSavesANewScheme()
         Dim frm As Form = OpenFromMenu("RATECHARTToolStripMenuItem", "frmRateMaster")
@@ -180,6 +180,16 @@ Public Class Jobs1Tests
         Dim cmbScheme = CType(Find(frm, "cmbScheme"), ComboBox)
         cmbScheme.SelectedIndex = cmbScheme.Items.IndexOf("अभय योजना")
         Assert.That(Find(frm, "TxtSchemeDiscount").Text, [Is].EqualTo("10"), "a listed scheme shows its details")
+        ' A listed scheme's discount changed and saved again updates its row.
+        Find(frm, "TxtSchemeDiscount").Text = "20"
+        Click(frm, "btnSaveScheme")
+        Assert.That(frm.Cursor, [Is].EqualTo(Cursors.Arrow))
+        Click(frm, "btnExitImg")
+        frm = OpenFromMenu("RATECHARTToolStripMenuItem", "frmRateMaster")
+        cmbScheme = CType(Find(frm, "cmbScheme"), ComboBox)
+        cmbScheme.SelectedIndex = cmbScheme.Items.IndexOf("अभय योजना")
+        Assert.That(Find(frm, "TxtSchemeDiscount").Text, [Is].EqualTo("20"))
+        Assert.That(Count("Select * from tblSchemeMaster"), [Is].EqualTo(before + 1))
         Click(frm, "btnExitImg")
     End Sub
 
