@@ -25,6 +25,12 @@ Public Class frmSplash
     End Sub
 
     Private Sub btnStart_Click(sender As Object, e As EventArgs) Handles btnStart.Click
+        ' A password set through MASTER › पासवर्ड बदला is asked for first; a wrong one opens nothing.
+        Dim pwd As String = CheckFieldData("tblGPSetting", "GP_Password", " where ID=1")
+        If pwd <> "" AndAlso InputBox("पासवर्ड टाका", "पासवर्ड") <> pwd Then
+            MsgBox("आपण चुकीचा पासवर्ड टाकताय, आपण समोर जाऊ शकत नाही ", MsgBoxStyle.Critical, "ई-ग्रामसेवक संगणक प्रणाली")
+            Exit Sub
+        End If
         varGram = EncodeString(lblGram.Text)
         VarTaluka = EncodeString(lblTaluka.Text)
         VarDist = EncodeString(lblDistrict.Text)

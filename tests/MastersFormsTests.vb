@@ -89,10 +89,48 @@ Public Class MastersFormsTests
     End Sub
 
     <Test>
-    Public Sub ResetPWD_Opens()
+    Public Sub ResetPWD_RefusesAWrongOldPasswordOrNewOnesThatDiffer()
         Dim f As Form = OpenFromMenu("ChangePasswordToolStripMenuItem", "frmResetPWD")
-        Assert.IsTrue(f.Visible)
         Assert.AreSame(mdiForm, f.MdiParent)
+        ' A fresh database has no password: "abc" is not the old one.
+        Ctl(f, "txtOldPWD").Text = "abc"
+        Ctl(f, "txtNewPWD").Text = "gp123"
+        Ctl(f, "txtConfirmPWD").Text = "gp123"
+        Using d As New DialogAnswerer("")
+            Click(f, "btnSave")
+            StringAssert.Contains("चुकीचा जुना पासवर्ड", d.Messages)
+        End Using
+        Ctl(f, "txtOldPWD").Text = ""
+        Ctl(f, "txtConfirmPWD").Text = "gp124"
+        Using d As New DialogAnswerer("")
+            Click(f, "btnSave")
+            StringAssert.Contains("जुळत नाहीत", d.Messages)
+        End Using
+        Assert.AreEqual("", Row("Select GP_Password from tblGPSetting where ID=1"))
+    End Sub
+
+    <Test>
+    Public Sub ResetPWD_SetsThePasswordTheNextStartAsksFor()
+        Dim f As Form = OpenFromMenu("ChangePasswordToolStripMenuItem", "frmResetPWD")
+        Ctl(f, "txtNewPWD").Text = "gp123"
+        Ctl(f, "txtConfirmPWD").Text = "gp123"
+        Using New DialogAnswerer("")
+            Click(f, "btnSave")
+        End Using
+        Assert.AreEqual("gp123", Row("Select GP_Password from tblGPSetting where ID=1"))
+        ' The next start (MDI is hidden, not closed: closing it ends the program).
+        Dim splash As Form = DefaultForm("frmSplash")
+        mdiForm.Hide()
+        splash.Show()
+        Using d As New DialogAnswerer("gp12")
+            Click(splash, "btnStart")
+            StringAssert.Contains("चुकीचा पासवर्ड", d.Messages)
+        End Using
+        Assert.IsFalse(mdiForm.Visible)
+        Using New DialogAnswerer("gp123")
+            Click(splash, "btnStart")
+        End Using
+        Assert.IsTrue(mdiForm.Visible And Not splash.Visible)
     End Sub
 
     <Test>

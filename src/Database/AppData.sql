@@ -560,7 +560,8 @@ CREATE TABLE tblGPSetting (
     GP_Sun1                     TEXT,      -- assessment period "yyyy-yyyy"
     GP_Sun2                     TEXT,
     GP_Mobile                   TEXT,      -- GPMobile: SMS and OTP target
-    GP_OTPLogin                 YESNO NOT NULL DEFAULT 0
+    GP_OTPLogin                 YESNO NOT NULL DEFAULT 0,
+    GP_Password                 TEXT DEFAULT ''  -- asked at the start (frmResetPWD sets it); '' = none
 );
 
 CREATE TABLE tblGram (
