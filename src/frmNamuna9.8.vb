@@ -145,7 +145,7 @@ Partial Public Class frmNamuna9
             strSQL = ""
             ' Only the date part is kept, so N9_ISLastUpdated holds midnight of the run day.
             tmpCreatedDate = Date.Now.Date
-            For intLoopIndex As Integer = 0 To InttmpID.Length - 2    'कारण धड रेकॉर्ड आहेत तेवढ्यांसाठी
+            For intLoopIndex As Integer = 0 To InttmpID.Length - 1    'कारण धड रेकॉर्ड आहेत तेवढ्यांसाठी
                 ' Asked again on every pass so the row inserted in the previous pass is counted
                 ' before the next N9_ID is taken.
                 Dim intTmpTmpID As Integer = CheckTotalRecords("Select * from tblNamuna9YrWise", "tblNamuna9YrWise")
