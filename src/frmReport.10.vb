@@ -108,8 +108,12 @@ Partial Public Class frmReport
                 rpt = New rptNamuna9PG2Safai
             Case "Namuna9p2VisheshPani"
                 rpt = New rptNamuna9PG2VisheshPani
+            Case "Namuna9Genp2"
+                rpt = New rptNamunaGen9Page2
+            Case "Namuna9Panip2"
+                rpt = New rptNamuna9PaniP2_Original
             Case Else
-                ' Namuna9p2Big
+                ' Namuna9p2, Namuna9p2Big
                 rpt = New rptNamuna9Page2
         End Select
         ShowFilledReport(rpt, ds)

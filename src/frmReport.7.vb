@@ -68,7 +68,7 @@ Partial Public Class frmReport
                 FillFerfarRegister()
             Case "Namuna92020", "Namuna92020Big", "Namuna92020PagewiseTotal", "Namuna92020Sut", "Namuna9Gen2020", "Namuna9Gen2020Sut", "Namuna9W2020", "Namuna9W2020Sut", "Namuna92020Parola", "Namuna9Gen2020Parola", "Namuna9W2020Parola", "Namuna9W2020ParolaPG2", "Namuna92020ParolaWithSafai", "Namuna92020ParolaWithSafaiBig", "Namuna9k2020", "Namuna9k22020", "Namuna9kColor", "Namuna9k1Thete2020", "MagniLekh2020", "Namuna9k2020Parola", "Namuna9k2020ParolaSafai", "Namuna9k22020VisheshPaniWithSafai", "Namuna9k22020VisheshPaniWithSafaiWoSafai", "Namuna9k2020Sut", "MagniLekh2020Sut"
                 FillNamuna92020()
-            Case "Namuna9p2Big", "Namuna9p2Safai", "Namuna9p2VisheshPani", "Namuna9Genp2VisheshPani", "Namuna92020ParolaWithSafaiBigPG2"
+            Case "Namuna9p2", "Namuna9p2Big", "Namuna9Genp2", "Namuna9Panip2", "Namuna9p2Safai", "Namuna9p2VisheshPani", "Namuna9Genp2VisheshPani", "Namuna92020ParolaWithSafaiBigPG2"
                 FillNamuna9Page2()
             Case "Namuna9AllVasuliGen", "Namuna9AllVasuliPani", "Namuna9AllVasuliGenVishesh", "Namuna9AllVasuliVisheshPanikar", "Namuna9AllVasuliVisheshPanikarSafai"
                 FillNamuna9Vasuli()
