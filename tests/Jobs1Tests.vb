@@ -280,17 +280,17 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' ENTRY › नमुना ९, Add new year: the village, the year, from Namuna 8's current taxes, Make
-    ''' and save; then the year is shown in the register.
+    ''' ENTRY › नमुना ९, Add new year: the village, the year, from Namuna 8's current taxes (or the
+    ''' data source item given), Make and save; then the year is shown in the register.
     ''' </summary>
-    Shared Function Namuna9Year(year As String) As Form
+    Shared Function Namuna9Year(year As String, Optional source As Integer = 1) As Form
         Dim frm As Form = DefaultForm("frmNamuna9")
         If Not frm.Visible Then frm = OpenFromMenu("Namuna9ToolStripMenuItem", "frmNamuna9")
         Click(frm, "btnAddNewNamuna9")
         CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = 0
         Dim cmbSalAdd = CType(Find(frm, "cmbSalAdd"), ComboBox)
         cmbSalAdd.SelectedIndex = cmbSalAdd.Items.IndexOf(year)
-        CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = 1
+        CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = source
         Click(frm, "btnMakeAndSaveN9")
         Click(frm, "btnHidePnlNamuna9")
         ShowYear(frm, year)
@@ -420,14 +420,16 @@ Public Class Jobs1Tests
 
     ''' <summary>
     ''' J16: Namuna 9's register prints from the print panel: the register (general and water tax)
-    ''' with the village's entries for the year, and its second page.
+    ''' with the village's entries for the year (made from the old Namuna 9 item), and its second
+    ''' pages.
     ''' </summary>
     <Test>
     Public Sub Namuna9RegisterPrints()
         Dim a As Integer = Namuna8Entry("रामराव पाटील", 0)
         Namuna8Entry("सीता जाधव", 0)
         Namuna8Entry("हरी पवार", 1)
-        Dim frm As Form = Namuna9Year("2024-2025")
+        Dim frm As Form = Namuna9Year("2024-2025", 0)
+        Assert.That(Count("Select * from tblNamuna9YrWise where N9_FYR='2024-2025'"), [Is].EqualTo(2), "a row for each entry of the village")
         Click(frm, "btnOpenPrintSettingImg")
         Click(frm, "btnPrint9Gen")
         Assert.That(ReportShows("Namuna9Gen2020")("tblNamuna9New"), [Is].EqualTo(2), "the village's two entries")
@@ -440,6 +442,12 @@ Public Class Jobs1Tests
         Assert.That(page2.Rows.Count, [Is].EqualTo(2), "page 2 lists the same entries")
         Assert.That(page2.Rows(0)("App_20_Total1"), [Is].Not.EqualTo(DBNull.Value), "page 2 has the water tax")
         Assert.That(CDbl(page2.Rows(0)("App_20_Total1")), [Is].EqualTo(N8(a, "App_20_total1")))
+        For Each b In {({"btn9AllPG", "Namuna9p2", "rptNamuna9Page2"}), ({"PictureBox4", "Namuna9Genp2", "rptNamunaGen9Page2"}), ({"PictureBox25", "Namuna9Genp2", "rptNamunaGen9Page2"}), ({"PictureBox6", "Namuna9Panip2", "rptNamuna9PaniP2_Original"})}
+            Click(frm, b(0))
+            Dim shown As Object = CallByName(Find(DefaultForm("frmReport"), "CrystalReportViewer1"), "ReportSource", CallType.Get)
+            Assert.That(ReportShows(b(1))("tblMagniLekh"), [Is].EqualTo(2), b(0) & ": the village's entries")
+            Assert.That(TypeName(shown), [Is].EqualTo(b(2)))
+        Next
     End Sub
 
     ''' <summary>
