@@ -159,8 +159,8 @@ Partial Public Class frmNamuna9
         tmpVasuliDate = DateTime.Now.Date
         tmpVasuliFYR = dgPavti.Rows(ptrRowIndex).Cells(3).Value
         tmpN8DBID = dgPavti.Rows(ptrRowIndex).Cells(4).Value
-        ' The receipt ID used to find the dg1 row comes from cell 32 of dgPavti, not from cell 1
-        ' as in UpdatePavtiDetails.
+        ' The dg1 row is found by the holder's Namuna 8 id in cell 32 of dgPavti, not by the
+        ' receipt number in cell 1 as in UpdatePavtiDetails.
         tmpVasuliID = dgPavti.Rows(ptrRowIndex).Cells(32).Value
 
 
@@ -266,10 +266,10 @@ Partial Public Class frmNamuna9
 
         End Using
         Dim tmpVID As String = tmpVasuliID
-        ' The dg1 row is found where cell 29 equals the receipt ID, compared late-bound.
+        ' The dg1 row is found where cell 0, the Namuna 8 id, equals it, compared late-bound.
         Dim dg1RowIndex As Integer? = dg1.Rows.Cast(Of DataGridViewRow) _
            .FirstOrDefault(Function(row As DataGridViewRow)
-                               Return row.Cells(29).Value = tmpVID
+                               Return row.Cells(0).Value = tmpVID
                            End Function)?.Index
         ' If no dg1 row matched, dg1RowIndex has no value and reading Value throws
         ' InvalidOperationException. The dues update above has already been executed by then.
