@@ -30,7 +30,7 @@ Partial Public Class frmNamuna9
         Dim SQL As String = ""
         ' ID is in the GROUP BY so two entries with the same name and numbers still sum
         ' separately. The inner join returns only properties with at least one receipt in the
-        ' selected year.
+        ' selected year that is not deleted.
         SQL = "SELECT " & _
                     "tblApplicationNew.App_SrNo," & _
                     "tblApplicationNew.App_PropertyNo," & _
@@ -57,7 +57,7 @@ Partial Public Class frmNamuna9
                     "sum(tblVasuliReceipt.Vasuli_EkunPaniVishesh)" & _
                     " from tblApplicationNew inner join tblVasuliReceipt" & _
                     " on tblApplicationNew.ID=tblVasuliReceipt.Vasuli_N8DBID" & _
-                    " where tblVasuliReceipt.Vasuli_FYR='" & cmbSal.Text & "' and tblApplicationNew.App_Village=@tmpVillage " & _
+                    " where tblVasuliReceipt.Vasuli_FYR='" & cmbSal.Text & "' and tblVasuliReceipt.Vasuli_IsDeleted=False and tblApplicationNew.App_Village=@tmpVillage " & _
                     " group by tblApplicationNew.App_Name,tblApplicationNew.App_SrNo,tblApplicationNew.ID,tblApplicationNew.App_PropertyNo,tblApplicationNew.App_7" & _
                     " order by tblApplicationNew.id asc"
 
