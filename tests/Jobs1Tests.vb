@@ -493,7 +493,9 @@ Public Class Jobs1Tests
 
     ''' <summary>
     ''' J18: a collection taken in Namuna 9: the receipt is saved and the holder's dues for the year
-    ''' go down by it; the receipt prints; it is in the receipt history and the collection register.
+    ''' go down by it; the receipt prints; it is in the receipt history and the collection register;
+    ''' changed there, the difference is due again; deleted, the dues come back and the collection
+    ''' register leaves it out.
     ''' </summary>
     <Test>
     Public Sub Namuna9CollectionReceipt()
@@ -530,12 +532,35 @@ Public Class Jobs1Tests
         Assert.That(Find(frm, "txtPavtiNo1").Text, [Is].EqualTo("1"))
         Click(frm, "btnPrintPavti1")
         Assert.That(ReportShows("Namuna10Receipt2020")("tblNamuna10Vasuli"), [Is].EqualTo(1))
+        ' The light tax paid typed 5 less, Save the change.
+        Dim txtChaluDiwa As Control = Find(frm, "txtChaluDiwa")
+        txtChaluDiwa.Text = CStr(diwa - 5)
+        GetType(Control).GetMethod("OnKeyUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(txtChaluDiwa, {New KeyEventArgs(Keys.D5)})
+        Assert.That(AnswerYes(Sub() Click(frm, "btnBadalSave")), [Is].EqualTo("पावती मधील बदल सेव्ह करण्यात आले आहेत, धन्यवाद!" & vbLf))
+        Assert.That(Val(Value("tblVasuliReceipt", "Vasuli_ChaluDiwa", " where Vasuli_ID=1")), [Is].EqualTo(diwa - 5))
+        Assert.That(N9(a, "2024-2025", "N9_CHALUDIWA"), [Is].EqualTo(5), "the difference is due again")
+        Assert.That(CDbl(dg1.Rows(0).Cells(14).Value), [Is].EqualTo(5), "in the register too")
+        Assert.That(CDbl(dg1.Rows(0).Cells(15).Value), [Is].EqualTo(5))
         Click(frm, "imgClosePavti1")
 
         ' The year's collection register.
         Click(frm, "btnOpenPrintSettingImg")
         Click(frm, "btnPrint9GenPG2Vasuli")
         Assert.That(ReportShows("Namuna9AllVasuliGen")("tblVasuliReport"), [Is].EqualTo(1), "the holder who paid")
+
+        ' The receipt deleted.
+        CellClick(dg1, 0, 3)
+        Click(frm, "btnPaymentHistory")
+        CellClick(dgPavti, 0, 1)
+        Assert.That(AnswerYes(Sub() Click(frm, "btnDeletePavti1")), Does.EndWith("पावती डिलीट करण्यात आलेली आहे!, धन्यवाद" & vbLf))
+        Assert.That(Value("tblVasuliReceipt", "Vasuli_IsDeleted", " where Vasuli_ID=1"), [Is].EqualTo("True"))
+        Assert.That(N9(a, "2024-2025", "N9_PENDINGGHAR"), [Is].EqualTo(300), "the dues come back")
+        Assert.That(N9(a, "2024-2025", "N9_CHALUDIWA"), [Is].EqualTo(diwa))
+        Assert.That(CDbl(dg1.Rows(0).Cells(9).Value), [Is].EqualTo(300), "in the register too")
+        Assert.That(CDbl(dg1.Rows(0).Cells(15).Value), [Is].EqualTo(diwa))
+        Assert.That(dgPavti.Rows.Count, [Is].EqualTo(0), "the receipt is no longer listed")
+        Click(frm, "btnPrint9GenPG2Vasuli")
+        Assert.That(ReportShows("Namuna9AllVasuliGen"), Does.Not.ContainKey("tblVasuliReport"), "a deleted receipt is not collected")
     End Sub
 
     ''' <summary>
@@ -566,16 +591,19 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' Runs the action and answers Yes to the question it asks; the message-box closer (Driver)
-    ''' waits meanwhile, as it would answer No.
+    ''' Runs the action and answers Yes to the question it asks, closing any other message box;
+    ''' gives the messages shown, a line each. The message-box closer (Driver) waits meanwhile, as
+    ''' it would answer No.
     ''' </summary>
-    Shared Sub AnswerYes(action As Action)
+    Shared Function AnswerYes(action As Action) As String
         Dim closer As Timer = CType(GetType(Driver).GetField("closer", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer)
         closer.Stop()
-        Dim yes As New Timer With {.Interval = 50}
+        Dim yes As New Timer With {.Interval = 50}, shown As String = ""
         AddHandler yes.Tick, Sub()
-                                 For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
-                                     f.Controls.OfType(Of Button).First(Function(b) b.Text.Replace("&", "") = "Yes").PerformClick()
+                                 For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm" AndAlso x.Visible).ToList
+                                     shown &= CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)) & vbLf
+                                     Dim b As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text.Replace("&", "") = "Yes")
+                                     If b Is Nothing Then f.Close() Else b.PerformClick()
                                  Next
                              End Sub
         yes.Start()
@@ -585,7 +613,8 @@ Public Class Jobs1Tests
             yes.Dispose()
             closer.Start()
         End Try
-    End Sub
+        Return shown
+    End Function
 
     ''' <summary>
     ''' J21: ENTRY › नमुना ७ पावती: New numbers the receipt; the village's holder picked, the reason
