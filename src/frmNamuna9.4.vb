@@ -477,7 +477,7 @@ Partial Public Class frmNamuna9
         frmReport.FormBorderStyle = Windows.Forms.FormBorderStyle.None
         VarVillage = cmbVillage.Text
         ' Ordered by App_MalakID, then serial number.
-        lblSql.Text = "Select App_SrNo,App_Name,App_7,App_PendingGharpatti,App_17_Total1,App_TotalGharpatti,App_PendingDiwabatti,App_18_Total1,App_TotalDiwabatti,App_PendingHelthTax,App_19_Total1,App_TotalHelthTax,App_PendingPanipatti,App_19_Total1,App_TotalPanipatti,App_TotalGrossTax,App_NoticeFees,App_WarrantFees from tblApplicationNEw where App_Village=@VarVillage order by App_MalakID asc,App_SrNo asc"
+        lblSql.Text = "Select App_SrNo,App_Name,App_7,App_PendingGharpatti,App_17_Total1,App_TotalGharpatti,App_PendingDiwabatti,App_18_Total1,App_TotalDiwabatti,App_PendingHelthTax,App_19_Total1,App_TotalHelthTax,App_PendingPanipatti,App_20_Total1,App_TotalPanipatti,App_TotalGrossTax,App_NoticeFees,App_WarrantFees from tblApplicationNEw where App_Village=@VarVillage order by App_MalakID asc,App_SrNo asc"
         ReportMode = "Namuna9p2"
         frmReport.Show()
     End Sub
