@@ -910,7 +910,7 @@ VALUES (1, 0, 0, 0, 0);
 -- English GP, taluka and district for certificates (one row, set from the menu).
 INSERT INTO tblDakhlaGP (DakhlaGP, DakhlaTaluka, DakhlaDistrict) VALUES ('', '', '');
 INSERT INTO tblGPSetting (ID, GP_ID, GP_Gram, GP_Taluka, GP_District, GP_Sun1, GP_Sun2, GP_Mobile, GP_OTPLogin)
-VALUES (1, '', '', '', '', '', '', '', 0);
+VALUES (1, '101145', '', '', '', '', '', '', 0);
 
 -- Construction kinds, Rate_ID 1..9 in list order (Rate_ID = combo index + 1). Descriptions are
 -- Kruti Dev text like the two the code looks up by name: '[kkyh tkxk' (open land, Rate_ID 5,
