@@ -249,7 +249,7 @@ Partial Public Class frmUpdateOnlineDB
             MsgBox(ex.ToString, vbOKOnly)
         End Try
         AddVillageToComboBox("Select * from tblVillageMaster where Village_Gram=@VarGram", cmbVillage, "Village_Name", True)
-        If cmbVillage.Items.Count < 0 Then
+        If cmbVillage.Items.Count < 1 Then
         Else
             cmbVillage.SelectedIndex = 0
         End If
