@@ -504,6 +504,10 @@ Partial Public Class MDI
         End If
     End Sub
 
+    Private Sub AddToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AddToolStripMenuItem.Click
+        AddFieldAndSetting_RoundNumber()
+    End Sub
+
     Private Sub ADDN7PAVTITBLToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ADDN7PAVTITBLToolStripMenuItem.Click
         'tblN7Receipt
         CreatetblN7Receipt()
