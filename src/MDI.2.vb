@@ -239,12 +239,17 @@ Partial Public Class MDI
             Try
 
                 Dim filpath As String = My.Application.Info.DirectoryPath + "\EgramsevakUpdateUtility.exe"
+                ' The updater's address: the EGRAMSEVAK_UPDATE_URL environment variable, or the update host.
+                Dim url As String = Environment.GetEnvironmentVariable("EGRAMSEVAK_UPDATE_URL")
+                If url = "" Then url = "http://www.update-host.example/EgramsevakUpdateUtility.exe"
+                ' No progress dialog: Mono's Visual Basic runtime builds it without its controls and
+                ' throws NullReferenceException.
                 My.Computer.Network.DownloadFile(
-                    "http://www.update-host.example/EgramsevakUpdateUtility.exe",
+                    url,
                     filpath,
                     "",
                     "",
-                    True,
+                    False,
                     30,
                     True,
                     FileIO.UICancelOption.ThrowException)
