@@ -243,14 +243,14 @@ Partial Public Class MDI
                 Dim url As String = Environment.GetEnvironmentVariable("EGRAMSEVAK_UPDATE_URL")
                 If url = "" Then url = "http://www.update-host.example/EgramsevakUpdateUtility.exe"
                 ' No progress dialog: Mono's Visual Basic runtime builds it without its controls and
-                ' throws NullReferenceException.
+                ' throws NullReferenceException. The timeout is in milliseconds: 30 seconds.
                 My.Computer.Network.DownloadFile(
                     url,
                     filpath,
                     "",
                     "",
                     False,
-                    30,
+                    30000,
                     True,
                     FileIO.UICancelOption.ThrowException)
 
