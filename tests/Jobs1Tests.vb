@@ -107,9 +107,9 @@ Public Class Jobs1Tests
 
     ''' <summary>
     ''' ENTRY › नमुना ८: New, the village, the holder, one construction row, the total area, Save
-    ''' (as EventsTests enters one); gives the entry's id.
+    ''' (as EventsTests enters one); gives the entry's id (checked saved unless refused is set).
     ''' </summary>
-    Shared Function Namuna8Entry(name As String, village As Integer) As Integer
+    Shared Function Namuna8Entry(name As String, village As Integer, Optional refused As Boolean = False) As Integer
         Dim frm As Form = DefaultForm("FrmApplicationFormNew")
         If Not frm.Visible Then frm = OpenFromMenu("APPLICATIONFORMNEWToolStripMenuItem", "FrmApplicationFormNew")
         CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = village
@@ -125,13 +125,32 @@ Public Class Jobs1Tests
         Find(frm, "txtTotalArea").Text = "200"
         Click(frm, "btnSaveImg")
         Dim id As Integer = CInt(Val(Value("tblApplicationNew", "max(id)", " where App_Name='" & name & "'")))
-        Assert.That(id, [Is].GreaterThan(0), name & ": Namuna 8 saves the entry")
+        If Not refused Then Assert.That(id, [Is].GreaterThan(0), name & ": Namuna 8 saves the entry")
         Return id
     End Function
 
     Shared Function N8(id As Integer, field As String) As Double
         Return Val(Value("tblApplicationNew", field, " where id=" & id))
     End Function
+
+    ''' <summary>
+    ''' A new database is the demo (GP id 101145): with nine entries stored, ENTRY › नमुना ८ saves
+    ''' the tenth and refuses the eleventh with the demo message, and shuts New and Save.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna8DemoSavesTenEntriesOnly()
+        Assert.That(Find(DefaultForm("frmSplash"), "lblGPID").Text, [Is].EqualTo("101145"))
+        For i = 1 To 9
+            TestDatabase.Exec("", "insert into tblApplicationNew(App_SrNo,App_Village,App_PropertyNo,App_Name) values (" & i & ",'" & Villages(1) & "','" & i & "','धारक " & i & "')")
+        Next
+        Namuna8Entry("रामराव पाटील", 0)
+        Dim shown As String = Messages(Sub() Namuna8Entry("सीता जाधव", 0, True))
+        Assert.That(shown, Does.Contain("कृपया डेमो व्हर्जन मध्ये १० पेक्षां जास्त नोंदणी करणा येणार नाही"))
+        Assert.That(Count("Select * from tblApplicationNew"), [Is].EqualTo(10), "the eleventh is not saved")
+        Dim frm As Form = DefaultForm("FrmApplicationFormNew")
+        Assert.That(Find(frm, "btnNewImg").Enabled Or Find(frm, "btnSaveImg").Enabled, [Is].False)
+        Click(frm, "btnExitImg")
+    End Sub
 
     ''' <summary>J1: MASTER › दर चार्ट shows the stored rates and settings; Save writes the changes.</summary>
     <Test>
@@ -578,6 +597,28 @@ Public Class Jobs1Tests
             closer.Start()
         End Try
     End Sub
+
+    ''' <summary>Runs the action and gives the texts of the message boxes it shows, each closed once read.</summary>
+    Shared Function Messages(action As Action) As String
+        Dim closer As Timer = CType(GetType(Driver).GetField("closer", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer)
+        closer.Stop()
+        Dim shown As String = ""
+        Dim reader As New Timer With {.Interval = 50}
+        AddHandler reader.Tick, Sub()
+                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
+                                        shown &= CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)) & vbLf
+                                        f.Close()
+                                    Next
+                                End Sub
+        reader.Start()
+        Try
+            action()
+        Finally
+            reader.Dispose()
+            closer.Start()
+        End Try
+        Return shown
+    End Function
 
     ''' <summary>
     ''' J21: ENTRY › नमुना ७ पावती: New numbers the receipt; the village's holder picked, the reason

@@ -15,7 +15,8 @@ Public Class OnlineTests
     Shared gateway As SmsGateway
     Shared savedOnlineDir As String, savedSmsUrl As String
 
-    Const GPID As String = "102030", Gram As String = "सावरगाव", Taluka As String = "अकोला", District As String = "अकोला"
+    ' The GP id a new database has (the demo's): the online jobs run under it.
+    Const GPID As String = "101145", Gram As String = "सावरगाव", Taluka As String = "अकोला", District As String = "अकोला"
     ' The third village is kept for the Namuna 8 entry saved by a test.
     Shared ReadOnly Villages As String() = {"सावरगाव", "पिंपरी", "नांदगाव"}
     Const GPMobile As String = "9822012345", OtpText As String = "EGramsevakPro OTP: "
@@ -75,14 +76,17 @@ Public Class OnlineTests
         EGramsevakPro.DisconnectToOnlineDB()
         OnlineExec("insert into tblGPRegistrationDetails(Reg_GPID,Reg_SMSAcUserID,Reg_GPContactName,Reg_GPContactNumber) values ('" & GPID & "','SMSKEY-77','सुरेश ग्रामसेवक','" & GPMobile & "')")
 
-        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
-        probe.Start()
-        Dim port As Integer = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
-        probe.Stop()
-        Dim url As String = "http://127.0.0.1:" & port & "/sendsms"
+        Dim url As String = "http://127.0.0.1:" & FreePort() & "/sendsms"
         Environment.SetEnvironmentVariable("EGRAMSEVAK_SMS_URL", url)
         gateway = New SmsGateway(url)
     End Sub
+
+    Shared Function FreePort() As Integer
+        Dim probe As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        probe.Start()
+        FreePort = CType(probe.LocalEndpoint, Net.IPEndPoint).Port
+        probe.Stop()
+    End Function
 
     <OneTimeTearDown>
     Public Sub StopServers()
@@ -94,7 +98,7 @@ Public Class OnlineTests
     End Sub
 
     ''' <summary>
-    ''' A fresh database with the panchayat (its online registration ID, its mobile, OTP login on),
+    ''' A fresh database with the panchayat (the GP id it comes with, its mobile, OTP login on),
     ''' its location masters and three villages, three Namuna 8 entries with their owners' mobile
     ''' numbers and their Namuna 9 dues for the year, then the program from frmSplash: the OTP
     ''' reaches the gateway and is typed into the box that asks for it.
@@ -104,7 +108,7 @@ Public Class OnlineTests
         CloseMessageBoxes()
         If DefaultForm("MDI").Visible Then Return
         Dim dir As String = TestDatabase.Fresh()
-        TestDatabase.Exec(dir, "update tblGPSetting set GP_ID='" & GPID & "',GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2025-2026',GP_Mobile='" & GPMobile & "',GP_OTPLogin=1 where ID=1")
+        TestDatabase.Exec(dir, "update tblGPSetting set GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2025-2026',GP_Mobile='" & GPMobile & "',GP_OTPLogin=1 where ID=1")
         TestDatabase.Exec(dir, "insert into tblDistrictMaster(District_ID,District_Name) values (1,'" & District & "')")
         TestDatabase.Exec(dir, "insert into tblTalukaMaster(Taluka_ID,Taluka_Name,Taluka_District) values (1,'" & Taluka & "','" & District & "')")
         TestDatabase.Exec(dir, "insert into tblGram(Gram_ID,Gram_Name,Gram_Taluka,Gram_District) values (1,'" & Gram & "','" & Taluka & "','" & District & "')")
@@ -378,5 +382,68 @@ Public Class OnlineTests
         Assert.That(sent(1).Mobile, [Is].EqualTo(GPMobile))
         Assert.That(sent(1).Text, [Is].EqualTo("Entry no " & sr & " updated Old Tax " & FormatNumber(tax, 0) & " New Tax " & FormatNumber(tax, 0) & "Team(SoftTeam)"))
         Click(frm, "btnExitImg")
+    End Sub
+
+    ''' <summary>
+    ''' Utility › Online Update, EGRAMSEVAK_UPDATE_URL at a static HTTP server on this machine: the
+    ''' updater is saved beside the program and started (it leaves a mark when it runs), and the
+    ''' program asks to exit (Application.Exit, which closes the open forms one by one: this test
+    ''' cancels their closing, so that it lives on).
+    ''' </summary>
+    <Test>
+    Public Sub OnlineUpdateSavesAndStartsTheUpdaterAndExits()
+        ' The updater served: a program that writes the mark.
+        Dim mark As String = Path.Combine(onlineDir, "updater-ran")
+        Dim ab = AppDomain.CurrentDomain.DefineDynamicAssembly(New AssemblyName("EgramsevakUpdateUtility"), Emit.AssemblyBuilderAccess.Save, onlineDir)
+        Dim tb = ab.DefineDynamicModule("EgramsevakUpdateUtility", "EgramsevakUpdateUtility.exe").DefineType("Updater")
+        Dim main = tb.DefineMethod("Main", MethodAttributes.Public Or MethodAttributes.Static)
+        Dim il = main.GetILGenerator()
+        il.Emit(Emit.OpCodes.Ldstr, mark)
+        il.Emit(Emit.OpCodes.Ldstr, "ran")
+        il.Emit(Emit.OpCodes.Call, GetType(File).GetMethod("WriteAllText", {GetType(String), GetType(String)}))
+        il.Emit(Emit.OpCodes.Ret)
+        tb.CreateType()
+        ab.SetEntryPoint(main)
+        ab.Save("EgramsevakUpdateUtility.exe")
+        Dim updater As Byte() = File.ReadAllBytes(Path.Combine(onlineDir, "EgramsevakUpdateUtility.exe"))
+
+        Dim programDir As String = GetType(EGramsevakPro.MDI).Assembly.GetType("EGramsevakPro.My.MyProject").GetProperty("Application", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing).Info.DirectoryPath
+        Dim saved As String = Path.Combine(programDir, "EgramsevakUpdateUtility.exe")
+        File.Delete(saved)
+        Dim url As String = "http://127.0.0.1:" & FreePort() & "/"
+        Dim asked As String = "", exitAsked As Boolean = False
+        Dim keepRunning As FormClosingEventHandler = Sub(s, e)
+                                                         exitAsked = e.CloseReason = CloseReason.ApplicationExitCall
+                                                         e.Cancel = True
+                                                     End Sub
+        Dim mdi As Form = DefaultForm("MDI"), open As List(Of Form) = Application.OpenForms.Cast(Of Form).ToList
+        open.ForEach(Sub(f) AddHandler f.FormClosing, keepRunning)
+        Using server As New Net.HttpListener()
+            server.Prefixes.Add(url)
+            server.Start()
+            server.BeginGetContext(Sub(ar)
+                                       Dim ctx = server.EndGetContext(ar)
+                                       asked = ctx.Request.Url.AbsolutePath
+                                       ctx.Response.OutputStream.Write(updater, 0, updater.Length)
+                                       ctx.Response.Close()
+                                   End Sub, Nothing)
+            Environment.SetEnvironmentVariable("EGRAMSEVAK_UPDATE_URL", url & "updates/EgramsevakUpdateUtility.exe")
+            Try
+                Dim item As ToolStripItem = MenuItems(mdi.Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = "ToolUpdateApp")
+                GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
+                Assert.That(asked, [Is].EqualTo("/updates/EgramsevakUpdateUtility.exe"), "the updater is fetched from the set address")
+                Assert.That(File.ReadAllBytes(saved), [Is].EqualTo(updater), "and saved beside the program")
+                For i = 1 To 100
+                    If File.Exists(mark) Then Exit For
+                    Threading.Thread.Sleep(100)
+                Next
+                Assert.That(File.Exists(mark), "the saved updater is started")
+                Assert.That(exitAsked, "the program exits")
+            Finally
+                Environment.SetEnvironmentVariable("EGRAMSEVAK_UPDATE_URL", Nothing)
+                open.ForEach(Sub(f) RemoveHandler f.FormClosing, keepRunning)
+                File.Delete(saved)
+            End Try
+        End Using
     End Sub
 End Class

@@ -1,6 +1,10 @@
 Imports System.Reflection
 
-''' <summary>The start: frmSplash on a fresh database opens MDI, whose Load brings the database up to date.</summary>
+''' <summary>
+''' The start: frmSplash on a fresh database opens MDI, whose Load brings the database up to date;
+''' DB Tools › Add RounNumber Setting adds that setting again, and ENTRY › ऑनलाईन डाटा अपडेट opens
+''' when the panchayat has no village.
+''' </summary>
 <TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class StartTests
 
@@ -28,5 +32,27 @@ Public Class StartTests
         mdi.GetType.GetMethod("MDI_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mdi, {mdi, EventArgs.Empty})
         EGramsevakPro.ConnectToDatabase()
         Assert.AreEqual(1, EGramsevakPro.cnn.GetSchema("Columns", {Nothing, Nothing, "tblApplicationNew", "App_FixTax"}).Rows.Count)
+
+        TestDatabase.Exec(dir, "alter table tblConfig drop column Setting_RoundNumber")
+        Assert.That(EGramsevakPro.CheckColumnExist("Setting_RoundNumber", "tblConfig"), [Is].False)
+        MenuClick(mdi, "AddToolStripMenuItem")
+        Assert.AreEqual("True", EGramsevakPro.CheckFieldData("tblConfig", "Setting_RoundNumber", " where Setting_ID=1"))
+
+        TestDatabase.Exec(dir, "delete from tblVillageMaster")
+        MenuClick(mdi, "mnuOnlineDataUpdate")
+        Dim online As Form = DefaultForm("frmUpdateOnlineDB")
+        Assert.That(online.Visible AndAlso online.MdiParent Is mdi, "frmUpdateOnlineDB opens inside MDI")
+        Assert.AreEqual(0, CType(Find(online, "cmbVillage"), ComboBox).Items.Count)
+        online.Close()
+    End Sub
+
+    ''' <summary>Every item of the menu, submenus included.</summary>
+    Shared Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, MenuItems(CType(i, ToolStripMenuItem).DropDownItems), {})))
+    End Function
+
+    Shared Sub MenuClick(mdi As Form, name As String)
+        Dim item As ToolStripItem = MenuItems(mdi.Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = name)
+        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
     End Sub
 End Class
