@@ -239,13 +239,18 @@ Partial Public Class MDI
             Try
 
                 Dim filpath As String = My.Application.Info.DirectoryPath + "\EgramsevakUpdateUtility.exe"
+                ' The updater's address: the EGRAMSEVAK_UPDATE_URL environment variable, or the update host.
+                Dim url As String = Environment.GetEnvironmentVariable("EGRAMSEVAK_UPDATE_URL")
+                If url = "" Then url = "http://www.update-host.example/EgramsevakUpdateUtility.exe"
+                ' No progress dialog: Mono's Visual Basic runtime builds it without its controls and
+                ' throws NullReferenceException. The timeout is in milliseconds: 30 seconds.
                 My.Computer.Network.DownloadFile(
-                    "http://www.update-host.example/EgramsevakUpdateUtility.exe",
+                    url,
                     filpath,
                     "",
                     "",
-                    True,
-                    30,
+                    False,
+                    30000,
                     True,
                     FileIO.UICancelOption.ThrowException)
 
@@ -502,6 +507,10 @@ Partial Public Class MDI
         If cnn.State = ConnectionState.Open Then
             cnn.Close()
         End If
+    End Sub
+
+    Private Sub AddToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles AddToolStripMenuItem.Click
+        AddFieldAndSetting_RoundNumber()
     End Sub
 
     Private Sub ADDN7PAVTITBLToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ADDN7PAVTITBLToolStripMenuItem.Click
