@@ -144,7 +144,7 @@ Public Class Jobs1Tests
             TestDatabase.Exec("", "insert into tblApplicationNew(App_SrNo,App_Village,App_PropertyNo,App_Name) values (" & i & ",'" & Villages(1) & "','" & i & "','धारक " & i & "')")
         Next
         Namuna8Entry("रामराव पाटील", 0)
-        Dim shown As String = Messages(Sub() Namuna8Entry("सीता जाधव", 0, True))
+        Dim shown As String = AnswerYes(Sub() Namuna8Entry("सीता जाधव", 0, True))
         Assert.That(shown, Does.Contain("कृपया डेमो व्हर्जन मध्ये १० पेक्षां जास्त नोंदणी करणा येणार नाही"))
         Assert.That(Count("Select * from tblApplicationNew"), [Is].EqualTo(10), "the eleventh is not saved")
         Dim frm As Form = DefaultForm("FrmApplicationFormNew")
@@ -671,28 +671,6 @@ Public Class Jobs1Tests
             action()
         Finally
             yes.Dispose()
-            closer.Start()
-        End Try
-        Return shown
-    End Function
-
-    ''' <summary>Runs the action and gives the texts of the message boxes it shows, each closed once read.</summary>
-    Shared Function Messages(action As Action) As String
-        Dim closer As Timer = CType(GetType(Driver).GetField("closer", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing), Timer)
-        closer.Stop()
-        Dim shown As String = ""
-        Dim reader As New Timer With {.Interval = 50}
-        AddHandler reader.Tick, Sub()
-                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
-                                        shown &= CStr(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)) & vbLf
-                                        f.Close()
-                                    Next
-                                End Sub
-        reader.Start()
-        Try
-            action()
-        Finally
-            reader.Dispose()
             closer.Start()
         End Try
         Return shown

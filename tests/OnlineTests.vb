@@ -429,8 +429,7 @@ Public Class OnlineTests
                                    End Sub, Nothing)
             Environment.SetEnvironmentVariable("EGRAMSEVAK_UPDATE_URL", url & "updates/EgramsevakUpdateUtility.exe")
             Try
-                Dim item As ToolStripItem = MenuItems(mdi.Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = "ToolUpdateApp")
-                GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
+                StartTests.MenuClick(mdi, "ToolUpdateApp")
                 Assert.That(asked, [Is].EqualTo("/updates/EgramsevakUpdateUtility.exe"), "the updater is fetched from the set address")
                 Assert.That(File.ReadAllBytes(saved), [Is].EqualTo(updater), "and saved beside the program")
                 For i = 1 To 100

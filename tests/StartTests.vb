@@ -39,20 +39,13 @@ Public Class StartTests
         Assert.AreEqual("True", EGramsevakPro.CheckFieldData("tblConfig", "Setting_RoundNumber", " where Setting_ID=1"))
 
         TestDatabase.Exec(dir, "delete from tblVillageMaster")
-        MenuClick(mdi, "mnuOnlineDataUpdate")
-        Dim online As Form = DefaultForm("frmUpdateOnlineDB")
-        Assert.That(online.Visible AndAlso online.MdiParent Is mdi, "frmUpdateOnlineDB opens inside MDI")
+        Dim online As Form = Jobs1Tests.OpenFromMenu("mnuOnlineDataUpdate", "frmUpdateOnlineDB")
         Assert.AreEqual(0, CType(Find(online, "cmbVillage"), ComboBox).Items.Count)
         online.Close()
     End Sub
 
-    ''' <summary>Every item of the menu, submenus included.</summary>
-    Shared Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        Return items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, MenuItems(CType(i, ToolStripMenuItem).DropDownItems), {})))
-    End Function
-
     Shared Sub MenuClick(mdi As Form, name As String)
-        Dim item As ToolStripItem = MenuItems(mdi.Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = name)
+        Dim item As ToolStripItem = Jobs1Tests.MenuItems(mdi.Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = name)
         GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
     End Sub
 End Class
