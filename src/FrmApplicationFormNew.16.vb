@@ -382,22 +382,22 @@ Partial Public Class FrmApplicationFormNew
         tmpBandhkamPrakar = ""
     End Sub
 
-    Private Sub txtNAme_Enter(sender As Object, e As EventArgs)
+    Private Sub txtNAme_Enter(sender As Object, e As EventArgs) Handles txtNAme.Enter
         txtNAme.BackColor = System.Drawing.Color.LightYellow
         txtNAme.ForeColor = System.Drawing.Color.DarkBlue
     End Sub
 
-    Private Sub txtNAme_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtNAme_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtNAme.KeyPress
         If e.KeyChar = Chr(13) Then
             txtWifeName.Focus()
         End If
     End Sub
 
-    Private Sub txtNAme_Leave(sender As Object, e As EventArgs)
+    Private Sub txtNAme_Leave(sender As Object, e As EventArgs) Handles txtNAme.Leave
         txtNAme.BackColor = System.Drawing.Color.White
         txtNAme.ForeColor = System.Drawing.Color.Black
     End Sub
-    Private Sub txtNAme_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub txtNAme_SelectedIndexChanged(sender As Object, e As EventArgs) Handles txtNAme.SelectedIndexChanged
         If txtNAme.Text = "" Then Exit Sub
         Try
             ' The owner index may be out of range for the other two lists. The exception is

@@ -246,7 +246,7 @@ Partial Public Class FrmApplicationFormNew
     ''' <summary>
     ''' The total is recalculated after removal for the same reason.
     ''' </summary>
-    Private Sub btnRemoveItemsImg_Click(sender As Object, e As EventArgs)
+    Private Sub btnRemoveItemsImg_Click(sender As Object, e As EventArgs) Handles btnRemoveItemsImg.Click
         Call btnRemoveItem_Click(sender, e)
         Call btnCalcTotal_Click(sender, e)
     End Sub
@@ -321,7 +321,7 @@ Partial Public Class FrmApplicationFormNew
     ''' 1, where n is the row index, so the first row is "Doc 0". Clicking column 1 or 2 previews
     ''' that file; any other column hides the preview.
     ''' </summary>
-    Private Sub dg1_CellContentClick_1(sender As Object, e As DataGridViewCellEventArgs)
+    Private Sub dg1_CellContentClick_1(sender As Object, e As DataGridViewCellEventArgs) Handles dg1.CellContentClick
         Try
             Dim fstring As String = ""
 
@@ -358,7 +358,7 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub btnAddRow1_Click_1(sender As Object, e As EventArgs)
+    Private Sub btnAddRow1_Click_1(sender As Object, e As EventArgs) Handles btnAddRow1.Click
         Call btnAddRow_Click(sender, e)
     End Sub
 
@@ -440,12 +440,12 @@ Partial Public Class FrmApplicationFormNew
     ''' A field is shown in dark blue on light yellow while entered and reset to black on white on
     ''' Leave. The same pair of handlers repeats for each field below.
     ''' </summary>
-    Private Sub txtWifeName_Enter(sender As Object, e As EventArgs)
+    Private Sub txtWifeName_Enter(sender As Object, e As EventArgs) Handles txtWifeName.Enter
         txtWifeName.BackColor = Color.LightYellow
         txtWifeName.ForeColor = Color.DarkBlue
     End Sub
 
-    Private Sub txtWifeName_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtWifeName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtWifeName.KeyPress
         ' Chr(13) is Enter. Enter moves on in this order: txtWifeName, txtBhogwatdar,
         ' txtMobileNumber, txtRoadName, txtAdharNumber, txtCTsurveyNo, txtConstructionArea1.
         If e.KeyChar = (Chr(13)) Then
@@ -453,7 +453,7 @@ Partial Public Class FrmApplicationFormNew
         End If
     End Sub
 
-    Private Sub txtWifeName_Leave(sender As Object, e As EventArgs)
+    Private Sub txtWifeName_Leave(sender As Object, e As EventArgs) Handles txtWifeName.Leave
         txtWifeName.BackColor = Color.White
         txtWifeName.ForeColor = Color.Black
     End Sub
@@ -461,18 +461,18 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub txtBhogwatdar_Enter(sender As Object, e As EventArgs)
+    Private Sub txtBhogwatdar_Enter(sender As Object, e As EventArgs) Handles txtBhogwatdar.Enter
         txtBhogwatdar.BackColor = Color.LightYellow
         txtBhogwatdar.ForeColor = Color.DarkBlue
     End Sub
 
-    Private Sub txtBhogwatdar_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtBhogwatdar_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtBhogwatdar.KeyPress
         If e.KeyChar = (Chr(13)) Then
             txtMobileNumber.Focus()
         End If
     End Sub
 
-    Private Sub txtBhogwatdar_Leave(sender As Object, e As EventArgs)
+    Private Sub txtBhogwatdar_Leave(sender As Object, e As EventArgs) Handles txtBhogwatdar.Leave
         txtBhogwatdar.BackColor = Color.White
         txtBhogwatdar.ForeColor = Color.Black
     End Sub
@@ -481,18 +481,18 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub txtMobileNumber_Enter(sender As Object, e As EventArgs)
+    Private Sub txtMobileNumber_Enter(sender As Object, e As EventArgs) Handles txtMobileNumber.Enter
         txtMobileNumber.BackColor = Color.LightYellow
         txtMobileNumber.ForeColor = Color.DarkBlue
     End Sub
 
-    Private Sub txtMobileNumber_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtMobileNumber_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMobileNumber.KeyPress
         If e.KeyChar = (Chr(13)) Then
             txtRoadName.Focus()
         End If
     End Sub
 
-    Private Sub txtMobileNumber_Leave(sender As Object, e As EventArgs)
+    Private Sub txtMobileNumber_Leave(sender As Object, e As EventArgs) Handles txtMobileNumber.Leave
         txtMobileNumber.BackColor = Color.White
         txtMobileNumber.ForeColor = Color.Black
     End Sub
@@ -501,18 +501,18 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub txtRoadName_Enter(sender As Object, e As EventArgs)
+    Private Sub txtRoadName_Enter(sender As Object, e As EventArgs) Handles txtRoadName.Enter
         txtRoadName.BackColor = Color.LightYellow
         txtRoadName.ForeColor = Color.DarkBlue
     End Sub
 
-    Private Sub txtRoadName_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtRoadName_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtRoadName.KeyPress
         If e.KeyChar = (Chr(13)) Then
             txtAdharNumber.Focus()
         End If
     End Sub
 
-    Private Sub txtRoadName_Leave(sender As Object, e As EventArgs)
+    Private Sub txtRoadName_Leave(sender As Object, e As EventArgs) Handles txtRoadName.Leave
         txtRoadName.BackColor = Color.White
         txtRoadName.ForeColor = Color.Black
     End Sub
@@ -520,30 +520,30 @@ Partial Public Class FrmApplicationFormNew
     Private Sub txtRoadName_TextChanged(sender As Object, e As EventArgs)
 
     End Sub
-    Private Sub txtAdharNumber_Enter(sender As Object, e As EventArgs)
+    Private Sub txtAdharNumber_Enter(sender As Object, e As EventArgs) Handles txtAdharNumber.Enter
         txtAdharNumber.BackColor = Color.LightYellow
         txtAdharNumber.ForeColor = Color.DarkBlue
 
     End Sub
 
-    Private Sub txtAdharNumber_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtAdharNumber_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtAdharNumber.KeyPress
         If e.KeyChar = (Chr(13)) Then
             txtCTsurveyNo.Focus()
         End If
     End Sub
 
-    Private Sub txtAdharNumber_Leave(sender As Object, e As EventArgs)
+    Private Sub txtAdharNumber_Leave(sender As Object, e As EventArgs) Handles txtAdharNumber.Leave
         txtAdharNumber.BackColor = Color.White
         txtAdharNumber.ForeColor = Color.Black
 
     End Sub
-    Private Sub txtCTsurveyNo_Enter(sender As Object, e As EventArgs)
+    Private Sub txtCTsurveyNo_Enter(sender As Object, e As EventArgs) Handles txtCTsurveyNo.Enter
         txtCTsurveyNo.BackColor = Color.LightYellow
         txtCTsurveyNo.ForeColor = Color.DarkBlue
 
     End Sub
 
-    Private Sub txtCTsurveyNo_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtCTsurveyNo_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCTsurveyNo.KeyPress
         If e.KeyChar = (Chr(13)) Then
             txtConstructionArea1.Focus()
         End If
@@ -574,65 +574,65 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub txtChatrusima1_Enter(sender As Object, e As EventArgs)
+    Private Sub txtChatrusima1_Enter(sender As Object, e As EventArgs) Handles txtChatrusima1.Enter
         txtChatrusima1.BackColor = Color.LightYellow
         txtChatrusima1.ForeColor = Color.DarkBlue
 
     End Sub
 
-    Private Sub txtChatrusima1_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtChatrusima1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtChatrusima1.KeyPress
         If e.KeyChar = (Chr(13)) Then
             txtChatrusima2.Focus()
         End If
     End Sub
-    Private Sub txtChatrusima3_Enter(sender As Object, e As EventArgs)
+    Private Sub txtChatrusima3_Enter(sender As Object, e As EventArgs) Handles txtChatrusima3.Enter
         txtChatrusima3.BackColor = Color.LightYellow
         txtChatrusima3.ForeColor = Color.DarkBlue
 
     End Sub
 
-    Private Sub txtChatrusima3_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtChatrusima3_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtChatrusima3.KeyPress
         If e.KeyChar = (Chr(13)) Then
             txtChatrusima4.Focus()
         End If
     End Sub
 
-    Private Sub txtChatrusima2_Enter(sender As Object, e As EventArgs)
+    Private Sub txtChatrusima2_Enter(sender As Object, e As EventArgs) Handles txtChatrusima2.Enter
         txtChatrusima2.BackColor = Color.LightYellow
         txtChatrusima2.ForeColor = Color.DarkBlue
 
     End Sub
 
-    Private Sub txtChatrusima2_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtChatrusima2_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtChatrusima2.KeyPress
         If e.KeyChar = (Chr(13)) Then
             txtChatrusima3.Focus()
         End If
     End Sub
-    Private Sub txtChatrusima4_Enter(sender As Object, e As EventArgs)
+    Private Sub txtChatrusima4_Enter(sender As Object, e As EventArgs) Handles txtChatrusima4.Enter
         txtChatrusima4.BackColor = Color.LightYellow
         txtChatrusima4.ForeColor = Color.DarkBlue
 
     End Sub
 
-    Private Sub txtChatrusima4_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtChatrusima4_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtChatrusima4.KeyPress
         If e.KeyChar = (Chr(13)) Then
             cmbMalmattaKhaliJaga.Focus()
         End If
     End Sub
 
 
-    Private Sub txtConstructionTypeSide1_Enter(sender As Object, e As EventArgs)
+    Private Sub txtConstructionTypeSide1_Enter(sender As Object, e As EventArgs) Handles txtConstructionTypeSide1.Enter
         txtConstructionTypeSide1.BackColor = Color.LightYellow
         txtConstructionTypeSide1.ForeColor = Color.DarkBlue
 
     End Sub
 
-    Private Sub txtConstructionTypeSide1_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub txtConstructionTypeSide1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtConstructionTypeSide1.KeyPress
         If e.KeyChar = (Chr(13)) Then
             txtConstructionTypeSide2.Focus()
         End If
     End Sub
-    Private Sub cmbMajla_Enter(sender As Object, e As EventArgs)
+    Private Sub cmbMajla_Enter(sender As Object, e As EventArgs) Handles cmbMajla.Enter
         cmbMajla.BackColor = Color.LightYellow
         cmbMajla.ForeColor = Color.DarkBlue
 
@@ -642,7 +642,7 @@ Partial Public Class FrmApplicationFormNew
     ''' Enter moves from cmbMajla to cmbBharank. The water, latrine and gharkul combos below chain
     ''' on to txtShera.
     ''' </summary>
-    Private Sub cmbMajla_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub cmbMajla_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbMajla.KeyPress
         If e.KeyChar = (Chr(13)) Then
             cmbBharank.Focus()
         End If
@@ -652,43 +652,43 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub cmbWaterConnection_Enter(sender As Object, e As EventArgs)
+    Private Sub cmbWaterConnection_Enter(sender As Object, e As EventArgs) Handles cmbWaterConnection.Enter
         cmbWaterConnection.BackColor = Color.LightYellow
         cmbWaterConnection.ForeColor = Color.DarkBlue
 
     End Sub
 
-    Private Sub cmbWaterConnection_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub cmbWaterConnection_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbWaterConnection.KeyPress
         If e.KeyChar = (Chr(13)) Then
             cmbLatrin.Focus()
         End If
     End Sub
 
-    Private Sub cmbLatrin_Enter(sender As Object, e As EventArgs)
+    Private Sub cmbLatrin_Enter(sender As Object, e As EventArgs) Handles cmbLatrin.Enter
         cmbLatrin.BackColor = Color.LightYellow
         cmbLatrin.ForeColor = Color.DarkBlue
 
     End Sub
 
-    Private Sub cmbLatrin_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub cmbLatrin_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbLatrin.KeyPress
         If e.KeyChar = (Chr(13)) Then
             cmbGharkul.Focus()
         End If
     End Sub
 
-    Private Sub cmbGharkul_Enter(sender As Object, e As EventArgs)
+    Private Sub cmbGharkul_Enter(sender As Object, e As EventArgs) Handles cmbGharkul.Enter
         cmbGharkul.BackColor = Color.LightYellow
         cmbGharkul.ForeColor = Color.DarkBlue
 
     End Sub
 
-    Private Sub cmbGharkul_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub cmbGharkul_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbGharkul.KeyPress
         If e.KeyChar = (Chr(13)) Then
             txtShera.Focus()
         End If
     End Sub
 
-    Private Sub cmbBharank_Leave(sender As Object, e As EventArgs)
+    Private Sub cmbBharank_Leave(sender As Object, e As EventArgs) Handles cmbBharank.Leave
         cmbBharank.BackColor = Color.White
         cmbBharank.ForeColor = Color.Black
 
@@ -698,55 +698,55 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub txtCTsurveyNo_Leave(sender As Object, e As EventArgs)
+    Private Sub txtCTsurveyNo_Leave(sender As Object, e As EventArgs) Handles txtCTsurveyNo.Leave
         txtCTsurveyNo.BackColor = Color.White
         txtCTsurveyNo.ForeColor = Color.Black
     End Sub
-    Private Sub txtChatrusima1_Leave(sender As Object, e As EventArgs)
+    Private Sub txtChatrusima1_Leave(sender As Object, e As EventArgs) Handles txtChatrusima1.Leave
         txtChatrusima1.BackColor = Color.White
         txtChatrusima1.ForeColor = Color.Black
     End Sub
-    Private Sub txtChatrusima2_Leave(sender As Object, e As EventArgs)
+    Private Sub txtChatrusima2_Leave(sender As Object, e As EventArgs) Handles txtChatrusima2.Leave
         txtChatrusima2.BackColor = Color.White
         txtChatrusima2.ForeColor = Color.Black
     End Sub
-    Private Sub txtChatrusima3_Leave(sender As Object, e As EventArgs)
+    Private Sub txtChatrusima3_Leave(sender As Object, e As EventArgs) Handles txtChatrusima3.Leave
         txtChatrusima3.BackColor = Color.White
         txtChatrusima3.ForeColor = Color.Black
     End Sub
-    Private Sub txtChatrusima4_Leave(sender As Object, e As EventArgs)
+    Private Sub txtChatrusima4_Leave(sender As Object, e As EventArgs) Handles txtChatrusima4.Leave
         txtChatrusima4.BackColor = Color.White
         txtChatrusima4.ForeColor = Color.Black
     End Sub
-    Private Sub txtConstructionTypeSide1_Leave(sender As Object, e As EventArgs)
+    Private Sub txtConstructionTypeSide1_Leave(sender As Object, e As EventArgs) Handles txtConstructionTypeSide1.Leave
         txtConstructionTypeSide1.BackColor = Color.White
         txtConstructionTypeSide1.ForeColor = Color.Black
     End Sub
     ''' <summary>
     ''' Unlike the other fields, the text stays dark blue after leaving.
     ''' </summary>
-    Private Sub cmbMajla_Leave(sender As Object, e As EventArgs)
+    Private Sub cmbMajla_Leave(sender As Object, e As EventArgs) Handles cmbMajla.Leave
         cmbMajla.BackColor = Color.White
         cmbMajla.ForeColor = Color.DarkBlue
     End Sub
-    Private Sub cmbWaterConnection_Leave(sender As Object, e As EventArgs)
+    Private Sub cmbWaterConnection_Leave(sender As Object, e As EventArgs) Handles cmbWaterConnection.Leave
         cmbWaterConnection.BackColor = Color.White
         cmbWaterConnection.ForeColor = Color.Black
     End Sub
-    Private Sub cmbLatrin_Leave(sender As Object, e As EventArgs)
+    Private Sub cmbLatrin_Leave(sender As Object, e As EventArgs) Handles cmbLatrin.Leave
         cmbLatrin.BackColor = Color.White
         cmbLatrin.ForeColor = Color.Black
     End Sub
-    Private Sub cmbGharkul_Leave(sender As Object, e As EventArgs)
+    Private Sub cmbGharkul_Leave(sender As Object, e As EventArgs) Handles cmbGharkul.Leave
         cmbGharkul.BackColor = Color.White
         cmbGharkul.ForeColor = Color.Black
     End Sub
-    Private Sub txtShera_Enter(sender As Object, e As EventArgs)
+    Private Sub txtShera_Enter(sender As Object, e As EventArgs) Handles txtShera.Enter
         txtShera.BackColor = Color.LightYellow
         txtShera.ForeColor = Color.DarkBlue
     End Sub
 
-    Private Sub txtShera_Leave(sender As Object, e As EventArgs)
+    Private Sub txtShera_Leave(sender As Object, e As EventArgs) Handles txtShera.Leave
         txtShera.BackColor = Color.White
         txtShera.ForeColor = Color.Black
     End Sub

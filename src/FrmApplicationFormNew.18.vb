@@ -7,23 +7,23 @@ Imports ClosedXML.Excel
 Partial Public Class FrmApplicationFormNew
     Inherits System.Windows.Forms.Form
 
-    Private Sub cmbMalmattaKhaliJaga_Enter(sender As Object, e As EventArgs)
+    Private Sub cmbMalmattaKhaliJaga_Enter(sender As Object, e As EventArgs) Handles cmbMalmattaKhaliJaga.Enter
         cmbMalmattaKhaliJaga.BackColor = Color.LightYellow
         cmbMalmattaKhaliJaga.ForeColor = Color.DarkBlue
     End Sub
 
-    Private Sub cmbMalmattaKhaliJaga_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub cmbMalmattaKhaliJaga_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbMalmattaKhaliJaga.KeyPress
         If e.KeyChar = Microsoft.VisualBasic.ChrW(Keys.Enter) Then
             cmbConstructionType.Focus()
         End If
     End Sub
 
-    Private Sub cmbMalmattaKhaliJaga_Leave(sender As Object, e As EventArgs)
+    Private Sub cmbMalmattaKhaliJaga_Leave(sender As Object, e As EventArgs) Handles cmbMalmattaKhaliJaga.Leave
         cmbMalmattaKhaliJaga.BackColor = Color.White
         cmbMalmattaKhaliJaga.ForeColor = Color.Black
     End Sub
 
-    Private Sub cmbMalmattaKhaliJaga_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub cmbMalmattaKhaliJaga_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbMalmattaKhaliJaga.SelectedIndexChanged
         If cmbMalmattaKhaliJaga.Items.Count < 0 Then Exit Sub
         ' Quotes are doubled so a description containing an apostrophe stays inside the SQL string
         ' literal.
@@ -44,7 +44,7 @@ Partial Public Class FrmApplicationFormNew
         pnlPrintSetting.Show()
     End Sub
 
-    Private Sub pnlPrintSetting_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub pnlPrintSetting_MouseDown(sender As Object, e As MouseEventArgs) Handles pnlPrintSetting.MouseDown
         allowCoolMove = True
         ' The grab point inside the panel is kept, so while dragging the same spot stays under the
         ' cursor.
@@ -52,7 +52,7 @@ Partial Public Class FrmApplicationFormNew
         Me.Cursor = Cursors.SizeAll
     End Sub
 
-    Private Sub pnlPrintSetting_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub pnlPrintSetting_MouseMove(sender As Object, e As MouseEventArgs) Handles pnlPrintSetting.MouseMove
         If allowCoolMove Then
             ' Mouse coordinates are relative to the panel, so adding the change from the grab
             ' point moves the panel with the cursor.
@@ -60,12 +60,12 @@ Partial Public Class FrmApplicationFormNew
         End If
     End Sub
 
-    Private Sub pnlPrintSetting_MouseUp(sender As Object, e As MouseEventArgs)
+    Private Sub pnlPrintSetting_MouseUp(sender As Object, e As MouseEventArgs) Handles pnlPrintSetting.MouseUp
         allowCoolMove = False
         Me.Cursor = Cursors.Default
     End Sub
 
-    Private Sub btnPnlPrintHide_Click(sender As Object, e As EventArgs)
+    Private Sub btnPnlPrintHide_Click(sender As Object, e As EventArgs) Handles btnPnlPrintHide.Click
         pnlPrintSetting.Hide()
     End Sub
 
@@ -556,7 +556,7 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub btnBrowseImage_Click(sender As Object, e As EventArgs)
+    Private Sub btnBrowseImage_Click(sender As Object, e As EventArgs) Handles btnBrowseImage.Click
         Dim CoolFilesfile As New OpenFileDialog
         Dim Choice As String
         'Open Dialog Box
@@ -589,7 +589,7 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub btnBrowseCadImage_Click(sender As Object, e As EventArgs)
+    Private Sub btnBrowseCadImage_Click(sender As Object, e As EventArgs) Handles btnBrowseCadImage.Click
         Dim CoolFilesfile As New OpenFileDialog
         Dim Choice As String
         'Open Dialog Box
@@ -662,7 +662,7 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub CbFixTax_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CbFixTax_CheckedChanged(sender As Object, e As EventArgs) Handles CbFixTax.CheckedChanged
         ' CheckState converts to True for both Checked and Indeterminate, and False only for
         ' Unchecked.
         txtFixTax.Enabled = CbFixTax.CheckState

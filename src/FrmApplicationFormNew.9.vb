@@ -472,7 +472,7 @@ Partial Public Class FrmApplicationFormNew
 
     End Sub
 
-    Private Sub cmbBharank_Enter(sender As Object, e As EventArgs)
+    Private Sub cmbBharank_Enter(sender As Object, e As EventArgs) Handles cmbBharank.Enter
         cmbBharank.BackColor = Color.LightYellow
         cmbBharank.ForeColor = Color.DarkBlue
     End Sub
@@ -480,7 +480,7 @@ Partial Public Class FrmApplicationFormNew
     ''' <summary>
     ''' Enter runs btnAddItemsImg_Click so the entry can be added from the keyboard.
     ''' </summary>
-    Private Sub cmbBharank_KeyPress(sender As Object, e As KeyPressEventArgs)
+    Private Sub cmbBharank_KeyPress(sender As Object, e As KeyPressEventArgs) Handles cmbBharank.KeyPress
         If e.KeyChar = ChrW(Keys.Enter) Then
             btnAddItemsImg_Click(sender, e)
         End If

@@ -97,10 +97,25 @@ Public Class EventsTests
         Assert.That(Find(frm, "txtNAme").Text, [Is].EqualTo("रामराव पाटील"), "picking the entry loads it")
         Assert.That(CType(Find(frm, "lstConstructionType1"), ListBox).Items.Count, [Is].EqualTo(1))
 
-        ' Update
+        ' Update, with a fixed tax (its amount opens only while the box is ticked) and a document
+        ' row added on the Preview tab, which Update stores.
         Find(frm, "txtWifeName").Text = "सीता"
+        Dim fixTax = CType(Find(frm, "CbFixTax"), CheckBox)
+        fixTax.Checked = True
+        fixTax.Checked = False
+        Assert.That(Find(frm, "txtFixTax").Enabled, [Is].False)
+        fixTax.Checked = True
+        Assert.That(Find(frm, "txtFixTax").Enabled)
+        Find(frm, "txtFixTax").Text = "500"
+        Click(frm, "btnAddRow1")
+        CType(Find(frm, "dg1"), DataGridView).Rows(0).Cells(2).Value = "naksha.jpg"
         Click(frm, "btnUpdateImg")
         Assert.That(Value("tblApplicationNew", "App_WifeName", " where id=" & id), [Is].EqualTo("सीता"), "Update writes the change")
+        Assert.That(Val(Value("tblApplicationNew", "App_FixTaxAmt", " where id=" & id)), [Is].EqualTo(500))
+        Assert.That(Value("tblImages", "Img_Path", " where Img_OwnerName='रामराव पाटील'"), [Is].EqualTo("naksha.jpg"), "the document is stored")
+        Click(frm, "btnShowPrintPanel")
+        Click(frm, "btnPnlPrintHide")
+        Assert.That(Find(frm, "pnlPrintSetting").Visible, [Is].False, "the print panel closes")
 
         ' Delete
         cmbList.SelectedIndex = 0
