@@ -12,29 +12,9 @@ Imports Mono.Data.Sqlite
 <TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class Jobs2Tests
     Shared dir As String
-    Shared culture As Globalization.CultureInfo
 
     Const Gram As String = "सावरगाव", Taluka As String = "अकोला", District As String = "अकोला"
     Shared ReadOnly Villages As String() = {"सावरगाव", "पिंपरी"}
-
-    ''' <summary>Every item of the menu, submenus included.</summary>
-    Shared Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        Return items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, MenuItems(CType(i, ToolStripMenuItem).DropDownItems), {})))
-    End Function
-
-    ''' <summary>A click on an MDI menu item (hidden ones too: their handler is what a click runs).</summary>
-    Shared Sub Menu(item As String)
-        Dim mdi As Form = DefaultForm("MDI")
-        Dim mi As ToolStripItem = MenuItems(mdi.Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = item)
-        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mi, {EventArgs.Empty})
-    End Sub
-
-    Shared Function OpenFromMenu(item As String, form As String) As Form
-        Menu(item)
-        Dim frm As Form = DefaultForm(form)
-        Assert.That(frm.Visible AndAlso frm.MdiParent Is DefaultForm("MDI"), form & " opens inside MDI")
-        Return frm
-    End Function
 
     ''' <summary>MDI › CERTIFICATES, then a click on the certificate's label in the side menu.</summary>
     Shared Function OpenCertificate(label As String, form As String) As Form
@@ -97,9 +77,6 @@ Public Class Jobs2Tests
     ''' </summary>
     <SetUp>
     Public Sub StartWithFreshDatabase()
-        ' The program is used where dates read day first (its death certificate converts them so).
-        culture = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-IN")
         dir = TestDatabase.Fresh()
         Exec("update tblGPSetting set GP_Gram='" & Gram & "',GP_Taluka='" & Taluka & "',GP_District='" & District & "',GP_Sun1='2024-2025',GP_Sun2='2025-2026' where ID=1")
         Exec("insert into tblDistrictMaster(District_ID,District_Name) values (1,'" & District & "')")
@@ -141,7 +118,6 @@ Public Class Jobs2Tests
         Next
         DefaultForm("MDI").Controls.Find("pnlSearch", True)(0).Visible = False
         EGramsevakPro.DisconnectDatabase()
-        Threading.Thread.CurrentThread.CurrentCulture = culture
     End Sub
 
     ' J27
@@ -283,14 +259,15 @@ Public Class Jobs2Tests
         Assert.That(panel.Visible, [Is].False, "and hides it again")
     End Sub
 
-    ''' <summary>New, type every field, Save: the certificate is saved and its fee registered.</summary>
-    Shared Sub NewAndSave(frm As Form, table As String)
+    ''' <summary>New, type every field (and what fill sets), Save: the certificate is saved and its fee registered.</summary>
+    Shared Sub NewAndSave(frm As Form, table As String, Optional fill As Action = Nothing)
         Dim before As Integer = CInt(Scalar("select count(*) from " & table))
         Dim fees As Integer = CInt(Scalar("select count(*) from tblDakhlaRegister"))
         Click(frm, "btnNEw")
         For Each tb In Find(frm, "Panel1").Controls.OfType(Of TextBox).Where(Function(t) t.Name <> "txtID")
             tb.Text = frm.Name & " " & tb.Name
         Next
+        If fill IsNot Nothing Then fill()
         Click(frm, "btnSave")
         Assert.That(Scalar("select count(*) from " & table), [Is].EqualTo(CStr(before + 1)), frm.Name & " saves a row")
         Assert.That(Scalar("select count(*) from tblDakhlaRegister"), [Is].EqualTo(CStr(fees + 1)), frm.Name & " logs its fee in the register")
@@ -310,15 +287,17 @@ Public Class Jobs2Tests
         Assert.That(tables("tblJanmDakhla"), [Is].EqualTo(1))
     End Sub
 
-    ' J39
+    ' J39: in the culture tests/run.sh and the README's start give (en-IN), the death date is kept as given.
     <Test>
     Public Sub DeathCertificateIsSavedAndPrinted()
         Dim frm As Form = OpenCertificate("Label4", "frmMrutyuchaDakhla")
-        NewAndSave(frm, "tblMrutyuDakhla")
+        NewAndSave(frm, "tblMrutyuDakhla", Sub() CType(Find(frm, "dtBirthDate"), DateTimePicker).Value = New Date(2024, 3, 25))
         Dim texts As Dictionary(Of String, String) = Nothing, title As String = Nothing
         Dim tables = Viewer(frm, "btnPrint", "Mrutyu", texts, title)
         Assert.That(title, [Is].EqualTo("rptMrutyuDakhla"))
         Assert.That(tables("tblMrutyuDakhla"), [Is].EqualTo(1))
+        Dim grid = Find(DefaultForm("frmReport"), "CrystalReportViewer1").Controls.OfType(Of TabControl).First.TabPages(0).Controls.OfType(Of DataGridView).First
+        Assert.That(CDate(grid.Rows(0).Cells("MrutyuDOd1").Value), [Is].EqualTo(New Date(2024, 3, 25)))
     End Sub
 
     ' J41 (its label is hidden in the side menu; a click runs its handler)

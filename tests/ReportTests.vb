@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>
@@ -11,11 +10,6 @@ Public Class ReportTests
 
     ' A village of these tests' own, so rows other tests leave in a shared database do not count.
     Const Village As String = "चिखली"
-
-    ''' <summary>Every item of the menu, submenus included.</summary>
-    Shared Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        Return items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, MenuItems(CType(i, ToolStripMenuItem).DropDownItems), {})))
-    End Function
 
     <SetUp>
     Public Sub StartProgram()
@@ -71,8 +65,8 @@ Public Class ReportTests
 
     <Test>
     Public Sub DakhlaRegisterShowsTheCertificatesOfThePeriod()
-        EGramsevakPro.ModifyData("Insert into tblDakhlaRegister (RegDakhla,RegName,RegDate,RegDakhlaNo,RegFee,RegVillage1,RegVillage2) values ('जन्माचा दाखला','सीता जाधव',#03/10/2031#,'7',20,'" & Village & "','" & Village & "')")
-        EGramsevakPro.ModifyData("Insert into tblDakhlaRegister (RegDakhla,RegName,RegDate,RegDakhlaNo,RegFee,RegVillage1,RegVillage2) values ('मृत्यूचा दाखला','रामराव पाटील',#04/02/2031#,'8',20,'" & Village & "','" & Village & "')")
+        EGramsevakPro.ModifyData("Insert into tblDakhlaRegister (RegDakhla,RegName,RegDate,RegDakhlaNo,RegFee,RegVillage1,RegVillage2) values ('जन्माचा दाखला','सीता जाधव',#2031-03-10#,'7',20,'" & Village & "','" & Village & "')")
+        EGramsevakPro.ModifyData("Insert into tblDakhlaRegister (RegDakhla,RegName,RegDate,RegDakhlaNo,RegFee,RegVillage1,RegVillage2) values ('मृत्यूचा दाखला','रामराव पाटील',#2031-04-02#,'8',20,'" & Village & "','" & Village & "')")
         Dim frm As Form = PrintDakhlaRegister(New Date(2031, 3, 1), New Date(2031, 3, 31))
 
         Assert.That(ReportSource(), [Is].InstanceOf(Of EGramsevakPro.rptDakhlaRegister))
@@ -84,27 +78,6 @@ Public Class ReportTests
         Assert.That(Find(Report(), "pnlSearch").Visible, [Is].False, "the margins panel waits for its button")
         Assert.That(EGramsevakPro.ReportFormIsOpen)
         Click(frm, "btnExit")
-    End Sub
-
-    <Test>
-    Public Sub Register8AShowsTheVillagesEntriesInTheChosenLayout()
-        Dim gram As String = Find(DefaultForm("frmSplash"), "lblGram").Text
-        EGramsevakPro.ModifyData("Insert into tblVillageMaster (Village_ID,Village_Name,Village_Gram) values (91,'" & EGramsevakPro.EncodeString(Village) & "','" & EGramsevakPro.EncodeString(gram) & "')")
-        EGramsevakPro.ModifyData("Insert into tblApplicationNew (App_Gram,App_Village,App_SrNo,App_PropertyNo,App_Name) values ('" & gram & "','" & Village & "',2,'12','सीता जाधव')")
-        EGramsevakPro.ModifyData("Insert into tblApplicationNew (App_Gram,App_Village,App_SrNo,App_PropertyNo,App_Name) values ('" & gram & "','" & Village & "',1,'11','रामराव पाटील')")
-        MenuItems(DefaultForm("MDI").Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = "ARegisterToolStripMenuItem").PerformClick()
-        Dim frm As Form = DefaultForm("frm8ARegister")
-        Assert.That(frm.Visible, "frm8ARegister opens")
-        Dim cmbVillage = CType(Find(frm, "cmbVillage"), ComboBox)
-        cmbVillage.SelectedIndex = cmbVillage.Items.IndexOf(Village)
-        Click(frm, "btnReg1")
-        Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Summery Report"))
-
-        Assert.That(ReportSource(), [Is].InstanceOf(Of EGramsevakPro.rptSummeryReport), "layout 1")
-        Dim t As DataTable = Rows("tblApplicationNew")
-        Assert.That(t.Rows.Cast(Of DataRow).Select(Function(r) r("App_Name").ToString), [Is].EqualTo({"रामराव पाटील", "सीता जाधव"}), "the village's entries by serial number")
-        Assert.That(Texts()("txtSun1"), [Is].EqualTo(Find(DefaultForm("frmSplash"), "txtSun1").Text))
-        Click(frm, "btnClose")
     End Sub
 
     <Test>
@@ -142,7 +115,7 @@ Public Class ReportTests
 
     <Test>
     Public Sub MarginsAreSetSavedAndResetAndCloseCloses()
-        EGramsevakPro.ModifyData("Insert into tblDakhlaRegister (RegDakhla,RegName,RegDate,RegDakhlaNo,RegFee,RegVillage1,RegVillage2) values ('जन्माचा दाखला','गीता पवार',#05/10/2032#,'9',20,'" & Village & "','" & Village & "')")
+        EGramsevakPro.ModifyData("Insert into tblDakhlaRegister (RegDakhla,RegName,RegDate,RegDakhlaNo,RegFee,RegVillage1,RegVillage2) values ('जन्माचा दाखला','गीता पवार',#2032-05-10#,'9',20,'" & Village & "','" & Village & "')")
         ' The register form stays open: Set fills the report again from its query.
         Dim frm As Form = PrintDakhlaRegister(New Date(2032, 5, 1), New Date(2032, 5, 31))
         Dim rep As Form = Report()

@@ -2,7 +2,8 @@
 # Builds the program and its tests, runs them under Xvfb with NUnit's console runner, prints "N passed, N failed".
 set -uo pipefail
 cd "$(dirname "$0")/.."
-export MONO_IOMAP=all
+# The program is made for the Indian culture (day-first dates); Mono takes it from LANG.
+export MONO_IOMAP=all LANG=en_IN.UTF-8
 dotnet build tests/EGramsevakPro.Tests.vbproj -nologo -v q || { echo "0 passed, 1 failed"; exit 1; }
 runner=$(ls ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
 out=$(mktemp)
