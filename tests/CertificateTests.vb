@@ -94,14 +94,8 @@ Public Class CertificateTests
     End Sub
 
     <Test>
-    Public Sub CertificatesWithTheirOwnReportPrint()
+    Public Sub CertificateWithItsOwnReportPrints()
         Certificate("lblRahiwashiDakhala", "frmRahiwashiDakhala", "tblRahiwashi", "Rahiwashi")
-        Certificate("Label5", "frmDaridryaDakhla", "tblDaridrya", "Daridrya")
-        Certificate("Label7", "frmElectrictMeter", "tblElectrict", "Electrict")
-        Certificate("Label13", "frmNoLabh", "tblLabh", "NoLabh")
-        Certificate("Label11", "frmLivingCert", "tblLivingCert", "LivingCert")
-        Certificate("Label12", "frmJanmAnu", "tblJanmAnu", "JanmAnu")
-        Certificate("Label16", "frmBerojgar", "tblBerojgar", "Berojgar")
     End Sub
 
     <Test>

@@ -43,4 +43,24 @@ Public Module Driver
         CType(Find(splash, "btnStart"), Button).PerformClick()
         Return DefaultForm("MDI")
     End Function
+
+    ''' <summary>Every item of the menu, submenus included.</summary>
+    Public Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
+        Return items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, MenuItems(CType(i, ToolStripMenuItem).DropDownItems), {})))
+    End Function
+
+    ''' <summary>A click on an MDI menu item (hidden ones too: their handler is what a click runs).</summary>
+    Public Sub Menu(item As String)
+        Dim mdi As Form = DefaultForm("MDI")
+        Dim mi As ToolStripItem = mdi.Controls.OfType(Of ToolStrip).SelectMany(Function(s) MenuItems(s.Items)).First(Function(i) i.Name = item)
+        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mi, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>The MDI menu item's click; the form must open inside MDI.</summary>
+    Public Function OpenFromMenu(item As String, form As String) As Form
+        Menu(item)
+        Dim frm As Form = DefaultForm(form)
+        Assert.That(frm.Visible AndAlso frm.MdiParent Is DefaultForm("MDI"), form & " opens inside MDI")
+        Return frm
+    End Function
 End Module

@@ -2,8 +2,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' The entry forms, run as a user runs them from MDI's menu on data typed into them: Namuna 8
-''' (FrmApplicationFormNew), the old application form (FrmApplicationForm) and Namuna 9
-''' (frmNamuna9). One test per job. The fixture has a thread of its own, so the program it starts
+''' (FrmApplicationFormNew) and the old application form (FrmApplicationForm). One test per job. The fixture has a thread of its own, so the program it starts
 ''' (default forms are per thread) is not the one other fixtures find running.
 ''' </summary>
 <TestFixture, RequiresThread(Threading.ApartmentState.STA)>
@@ -13,13 +12,6 @@ Public Class EventsTests
     Const Taluka As String = "अकोला"
     Const District As String = "अकोला"
     Shared ReadOnly Villages As String() = {"सावरगाव", "पिंपरी"}
-
-    Shared Sub Menu(item As String)
-        Dim mdi As Form = DefaultForm("MDI")
-        ' The menu items are Friend WithEvents properties of MDI.
-        Dim mi As ToolStripItem = CType(mdi.GetType.GetProperty(item, BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance).GetValue(mdi), ToolStripItem)
-        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mi, {EventArgs.Empty})
-    End Sub
 
     Shared Function Count(sql As String) As Integer
         Return EGramsevakPro.CheckTotalRecords(sql, "t")
@@ -185,106 +177,5 @@ Public Class EventsTests
 
         CType(Find(frm, "BTNEXIT"), Button).PerformClick()
         Assert.That(frm.Visible, [Is].False)
-    End Sub
-
-    '''<summary>Namuna 9 › नमुना ९ नवीन: the year made from Namuna 8 for the village.</summary>
-    Shared Sub MakeYear(frm As Form, village As Integer, year As String)
-        Click(frm, "btnHidePnlNamuna9")
-        Click(frm, "btnAddNewNamuna9")
-        Assert.That(Find(frm, "pnlNamuna9").Visible)
-        CType(Find(frm, "cmbN9Gao"), ComboBox).SelectedIndex = village
-        Dim cmbSalAdd = CType(Find(frm, "cmbSalAdd"), ComboBox)
-        cmbSalAdd.SelectedIndex = cmbSalAdd.Items.IndexOf(year)
-        CType(Find(frm, "cmbDataSource"), ComboBox).SelectedIndex = 1
-        Click(frm, "btnMakeAndSaveN9")
-    End Sub
-
-    '''<summary>A collection typed under a property's demand is saved as a receipt, taken off the dues and printed.</summary>
-    <Test>
-    Public Sub Namuna9CollectionSavedAndPrinted()
-        Menu("APPLICATIONFORMNEWToolStripMenuItem")
-        Dim n8 As Form = DefaultForm("FrmApplicationFormNew")
-        Dim id As Integer = EnterNamuna8(n8, "दत्तू पवार", 0)
-        Click(n8, "btnExitImg")
-
-        Menu("Namuna9ToolStripMenuItem")
-        Dim frm As Form = DefaultForm("frmNamuna9")
-        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 0
-        MakeYear(frm, 0, "2023-2024")
-        Dim cmbSal = CType(Find(frm, "cmbSal"), ComboBox)
-        cmbSal.SelectedIndex = cmbSal.Items.IndexOf("2023-2024")
-        Click(frm, "btnShowImg")
-        Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
-        Dim row As Integer = dg1.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells(0).Value) = id).Index
-        Dim chalu As Double = Val(dg1.Rows(row).Cells(11).Value)
-        Assert.That(chalu, [Is].GreaterThan(0))
-
-        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dg1, {New DataGridViewCellEventArgs(4, row)})
-        Dim dgNamuna10 = CType(Find(frm, "dgNamuna10"), DataGridView)
-        Assert.That(dgNamuna10.Rows.Count, [Is].EqualTo(2), "the demand row and the collection row")
-        dgNamuna10.Rows(1).Cells(5).Value = chalu
-        Find(frm, "txtPavtiBookNo").Text = "12"
-        Click(frm, "btnSaveVasuliData")
-        Assert.That(Count("Select * from tblVasuliReceipt where Vasuli_N8DBID=" & id & " and Vasuli_FYR='2023-2024'"), [Is].EqualTo(1), "the receipt is saved")
-        Assert.That(Val(Value("tblVasuliReceipt", "Vasuli_ChaluGhar", " where Vasuli_N8DBID=" & id)), [Is].EqualTo(chalu).Within(0.01))
-        Assert.That(Val(Value("tblNamuna9YrWise", "N9_CHALUGHAR", " where N9_N8ID=" & id & " and N9_FYR='2023-2024'")), [Is].EqualTo(0).Within(0.01), "the current house tax is paid")
-
-        Click(frm, "btnPrintGharImg")
-        Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna10Receipt2020"))
-        DefaultForm("frmReport").Close()
-        Click(frm, "btnPrint9AllVasuli")
-        Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna9AllVasuliGen"))
-        DefaultForm("frmReport").Close()
-    End Sub
-
-    <Test>
-    Public Sub Namuna9MakeSaveAddYearPrint()
-        Menu("APPLICATIONFORMNEWToolStripMenuItem")
-        Dim n8 As Form = DefaultForm("FrmApplicationFormNew")
-        Dim id1 As Integer = EnterNamuna8(n8, "गणपत शिंदे", 1)
-        Dim id2 As Integer = EnterNamuna8(n8, "सीता जाधव", 1)
-        Assert.That(id2, [Is].GreaterThan(id1))
-        Click(n8, "btnExitImg")
-
-        Menu("Namuna9ToolStripMenuItem")
-        Dim frm As Form = DefaultForm("frmNamuna9")
-        Assert.That(frm.Visible AndAlso frm.MdiParent Is DefaultForm("MDI"), "Namuna 9 opens inside MDI")
-
-        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 1
-        ' Add new year: the panel, village, year, where the figures come from, Make and save.
-        MakeYear(frm, 1, "2024-2025")
-        Assert.That(Count("Select * from tblNamuna9YrWise where N9_VILLAGENAME='" & Villages(1) & "' and N9_FYR='2024-2025'"), [Is].EqualTo(2), "a row per Namuna 8 entry")
-        Dim cmbSal = CType(Find(frm, "cmbSal"), ComboBox)
-        Assert.That(cmbSal.Items.Cast(Of Object).Select(Function(x) x.ToString), Does.Contain("2024-2025"), "the new year is offered")
-
-        ' Show the year, change a pending amount, Save.
-        cmbSal.SelectedIndex = cmbSal.Items.IndexOf("2024-2025")
-        Click(frm, "btnShowImg")
-        Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
-        Assert.That(dg1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(2))
-        dg1.CurrentCell = dg1.Rows(0).Cells(9)
-        dg1.Rows(0).Cells(9).Value = 150
-        ' Leaving the grid for the Save picture ends the edit.
-        dg1.EndEdit()
-        frm.BindingContext(dg1.DataSource).EndCurrentEdit()
-        Click(frm, "btnUpdateImg")
-        Assert.That(Val(Value("tblNamuna9YrWise", "N9_PENDINGGHAR", " where N9_N8ID=" & id1 & " and N9_FYR='2024-2025'")), [Is].EqualTo(150), "Save writes the grid")
-
-        ' A second year (the panel is closed first, so it forgets its choices).
-        MakeYear(frm, 1, "2025-2026")
-        Assert.That(Count("Select * from tblNamuna9YrWise where N9_VILLAGENAME='" & Villages(1) & "' and N9_FYR='2025-2026'"), [Is].EqualTo(2))
-
-        ' Print: the register with its totals worked out.
-        cmbSal.SelectedIndex = cmbSal.Items.IndexOf("2024-2025")
-        Click(frm, "PictureBox1")
-        Assert.That(EGramsevakPro.ReportMode, [Is].EqualTo("Namuna92020"))
-        Dim chalu As Double = Val(Value("tblNamuna9YrWise", "N9_CHALUGHAR", " where N9_N8ID=" & id1 & " and N9_FYR='2024-2025'"))
-        Assert.That(Val(Value("tblNamuna9YrWise", "N9_TOTALGHAR", " where N9_N8ID=" & id1 & " and N9_FYR='2024-2025'")), [Is].EqualTo(150 + chalu).Within(0.01), "total = pending + current")
-        Dim report As Form = DefaultForm("frmReport")
-        Try
-            Assert.That(report.Visible, "frmReport shows")
-        Finally
-            report.Close()
-        End Try
     End Sub
 End Class

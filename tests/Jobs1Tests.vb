@@ -21,21 +21,6 @@ Public Class Jobs1Tests
         GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New DataGridViewCellEventArgs(col, row)})
     End Sub
 
-    ''' <summary>Every item of the menu, submenus included.</summary>
-    Shared Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        Return items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, MenuItems(CType(i, ToolStripMenuItem).DropDownItems), {})))
-    End Function
-
-    ''' <summary>The MDI menu item's click; the form must open inside MDI.</summary>
-    Shared Function OpenFromMenu(item As String, form As String) As Form
-        Dim mdi As Form = DefaultForm("MDI")
-        Dim mi As ToolStripItem = MenuItems(mdi.Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = item)
-        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mi, {EventArgs.Empty})
-        Dim frm As Form = DefaultForm(form)
-        Assert.That(frm.Visible AndAlso frm.MdiParent Is mdi, form & " opens inside MDI")
-        Return frm
-    End Function
-
     Shared Function Count(sql As String) As Integer
         Return EGramsevakPro.CheckTotalRecords(sql, "t")
     End Function

@@ -23,20 +23,6 @@ Public Class OnlineTests
     ' The financial year frmSplash selects, which the Namuna 9 rows below are for.
     Shared ReadOnly Year As String = If(Now.Month >= 4, Now.Year, Now.Year - 1) & "-" & (If(Now.Month >= 4, Now.Year, Now.Year - 1) + 1)
 
-    ''' <summary>Every item of the menu, submenus included.</summary>
-    Shared Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        Return items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, MenuItems(CType(i, ToolStripMenuItem).DropDownItems), {})))
-    End Function
-
-    Shared Function OpenFromMenu(item As String, form As String) As Form
-        Dim mdi As Form = DefaultForm("MDI")
-        Dim mi As ToolStripItem = MenuItems(mdi.Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = item)
-        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mi, {EventArgs.Empty})
-        Dim frm As Form = DefaultForm(form)
-        Assert.That(frm.Visible AndAlso frm.MdiParent Is mdi, form & " opens inside MDI")
-        Return frm
-    End Function
-
     ''' <summary>Rows of the online stand-in's catalog dalriLin (the program's online database).</summary>
     Shared Function Online(sql As String) As DataTable
         Using con As New SqliteConnection("Data Source=" & Path.Combine(onlineDir, "dalriLin.db"))
@@ -429,7 +415,7 @@ Public Class OnlineTests
                                    End Sub, Nothing)
             Environment.SetEnvironmentVariable("EGRAMSEVAK_UPDATE_URL", url & "updates/EgramsevakUpdateUtility.exe")
             Try
-                StartTests.MenuClick(mdi, "ToolUpdateApp")
+                Menu("ToolUpdateApp")
                 Assert.That(asked, [Is].EqualTo("/updates/EgramsevakUpdateUtility.exe"), "the updater is fetched from the set address")
                 Assert.That(File.ReadAllBytes(saved), [Is].EqualTo(updater), "and saved beside the program")
                 For i = 1 To 100

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The reports and the ownership transfer, run as a user runs them: start from frmSplash, open the
 ''' form from its MDI menu (from Namuna 8 for the transfer), Show/Print; frmReport must show the
@@ -33,21 +31,6 @@ Public Class ReportsTests
         splash.Show()
         Click(splash, "btnStart")
     End Sub
-
-    ''' <summary>Every item of the menu, submenus included.</summary>
-    Shared Function MenuItems(items As ToolStripItemCollection) As IEnumerable(Of ToolStripItem)
-        Return items.Cast(Of ToolStripItem).SelectMany(Function(i) {i}.Concat(If(TypeOf i Is ToolStripMenuItem, MenuItems(CType(i, ToolStripMenuItem).DropDownItems), {})))
-    End Function
-
-    ''' <summary>The MDI menu item (hidden ones too: their handler is what a click runs).</summary>
-    Shared Function OpenFromMenu(item As String, form As String) As Form
-        Dim mdi As Form = DefaultForm("MDI")
-        Dim mi As ToolStripItem = MenuItems(mdi.Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = item)
-        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mi, {EventArgs.Empty})
-        Dim frm As Form = DefaultForm(form)
-        Assert.That(frm.Visible AndAlso frm.MdiParent Is mdi, form & " opens inside MDI")
-        Return frm
-    End Function
 
     ''' <summary>
     ''' Print, check the mode and that frmReport shows the report; gives the viewer's data tables

@@ -35,17 +35,12 @@ Public Class StartTests
 
         TestDatabase.Exec(dir, "alter table tblConfig drop column Setting_RoundNumber")
         Assert.That(EGramsevakPro.CheckColumnExist("Setting_RoundNumber", "tblConfig"), [Is].False)
-        MenuClick(mdi, "AddToolStripMenuItem")
+        Menu("AddToolStripMenuItem")
         Assert.AreEqual("True", EGramsevakPro.CheckFieldData("tblConfig", "Setting_RoundNumber", " where Setting_ID=1"))
 
         TestDatabase.Exec(dir, "delete from tblVillageMaster")
-        Dim online As Form = Jobs1Tests.OpenFromMenu("mnuOnlineDataUpdate", "frmUpdateOnlineDB")
+        Dim online As Form = OpenFromMenu("mnuOnlineDataUpdate", "frmUpdateOnlineDB")
         Assert.AreEqual(0, CType(Find(online, "cmbVillage"), ComboBox).Items.Count)
         online.Close()
-    End Sub
-
-    Shared Sub MenuClick(mdi As Form, name As String)
-        Dim item As ToolStripItem = Jobs1Tests.MenuItems(mdi.Controls.OfType(Of MenuStrip).First.Items).First(Function(i) i.Name = name)
-        GetType(ToolStripItem).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(item, {EventArgs.Empty})
     End Sub
 End Class
