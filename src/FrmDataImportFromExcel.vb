@@ -276,12 +276,13 @@ Public Class FrmDataImportFromExcel
 
 
 
+        ' New proposes the next serial of the village Namuna 8 shows, so the village is set first.
+        FrmApplicationFormNew.cmbVillage.Text = tmpVillage
         FrmApplicationFormNew.Button1.PerformClick() 'Function in frmNamuna8
 
         FrmApplicationFormNew.txtPropNo.Text = tmpPropertyNo
         FrmApplicationFormNew.txtNAme.Text = tmpAppName
         FrmApplicationFormNew.txtTotalArea.Text = 0
-        FrmApplicationFormNew.cmbVillage.Text = tmpVillage
         FrmApplicationFormNew.cmbWaterConnection.SelectedIndex = 3
         FrmApplicationFormNew.txtBhogwatdar.Text = tmpRastaName
         FrmApplicationFormNew.txtShera.Text = Shera

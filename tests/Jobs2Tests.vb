@@ -336,7 +336,8 @@ Public Class Jobs2Tests
     ' J60
     <Test>
     Public Sub ImportMakesNamunaEightEntriesFromTheImportDatabase()
-        Exec("update tblConstructionRate set Rate_ConstructionRate=2, Rate_Kimat=1000 where Rate_ID=1")
+        ' Serials start at 1: Namuna 8's New proposes the village's count plus the starting number.
+        Exec("update tblConstructionRate set Rate_ConstructionRate=2, Rate_Kimat=1000 where Rate_ID=1; update tblConfig set Setting_StartingNumber=1")
         Exec("insert into tblApplicationDataImport(NewID,PropNo,App_Name,App_Bhogvatdar,Village_WardNo,Malmatta_Prakar,Majla,Year,Lambi,Rundi,TotalSqrft,Shera) values " &
              "(1,'301','गणेश कदम','स्वतः','" & Villages(1) & "','dPps ?kj',0,'2015',10,20,200,'')," &
              "(2,'302','मोहन देशमुख','स्वतः','" & Villages(1) & "','dPps ?kj',0,'2016',0,0,150,'')", "dbImportData")
@@ -347,7 +348,7 @@ Public Class Jobs2Tests
         Assert.That(Find(frm, "txtRecordToTrf").Text, [Is].EqualTo("2"))
         Click(frm, "btnTransferData")
         Assert.That(DefaultForm("FrmApplicationFormNew").Visible, "the entries are typed into Namuna 8")
-        Assert.That(Scalar("select count(*) from tblApplicationNew where App_Village='" & Villages(1) & "'"), [Is].EqualTo("3"), "two entries made")
+        Assert.That(Scalar("select group_concat(App_SrNo) from tblApplicationNew where App_Village='" & Villages(1) & "'"), [Is].EqualTo("1,2,3"), "two entries made, numbered on in their own village (Namuna 8 shows the other)")
         Assert.That(Scalar("select App_PropertyNo from tblApplicationNew where App_Name='मोहन देशमुख'"), [Is].EqualTo("302"))
         Assert.That(Scalar("select count(*) from tblConstDetails where Const_AppName='गणेश कदम'"), [Is].EqualTo("1"), "the first holder's item")
         Assert.That(Scalar("select Const_Side1||'x'||Const_Side2||' '||Const_ConstYear from tblConstDetails where Const_AppName='मोहन देशमुख'"), [Is].EqualTo("1x150 2016"), "the form is new for each holder: only its own item")
