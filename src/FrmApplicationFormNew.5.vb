@@ -8,7 +8,7 @@ Imports System.Collections.Generic
 Partial Public Class FrmApplicationFormNew
     Inherits Form
 
-    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Friend Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
 
 
         ' The ten-entry demo cap applies only when the splash form's ID label holds this value.

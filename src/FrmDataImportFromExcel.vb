@@ -148,13 +148,6 @@ Public Class FrmDataImportFromExcel
 
         Dim transfercount As Integer = 0
 
-        ' Each entry is typed into Namuna 8 and its New button pressed, so Namuna 8 is open (and
-        ' loaded) while the entries are made.
-        If Not FrmApplicationFormNew.Visible Then
-            FrmApplicationFormNew.MdiParent = MDI
-            FrmApplicationFormNew.Show()
-        End If
-
         For Each dataGridViewRow As DataGridViewRow In dgDataNames.Rows
 
             Dim EntryTransfered As Boolean = False
@@ -208,7 +201,9 @@ Public Class FrmDataImportFromExcel
                 DisplayMalmattaFromDB(tmpPropNo, tmpAppName, tmpVillage, tmpAppBhogvatdar)
 
                 ' Call Function to Make Namuna 8 Entry
-                MakeNamuna8Entry(tmpPropNo, tmpAppName, tmpVillage, transfercount, tmpAppBhogvatdar, Shera)
+                MakeNamuna8Entry(tmpPropNo, tmpAppName, tmpVillage, transfercount, tmpAppBhogvatdar, Shera, dgMalmattaVarnan.DataSource)
+                ' One save per owner, after every item row has been added and totalled.
+                FrmApplicationFormNew.SaveButtonFunction2023()
 
                 ' Data to be added in th list ;items in the list
 
@@ -264,7 +259,13 @@ Public Class FrmDataImportFromExcel
     End Sub
 
 
-    Private Sub MakeNamuna8Entry(tmpPropertyNo As String, tmpAppName As String, tmpVillage As String, entrynumber As Integer, tmpRastaName As String, Shera As String)
+    ''' <summary>
+    ''' Types one owner into Namuna 8 as a user does: New, the owner's fields and one construction
+    ''' row per item; the caller saves. Items has the columns of DisplayMalmattaFromDB's query
+    ''' (PropNo, kind, Majla, Year, Lambi, Rundi, TotalSqrft). frmImportOldData makes its entries
+    ''' here too.
+    ''' </summary>
+    Friend Sub MakeNamuna8Entry(tmpPropertyNo As String, tmpAppName As String, tmpVillage As String, entrynumber As Integer, tmpRastaName As String, Shera As String, items As DataTable)
 
         Dim tmpVarnaName = ""
         Dim tmpMajla As Integer = 0
@@ -274,7 +275,11 @@ Public Class FrmDataImportFromExcel
         Dim tmpArea As Double = 0
         Dim tmpVarnaName_indexnum As Integer = 0
 
-
+        ' Namuna 8 is open (and loaded) while the entries are typed into it.
+        If Not FrmApplicationFormNew.Visible Then
+            FrmApplicationFormNew.MdiParent = MDI
+            FrmApplicationFormNew.Show()
+        End If
 
         ' New proposes the next serial of the village Namuna 8 shows, so the village is set first.
         FrmApplicationFormNew.cmbVillage.Text = tmpVillage
@@ -287,22 +292,20 @@ Public Class FrmDataImportFromExcel
         FrmApplicationFormNew.txtBhogwatdar.Text = tmpRastaName
         FrmApplicationFormNew.txtShera.Text = Shera
 
-        ' These are the rows DisplayMalmattaFromDB loaded last, so it must be called for the same
-        ' owner just before this method.
-        For Each dataGridViewRow As DataGridViewRow In dgMalmattaVarnan.Rows
-            tmpVarnaName = dataGridViewRow.Cells(1).Value
-            tmpMajla = dataGridViewRow.Cells(2).Value
-            tmpYear = dataGridViewRow.Cells(3).Value
+        For Each item As DataRow In items.Rows
+            tmpVarnaName = item(1)
+            tmpMajla = item(2)
+            tmpYear = item(3)
 
-            If Not IsDBNull(dataGridViewRow.Cells(4).Value) Then
-                tmpLambi = dataGridViewRow.Cells(4).Value
+            If Not IsDBNull(item(4)) Then
+                tmpLambi = item(4)
             Else
                 'If it's NULL, store a default value of 0.0
                 tmpLambi = 0.0
             End If
 
-            If Not IsDBNull(dataGridViewRow.Cells(5).Value) Then
-                tmpRundi = dataGridViewRow.Cells(5).Value
+            If Not IsDBNull(item(5)) Then
+                tmpRundi = item(5)
             Else
                 'If it's NULL, store a default value of 0.0
                 tmpRundi = 0.0
@@ -321,8 +324,8 @@ Public Class FrmDataImportFromExcel
             ' With no usable dimensions the item goes in as 1 × TotalSqrft, e.g. sides 1 and 250,
             ' so the form's side1 × side2 product still equals the stored area.
             If varnanarea <= 0 Then
-                ' Cells(6) is the Format(TotalSqrft,'0.00') column of the item query.
-                tmpArea = FormatNumber(dataGridViewRow.Cells(6).Value, 2) ' JaminVaparAnusar
+                ' Item(6) is the Format(TotalSqrft,'0.00') column of the item query.
+                tmpArea = FormatNumber(item(6), 2) ' JaminVaparAnusar
                 FrmApplicationFormNew.txtConstructionTypeSide1.Text = 1 ' Namunaa8
                 FrmApplicationFormNew.txtConstructionTypeSide2.Text = tmpArea ' Namunaa8
 
@@ -353,9 +356,6 @@ Public Class FrmDataImportFromExcel
         rtfLog.AppendText(entrynumber & vbCrLf & tmpAppName)
         rtfLog.SelectionStart = rtfLog.Text.Length
         rtfLog.ScrollToCaret()
-
-        ' One save per owner, after every item row has been added and totalled.
-        FrmApplicationFormNew.SaveButtonFunction2023()
 
     End Sub
 

@@ -1,35 +1,44 @@
 Imports System.Data.OleDb
 Public Class frmImportOldData
-    ' Utility › IMPORT DATA: copies the entries of the old register (tblApplication) into the
-    ' Namuna 8 register (tblApplicationNew). The columns both tables have are copied as they are;
-    ' the taxes are worked out when an entry is next saved on the Namuna 8 form.
-    Const OldColumns As String = "App_SrNo,App_Name,App_PropertyNo,App_WifeName,App_Sun1,App_Sun2,App_ConstructionType1,App_ConstructionType2," &
-        "App_txtFirstFloorSide1,App_txtFirstFloorSide2,App_txtSecondFloorSide1,App_txtSecondFloorSide2,App_WaterConnection,App_Latrin," &
-        "App_Udyog,App_Vyavsay,App_NoTax,App_Gharkul,App_Gotha,App_District,App_Taluka,App_Gram,App_Village"
+    ' Utility › IMPORT DATA: makes each entry of the old register (tblApplication) in Namuna 8 as
+    ' a user does: New, the holder and the construction rows (FrmDataImportFromExcel's
+    ' MakeNamuna8Entry), the old serial and wife's name, and Namuna 8's Save, which works out the
+    ' taxes, writes the rows and holds the demo cap.
 
     Private Sub btnImport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnImport.Click
         Me.Cursor = Cursors.WaitCursor
         ConnectToDatabase()
-        Dim dataadapter As New OleDbDataAdapter("Select " & OldColumns & ",App_Bhogwatdar from tblApplication where App_IsDeleted=? order by ID asc", cnn)
+        Dim dataadapter As New OleDbDataAdapter("Select * from tblApplication where App_IsDeleted=? order by ID asc", cnn)
         dataadapter.SelectCommand.Parameters.AddWithValue("@tmpIsDeleted", False)
         Dim oldEntries As New DataTable
         dataadapter.Fill(oldEntries)
-        Dim cols() As String = Split(OldColumns, ",")
         Dim imported As Integer = 0
         For i As Integer = 0 To oldEntries.Rows.Count - 1
             Dim row As DataRow = oldEntries.Rows(i)
             ' An entry the new register already has (same village and serial) is not copied again.
+            ' Namuna 8's save closes the connection.
+            ConnectToDatabase()
             Dim cmd As New OleDbCommand("Select count(*) from tblApplicationNew where App_Village=? and App_SrNo=?", cnn)
             cmd.Parameters.AddWithValue("@tmpVillage", row("App_Village"))
             cmd.Parameters.AddWithValue("@tmpSrNo", row("App_SrNo"))
             If CInt(cmd.ExecuteScalar) = 0 Then
-                cmd = New OleDbCommand("Insert into tblApplicationNew (" & OldColumns & ",App_BhogwatdarName)values(" & String.Join(",", Enumerable.Repeat("?", cols.Length + 1)) & ")", cnn)
-                For Each col As String In cols
-                    cmd.Parameters.AddWithValue("@" & col, row(col))
+                ' The old construction rows (up to three) as MakeNamuna8Entry's items; an old entry
+                ' has no floor or year, so each goes on the ground floor with New's year.
+                Dim items As New DataTable
+                For Each col As String In {"PropNo", "Kind", "Majla", "Year", "Lambi", "Rundi", "TotalSqrft"}
+                    items.Columns.Add(col)
                 Next
-                cmd.Parameters.AddWithValue("@App_BhogwatdarName", row("App_Bhogwatdar"))
-                cmd.ExecuteNonQuery()
-                imported = imported + 1
+                For k As Integer = 1 To 3
+                    If row("App_ConstructionType" & k) & "" <> "" Then items.Rows.Add(row("App_PropertyNo"), row("App_ConstructionType" & k), 0, "", row("App_ConstructionTypeSide1_" & k), row("App_ConstructionTypeSide2_" & k), 0)
+                Next
+                FrmDataImportFromExcel.MakeNamuna8Entry(row("App_PropertyNo") & "", row("App_Name") & "", row("App_Village") & "", imported, row("App_Bhogwatdar") & "", "", items)
+                FrmApplicationFormNew.txtSrNo.Text = row("App_SrNo")
+                FrmApplicationFormNew.txtWifeName.Text = row("App_WifeName") & ""
+                FrmApplicationFormNew.btnSave_Click(sender, e)
+                ' The demo cap refuses the save and shuts Namuna 8's New: the import stops there.
+                If Not FrmApplicationFormNew.btnNewImg.Enabled Then Exit For
+                ' A save shuts Save; an entry the form's checks refuse leaves it open.
+                If Not FrmApplicationFormNew.btnSaveImg.Enabled Then imported = imported + 1
             End If
             lblStatus.Text = (i + 1) & " / " & oldEntries.Rows.Count
             lblStatus.Refresh()

@@ -192,18 +192,40 @@ Public Class MastersFormsTests
     End Sub
 
     <Test>
-    Public Sub ImportOldData_CopiesTheOldEntriesOnce()
-        Exec("Insert into tblApplication (App_SrNo,App_Name,App_PropertyNo,App_Bhogwatdar,App_Village,App_IsDeleted) values (1,'अ','101','भ','" & Village1 & "',0),(2,'ब','102','','" & Village1 & "',0),(3,'क','103','','" & Village1 & "',1)")
+    Public Sub ImportOldData_MakesTheOldEntriesInNamuna8Once()
+        Exec("Update tblConstructionRate set Rate_ConstructionRate=2, Rate_Kimat=1000 where Rate_ID=1")
+        ' MDI's Load adds the columns Namuna 8's save writes to this fresh database, as a restart would.
+        mdiForm.GetType().GetMethod("MDI_Load", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(mdiForm, {mdiForm, EventArgs.Empty})
+        Dim cols As String = "App_SrNo,App_Name,App_PropertyNo,App_Bhogwatdar,App_Village,App_ConstructionType1,App_ConstructionTypeSide1_1,App_ConstructionTypeSide2_1,App_ConstructionType2,App_ConstructionTypeSide1_2,App_ConstructionTypeSide2_2,App_IsDeleted"
+        Exec("Insert into tblApplication (" & cols & ") values (1,'अ','101','भ','" & Village1 & "','dPps ?kj','10','20','dPps ?kj','5','4',0),(2,'ब','102','','" & Village1 & "','dPps ?kj','10','30','','','',0),(3,'क','103','','" & Village1 & "','dPps ?kj','10','30','','','',1)")
         ' Utility › IMPORT DATA is hidden in the designer.
         Dim f As Form = OpenFromMenu("IMPORTDATAToolStripMenuItem", "frmImportOldData")
         Using New DialogAnswerer("")
             Click(f, "btnImport")
         End Using
         Assert.AreEqual("1|अ|101|भ|" & Village1 & ",2|ब|102||" & Village1, Rows("Select App_SrNo,App_Name,App_PropertyNo,App_BhogwatdarName,App_Village from tblApplicationNew order by App_SrNo"))
+        ' Namuna 8 opens an imported entry with its construction rows and the taxes it worked out.
+        Dim n8 As Form = DefaultForm("FrmApplicationFormNew")
+        Driver.Click(n8, "btnSearchImg")
+        CType(Ctl(n8, "cmbList"), ListBox).SelectedIndex = 0
+        Assert.AreEqual(2, CType(Ctl(n8, "lstConstructionType1"), ListBox).Items.Count)
+        Assert.AreEqual("2", Row("Select count(*) from tblConstDetails where Const_AppName='अ'"))
+        Dim tax As Double = Val(Row("Select App_TotalGrossTax from tblApplicationNew where App_Name='अ'"))
+        Assert.Greater(tax, 0)
+        Assert.AreEqual(tax, Val(Ctl(n8, "lblTotalTotal").Text))
         Using New DialogAnswerer("")
             Click(f, "btnImport")
         End Using
         Assert.AreEqual("2", Row("Select count(*) from tblApplicationNew"))
+        ' With the demo GP id Namuna 8's save refuses the eleventh entry, and the import stops there.
+        Ctl(DefaultForm("frmSplash"), "lblGPID").Text = "101145"
+        Exec("Insert into tblApplication (" & cols & ") values " & String.Join(",", Enumerable.Range(4, 10).Select(Function(k) "(" & k & ",'ड" & k & "','" & k & "','','" & Village1 & "','dPps ?kj','10','10','','','',0)")))
+        Using answers As New DialogAnswerer("")
+            Click(f, "btnImport")
+            Assert.AreEqual(1, Split(answers.Messages, "कृपया डेमो व्हर्जन मध्ये १० पेक्षां जास्त नोंदणी करणा येणार नाही").Length - 1, answers.Messages)
+            StringAssert.Contains("8 नोंदी नमुना ८ मध्ये", answers.Messages)
+        End Using
+        Assert.AreEqual("10|11", Row("Select count(*),max(App_SrNo) from tblApplicationNew"))
     End Sub
 
     <Test>
