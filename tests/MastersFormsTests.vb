@@ -206,19 +206,19 @@ Public Class MastersFormsTests
         Assert.AreEqual("1|अ|101|भ|" & Village1 & ",2|ब|102||" & Village1, Rows("Select App_SrNo,App_Name,App_PropertyNo,App_BhogwatdarName,App_Village from tblApplicationNew order by App_SrNo"))
         ' Namuna 8 opens an imported entry with its construction rows and the taxes it worked out.
         Dim n8 As Form = DefaultForm("FrmApplicationFormNew")
-        Driver.Click(n8, "btnSearchImg")
-        CType(Ctl(n8, "cmbList"), ListBox).SelectedIndex = 0
-        Assert.AreEqual(2, CType(Ctl(n8, "lstConstructionType1"), ListBox).Items.Count)
+        Click(n8, "btnSearchImg")
+        CType(Find(n8, "cmbList"), ListBox).SelectedIndex = 0
+        Assert.AreEqual(2, CType(Find(n8, "lstConstructionType1"), ListBox).Items.Count)
         Assert.AreEqual("2", Row("Select count(*) from tblConstDetails where Const_AppName='अ'"))
         Dim tax As Double = Val(Row("Select App_TotalGrossTax from tblApplicationNew where App_Name='अ'"))
         Assert.Greater(tax, 0)
-        Assert.AreEqual(tax, Val(Ctl(n8, "lblTotalTotal").Text))
+        Assert.AreEqual(tax, Val(Find(n8, "lblTotalTotal").Text))
         Using New DialogAnswerer("")
             Click(f, "btnImport")
         End Using
         Assert.AreEqual("2", Row("Select count(*) from tblApplicationNew"))
         ' With the demo GP id Namuna 8's save refuses the eleventh entry, and the import stops there.
-        Ctl(DefaultForm("frmSplash"), "lblGPID").Text = "101145"
+        Find(DefaultForm("frmSplash"), "lblGPID").Text = "101145"
         Exec("Insert into tblApplication (" & cols & ") values " & String.Join(",", Enumerable.Range(4, 10).Select(Function(k) "(" & k & ",'ड" & k & "','" & k & "','','" & Village1 & "','dPps ?kj','10','10','','','',0)")))
         Using answers As New DialogAnswerer("")
             Click(f, "btnImport")
