@@ -209,7 +209,6 @@ Partial Public Class MDI
     Private Sub नमन८रपरटToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs)
         frmNamuna7Report.MdiParent = Me
         frmNamuna7Report.ControlBox = False
-        frmNamuna7Report.Dock = DockStyle.Fill
         frmNamuna7Report.FormBorderStyle = FormBorderStyle.None
         frmNamuna7Report.Show()
     End Sub
@@ -372,7 +371,6 @@ Partial Public Class MDI
     Private Sub ToolStripMenuItem13_Click(ByVal sender As Object, ByVal e As EventArgs)
         FrmNamuna8TaxRegister.MdiParent = Me
         FrmNamuna8TaxRegister.ControlBox = False
-        FrmNamuna8TaxRegister.Dock = DockStyle.Fill
         FrmNamuna8TaxRegister.FormBorderStyle = FormBorderStyle.None
         FrmNamuna8TaxRegister.Show()
     End Sub
@@ -521,7 +519,6 @@ Partial Public Class MDI
     Private Sub नमन७पवतरजसटरToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles नमन७पवतरजसटरToolStripMenuItem.Click
         frmNamuna7Report.MdiParent = Me
         frmNamuna7Report.ControlBox = False
-        frmNamuna7Report.Dock = DockStyle.Fill
         frmNamuna7Report.FormBorderStyle = FormBorderStyle.None
         frmNamuna7Report.Show()
     End Sub

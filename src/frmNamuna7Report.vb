@@ -87,7 +87,6 @@ Public Class frmNamuna7Report
     Private Sub PrintStatement()
         frmReport.MdiParent = MDI
         frmReport.ControlBox = False
-        frmReport.Dock = DockStyle.Fill
         frmReport.FormBorderStyle = FormBorderStyle.None
         Dim strSql As String
         strSql = ""

@@ -194,7 +194,7 @@ Public Class Jobs2Tests
     End Sub
 
     ' J32
-    <Test>
+    <Test, Timeout(60000)>
     Public Sub NamunaSevenRegisterListsAndTotalsTheReceiptsOfThePeriod()
         ' A Namuna 7 receipt, entered through ENTRY › नमुना ७ पावती.
         Dim pavti As Form = OpenFromMenu("mnuNamuna7Pavti", "FrmNamuna7Pavti")
@@ -206,13 +206,17 @@ Public Class Jobs2Tests
         Assert.That(Scalar("select count(*) from tblN7Receipt"), [Is].EqualTo("1"))
         pavti.Close()
 
+        ' The message loop lays each form out inside MDI, as after a user's click; the timeout fails
+        ' a layout that never settles.
         Dim frm As Form = OpenFromMenu("mnuNamuna7PavtiReport", "frmNamuna7Report")
+        Application.DoEvents()
         CType(Find(frm, "dtFromDate"), DateTimePicker).Value = Date.Today.AddDays(-1)
         CType(Find(frm, "dtToDate"), DateTimePicker).Value = Date.Today
         Click(frm, "btnShowImg")
         Assert.That(CType(Find(frm, "dg1"), DataGridView).Rows.Count, [Is].EqualTo(1))
         Assert.That(Find(frm, "txtTotal").Text, [Is].EqualTo("एकूण प्राप्त रक्कम :150"))
         Dim tables = Shows(frm, "btnPrintGharImg", "FillNamuna7VasuliReport")
+        Application.DoEvents()
         Assert.That(tables("tblN7Receipt"), [Is].EqualTo(1))
     End Sub
 
@@ -232,9 +236,10 @@ Public Class Jobs2Tests
     End Function
 
     ' J34
-    <Test>
+    <Test, Timeout(60000)>
     Public Sub GaothanSchemeDataIsWrittenToAnExcelFile()
         Dim frm As Form = OpenFromMenu("ToolStripMenuItem13", "FrmNamuna8TaxRegister")
+        Application.DoEvents()
         Click(frm, "PictureBox1")
         Dim grid = CType(Find(frm, "dg1"), DataGridView)
         Assert.That(grid.Rows.Count, [Is].EqualTo(2))
