@@ -141,7 +141,7 @@ Public Class ReportTests
     End Sub
 
     <Test>
-    Public Sub MarginsAreSetSavedAndResetAndCloseCloses()
+    Public Sub MarginsAreSetSavedAndResetPrintPrintsAndCloseCloses()
         EGramsevakPro.ModifyData("Insert into tblDakhlaRegister (RegDakhla,RegName,RegDate,RegDakhlaNo,RegFee,RegVillage1,RegVillage2) values ('जन्माचा दाखला','गीता पवार',#05/10/2032#,'9',20,'" & Village & "','" & Village & "')")
         ' The register form stays open: Set fills the report again from its query.
         Dim frm As Form = PrintDakhlaRegister(New Date(2032, 5, 1), New Date(2032, 5, 31))
@@ -170,6 +170,22 @@ Public Class ReportTests
         ' Opened again, the panel offers the saved margins.
         Click(rep, "btnMargins")
         Assert.That(Find(rep, "txtLeft").Text, [Is].EqualTo("0.5"))
+
+        ' Print: the print dialog (Mono's form of CommonDialog) answered OK, and the print ends.
+        Dim ok As New Timer With {.Interval = 200}, answered As Integer = 0
+        AddHandler ok.Tick, Sub()
+                                For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "DialogForm").ToList
+                                    CType(f.AcceptButton, Button).PerformClick()
+                                    answered += 1
+                                Next
+                            End Sub
+        ok.Start()
+        Try
+            Click(rep, "btnPrintImg")
+        Finally
+            ok.Dispose()
+        End Try
+        Assert.That(answered, [Is].EqualTo(1), "the print dialog was shown")
 
         Click(rep, "btnExit")
         Assert.That(rep.IsDisposed)

@@ -1,7 +1,8 @@
 ' Stand-in for the Crystal Reports engine (CrystalDecisions.CrystalReports.Engine), which is a
 ' Windows-only renderer that can't be had here. It keeps what the program gives a report (its
 ' data, its parameter values, the text and fonts of its named objects, its page margins) so the
-' stand-in viewer can show that content; it lays nothing out and prints nothing.
+' stand-in viewer can show that content, and the printer, copies and pages a print asks for; it
+' lays nothing out and prints nothing.
 '
 ' There is no .rpt layout behind a report, so the stand-in cannot know which objects a report
 ' has. ReportDefinition.Sections(i).ReportObjects(name) makes the object for a name the first
@@ -61,6 +62,17 @@ Namespace CrystalDecisions.CrystalReports.Engine
         ''' </summary>
         Public Sub SetParameterValue(ByVal name As String, ByVal val As Object)
             _parameters(name) = val
+        End Sub
+
+        ''' <summary>
+        ''' Prints nothing: PrintOptions keeps the copies, collation and pages asked for, beside
+        ''' its printer; a later print replaces them.
+        ''' </summary>
+        Public Sub PrintToPrinter(ByVal nCopies As Integer, ByVal collated As Boolean, ByVal startPageN As Integer, ByVal endPageN As Integer)
+            _printOptions.Copies = nCopies
+            _printOptions.Collated = collated
+            _printOptions.StartPage = startPageN
+            _printOptions.EndPage = endPageN
         End Sub
 
         ''' <summary>
@@ -222,12 +234,20 @@ Namespace CrystalDecisions.CrystalReports.Engine
 
     ''' <summary>
     ''' Margins are in twips (1440 to the inch), zero until the program applies some. PaperSize
-    ''' stays DefaultPaperSize: without a layout no report names a paper.
+    ''' stays DefaultPaperSize: without a layout no report names a paper. PrinterName is Nothing
+    ''' and Copies zero until the program names a printer and prints.
     ''' </summary>
     Public Class PrintOptions
         Private _margins As PageMargins
 
         Public Property PaperSize As PaperSize = PaperSize.DefaultPaperSize
+
+        Public Property PrinterName As String
+
+        Friend Property Copies As Integer
+        Friend Property Collated As Boolean
+        Friend Property StartPage As Integer
+        Friend Property EndPage As Integer
 
         Public ReadOnly Property PageMargins As PageMargins
             Get
