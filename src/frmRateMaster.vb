@@ -248,7 +248,7 @@ Partial Public Class frmRateMaster
             Dim flag As Boolean = False
             ' A row with no ID takes Rows.Count + 1 as its Rate_ID. For example, 8 rows in the
             ' grid gives 9.
-            If row.Cells(0).Value = Nothing Then
+            If IsDBNull(row.Cells(0).Value) OrElse row.Cells(0).Value = Nothing Then
                 rowNumber = dg1.Rows.Count + 1
             Else
                 rowNumber = row.Cells(0).Value
