@@ -501,6 +501,20 @@ Partial Public Class FrmApplicationFormNew
         Timer1.Enabled = False
     End Sub
 
+    ' Start Update walks the search list: each tick loads the next entry (TimerCntr) as picking
+    ' it does, recalculates and saves it; after the last one the timer stops.
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
+        If TimerCntr >= cmbList.Items.Count Then
+            TimerCntr = 0
+            Exit Sub
+        End If
+        cmbList.SelectedIndex = TimerCntr
+        btnAutoUpdate_Click(sender, e)
+        TimerCntr += 1
+        Timer1.Enabled = True
+    End Sub
+
 
     ''' <summary>
     ''' Recalculates and saves the whole record, in this order: clear the assessment labels,

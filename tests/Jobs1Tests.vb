@@ -150,7 +150,12 @@ Public Class Jobs1Tests
         Find(frm, "txtElect1").Text = "12"
         CType(Find(frm, "cbTip"), CheckBox).Checked = True
         Find(frm, "txtTip").Text = "टीप"
+        ' A construction kind typed into the grid's empty last row: a new row of its binding source.
+        Dim kind = CType(CType(CType(Find(frm, "dg1"), DataGridView).DataSource, BindingSource).AddNew(), DataRowView)
+        kind("Rate_PropertyDescription") = "iR;kps ?kj" : kind("Rate_ConstructionRate") = 3 : kind("Rate_Kimat") = 800 : kind("Rate_Type") = 12 : kind("Rate_GhasaraRateCol") = 1
+        kind.EndEdit()
         Click(frm, "btnSaveImg")
+        Assert.That(Count("Select * from tblConstructionRate where Rate_ID=" & CType(Find(frm, "dg1"), DataGridView).Rows.Count + 1 & " and Rate_PropertyDescription='iR;kps ?kj' and Rate_ConstructionRate=3 and Rate_Kimat=800 and Rate_Type=12 and Rate_GhasaraRateCol=1"), [Is].EqualTo(1), "the new kind is stored, with the grid's row count + 1 as its Rate_ID")
         Assert.That(Val(Value("tblRate", "Rate_Penalty", " where id=1")), [Is].EqualTo(5))
         Assert.That(Val(Value("tblRate", "Rate_NoticeFees", " where id=1")), [Is].EqualTo(25))
         Assert.That(Val(Value("tblRate", "Rate_WarrantFees", " where id=1")), [Is].EqualTo(40))
@@ -163,6 +168,45 @@ Public Class Jobs1Tests
         frm = OpenFromMenu("RATECHARTToolStripMenuItem", "frmRateMaster")
         Assert.That(Find(frm, "txtWarantFees").Text, [Is].EqualTo("40"))
         Assert.That(CType(Find(frm, "cbTip"), CheckBox).Checked, [Is].True)
+        Assert.That(CType(Find(frm, "dg1"), DataGridView).Rows.Cast(Of DataGridViewRow).Count(Function(r) CStr(r.Cells(1).FormattedValue) = "iR;kps ?kj"), [Is].EqualTo(1))
+        Click(frm, "btnExitImg")
+        Dim n8 As Form = OpenFromMenu("APPLICATIONFORMNEWToolStripMenuItem", "FrmApplicationFormNew")
+        Assert.That(CType(Find(n8, "cmbConstructionType"), ComboBox).Items.Contains("iR;kps ?kj"), "Namuna 8 offers the new kind")
+        Click(n8, "btnExitImg")
+    End Sub
+
+    ''' <summary>
+    ''' Namuna 8's Start Update: after the house rate is raised in the rate chart, the walk loads
+    ''' each searched entry in turn, saves it worked out at the new rate, and stops at the end.
+    ''' </summary>
+    <Test>
+    Public Sub Namuna8StartUpdateRecalculatesTheListedEntries()
+        Dim a As Integer = Namuna8Entry("रामराव पाटील", 0)
+        Dim b As Integer = Namuna8Entry("सीता जाधव", 0)
+        Dim oldTax As Double = N8(a, "App_17_Total1")
+        Click(DefaultForm("FrmApplicationFormNew"), "btnExitImg")
+        Dim rm As Form = OpenFromMenu("RATECHARTToolStripMenuItem", "frmRateMaster")
+        CType(Find(rm, "dg1"), DataGridView).Rows(0).Cells(2).Value = 4
+        Click(rm, "btnSaveImg")
+        Click(rm, "btnExitImg")
+        ' An entry made at the new rate gives the taxes that the walk must store.
+        Dim c As Integer = Namuna8Entry("गीता शिंदे", 0)
+        Dim frm As Form = DefaultForm("FrmApplicationFormNew")
+        Click(frm, "btnSearchImg")
+        Assert.That(CType(Find(frm, "cmbList"), ListBox).Items.Count, [Is].EqualTo(3))
+        Click(frm, "btnStartUpdateImg")
+        Dim timer = CType(frm.GetType.GetProperty("Timer1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(frm), Timer)
+        Dim until As Date = Now.AddSeconds(60)
+        While timer.Enabled AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+        Assert.That(timer.Enabled, [Is].False, "the walk ends")
+        Assert.That(N8(c, "App_17_Total1"), [Is].GreaterThan(oldTax))
+        For Each id In {a, b}
+            Assert.That(N8(id, "App_17_Total1"), [Is].EqualTo(N8(c, "App_17_Total1")), "the house tax at the new rate")
+            Assert.That(N8(id, "App_TotalGrossTax"), [Is].EqualTo(N8(c, "App_TotalGrossTax")), "the gross at the new rate")
+        Next
         Click(frm, "btnExitImg")
     End Sub
 
