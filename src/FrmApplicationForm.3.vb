@@ -36,17 +36,18 @@ Partial Public Class FrmApplicationForm
 
         ' If several rows match, each one overwrites the text fields, while construction entries
         ' from all of them are appended to the lists.
+        Try
         reader = cmd.ExecuteReader
         Do While reader.Read
             isFound = True
             txtName.Text = reader.Item("App_Name")
             txtPropNo.Text = reader.Item("App_PropertyNo")
-            txtWifeName.Text = reader.Item("App_WifeName")
+            txtWifeName.Text = If(IsDBNull(reader.Item("App_WifeName")), "", reader.Item("App_WifeName"))
             txtBhogwatdar.Text = reader.Item("App_Bhogwatdar")
-            txtPlotSide1.Text = reader.Item("App_PloatSide1")
-            txtPlotSide2.Text = reader.Item("App_PloatSide2")
-            txtPlotSide3.Text = reader.Item("App_PloatSide3")
-            txtPlotSide4.Text = reader.Item("App_PloatSide4")
+            txtPlotSide1.Text = If(IsDBNull(reader.Item("App_PloatSide1")), "", reader.Item("App_PloatSide1"))
+            txtPlotSide2.Text = If(IsDBNull(reader.Item("App_PloatSide2")), "", reader.Item("App_PloatSide2"))
+            txtPlotSide3.Text = If(IsDBNull(reader.Item("App_PloatSide3")), "", reader.Item("App_PloatSide3"))
+            txtPlotSide4.Text = If(IsDBNull(reader.Item("App_PloatSide4")), "", reader.Item("App_PloatSide4"))
             txtPlotTotalCountSide1.Text = reader.Item("App_PlotTotalCountSide1")
             txtPlotTotalCountSide2.Text = reader.Item("App_PlotTotalCountSide2")
             txtPlotTotalCountSide3.Text = reader.Item("App_PlotTotalCountSide3")
@@ -55,17 +56,17 @@ Partial Public Class FrmApplicationForm
             txtSun2.Text = reader.Item("App_Sun2")
             ' The three construction lists are filled together, so item n in each list describes
             ' the same construction entry.
-            If Not reader.Item("App_ConstructionType1") = "" Then
+            If Not IsDBNull(reader.Item("App_ConstructionType1")) AndAlso Not reader.Item("App_ConstructionType1") = "" Then
                 lstConstructionType1.Items.Add(reader.Item("App_ConstructionType1"))
                 lstConstructionTypeSide1.Items.Add(reader.Item("App_ConstructionTypeSide1_1"))
                 lstConstructionTypeSide2.Items.Add(reader.Item("App_ConstructionTypeSide2_1"))
             End If
-            If Not reader.Item("App_ConstructionType2") = "" Then
+            If Not IsDBNull(reader.Item("App_ConstructionType2")) AndAlso Not reader.Item("App_ConstructionType2") = "" Then
                 lstConstructionType1.Items.Add(reader.Item("App_ConstructionType2"))
                 lstConstructionTypeSide1.Items.Add(reader.Item("App_ConstructionTypeSide1_2"))
                 lstConstructionTypeSide2.Items.Add(reader.Item("App_ConstructionTypeSide2_2"))
             End If
-            If Not reader.Item("App_ConstructionType3") = "" Then
+            If Not IsDBNull(reader.Item("App_ConstructionType3")) AndAlso Not reader.Item("App_ConstructionType3") = "" Then
                 lstConstructionType1.Items.Add(reader.Item("App_ConstructionType3"))
                 lstConstructionTypeSide1.Items.Add(reader.Item("App_ConstructionTypeSide1_3"))
                 lstConstructionTypeSide2.Items.Add(reader.Item("App_ConstructionTypeSide2_3"))
@@ -87,7 +88,10 @@ Partial Public Class FrmApplicationForm
             cbGotha.Checked = reader.Item("App_Gotha")
 
         Loop
-        DisconnectDatabase()
+        Finally
+            If reader IsNot Nothing Then reader.Close()
+            DisconnectDatabase()
+        End Try
         'End of sr no checking
         If isFound = True Then
             btnBuildTable_Click(sender, e)
@@ -444,9 +448,12 @@ Partial Public Class FrmApplicationForm
         Dim cn1 As String = lstConstructionType1.SelectedItem
         Dim cn2 As String = lstConstructionTypeSide1.SelectedItem
         Dim cn3 As String = lstConstructionTypeSide2.SelectedItem
-        lstConstructionType1.Items.Remove(cn1)
-        lstConstructionTypeSide1.Items.Remove(cn2)
-        lstConstructionTypeSide2.Items.Remove(cn3)
+        Dim idx As Integer = lstConstructionType1.SelectedIndex
+        If idx >= 0 Then
+            lstConstructionType1.Items.RemoveAt(idx)
+            lstConstructionTypeSide1.Items.RemoveAt(idx)
+            lstConstructionTypeSide2.Items.RemoveAt(idx)
+        End If
     End Sub
 
     Private Sub btnSearch_Click_1(sender As Object, e As EventArgs) Handles btnSearch.Click
@@ -485,6 +492,8 @@ Partial Public Class FrmApplicationForm
 
             prevSrno = read.Item("App_srno")
         Loop
+        read.Close()
+        DisconnectDatabase()
         ' This is the number of live records for the chosen gram and village.
         lblTotalRecords.Text = index
 
@@ -512,9 +521,9 @@ Partial Public Class FrmApplicationForm
 
         Dim cmd As OleDb.OleDbCommand = Nothing
         ' This is a soft delete. The row stays in the table, and every search here filters on
-        ' App_IsDeleted=No. The WHERE clause has no village, so every matching row in the gram is
-        ' marked.
-        Query = "Update tblApplication set App_IsDeleted=Yes where App_SrNo=@tmpSrNo and App_Name=@tmpName and App_Gram=@tmpGram"
+        ' App_IsDeleted=No. The WHERE clause also matches the village, so only rows in that
+        ' village of the gram are marked.
+        Query = "Update tblApplication set App_IsDeleted=Yes where App_SrNo=@tmpSrNo and App_Name=@tmpName and App_Gram=@tmpGram and App_Village=@tmpVillage"
         ConnectToDatabase()
         cmd = New OleDb.OleDbCommand(Query, cnn)
         ' OleDb binds these parameters by position, not by name, so the order of the Add calls
@@ -523,6 +532,7 @@ Partial Public Class FrmApplicationForm
             .Add(New OleDbParameter("@tmpSrNo", txtSrNo.Text))
             .Add(New OleDbParameter("@tmpName", sName))
             .Add(New OleDbParameter("@tmpGram", sGram))
+            .Add(New OleDbParameter("@tmpVillage", cmbVillage.Text))
             .Add(New OleDbParameter("@tmpName", sName))
 
         End With
@@ -534,7 +544,10 @@ Partial Public Class FrmApplicationForm
 
         ' Removing the entry from both lists keeps them aligned with the records that are still
         ' listed.
-        cmbList.Items.Remove(cmbList.SelectedItem)
-        cmbsr.Items.Remove(cmbsr.SelectedItem)
+        Dim delIndex As Integer = cmbList.SelectedIndex
+        If delIndex >= 0 Then
+            cmbList.Items.RemoveAt(delIndex)
+            cmbsr.Items.RemoveAt(delIndex)
+        End If
     End Sub
 End Class
