@@ -236,9 +236,13 @@ Partial Public Class FrmApplicationFormNew
                 tmpImgPath = dg1.Rows(e.RowIndex).Cells(2).Value
                 ' A blank or unreadable path throws here and is reported by the Catch below. GDI+
                 ' keeps the file open for as long as the Bitmap exists.
+                Dim oldImg As Image = PictureBox1.Image
                 PictureBox1.Image = New Bitmap(tmpImgPath)
+                If oldImg IsNot Nothing Then oldImg.Dispose()
             Else
+                Dim oldImg As Image = PictureBox1.Image
                 PictureBox1.Image = Nothing
+                If oldImg IsNot Nothing Then oldImg.Dispose()
                 pnlImg.Visible = False
             End If
 
@@ -271,6 +275,9 @@ Partial Public Class FrmApplicationFormNew
             ImgID = CheckTotalRecords("Select * from tblImages", "tblImages")
             tmpPath = row.Cells(2).Value
             tmpDocName = row.Cells(1).Value
+            If tmpDocName = "" Then
+                tmpDocName = "Doc " & row.Index
+            End If
             ' The grid row index goes into img_TblSrID. Img_SrNo receives txtSrNo.Text through its
             ' parameter.
             tmpSrNo = row.Index
@@ -300,9 +307,6 @@ Partial Public Class FrmApplicationFormNew
                 cmd.ExecuteNonQuery()
             End If
 
-            If tmpDocName = "" Then
-                tmpDocName = "Doc " & row.Index
-            End If
             ' The connection is closed after every row. ConnectToDatabase is called again at the
             ' start of the next row.
             If cnn.State = ConnectionState.Open Then
@@ -393,6 +397,8 @@ Partial Public Class FrmApplicationFormNew
             dg1.Rows.Add(values)
 
         End While
+        reader.Close()
+        cmd.Dispose()
 
 
         dg1.Columns(2).ReadOnly = True
