@@ -21,6 +21,7 @@ Partial Public Class FrmApplicationFormNew
         lstTmpBharank.Items.Clear()
         lstConstructionTypeCatagery.Items.Clear()
         lstBhMulya.Items.Clear()
+        Try
         For i = 0 To lstConstructionType1.Items.Count - 1
             Dim tempConstTypeCatagery As String = ""
             tempConstTypeCatagery = CheckFieldDataWithVar("tblConstructionRate", "Rate_Type", " where Rate_PropertyDescription=@tmpVar1", lstConstructionType1.Items(i), Nothing)
@@ -156,8 +157,10 @@ Partial Public Class FrmApplicationFormNew
                 txtConstructionYear1.Text = ""
             End If
         Next
+        Finally
         ' Called once after the loop so all rate lookups run first.
         DisconnectDatabase()
+        End Try
     End Sub
 
     Private Function CheckKaracheDar1(ConstructionTyp As String, Rate As Boolean) As String
