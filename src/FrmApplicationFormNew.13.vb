@@ -221,7 +221,7 @@ Partial Public Class FrmApplicationFormNew
                 End If
 
                 If tmpConstructionTypeYear = "13" Then
-                    SqMetertoSqFt = 1
+                    SqMetertoSqFt = 10.76391041670972
                 Else
                     SqMetertoSqFt = 10.76391041670972
                 End If
@@ -240,7 +240,7 @@ Partial Public Class FrmApplicationFormNew
                 End If
 
                 Dim tmpCOnstArea1 As Double = 0
-                If ComboBox1.SelectedItem = 1 Then
+                If ComboBox1.SelectedIndex = 0 Then
                     tmpCOnstArea1 = AreainSqMeter / SqMetertoSqFt
                     BuildingRateSqMeter = FormatNumber(BuildingRateSqMeter + AreainSqMeter / SqMetertoSqFt, 2)
                 Else
@@ -267,9 +267,9 @@ Partial Public Class FrmApplicationFormNew
                     End If
                 Else
                     If CDbl(lstConstructionTypeSide2.Items(clc).ToString()) = 1 Then
-                        JaminSqFT = JaminSqFT & tmpKhuliJagaDarFormatted & "-(" + lstConstructionTypeSide1.Items(clc).ToString() + ")"
+                        JaminSqFT = JaminSqFT & tmpKhuliJagaDarFormatted & "-(" + lstConstructionTypeSide1.Items(clc).ToString() + ")" & vbNewLine
                     Else
-                        JaminSqFT = JaminSqFT & tmpKhuliJagaDarFormatted & "-(" + lstConstructionTypeSide1.Items(clc).ToString() + " x " + lstConstructionTypeSide2.Items(clc).ToString() + ")"
+                        JaminSqFT = JaminSqFT & tmpKhuliJagaDarFormatted & "-(" + lstConstructionTypeSide1.Items(clc).ToString() + " x " + lstConstructionTypeSide2.Items(clc).ToString() + ")" & vbNewLine
                     End If
                 End If
             End If
