@@ -111,8 +111,8 @@ Partial Public Class FrmApplicationFormNew
                 lblConstructionAreaSQFTRate5.Text = 0
             End If
         ElseIf txtSecondFloorSide1.Text = "" And txtSecondFloorSide2.Text = "" Then
-            lblConstructionAreaSideA5.Text = ""
-            lblConstructionAreaSideB5.Text = ""
+            lblConstructionAreaSideA5.Text = "0"
+            lblConstructionAreaSideB5.Text = "0"
             lblSecondFloor.Text = ""
         End If
 
@@ -201,6 +201,10 @@ Partial Public Class FrmApplicationFormNew
             lblConstructionAreaSideB1.Text = lstConstructionTypeSide2.Items(0).ToString
             lblConstructionAreaSideA2.Text = lstConstructionTypeSide1.Items(1).ToString
             lblConstructionAreaSideB2.Text = lstConstructionTypeSide2.Items(1).ToString
+            If cbNoTax.Checked = True Then
+                lblConstructionAreaSQFTRate1.Text = 0
+                lblConstructionAreaSQFTRate2.Text = 0
+            End If
             lblHomeTax1.Text = CDbl(lblConstructionAreaSideA1.Text) * CDbl(lblConstructionAreaSideB1.Text) * CDbl(lblConstructionAreaSQFTRate1.Text)
             lblHomeTax2.Text = CDbl(lblConstructionAreaSideA2.Text) * CDbl(lblConstructionAreaSideB2.Text) * CDbl(lblConstructionAreaSQFTRate2.Text)
             lblHomeTax4.Text = CDbl(lblConstructionAreaSideA4.Text) * CDbl(lblConstructionAreaSideB4.Text) * CDbl(lblConstructionAreaSQFTRate4.Text)
@@ -235,6 +239,8 @@ Partial Public Class FrmApplicationFormNew
             End If
             tmpQ = Nothing
             If cbNoTax.Checked = True Then
+                lblConstructionAreaSQFTRate1.Text = 0
+                lblConstructionAreaSQFTRate2.Text = 0
                 lblConstructionAreaSQFTRate3.Text = 0
             End If
 
