@@ -44,7 +44,7 @@ Partial Public Class FrmApplicationFormNew
         Dim JaminPlinthTotal As Double
 
 
-        lblAreaSqMeterTotal.Text = txtTotalArea.Text
+        lblAreaSqMeterTotal.Text = If(txtTotalArea.Text = "", "0", txtTotalArea.Text)
 
         'New KarachaDar Code
         ' ---- Start KarachaDar --------
@@ -156,10 +156,10 @@ Partial Public Class FrmApplicationFormNew
         If (TotalAreaDecision >= 1) And (TotalAreaDecision <= 300) Then
             DiwaBatti = Elect_Tax001to300
             Arogyakar = Health_Tax001to300
-        ElseIf (TotalAreaDecision >= 301) And (TotalAreaDecision <= 700) Then
+        ElseIf (TotalAreaDecision > 300) And (TotalAreaDecision <= 700) Then
             DiwaBatti = Elect_Tax301to700
             Arogyakar = Health_Tax301to700
-        ElseIf (TotalAreaDecision >= 701) Then
+        ElseIf (TotalAreaDecision > 700) Then
             DiwaBatti = Elect_Tax701andAbove
             Arogyakar = Health_Tax701andAbove
         Else
@@ -316,19 +316,20 @@ Partial Public Class FrmApplicationFormNew
             srNumberCntr = UserSelectedBandkamPrakarIndex
         Next
         ' When the last listed type is not this literal, an extra row is appended. An empty list
-        ' also takes this path, and SRNumber then begins with a line break.
+        ' also takes this path, and the appended row is then the first.
         If tmpBandhkamPrakar <> "[kkyh tkxk" Then
-            ' The last index plus 1 is the last row number, so plus 2 numbers the appended row.
+            Dim RowBreak As String = If(lstConstructionType1.Items.Count = 0, "", vbCrLf)
+            ' The appended row takes the number after the last listed type.
             ' With three types it is row 4.
-            SRNumber = SRNumber & vbCrLf & (srNumberCntr + 2)
-            BandhkamPrakar = BandhkamPrakar & vbCrLf & "[kkyh tkxk"
-            BandhkamLambiRundi = BandhkamLambiRundi & vbCrLf & "0 X 0"
-            BandhkamLambiRundiSqMtr = BandhkamLambiRundiSqMtr & vbCrLf & "0 X 0"
+            SRNumber = SRNumber & RowBreak & (lstConstructionType1.Items.Count + 1)
+            BandhkamPrakar = BandhkamPrakar & RowBreak & "[kkyh tkxk"
+            BandhkamLambiRundi = BandhkamLambiRundi & RowBreak & "0 X 0"
+            BandhkamLambiRundiSqMtr = BandhkamLambiRundiSqMtr & RowBreak & "0 X 0"
             ' The open area is treated as square metres here, so 23.23 x 10.7639 = 250.04 goes in
             ' the square-foot column and the metre value goes in the next.
-            BandhkamKshetrafal = BandhkamKshetrafal & vbCrLf & Math.Round(lblJaminSqMeter.Text * SqFT_To_Mtr_Konv_Factor, 2)
-            BandhkamKshetrafalSqmtr = BandhkamKshetrafalSqmtr & vbCrLf & CDbl(lblJaminSqMeter.Text)
-            BandhkamYear = BandhkamYear & vbCrLf & "--"
+            BandhkamKshetrafal = BandhkamKshetrafal & RowBreak & Math.Round(lblJaminSqMeter.Text * SqFT_To_Mtr_Konv_Factor, 2)
+            BandhkamKshetrafalSqmtr = BandhkamKshetrafalSqmtr & RowBreak & CDbl(lblJaminSqMeter.Text)
+            BandhkamYear = BandhkamYear & RowBreak & "--"
         End If
         'Update to tblApplicationNew
 
