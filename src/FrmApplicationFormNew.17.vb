@@ -21,6 +21,7 @@ Partial Public Class FrmApplicationFormNew
         Dim vVilla As String = cmbVillage.Text
         Dim varmalakname As String = txtNAme.Text
         Dim recadded As Boolean = False
+        Dim vFoundID As Object = Nothing
         sSql = "Select * from tblMalakMaster where Malak_Name=@tmpNAme and Malak_VillageName=@tmpVillageName"
         ConnectToDatabase()
         cmd = New OleDbCommand(sSql, cnn)
@@ -33,6 +34,7 @@ Partial Public Class FrmApplicationFormNew
         dr = cmd.ExecuteReader
         If dr.Read Then
             recadded = True
+            vFoundID = dr.Item("id")
         End If
         cmd = Nothing : dr = Nothing : sSql = ""
         Call DisconnectDatabase()
@@ -46,8 +48,8 @@ Partial Public Class FrmApplicationFormNew
         Dim vwife As String = txtWifeName.Text
         Dim vmobile As String = txtMobileNumber.Text
         Dim vUpdatedte As Date = Date.Now.Date
-        ' The update below targets the row whose id equals this text, not the row found by the
-        ' name lookup.
+        ' The update below targets the row found by the name lookup, not the row whose id equals
+        ' this text.
         If cmbMalakID.Text = "" Then
             cmbMalakID.Text = 0
         End If
@@ -59,7 +61,7 @@ Partial Public Class FrmApplicationFormNew
             With cmd.Parameters
                 .Add(New OleDbParameter("@tmpMalakWifeName", (vwife)))
                 .Add(New OleDbParameter("@tmpMobileNumber", (vmobile)))
-                .Add(New OleDbParameter("@tmpID", (cmbMalakID.Text)))
+                .Add(New OleDbParameter("@tmpID", (vFoundID)))
             End With
         ElseIf recadded = False Then
             sSql = "Insert into tblMalakMaster (Malak_ID,Malak_Name,Malak_WifeName,Malak_MobileNumber,Malak_VillageName,Malak_UpdateDate)values(@tmpMalakID,@tmpMalakName," &
@@ -328,7 +330,9 @@ Partial Public Class FrmApplicationFormNew
             Dim chooser As New OpenFileDialog
             ' Column 2 is read-only so the path can only be set through the file chooser.
             dg1.Columns(2).ReadOnly = True
+            Dim oldImage As Image = PictureBox1.Image
             PictureBox1.Image = Nothing
+            If oldImage IsNot Nothing Then oldImage.Dispose()
             If e.ColumnIndex = 3 Then
                 fstring = If(chooser.ShowDialog() = DialogResult.OK, chooser.FileName, "")
                 If fstring = "" Then Exit Sub
