@@ -83,6 +83,7 @@ Partial Public Class FrmApplicationFormNew
         If txtTotalArea.Text = "" Then txtTotalArea.Text = 0
         tmpTotalArea = FormatNumber(txtTotalArea.Text, 2)
         For i As Integer = 0 To lstConstructionTypeCatagery.Items.Count - 1
+            If i >= lstConstructionTypeCatagery.Items.Count Then Exit For
             If lstConstructionTypeCatagery.Items(i) = 10 Then
                 Dim tmpIntVal1 As Double = CDbl(lstConstructionTypeSide1.Items(i)) + CDbl(lstConstructionTypeSide2.Items(i))
                 If tmpIntVal1 <= 0 Then
@@ -110,6 +111,7 @@ Partial Public Class FrmApplicationFormNew
 
                     lstConstructionTypeCatagery.Items.RemoveAt(ij)
                     lstTmpMalmattaVarnanTIP.Items.RemoveAt(ij)
+                    i -= 1
 
                 Else
                     IsGhasaraEntered = True
@@ -419,18 +421,18 @@ Partial Public Class FrmApplicationFormNew
 
         qrc.QrcodeGen(pbQRCode, qrcodetext)
 
-        Dim DummyBm As New Bitmap(ResizeImage(pbQRCode.Image, 260, 260))
-
-
-        ImgDataQR = ImageToByteArray(New Bitmap(DummyBm))
+        Using resizedQR As Image = ResizeImage(pbQRCode.Image, 260, 260), DummyBm As New Bitmap(resizedQR), copyQR As New Bitmap(DummyBm)
+            ImgDataQR = ImageToByteArray(copyQR)
+        End Using
         Dim IpAddr As String = ""
 
 
         If pbQRCode.Image Is Nothing Then
             ReDim ImgDataQR(-1)
         Else
-            Dim resizedimage As New Bitmap(ResizeImage(pbQRCode.Image, 260, 260))
-            ImgDataQR = ImageToByteArray(New Bitmap(resizedimage))
+            Using resizedQR As Image = ResizeImage(pbQRCode.Image, 260, 260), resizedimage As New Bitmap(resizedQR), copyQR As New Bitmap(resizedimage)
+                ImgDataQR = ImageToByteArray(copyQR)
+            End Using
         End If
         If IpAddr = "" Then IpAddr = "-"
         ' The QR image is stored in App_MapImage as JPEG bytes scaled to fit 260 × 260.
@@ -459,7 +461,9 @@ Partial Public Class FrmApplicationFormNew
         Using ms As New MemoryStream(byteArray)
             Try
                 ' Bytes that cannot be decoded yield Nothing instead of an exception.
-                Return Image.FromStream(ms)
+                Using img As Image = Image.FromStream(ms)
+                    Return New Bitmap(img)
+                End Using
             Catch ex As Exception
                 Return Nothing
             End Try
@@ -568,7 +572,13 @@ Partial Public Class FrmApplicationFormNew
         End If
         Try
             Dim fstrm As New FileStream(CoolFilesfile.FileName, FileMode.Open, FileAccess.Read)
-            pbImage.Image = Image.FromStream(fstrm)
+            Try
+                Using tmpImg As Image = Image.FromStream(fstrm)
+                    pbImage.Image = New Bitmap(tmpImg)
+                End Using
+            Finally
+                fstrm.Dispose()
+            End Try
             pbImage.SizeMode = PictureBoxSizeMode.StretchImage
             lblFileName.Text = CoolFilesfile.FileName
             fstrm.Dispose()
@@ -599,7 +609,13 @@ Partial Public Class FrmApplicationFormNew
         End If
         Try
             Dim fstrm As New FileStream(CoolFilesfile.FileName, FileMode.Open, FileAccess.Read)
-            PbAutoCad.Image = Image.FromStream(fstrm)
+            Try
+                Using tmpImg As Image = Image.FromStream(fstrm)
+                    PbAutoCad.Image = New Bitmap(tmpImg)
+                End Using
+            Finally
+                fstrm.Dispose()
+            End Try
             PbAutoCad.SizeMode = PictureBoxSizeMode.StretchImage
             lblFileNameCad.Text = CoolFilesfile.FileName
             fstrm.Dispose()
