@@ -32,13 +32,15 @@ Partial Public Class FrmApplicationFormNew
         Dim intControlIndex As Integer
         Dim ControlNumber As Integer = 0
 
-        ' Every pass overwrites ControlNumber, so only the last item in the list decides it. It
-        ' becomes 2 or 5 when that item matches one of the two texts, and 0 otherwise.
+        ' The first item in the list that matches one of the two texts decides ControlNumber. It
+        ' becomes 2 or 5 for that match, and stays 0 when no item matches.
         For intControlIndex = 0 To lstConstructionType1.Items.Count - 1
             If lstConstructionType1.Items(intControlIndex).ToString = "iRFkj] bZV] feVVh] fVui=s dk ?kj" Then
                 ControlNumber = 2
+                Exit For
             ElseIf lstConstructionType1.Items(intControlIndex).ToString = "vkj lh-lh- ¼u;h LyWcdk ?kj½" Then
                 ControlNumber = 5
+                Exit For
             Else
                 ControlNumber = 0
             End If
@@ -119,16 +121,24 @@ Partial Public Class FrmApplicationFormNew
                 Me.lblConstructionAreaSQFTRate5.Text = 0
             End If
         ElseIf txtSecondFloorSide1.Text = "" And txtSecondFloorSide2.Text = "" Then
-            lblConstructionAreaSideA5.Text = ""
-            lblConstructionAreaSideB5.Text = ""
+            lblConstructionAreaSideA5.Text = "0"
+            lblConstructionAreaSideB5.Text = "0"
             lblSecondFloor.Text = ""
         End If
 
 
-        ' Only one, two or three construction types are handled. With any other count, no row is
+        ' Zero, one, two or three construction types are handled. With any other count, no row is
         ' refilled and the home tax labels keep their earlier values.
         If lstConstructionType1.Items.Count = 1 Then
             lblConstructionType1.Text = lstConstructionType1.Items(0).ToString()
+            lblConstructionType2.Text = ""
+            lblConstructionType3.Text = ""
+            lblConstructionAreaSideA2.Text = ""
+            lblConstructionAreaSideB2.Text = ""
+            lblConstructionAreaSideA3.Text = ""
+            lblConstructionAreaSideB3.Text = ""
+            lblHomeTax2.Text = "0"
+            lblHomeTax3.Text = "0"
 
             ' The rate is matched on the type text through a query parameter. When no match is
             ' found, the rate shows as 0.
@@ -183,6 +193,10 @@ Partial Public Class FrmApplicationFormNew
         ElseIf lstConstructionType1.Items.Count = 2 Then
             lblConstructionType1.Text = lstConstructionType1.Items(0).ToString()
             lblConstructionType2.Text = lstConstructionType1.Items(1).ToString()
+            lblConstructionType3.Text = ""
+            lblConstructionAreaSideA3.Text = ""
+            lblConstructionAreaSideB3.Text = ""
+            lblHomeTax3.Text = "0"
 
             ConstRate = CheckFieldDataWithVar("tblConstructionRate", "Rate_ConstructionRate", "where Rate_PropertyDescription=@tmpVar1", lblConstructionType1.Text, Nothing)
             If ConstRate = "" Then
@@ -199,6 +213,10 @@ Partial Public Class FrmApplicationFormNew
                 Me.lblConstructionAreaSQFTRate2.Text = ConstRate
             End If
             ConstRate = Nothing
+            If Me.cbNoTax.Checked = True Then
+                Me.lblConstructionAreaSQFTRate1.Text = 0
+                Me.lblConstructionAreaSQFTRate2.Text = 0
+            End If
 
             lblConstructionAreaSideA1.Text = lstConstructionTypeSide1.Items(0).ToString()
             lblConstructionAreaSideB1.Text = lstConstructionTypeSide2.Items(0).ToString()
@@ -244,6 +262,8 @@ Partial Public Class FrmApplicationFormNew
             ConstRate = Nothing
 
             If Me.cbNoTax.Checked = True Then
+                Me.lblConstructionAreaSQFTRate1.Text = 0
+                Me.lblConstructionAreaSQFTRate2.Text = 0
                 Me.lblConstructionAreaSQFTRate3.Text = 0
             End If
 
@@ -274,6 +294,21 @@ Partial Public Class FrmApplicationFormNew
             If lblConstructionAreaSideA5.Text <> "" Then
                 lblHomeTax5.Text = CDbl(lblConstructionAreaSideA5.Text) * CDbl(lblConstructionAreaSideB5.Text) * CDbl(lblConstructionAreaSQFTRate5.Text)
             End If
+        ElseIf lstConstructionType1.Items.Count = 0 Then
+            lblConstructionType1.Text = ""
+            lblConstructionType2.Text = ""
+            lblConstructionType3.Text = ""
+            lblConstructionAreaSideA1.Text = ""
+            lblConstructionAreaSideB1.Text = ""
+            lblConstructionAreaSideA2.Text = ""
+            lblConstructionAreaSideB2.Text = ""
+            lblConstructionAreaSideA3.Text = ""
+            lblConstructionAreaSideB3.Text = ""
+            lblHomeTax1.Text = "0"
+            lblHomeTax2.Text = "0"
+            lblHomeTax3.Text = "0"
+            lblHomeTax4.Text = CDbl(lblConstructionAreaSideA4.Text) * CDbl(lblConstructionAreaSideB4.Text) * CDbl(lblConstructionAreaSQFTRate4.Text)
+            lblHomeTax5.Text = CDbl(lblConstructionAreaSideA5.Text) * CDbl(lblConstructionAreaSideB5.Text) * CDbl(lblConstructionAreaSQFTRate5.Text)
         End If
 
         ' The areas start at zero so that skipped rows add nothing to the gross area.
