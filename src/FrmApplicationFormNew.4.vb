@@ -242,6 +242,7 @@ Partial Public Class FrmApplicationFormNew
             ElseIf cmbWaterConnection.SelectedIndex = 2 Then
                 lblPaniPatti.Text = CStr(waterSpecialTax)
             ElseIf cmbWaterConnection.SelectedIndex = 3 Then
+                lblPaniPatti.Text = CStr(waterKarasPatrNasleliImaratTax)
             Else
                 lblPaniPatti.Text = CStr(dblWaterCondDate)
             End If
