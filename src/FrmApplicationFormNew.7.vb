@@ -261,11 +261,12 @@ Partial Public Class FrmApplicationFormNew
                             ' A missing or unreadable image file clears both the picture and the
                             ' stored file name instead of stopping the load.
                             Try
-                                Dim fs As New FileStream(folderpath & lblFileName.Text, FileMode.Open, FileAccess.Read)
-                                pbImage.Image = Image.FromStream(fs)
+                                Using fs As New FileStream(folderpath & lblFileName.Text, FileMode.Open, FileAccess.Read)
+                                    Using tmpImg As Image = Image.FromStream(fs)
+                                        pbImage.Image = New Bitmap(tmpImg)
+                                    End Using
+                                End Using
                                 pbImage.SizeMode = PictureBoxSizeMode.StretchImage
-                                fs.Dispose()
-                                fs = Nothing
                             Catch ex As Exception
                                 pbImage.Image = Nothing
                                 lblFileName.Text = ""
