@@ -72,6 +72,7 @@ Partial Public Class FrmApplicationFormNew
             .Add(New OleDbParameter("@tmpDBID", tmpDBID))
         End With
 
+        Try
         rd = cmd.ExecuteReader
 
         ' If more than one row matches, the controls keep the values of the last row read.
@@ -207,9 +208,14 @@ Partial Public Class FrmApplicationFormNew
 
                 Try
                     Dim stremImg As New IO.FileStream(pthImg & lblFileName.Text, IO.FileMode.Open, IO.FileAccess.Read)
-                    pbImage.Image = Image.FromStream(stremImg)
+                    Try
+                        Using img As Image = Image.FromStream(stremImg)
+                            pbImage.Image = New Bitmap(img)
+                        End Using
+                    Finally
+                        stremImg.Dispose()
+                    End Try
                     pbImage.SizeMode = PictureBoxSizeMode.StretchImage
-                    stremImg.Dispose()
                     stremImg = Nothing
                 Catch ex As Exception
                     pbImage.Image = Nothing
@@ -238,6 +244,13 @@ Partial Public Class FrmApplicationFormNew
             cbDiwakar.Checked = isLastIndex
 
         End While
+        Catch
+            If rd IsNot Nothing Then rd.Close()
+            cmd.Dispose()
+            If cnn.State = ConnectionState.Open Then cnn.Close()
+            Me.Cursor = Cursors.Arrow
+            Throw
+        End Try
 
         tmp = ""
         cmd.Dispose()
