@@ -56,8 +56,13 @@ Partial Public Class FrmApplicationFormNew
                                 ' before any list is touched, so a bad rate adds nothing.
                                 Dim tmp_khalijaga As Double = CDbl(txtKhaliJagaDar.Text)
                                 ' From here the side texts are multiplied as numbers, so they must
-                                ' be numeric. A failed conversion after these four Adds leaves
-                                ' these lists one item longer than the rest.
+                                ' be numeric. They are checked before these four Adds, so a bad
+                                ' side adds nothing to any list.
+                                If Not IsNumeric(txtConstructionTypeSide1.Text) OrElse Not IsNumeric(txtConstructionTypeSide2.Text) Then
+                                    MsgBox("कृपया बांधकामाची लांबी व रुंदी टाका!", MsgBoxStyle.Critical, "इ ग्रामसेवक प्रणाली")
+                                    txtConstructionTypeSide1.Focus()
+                                    Exit Sub
+                                End If
                                 lstConstructionType1.Items.Add(cmbConstructionType.Text)
                                 lsttmpConstType.Items.Add(cmbConstructionType.Text)
                                 lstConstructionTypeSide1.Items.Add(txtConstructionTypeSide1.Text)
@@ -430,6 +435,7 @@ Partial Public Class FrmApplicationFormNew
         Dim szTempConstList As String = ""
         DeleteConstDetails()
         If cnn.State = ConnectionState.Open Then cnn.Close()
+        Try
         For i = 0 To lstConstructionType1.Items.Count - 1
             szTempConstList = lstConstructionType1.Items(i)
             ' OleDb binds parameters by position, not by name, so the Add calls below must follow
@@ -462,13 +468,16 @@ Partial Public Class FrmApplicationFormNew
             cmd.Parameters.AddWithValue("@CID", lblCode.Text)
             cmd.Parameters.AddWithValue("@MalmattaVarnanTIP", lstTmpMalmattaVarnanTIP.Items(i))
             ' Each row is its own command. If one insert fails, the rows already written stay in
-            ' the table and the wait cursor is not reset.
+            ' the table.
             cmd.ExecuteNonQuery()
             cmd.Dispose()
             If cnn.State = ConnectionState.Open Then cnn.Close()
         Next
+        Finally
+        If cmd IsNot Nothing Then cmd.Dispose()
         Me.Cursor = Cursors.Arrow
         DisconnectDatabase()
+        End Try
 
     End Sub
 
@@ -513,6 +522,7 @@ Partial Public Class FrmApplicationFormNew
         lstBhMulyaAfterGhasara.Items.Clear()
         lstTmpBharank.Items.Clear()
         lstTmpMalmattaVarnanTIP.Items.Clear()
+        lstConstructionTypeCatagery.Items.Clear()
 
         txtMalmattaVarnanTip.Text = ""
 
