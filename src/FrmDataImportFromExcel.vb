@@ -238,6 +238,7 @@ Public Class FrmDataImportFromExcel
 
         If cnn.State = ConnectionState.Open Then cnn.Close()
         connection.Open()
+        Try
 
         ' Skipping the update when nothing was transferred avoids an empty "in ()" list. The grid
         ' flags set inside the loop only keep rows from being picked twice before the next reload.
@@ -249,7 +250,9 @@ Public Class FrmDataImportFromExcel
             cmd.ExecuteNonQuery()
         End If
 
-        If cnn.State = ConnectionState.Open Then cnn.Close()
+        Finally
+            If connection.State = ConnectionState.Open Then connection.Close()
+        End Try
 
         '------------------------------------------------
         connection = Nothing
