@@ -48,6 +48,8 @@ Public Class FrmMalakMaster
             End If
             dg.Rows.Add(RowValues)
         Loop
+        drDG.Close()
+        DisconnectDatabase()
 
     End Sub
 
@@ -71,6 +73,8 @@ Public Class FrmMalakMaster
         Do While drDG.Read
             lstNames.Items.Add(drDG.Item("App_Name"))
         Loop
+        drDG.Close()
+        DisconnectDatabase()
     End Sub
 
     ''' <summary>
@@ -78,9 +82,12 @@ Public Class FrmMalakMaster
     ''' </summary>
     Private Sub btnSetID_Click(sender As Object, e As EventArgs) Handles btnSetID.Click
         MsgBox("कृपया लक्ष द्या, क्रमांक सेट करताना आपल्या रेकोर्ड च्या संख्ये नुसार तसेच संगणकाच्या स्पीड नुसार वेळ लागू शकतो. त्यामुळे काही वेळ वाट बघावी!", MsgBoxStyle.Information)
-        lstNames.SelectedIndex = 0
+        If lstNames.Items.Count > 0 Then lstNames.SelectedIndex = 0
         SetID()
         MsgBox("धन्यवाद आपल्या मालमत्ता धारकांना क्रमांक सेट करण्यात आलेले आहेत!", MsgBoxStyle.Information)
+        For Each dr As DataGridViewRow In dg.Rows
+            If Not dr.IsNewRow Then dr.Cells(3).Value = CInt(dr.Cells(3).Value)
+        Next
         dg.Sort(dg.Columns(3), System.ComponentModel.ListSortDirection.Ascending)
         ' Lets the user adjust the numbers in the grid before saving.
         dg.EditMode = DataGridViewEditMode.EditOnEnter
@@ -94,8 +101,8 @@ Public Class FrmMalakMaster
     ''' gives A=1, B=2, C=4; the second A finds no row at 0, so 3 is skipped.
     ''' </summary>
     Private Sub SetID()
-        Cursor = Cursors.WaitCursor
         If Not lstNames.Items.Count > 0 Then Exit Sub
+        Cursor = Cursors.WaitCursor
         Dim TmpName As String = ""
         lstNames.SelectedIndex = 0
         For i As Integer = 0 To lstNames.Items.Count - 1
@@ -142,7 +149,8 @@ Public Class FrmMalakMaster
                         "Malak_Name varchar(250)," & _
                         "Malak_WifeName varchar(250)," & _
                         "Malak_MobileNumber varchar(250)," & _
-                        "Malak_UpdateDate DateTime)"
+                        "Malak_UpdateDate DateTime," & _
+                        "Malak_VillageName varchar(250))"
             UpdateDBCreateTable(CreateTable)
         End If
     End Sub
@@ -198,11 +206,11 @@ Public Class FrmMalakMaster
 
             'Check if data Exist
             ConnectToDatabase()
-            ' The lookup is not filtered by village, so a number already stored for any village
-            ' counts as existing.
-            qryMalMaster = "Select * from tblMalakMAster where Malak_ID=@tmpMalakID"
+            ' The lookup is filtered by village, since numbering restarts at 1 for every village.
+            qryMalMaster = "Select * from tblMalakMAster where Malak_ID=@tmpMalakID and Malak_VillageName=@VillageName"
             cmdMalMaster = New OleDb.OleDbCommand(qryMalMaster, cnn)
             cmdMalMaster.Parameters.AddWithValue("@tmpMalakID", tmpMalakID)
+            cmdMalMaster.Parameters.AddWithValue("@VillageName", VillageName)
             drMalMaster = cmdMalMaster.ExecuteReader
             If drMalMaster.Read Then
                 DataAlreadyExist = True
