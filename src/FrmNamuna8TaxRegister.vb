@@ -88,6 +88,7 @@ Public Class FrmNamuna8TaxRegister
 
     Private Sub CreateExcelWorkbook()
         Dim wb = New XLWorkbook
+        Try
         Dim tSaveFile As String = ""
         Dim wsName As String
 
@@ -243,6 +244,9 @@ Public Class FrmNamuna8TaxRegister
 
         wb.SaveAs(tSaveFile)
         MsgBox("फाईल सेव्ह करण्यात आलेली आहे, धन्यवाद!", MsgBoxStyle.Information, "ई-ग्रामसेवक संगणक प्रणाली..")
+        Finally
+            wb.Dispose()
+        End Try
         wb = Nothing
 
     End Sub
