@@ -43,8 +43,10 @@ Public Class GenQRCoder
                                                                     EciMode.Default,
                                                                     -1)
 
-            Dim QRCode = New Bitmap(New QRCode(QRdata).GetGraphic(6), New Size(250, 250))
-            Return (QRCode)
+            Using FullSize = New QRCode(QRdata).GetGraphic(6)
+                Dim QRCode = New Bitmap(FullSize, New Size(250, 250))
+                Return (QRCode)
+            End Using
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -65,6 +67,7 @@ Public Class GenQRCoder
             End If
 
         Catch ex As Exception
+            ImageFullPath = ""
             MessageBox.Show(ex.Message, "Error!", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
         Return ImageFullPath
