@@ -139,8 +139,8 @@ Partial Public Class MDI
         frmFerfarRegister.MdiParent = Me
         frmFerfarRegister.MinimizeBox = False
         frmFerfarRegister.MaximizeBox = False
-        frmFerfarRegister.Show()
         frmFerfarRegister.StartPosition = FormStartPosition.CenterParent
+        frmFerfarRegister.Show()
     End Sub
 
     Private Sub एसएमएसअलरटToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles एसएमएसअलरटToolStripMenuItem.Click
@@ -428,6 +428,7 @@ Partial Public Class MDI
         Catch ex As Exception
             MsgBox(ex.ToString)
         End Try
+        dRead.Close()
         cmd = Nothing
         dRead = Nothing
         strSql = Nothing
@@ -459,6 +460,7 @@ Partial Public Class MDI
             Try
                 cmd.ExecuteNonQuery()
             Catch ex As Exception
+                MsgBox(ex.ToString)
             End Try
             DisconnectDatabase()
         Catch ex As Exception
@@ -476,7 +478,7 @@ Partial Public Class MDI
     End Sub
 
     Private Sub UpdateAppMalakErrToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles UpdateAppMalakErrToolStripMenuItem.Click
-        ChnageAppMapImageDataType()
+        ChnageAppMalakImageDataType()
         MsgBox("DB Updated Successfully!", MsgBoxStyle.Information, "ई-ग्रामसेवक संगणक प्रणाली...")
     End Sub
 
@@ -579,6 +581,8 @@ Partial Public Class MDI
             End Using
             i = i + 1
         End While
+        dRead.Close()
+        DisconnectDatabase()
         MsgBox("ID Updated Successfully!")
 
     End Sub
