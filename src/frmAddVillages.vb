@@ -25,8 +25,6 @@ Public Class frmAddVillages
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 
-        lstVillage.Items.Add(txtVillage.Text)
-
         Dim vName As String = ""
         Dim vTaluka As String = ""
         Dim vDist As String = ""
@@ -39,17 +37,24 @@ Public Class frmAddVillages
         vGram = EncodeString(frmSplash.lblGram.Text)
 
         Dim Qry As String = ""
-        Qry = "Insert into tblVillageMAster (Village_ID,Village_Name,Village_Gram,Village_Taluka,Village_District)values(1,?,?,?,?)"
+        Qry = "Insert into tblVillageMAster (Village_ID,Village_Name,Village_Gram,Village_Taluka,Village_District)values(?,?,?,?,?)"
 
         ConnectToDatabase()
+        Dim idCmd As New OleDbCommand("Select Max(Village_ID) from tblVillageMaster", cnn)
+        Dim maxId As Object = idCmd.ExecuteScalar()
+        Dim vID As Integer = 1
+        If maxId IsNot Nothing AndAlso Not IsDBNull(maxId) Then vID = CInt(maxId) + 1
+
         Dim cmd As New OleDbCommand(Qry, cnn)
         ' OLE DB binds each ? by position, not by name, so these Add calls must stay in the
-        ' insert's column order: Name, Gram, Taluka, District.
+        ' insert's column order: ID, Name, Gram, Taluka, District.
+        cmd.Parameters.AddWithValue("@Village_ID", vID)
         cmd.Parameters.AddWithValue("@Village_Name", vName)
         cmd.Parameters.AddWithValue("@Village_Gram", vGram)
         cmd.Parameters.AddWithValue("@Village_Taluka", vTaluka)
         cmd.Parameters.AddWithValue("@Village_District", vDist)
         cmd.ExecuteNonQuery()
+        lstVillage.Items.Add(txtVillage.Text)
 
         MsgBox("गाव समाविष्ठ करण्यात आले आहे !")
 
