@@ -110,8 +110,8 @@ Partial Public Class FrmApplicationForm
             End If
 
         ElseIf Me.txtSecondFloorSide1.Text = "" And Me.txtSecondFloorSide2.Text = "" Then
-            Me.lblConstructionAreaSideA5.Text = ""
-            Me.lblConstructionAreaSideB5.Text = ""
+            Me.lblConstructionAreaSideA5.Text = "0"
+            Me.lblConstructionAreaSideB5.Text = "0"
             Me.lblSecondFloor.Text = ""
 
         End If
@@ -140,6 +140,12 @@ Partial Public Class FrmApplicationForm
 
             Me.lblConstructionAreaSideA1.Text = Me.lstConstructionTypeSide1.Items.Item(0).ToString
             Me.lblConstructionAreaSideB1.Text = Me.lstConstructionTypeSide2.Items.Item(0).ToString
+            Me.lblConstructionAreaSideA2.Text = ""
+            Me.lblConstructionAreaSideB2.Text = ""
+            Me.lblConstructionAreaSideA3.Text = ""
+            Me.lblConstructionAreaSideB3.Text = ""
+            Me.lblHomeTax2.Text = "0"
+            Me.lblHomeTax3.Text = "0"
 
             'Me.lblConstructionType1.Text ka prakar check karo file me hai ya nahi
             ConstructionRate = CheckFieldDataWithVar("tblConstructionRate", "Rate_ConstructionRate", "where Rate_PropertyDescription=@tmpVar", Me.lblConstructionType1.Text, Nothing)
@@ -208,6 +214,15 @@ Partial Public Class FrmApplicationForm
             End If
             ConstructionRate = Nothing
 
+            If cbNoTax.Checked = True Then
+                lblConstructionAreaSQFTRate1.Text = 0
+                lblConstructionAreaSQFTRate2.Text = 0
+            End If
+
+            Me.lblConstructionAreaSideA3.Text = ""
+            Me.lblConstructionAreaSideB3.Text = ""
+            Me.lblHomeTax3.Text = "0"
+
             Me.lblConstructionAreaSideA1.Text = Me.lstConstructionTypeSide1.Items.Item(0).ToString
             Me.lblConstructionAreaSideB1.Text = Me.lstConstructionTypeSide2.Items.Item(0).ToString
             Me.lblConstructionAreaSideA2.Text = Me.lstConstructionTypeSide1.Items.Item(1).ToString
@@ -253,6 +268,8 @@ Partial Public Class FrmApplicationForm
             ConstructionRate = Nothing
 
             If cbNoTax.Checked = True Then
+                lblConstructionAreaSQFTRate1.Text = 0
+                lblConstructionAreaSQFTRate2.Text = 0
                 lblConstructionAreaSQFTRate3.Text = 0
             End If
 
@@ -352,14 +369,16 @@ Partial Public Class FrmApplicationForm
         remaningEmptyPlotArea = CDbl(Me.lblEmptyPlotAreaSQFT1.Text)
 
         'Check Plot Rates
-        If remaningEmptyPlotArea >= 1 And remaningEmptyPlotArea <= 500 Then
+        If remaningEmptyPlotArea > 0 And remaningEmptyPlotArea <= 500 Then
             Me.lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_1To500SqftRate", "where OpenPlot_ID=1")
-        ElseIf remaningEmptyPlotArea >= 501 And remaningEmptyPlotArea <= 1000 Then
+        ElseIf remaningEmptyPlotArea > 500 And remaningEmptyPlotArea <= 1000 Then
             Me.lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_501To1000SqftRate", "where OpenPlot_ID=1")
-        ElseIf remaningEmptyPlotArea >= 1001 And remaningEmptyPlotArea <= 1500 Then
+        ElseIf remaningEmptyPlotArea > 1000 And remaningEmptyPlotArea <= 1500 Then
             Me.lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_1001To1500SqftRate", "where OpenPlot_ID=1")
         ElseIf remaningEmptyPlotArea > 1500 Then
             Me.lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_Above1500Rate", "where OpenPlot_ID=1")
+        Else
+            Me.lblEmptyPlotSQFTRate1.Text = "0"
         End If
 
         ' This comes after the slab lookup so the exemption always overrides the table rate.
