@@ -305,6 +305,7 @@ Public Class frmJanmachaDakhla
             EditMode = True
             btnSave.Enabled = True
         End While
+        reader.Close()
         cmd = Nothing
         reader = Nothing
 
