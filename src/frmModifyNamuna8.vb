@@ -71,12 +71,13 @@ Public Class frmModifyNamuna8
             Next
         Catch ex As Exception
             ' Errors are only shown, not rethrown. The column setup after this block therefore
-            ' still runs on whatever the grid already holds.
+            ' still runs on whatever the grid already holds, and is skipped if it has no columns.
             MessageBox.Show("An error occurred: " & ex.Message)
         Finally
             DisconnectDatabase()
 
         End Try
+        If dg1.Columns("id") Is Nothing Then Exit Sub
         dg1.Columns("id").Visible = False
 
         dg1.Columns("App_SrNo").HeaderText = "अ.क्र."
@@ -109,13 +110,13 @@ Public Class frmModifyNamuna8
         Dim headerCheckbox As CheckBox = CType(sender, CheckBox)
         Dim isChecked As Boolean = headerCheckbox.Checked
 
+        ' EndEdit commits the cell being edited first, so its old value cannot overwrite the one
+        ' set below.
+        dg1.EndEdit()
         ' Loop through all rows and set the checkbox state based on the header checkbox
         For Each row As DataGridViewRow In dg1.Rows
             row.Cells("chk").Value = isChecked
         Next
-        ' EndEdit commits the cell being edited, so it cannot keep its old value over the one just
-        ' set.
-        dg1.EndEdit()
     End Sub
 
     Private Sub dg1_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dg1.CellContentClick
@@ -416,7 +417,25 @@ Public Class frmModifyNamuna8
             If cbNoTax.Checked = True Then
                 ' An exemption zeroes the house tax, lighting, health, both water taxes and both
                 ' levies, and sets App_NoTax.
-                varNoTax = "App_NoTax=True,App_LatrinKarChalu=0,App_LatrinKarEkun=0,App_SafaiKarChalu=0,App_SafaiKarEkun=0,App_18='0',App_18_Total1='0',App_19='0',App_19_total1='0',App_17='0',App_17_Total1='0',App_20='0',App_20_total1='0',App_20_1='0',App_20_total1_1='0'"
+                ' A column may be set only once in one UPDATE, so columns an earlier ticked group
+                ' already assigns are left out here, and ticked water rates are set to 0.
+                varNoTax = "App_NoTax=True,App_17='0',App_17_Total1='0'"
+                If Not varToiletKar.Contains("App_LatrinKarChalu") Then varNoTax &= ",App_LatrinKarChalu=0,App_LatrinKarEkun=0"
+                If Not varSafaiKar.Contains("App_SafaiKarChalu") Then varNoTax &= ",App_SafaiKarChalu=0,App_SafaiKarEkun=0"
+                If varDiwakar = "" Then varNoTax &= ",App_18='0',App_18_Total1='0',App_19='0',App_19_total1='0'"
+                If Rin1 <> "" Then
+                    updateParams(1) = "0"
+                    updateParams(2) = "0"
+                Else
+                    varNoTax &= ",App_20='0',App_20_total1='0'"
+                End If
+                If Rin2 <> "" Then
+                    Dim w2 As Integer = If(Rin1 <> "", 4, 0)
+                    updateParams(w2 + 1) = "0"
+                    updateParams(w2 + 2) = "0"
+                Else
+                    varNoTax &= ",App_20_1='0',App_20_total1_1='0'"
+                End If
             ElseIf cbNoTax.Checked = False Then
                 varNoTax = "App_NoTax=False"
             End If
@@ -511,15 +530,21 @@ Public Class frmModifyNamuna8
             sqlUpdateTax = ""
         Else
             Dim cmd As OleDbCommand = Nothing
-            ConnectToDatabase()
-            cmd = New OleDbCommand(sqlUpdateTax, cnn)
-            ' Values are added in list order to match the ? marks. Water 1 supplies four, water 2
-            ' four, and toilet one, counting only the groups that are ticked.
-            For Each paramValue As Object In updateParams
-                cmd.Parameters.AddWithValue("?", paramValue)
-            Next
-            cmd.ExecuteNonQuery()
-            DisconnectDatabase()
+            Try
+                ConnectToDatabase()
+                cmd = New OleDbCommand(sqlUpdateTax, cnn)
+                ' Values are added in list order to match the ? marks. Water 1 supplies four, water 2
+                ' four, and toilet one, counting only the groups that are ticked.
+                For Each paramValue As Object In updateParams
+                    cmd.Parameters.AddWithValue("?", paramValue)
+                Next
+                cmd.ExecuteNonQuery()
+            Catch ex As Exception
+                MessageBox.Show("An error occurred: " & ex.Message)
+                Exit Sub
+            Finally
+                DisconnectDatabase()
+            End Try
             MsgBox("माहिती अपडेट करण्यात आली आहे, धन्यवाद!", MsgBoxStyle.Information, "ई-ग्रामसेवक संगणक प्रणाली...")
             'Now update new tax
             ConnectToDatabase()
@@ -573,6 +598,8 @@ Public Class frmModifyNamuna8
             varR21_5 = dr("Water_NormalTax2")
             varR21_6 = dr("Water_NormalTax3")
         End If
+        dr.Close()
+        DisconnectDatabase()
 
         If cmbIndex = 0 Then
             Return varR21
