@@ -70,11 +70,10 @@ Public Class frmMrutyuchaDakhla
         Dim ParentPerAddress As String = ""
         Dim ParentBirthAddress1 As String = ""
         Dim ParentPerAddress1 As String = ""
-        ' CDate reads this string in the current culture, so the date survives only where that
-        ' culture reads dd/MM/yyyy. The round trip drops the time of day.
-        Dim varDate As Date = CDate(dtDate.Value.ToString(Format))
-        Dim varRegDate As Date = CDate(dtRegDAte.Value.ToString(Format))
-        Dim varBirthDate As Date = CDate(dtBirthDate.Value.ToString(Format))
+        ' The picker values are taken directly, without the time of day.
+        Dim varDate As Date = dtDate.Value.Date
+        Dim varRegDate As Date = dtRegDAte.Value.Date
+        Dim varBirthDate As Date = dtBirthDate.Value.Date
         PArentBirthAddress = txtBirthAddress1.Text
         ParentBirthAddress1 = txtBirthAddress2.Text
         ParentPerAddress = txtPerAddress1.Text
@@ -141,6 +140,10 @@ Public Class frmMrutyuchaDakhla
         txtShrea2.Text = ""
         txtDeathAddress1.Text = ""
         txtDeathAddress2.Text = ""
+        txtBirthAddress1.Text = ""
+        txtBirthAddress2.Text = ""
+        txtPerAddress1.Text = ""
+        txtPerAddress2.Text = ""
         EditMode = False
         btnSave.Enabled = True
         dtDate.Value = Date.Now.Date
@@ -234,6 +237,7 @@ Public Class frmMrutyuchaDakhla
             EditMode = True
             btnSave.Enabled = True
         End While
+        tmpReader.Close()
         tmpCmd = Nothing : tmpReader = Nothing
     End Sub
 
