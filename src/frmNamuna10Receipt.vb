@@ -72,9 +72,9 @@ Public Class frmNamuna10Receipt
     End Sub
 
     ''' <summary>
-    ''' Runs on every keystroke, so clearing the box puts 0 back in it at once.
+    ''' Runs when the box loses focus, so a cleared box is set to 0 only after the clerk leaves it.
     ''' </summary>
-    Private Sub txtChaluArogya1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChaluArogya1.TextChanged
+    Private Sub txtChaluArogya1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChaluArogya1.LostFocus
         CalcTotalFromTWOTxtBox(txtPendingArogya1, txtChaluArogya1, txtTotalArogya1, tmpTxtBox)
     End Sub
 
@@ -380,6 +380,9 @@ Public Class frmNamuna10Receipt
     ''' forward to the button handlers.
     ''' </summary>
     Private Sub btnSaveGharImg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveGharImg.Click
+        CalcTotalFromTWOTxtBox(txtPendingGhar1, txtChaluGhar1, txtTotalGhar1, txtDand1)
+        CalcTotalFromTWOTxtBox(txtPendingDiwa1, txtChaluDiwa1, txtTotalDiwa1, tmpTxtBox)
+        CalcTotalFromTWOTxtBox(txtPendingArogya1, txtChaluArogya1, txtTotalArogya1, tmpTxtBox)
         btnSaveGhar_Click(sender, e)
     End Sub
 
