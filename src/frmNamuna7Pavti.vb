@@ -77,6 +77,7 @@ Public Class FrmNamuna7Pavti
             txtID.Items.Add(GharDataReader("ID"))
 
         End While
+        GharDataReader.Close()
     End Sub
 
     Private Sub cmbVillage_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbVillage.SelectedIndexChanged
@@ -171,7 +172,11 @@ Public Class FrmNamuna7Pavti
             PavtiVillage = cmbVillage.Text
 
         End If
-        PavtiNumber = txtReceiptNo.Text
+        If Not Integer.TryParse(txtReceiptNo.Text, PavtiNumber) Then
+            MsgBox("कृपया पावती क्रमांक टाका.", MsgBoxStyle.Critical, "ई-ग्रामसेवक संगणक प्रणाली")
+            txtReceiptNo.SelectAll()
+            Exit Sub
+        End If
         ' An empty book number is stored as "--", and an empty reason as "-" below.
         If txtBookNo.Text = "" Then
             txtBookNo.Text = "--"
@@ -213,6 +218,7 @@ Public Class FrmNamuna7Pavti
         If CDbl(txtAmount.Text) = 0 Then
             MsgBox("कृपया पावती रक्कम टाका.", MsgBoxStyle.Critical, "ई-ग्रामसेवक संगणक प्रणाली")
             txtAmount.SelectAll()
+            Exit Sub
         End If
 
         PavtiAmount = txtAmount.Text
@@ -275,8 +281,8 @@ Public Class FrmNamuna7Pavti
         ' sets N7_ISDELETED, so deleted receipts still count.
         strSql = "Select Count(*) from tblN7Receipt"
         ConnectToDatabase()
+        cmdGrantha = New OleDbCommand(strSql, cnn)
         Using cmdGrantha
-            cmdGrantha = New OleDbCommand(strSql, cnn)
 
             ReceiptNo = cmdGrantha.ExecuteScalar()
         End Using
@@ -287,8 +293,8 @@ Public Class FrmNamuna7Pavti
         strSql = "SELECT N7_REASON FROM tblN7Receipt GROUP BY N7_REASON HAVING COUNT(*) > 0"
         ConnectToDatabase()
 
+        cmdGrantha = New OleDbCommand(strSql, cnn)
         Using cmdGrantha
-            cmdGrantha = New OleDbCommand(strSql, cnn)
             GranthaDataReader = cmdGrantha.ExecuteReader()
 
             cmbPaymentReason.Items.Clear()
@@ -364,9 +370,9 @@ Public Class FrmNamuna7Pavti
         Dim da As New OleDb.OleDbDataAdapter(strSql, cnn)
         Dim PavtiDataset As New DataSet
         da.SelectCommand.Parameters.AddWithValue("@tmpPavtiIsDeleted", tmpPavtiIsDeleted)
-        ' The dates are bound as day/month/year text, not as Date values.
-        da.SelectCommand.Parameters.AddWithValue("@tmpStartDate", TmpSDate.Date.ToString("dd/MM/yyyy"))
-        da.SelectCommand.Parameters.AddWithValue("@tmpEndDate", TmpEDate.Date.ToString("dd/MM/yyyy"))
+        ' The dates are bound as Date values.
+        da.SelectCommand.Parameters.AddWithValue("@tmpStartDate", TmpSDate.Date)
+        da.SelectCommand.Parameters.AddWithValue("@tmpEndDate", TmpEDate.Date)
 
         da.Fill(PavtiDataset, "tblN7Receipt")
         dgReceipts.DataSource = PavtiDataset.Tables("tblN7Receipt")
@@ -449,7 +455,9 @@ Public Class FrmNamuna7Pavti
                 btnSaveGharImg.Enabled = False
                 btnDeleteImg.Enabled = False
             End If
+            ReceiptDataReader.Close()
         End Using
+        DisconnectDatabase()
 
         ' Set after the load, so the next save runs the update path keyed on lblID.
         EditMode = True
