@@ -144,6 +144,7 @@ Partial Public Class frmNamuna9
         Dim N9_CountForBusyWait As Integer = 0
 
         ' Each property uses its own connection for the read and another for the write.
+        Try
         For Each row As DataRow In table.Rows
             Dim villageName As String = row("N9_VILLAGENAME")
             Dim yearsFYR As String = row("N9_FYR")
@@ -166,21 +167,22 @@ Partial Public Class frmNamuna9
 
             ' If the source year has no row for this property, the amounts stay 0 from the reset
             ' below, and the target-year arrears are written as 0. A null amount in a found row
-            ' cannot convert to Double and raises an error.
+            ' is taken as 0.
             If reader1.Read Then
-                totalPendingAmt1 = reader1(N9Thakit)
-                totalPendingAmt2 = reader1(N9Chalu)
-                totalPendingAmt3 = reader1(N9Ekun)
+                totalPendingAmt1 = If(IsDBNull(reader1(N9Thakit)), 0, reader1(N9Thakit))
+                totalPendingAmt2 = If(IsDBNull(reader1(N9Chalu)), 0, reader1(N9Chalu))
+                totalPendingAmt3 = If(IsDBNull(reader1(N9Ekun)), 0, reader1(N9Ekun))
 
-                totalPendingAmtWater = reader1(N9ThakitWater)
-                totalPendingAmtWaterVishesh = reader1(N9ChaluWater)
-                totalPendingAmtSafai = reader1(N9EkunWater)
+                totalPendingAmtWater = If(IsDBNull(reader1(N9ThakitWater)), 0, reader1(N9ThakitWater))
+                totalPendingAmtWaterVishesh = If(IsDBNull(reader1(N9ChaluWater)), 0, reader1(N9ChaluWater))
+                totalPendingAmtSafai = If(IsDBNull(reader1(N9EkunWater)), 0, reader1(N9EkunWater))
 
-                totalPendingAmtToilet = reader1(N9ThakitToilet)
+                totalPendingAmtToilet = If(IsDBNull(reader1(N9ThakitToilet)), 0, reader1(N9ThakitToilet))
 
             End If
 
             command1 = Nothing
+            reader1.Close()
             reader1 = Nothing
             DisconnectDatabase()
             ' The amounts are placed into the SQL text as numbers. Only the three key values are
@@ -198,7 +200,7 @@ Partial Public Class frmNamuna9
             command1.Parameters.AddWithValue("@N8Id", n8IdText)
             command1.Parameters.AddWithValue("@VillageName", villageName)
             command1.Parameters.AddWithValue("@Fyr", yearsFYR)
-            command1.ExecuteReader()
+            command1.ExecuteNonQuery()
             command1 = Nothing
 
             Call DisconnectDatabase()
@@ -224,8 +226,13 @@ Partial Public Class frmNamuna9
                 N9_CountForBusyWait = 0
             End If
         Next
+        MsgBox("बदल करण्यात आला आहे, धन्यवाद !", MsgBoxStyle.Information, "ई-ग्रामसेवक संगणक प्रणाली...")
+        Finally
+        If reader1 IsNot Nothing Then reader1.Close()
+        If cnn IsNot Nothing AndAlso cnn.State <> ConnectionState.Closed Then DisconnectDatabase()
 
         Me.Cursor = Cursors.Arrow
+        End Try
 
     End Sub
 
@@ -433,7 +440,6 @@ Partial Public Class frmNamuna9
     Private Sub PictureBox7_Click_1(sender As Object, e As EventArgs) Handles PictureBox7.Click
         'transfer pending amounts to next year's flow
         Call TransferPendingAmtToNextYear()
-        MsgBox("बदल करण्यात आला आहे, धन्यवाद !", MsgBoxStyle.Information, "ई-ग्रामसेवक संगणक प्रणाली...")
 
     End Sub
 
@@ -515,7 +521,7 @@ Partial Public Class frmNamuna9
         ' the literal.
         sql = "Select tblApplicationNew.ID,tblApplicationNew.App_srNo,tblApplicationNew.App_PropertyNo,tblApplicationNew.App_Name,tblApplicationNew.App_BhogwatdarName,tblNamuna9YrWise.N9_ID,tblNamuna9YrWise.N9_VILLAGENAME,tblNamuna9YrWise.N9_FYR,tblNamuna9YrWise.N9_N8ID,tblNamuna9YrWise.N9_PENDINGGHAR,tblNamuna9YrWise.N9_DANDGHAR,tblNamuna9YrWise.N9_CHALUGHAR,tblNamuna9YrWise.N9_TOTALGHAR, tblNamuna9YrWise.N9_PENDINGDIWA,tblNamuna9YrWise.N9_CHALUDIWA,tblNamuna9YrWise.N9_TOTALDIWA, tblNamuna9YrWise.N9_PENDINGHELTH,tblNamuna9YrWise.N9_CHALUHELTH,tblNamuna9YrWise.N9_TOTALHELTH, tblNamuna9YrWise.N9_PENDINGWater,tblNamuna9YrWise.N9_CHALUWater,tblNamuna9YrWise.N9_TOTALWater, tblNamuna9YrWise.N9_PENDINGWaterVishesh,tblNamuna9YrWise.N9_CHALUWaterVishesh,tblNamuna9YrWise.N9_TOTALWaterVishesh, tblNamuna9YrWise.N9_PENDINGSafai,tblNamuna9YrWise.N9_CHALUSafail,tblNamuna9YrWise.N9_TOTALSafai, tblNamuna9YrWise.N9_PENDINGToilet,tblNamuna9YrWise.N9_CHALUToilet,tblNamuna9YrWise.N9_TOTALToilet, tblNamuna9YrWise.N9_WarantFee,tblNamuna9YrWise.N9_NoticeFee, tblNamuna9YrWise.N9_AllTotal,tblNamuna9YrWise.N9_Sut" _
             & " from tblApplicationNew left join tblNamuna9YrWise on tblApplicationNew.ID=tblNamuna9YrWise.N9_N8ID" _
-            & " where tblApplicationNew.App_Village=@VarVillage and tblNamuna9YrWise.N9_FYR='" & cmbSal.Text.Replace("'", "''") & "'" & sqlNilPani & " " & sqlNoTax & " " & sql2 & sql1 & " " & ward & " " & sqlorder
+            & " where tblApplicationNew.App_Village=@VarVillage and tblNamuna9YrWise.N9_FYR='" & cmbSal.Text.Replace("'", "''") & "'" & sqlNilPani & " " & sqlNoTax & " " & sql2 & " " & ward & sql1 & " " & sqlorder
 
         ' The finished query text is kept in lblSql.
         lblSql.Text = sql
