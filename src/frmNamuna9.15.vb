@@ -187,6 +187,7 @@ Partial Public Class frmNamuna9
                 Next
 
             End If
+            rsdb.Close()
 
         Next
 
@@ -484,6 +485,7 @@ Partial Public Class frmNamuna9
 
         Call ConnectToDatabase()
 
+        Try
         For Each dr As DataGridViewRow In dg1.Rows
             If cbRefreshAll.Checked = False Then
                 ' Compared as values, so the first row whose id matches is refreshed and Exit For
@@ -503,6 +505,7 @@ Partial Public Class frmNamuna9
                         dr.Cells(21).Value = rsdb("App_SafaiKarChalu")
                         dr.Cells(24).Value = rsdb("App_LatrinKarChalu")
                     End If
+                    rsdb.Close()
                     Exit For
                 End If
             ElseIf cbRefreshAll.Checked = True Then
@@ -518,13 +521,16 @@ Partial Public Class frmNamuna9
                     dr.Cells(21).Value = rsdb("App_SafaiKarChalu")
                     dr.Cells(24).Value = rsdb("App_LatrinKarChalu")
                 End If
+                rsdb.Close()
             End If
 
             cmddb = Nothing
             rsdb = Nothing
         Next
-        Call DisconnectDatabase()
-        Me.Cursor = Cursors.Arrow
+        Finally
+            Call DisconnectDatabase()
+            Me.Cursor = Cursors.Arrow
+        End Try
     End Sub
 
 
