@@ -176,10 +176,10 @@ Partial Public Class frmNamuna9
         da.SelectCommand.Parameters.AddWithValue("@tmpPavtiFYR", tmpFYR)
         da.SelectCommand.Parameters.AddWithValue("@tmpPavtiIsDeleted", tmpPavtiIsDeleted)
         da.SelectCommand.Parameters.AddWithValue("@tmpVillage", tmpVillage)
-        ' Both bounds are passed as date-only text such as "05/04/2024", so any time of day on the
+        ' Both bounds are passed as date-only values, so any time of day on the
         ' pickers is dropped.
-        da.SelectCommand.Parameters.AddWithValue("@tmpStartDate", tmpStartDateTime.Date.ToString("dd/MM/yyyy"))
-        da.SelectCommand.Parameters.AddWithValue("@tmpEndDate", tmpEndDateTime.Date.ToString("dd/MM/yyyy"))
+        da.SelectCommand.Parameters.Add("@tmpStartDate", OleDbType.Date).Value = tmpStartDateTime.Date
+        da.SelectCommand.Parameters.Add("@tmpEndDate", OleDbType.Date).Value = tmpEndDateTime.Date
         da.SelectCommand.Parameters.AddWithValue("@SearchString", tmpSearch)
         da.Fill(ds, "tblVasuliReceipt")
         dgPavti.DataSource = ds.Tables("tblVasuliReceipt")
