@@ -20,9 +20,10 @@ Partial Public Class frmNamuna9
         cmbPaymentMode.SelectedIndex = -1
         txtTrID.Text = ""
 
-        ' DeleteVasuliPavti reads this index back to find the receipt's row, so it is only valid
-        ' while the grid keeps the same rows in the same order.
+        ' DeleteVasuliPavti reads this index back to find the receipt's row. The key cells are
+        ' kept in Tag so that dgPavti_Sorted can move the index to the same receipt after a sort.
         lblPavtiRowIndex.Text = e.RowIndex
+        lblPavtiRowIndex.Tag = New Object() {dgPavti.Rows(i).Cells(1).Value, dgPavti.Rows(i).Cells(2).Value, dgPavti.Rows(i).Cells(3).Value, dgPavti.Rows(i).Cells(4).Value}
 
         With dgPavti
             Try
@@ -225,6 +226,17 @@ Partial Public Class frmNamuna9
 
 
         End With
+    End Sub
+
+    Private Sub dgPavti_Sorted(sender As Object, e As EventArgs) Handles dgPavti.Sorted
+        Dim varKey As Object() = TryCast(lblPavtiRowIndex.Tag, Object())
+        If varKey Is Nothing Then Exit Sub
+        For Each varRow As DataGridViewRow In dgPavti.Rows
+            If Object.Equals(varRow.Cells(1).Value, varKey(0)) AndAlso Object.Equals(varRow.Cells(2).Value, varKey(1)) AndAlso Object.Equals(varRow.Cells(3).Value, varKey(2)) AndAlso Object.Equals(varRow.Cells(4).Value, varKey(3)) Then
+                lblPavtiRowIndex.Text = varRow.Index
+                Exit For
+            End If
+        Next
     End Sub
 
     Private Sub BtnDeletePavti1_Click(sender As Object, e As EventArgs) Handles btnDeletePavti1.Click
