@@ -200,7 +200,7 @@ Partial Public Class frmNamuna9
             ' to the even neighbour. Example: current total 1000 gives a rebate of 1000 * 0.66 =
             ' 660.
             .txtChaluSut.Text = Math.Round(CDbl(.txtTotalChalu.Text) * sutPercentage, 0)
-            .txtTotalSut.Text = .txtChaluSut.Text
+            .txtTotalSut.Text = CDbl(.txtPendingSut.Text) + CDbl(.txtChaluSut.Text)
             .txtTotalThakitAfterSut.Text = CDbl(.txtTotalThakit.Text) - CDbl(.txtPendingSut.Text)
             .txtTotalDandAfterSut.Text = .txtTotalDand.Text
             ' This must follow the rebate assignment, because it reads txtChaluSut as just
