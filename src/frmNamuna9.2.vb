@@ -146,7 +146,7 @@ Partial Public Class frmNamuna9
     End Sub
 
     Private Sub cmbGram_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbGram.SelectedIndexChanged
-        varGram = cmbGram.Text
+        varGram = EncodeString(cmbGram.Text.ToString)
         VarTaluka = cmbTaluka.Text
         AddVillageToComboBox("Select * from tblVillageMaster where Village_Gram=@VarGram", cmbVillage, "Village_Name", True)
     End Sub
