@@ -123,19 +123,25 @@ Partial Public Class frmNamuna9
                 UpdateAndAdjustPavtiAmount()
             Catch ex As Exception
                 MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Throw
             End Try
         End Using
     End Sub
     ''' <summary>
-    ''' The success message is shown after UpdatePavtiDetails returns, whatever that call reported.
+    ''' The success message is shown only when UpdatePavtiDetails completes without error.
     ''' </summary>
     Private Sub btnBadalSave_Click(sender As Object, e As EventArgs) Handles btnBadalSave.Click
         Me.Cursor = Cursors.WaitCursor
-        UpdatePavtiDetails()
+        Try
+            UpdatePavtiDetails()
+        Catch
+            Me.Cursor = Cursors.Arrow
+            Exit Sub
+        End Try
         MsgBox("पावती मधील बदल सेव्ह करण्यात आले आहेत, धन्यवाद!", MsgBoxStyle.Information + MsgBoxStyle.OkOnly, "ई-ग्रामसेवक संगणक प्रणाली....")
         ' The history is reloaded, then the previous selection is restored from the indices in the
         ' two labels. lblRowIndex was just set by UpdateAndAdjustPavtiAmount to the row that
-        ' received the adjustment.
+        ' received the adjustment, when such a dg1 row was found.
         LoadPaymentHistorySearch("All")
         dgPavti.Rows(lblPavtiRowIndex.Text).Selected = True
         dg1.Rows(lblRowIndex.Text).Selected = True
@@ -271,8 +277,12 @@ Partial Public Class frmNamuna9
            .FirstOrDefault(Function(row As DataGridViewRow)
                                Return row.Cells(0).Value = tmpVID
                            End Function)?.Index
-        ' If no dg1 row matched, dg1RowIndex has no value and reading Value throws
-        ' InvalidOperationException. The dues update above has already been executed by then.
+        ' If no dg1 row matched, dg1RowIndex has no value and the grid is left as it is. The
+        ' dues update above has already been executed by then.
+        If Not dg1RowIndex.HasValue Then
+            Me.Cursor = Cursors.Arrow
+            Exit Sub
+        End If
         lblRowIndex.Text = dg1RowIndex.Value
         ' Each tax adds its balances to its component cells first, then rebuilds that tax's
         ' subtotal from the updated cells. For example, 300 + 20 + 500 in cells 9, 10 and 11 gives
