@@ -236,6 +236,7 @@ Partial Public Class frmNamuna9
     ''' <summary>
     ''' Recomputes the edited row's pair totals, the deduction in cell 33 and the grand total in
     ''' cell 34. Each guarded read falls back to 0 when the cell is empty or not numeric.
+    ''' Nothing is done when the grid has fewer columns than the cells used here.
     ''' </summary>
     Private Sub dg1_CellEndEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dg1.CellEndEdit
         Dim dGharpatti, dGharpattiDand, dGharpattiChalu, dKharchane As Double
@@ -248,6 +249,8 @@ Partial Public Class frmNamuna9
         Dim dOtherCharge1, dOtherCharge2 As Double
         Dim ChaluKarExempt As Double
         Dim TotalDand, dTaxInTotal As Double
+
+        If dg1.Columns.Count < 36 Then Exit Sub
 
 
         Try
