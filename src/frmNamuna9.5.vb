@@ -198,7 +198,7 @@ Partial Public Class frmNamuna9
 
             ' This adds up totals computed above in this loop, so it must remain the last step for
             ' each row.
-            Row.Cells(28).Value = CDbl(Row.Cells(7).Value) + CDbl(Row.Cells(10).Value) + CDbl(Row.Cells(13).Value) + CDbl(Row.Cells(16).Value) + CDbl(Row.Cells(19).Value) + CDbl(Row.Cells(22).Value) + CDbl(Row.Cells(26).Value) + CDbl(Row.Cells(27).Value)  ''Namuna Ekun Kar
+            Row.Cells(28).Value = CDbl(Row.Cells(7).Value) + CDbl(Row.Cells(10).Value) + CDbl(Row.Cells(13).Value) + CDbl(Row.Cells(16).Value) + CDbl(Row.Cells(19).Value) + CDbl(Row.Cells(22).Value) + CDbl(Row.Cells(25).Value) + CDbl(Row.Cells(26).Value) + CDbl(Row.Cells(27).Value)  ''Namuna Ekun Kar
         Next
         ' The gross total runs once, after every row has its new totals.
         CalculateGrossTotalinDG()
@@ -286,7 +286,7 @@ Partial Public Class frmNamuna9
             Row(24) = CDbl(Row(22).ToString) + CDbl(Row(23).ToString)          ''Siwage
             Row(27) = CDbl(Row(25).ToString) + CDbl(Row(26).ToString)          ''Shikshan
             Row(30) = CDbl(Row(28).ToString) + CDbl(Row(29).ToString)          ''Mank karmachari
-            Row(33) = CDbl(Row(12).ToString) + CDbl(Row(15).ToString) + CDbl(Row(18).ToString) + CDbl(Row(21).ToString) + CDbl(Row(24).ToString) + CDbl(Row(27).ToString) + CDbl(Row(30).ToString) + CDbl(Row(32).ToString)  ''Namuna Ekun Kar
+            Row(33) = CDbl(Row(12).ToString) + CDbl(Row(15).ToString) + CDbl(Row(18).ToString) + CDbl(Row(21).ToString) + CDbl(Row(24).ToString) + CDbl(Row(27).ToString) + CDbl(Row(30).ToString) + CDbl(Row(31).ToString) + CDbl(Row(32).ToString)  ''Namuna Ekun Kar
         Next
     End Sub
 
