@@ -51,7 +51,7 @@ Partial Public Class frmNamuna9
             Dim tmpGharAllTotal As Double = 0
 
             If cbDand.Checked = True Then
-                DandPer = CDbl(DandRate) / 100
+                DandPer = CDbl(DandRate)
             Else
                 DandPer = 0
             End If
@@ -227,6 +227,7 @@ Partial Public Class frmNamuna9
         Catch ex As Exception
             MsgBox("कृपया या सुविधेच्या वापरासाठी आपली प्रणाली अपडेट करून घ्यावी! अपडेट साठी संपर्क ९८७६५४३२१०", MsgBoxStyle.Information)
             TmpNamuna9DandRate = 0
+            Me.Cursor = Cursors.Arrow
             Exit Sub
         End Try
         Call LoadNamuna92023_WithSqlCalculationTotal(False)
