@@ -336,7 +336,7 @@ Partial Public Class frmNamuna9
         If cbWaterConnection.Checked = True Then
             cmbWaterConnection.Enabled = True
         Else
-            cmbWaterConnection.Enabled = True
+            cmbWaterConnection.Enabled = False
         End If
     End Sub
 
