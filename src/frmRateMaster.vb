@@ -73,8 +73,8 @@ Partial Public Class frmRateMaster
 
         txtRate6_1.Text = CheckFieldData("tblConstructionRate", "Rate_ConstructionRate", " where Rate_ID=7")
         txtRate6_2.Text = CheckFieldData("tblConstructionRate", "Rate_ExtraSpaceRate", " where Rate_ID=7")
-        txtRate6.Text = CheckFieldData("tblConstructionRate", "Rate_Kimat", " where Rate_ID=9")
-        txtType6.Text = CheckFieldData("tblConstructionRate", "Rate_type", " where Rate_ID=9")
+        txtRate6.Text = CheckFieldData("tblConstructionRate", "Rate_Kimat", " where Rate_ID=7")
+        txtType6.Text = CheckFieldData("tblConstructionRate", "Rate_type", " where Rate_ID=7")
 
 
         txtOpenPlotRate1.Text = CheckFieldData("tblOpenPlotRate", "OpenPlot_1To500SqftRate", " where OpenPlot_ID=1")
@@ -117,7 +117,7 @@ Partial Public Class frmRateMaster
         txtWarantFees.Text = CheckFieldData("tblRate", "Rate_WarrantFees", " where id=1")
 
         txtFerkarAkarniYear.Text = CheckFieldData("tblSetting", "Setting_FerkarAkarniYR", " where id=1")
-        txtStartNumber.Text = CheckFieldData("tblConfig", "Setting_StartingNumber", " where id=1")
+        txtStartNumber.Text = CheckFieldData("tblConfig", "Setting_StartingNumber", " where Setting_ID=1")
         ' The stored value is converted implicitly to Boolean when assigned to Checked.
         cbRoundUpN8.Checked = CheckFieldData("tblConfig", "Setting_RoundNumber", " where Setting_ID=1")
 
