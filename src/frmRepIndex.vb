@@ -53,7 +53,7 @@ Public Class frmRepIndex
 
         ' The total runs the same query with the same four values as the grid, so both use one
         ' filter.
-        txtTotal.Text = CalcAmtNew(SqlString, "App_GrossTax")
+        txtTotal.Text = CalcAmtNew(SqlString, "App_21")
 
     End Sub
 
