@@ -165,7 +165,7 @@ Partial Public Class frmReport
         ' tmpMargin is False by default, so the report keeps its designed margins unless something
         ' sets this flag. The margins are applied before the report is handed to the viewer.
         If tmpMargin = True Then
-            rptNamuna10Receipt.PrintOptions.ApplyPageMargins(New PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+            rptNamuna10Receipt.PrintOptions.ApplyPageMargins(New PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
         End If
 
         CrystalReportViewer1.ReportSource = rptNamuna10Receipt
@@ -259,7 +259,7 @@ Partial Public Class frmReport
             crName = rptNamuna10Receipt.ReportDefinition.Sections(4).ReportObjects.Item("txtDate1")
             crName.Text = Format((frmNamuna10Receipt.dtDate.Value.Date), "dd/MMM/yyyy")
             If tmpMargin = True Then
-                rptNamuna10Receipt.PrintOptions.ApplyPageMargins(New PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+                rptNamuna10Receipt.PrintOptions.ApplyPageMargins(New PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
             End If
 
 
