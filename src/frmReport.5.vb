@@ -96,7 +96,7 @@ Partial Public Class frmReport
 
         ' Margins are applied only when tmpMargin is True. Crystal margins are in twips, at 1440
         ' per inch, so 0.5 in a box becomes 720.
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
 
         ' Bind only after all rows and the QR image are in the data set.
         rpt.SetDataSource(objDataset1)
@@ -145,6 +145,8 @@ Partial Public Class frmReport
             Next
             objDataset1.tblToilet.AddtblToiletRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptNoDues
 
@@ -195,6 +197,8 @@ Partial Public Class frmReport
             Next
             objDataset1.tblWidow.AddtblWidowRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptWidow
 
@@ -245,6 +249,8 @@ Partial Public Class frmReport
             Next
             objDataset1.tblReceipt.AddtblReceiptRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptReceipt
 
@@ -350,6 +356,8 @@ Partial Public Class frmReport
             Next
             objDataset1.tblDakhlaRegistar.AddtblDakhlaRegistarRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptDakhlaRegister
 
@@ -417,6 +425,8 @@ Partial Public Class frmReport
             Next
             objDataset1.tblToilet.AddtblToiletRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptNiradhar
 
@@ -547,6 +557,8 @@ Partial Public Class frmReport
             Next
             objDataset1.tblToilet.AddtblToiletRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptVartnuk
 
