@@ -97,7 +97,9 @@ Partial Public Class frmReport
             tmpMargin = False
             CheckMarjinTableAndAdd()
         Finally
+            If dr IsNot Nothing Then dr.Close()
             cmd.Dispose()
+            DisconnectDatabase()
         End Try
 
     End Sub
@@ -141,13 +143,21 @@ Partial Public Class frmReport
             Else
                 tmpMarjinAvl = False
             End If
+            ds.Close()
         End Using
 
-        ' Text that is not a number throws here, before the Try below, so lblMsg is not changed.
-        tmpLeft = txtLeft.Text
-        tmpRight = txtRight.Text
-        tmpTop = txtTop.Text
-        tmpBottom = txtBottom.Text
+        ' Text that is not a number is reported through lblMsg and nothing is saved.
+        Try
+            tmpLeft = txtLeft.Text
+            tmpRight = txtRight.Text
+            tmpTop = txtTop.Text
+            tmpBottom = txtBottom.Text
+        Catch ex As Exception
+            lblMsg.Text = "Error Saving Data!"
+            lblMsg.ForeColor = Color.Red
+            DisconnectDatabase()
+            Exit Sub
+        End Try
         sqlstr = ""
         If tmpMarjinAvl = True Then
             sqlstr = "Update tblPrintMarjinSetting Set PRINT_LEFT=?,PRINT_RIGHT=?,PRINT_TOP=?,PRINT_BOTTOM=?,PRINT_LASTUPDATED=? where PRINT_PAGENAME=?"
