@@ -62,6 +62,10 @@ Partial Class frmRep1
         Me.lblCol2_2 = New System.Windows.Forms.Label()
         Me.lblCol3_2 = New System.Windows.Forms.Label()
         Me.lblCol4_2 = New System.Windows.Forms.Label()
+        Me.lblCol5_2 = New System.Windows.Forms.Label()
+        Me.lblCol5_3 = New System.Windows.Forms.Label()
+        Me.lblCol3Gross = New System.Windows.Forms.Label()
+        Me.lblCol4Gross = New System.Windows.Forms.Label()
         Me.lblCol6_2 = New System.Windows.Forms.Label()
         Me.lblEmptySpace2 = New System.Windows.Forms.Label()
         Me.lblTotal2 = New System.Windows.Forms.Label()
@@ -210,6 +214,10 @@ Partial Class frmRep1
         Me.tlpFigures.Controls.Add(Me.lblCol2_2, 3, 2)
         Me.tlpFigures.Controls.Add(Me.lblCol3_2, 4, 2)
         Me.tlpFigures.Controls.Add(Me.lblCol4_2, 5, 2)
+        Me.tlpFigures.Controls.Add(Me.lblCol5_2, 6, 2)
+        Me.tlpFigures.Controls.Add(Me.lblCol5_3, 6, 3)
+        Me.tlpFigures.Controls.Add(Me.lblCol3Gross, 4, 4)
+        Me.tlpFigures.Controls.Add(Me.lblCol4Gross, 5, 4)
         Me.tlpFigures.Controls.Add(Me.lblCol6_2, 7, 2)
         Me.tlpFigures.Controls.Add(Me.lblEmptySpace2, 8, 2)
         Me.tlpFigures.Controls.Add(Me.lblTotal2, 9, 2)
@@ -272,6 +280,10 @@ Partial Class frmRep1
         Me.lblCol2_2.Name = "lblCol2_2"
         Me.lblCol3_2.Name = "lblCol3_2"
         Me.lblCol4_2.Name = "lblCol4_2"
+        Me.lblCol5_2.Name = "lblCol5_2"
+        Me.lblCol5_3.Name = "lblCol5_3"
+        Me.lblCol3Gross.Name = "lblCol3Gross"
+        Me.lblCol4Gross.Name = "lblCol4Gross"
         Me.lblCol6_2.Name = "lblCol6_2"
         Me.lblEmptySpace2.Name = "lblEmptySpace2"
         Me.lblTotal2.Name = "lblTotal2"
@@ -363,6 +375,10 @@ Partial Class frmRep1
     Friend WithEvents lblCol2_2 As System.Windows.Forms.Label
     Friend WithEvents lblCol3_2 As System.Windows.Forms.Label
     Friend WithEvents lblCol4_2 As System.Windows.Forms.Label
+    Friend WithEvents lblCol5_2 As System.Windows.Forms.Label
+    Friend WithEvents lblCol5_3 As System.Windows.Forms.Label
+    Friend WithEvents lblCol3Gross As System.Windows.Forms.Label
+    Friend WithEvents lblCol4Gross As System.Windows.Forms.Label
     Friend WithEvents lblCol6_2 As System.Windows.Forms.Label
     Friend WithEvents lblEmptySpace2 As System.Windows.Forms.Label
     Friend WithEvents lblTotal2 As System.Windows.Forms.Label

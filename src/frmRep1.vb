@@ -44,9 +44,9 @@ Public Class frmRep1
 
         Dim grid()() As Label = {
             New Label() {lblVillage1, lblPropertyNo1, lblCol1_1, lblCol2_1, lblCol3_1, lblCol4_1, lblCol5_1, lblCol6_1, lblEmptySpace1, lblTotal1},
-            New Label() {lblVillage2, lblPropertyNo2, lblCol1_2, lblCol2_2, lblCol3_2, lblCol4_2, Nothing, lblCol6_2, lblEmptySpace2, lblTotal2},
-            New Label() {lblVillage3, lblPropertyNo3, lblCol1_3, lblCol2_3, lblCol3_3, lblCol4_3, Nothing, lblCol6_3, lblEmptySpace3, lblTotal3},
-            New Label() {Nothing, Nothing, lblCol1Gross, lblCol2Gross, Nothing, Nothing, lblCol5Gross, lblCol6Gross, lblEmptySpaceGross, lblTotalGross}}
+            New Label() {lblVillage2, lblPropertyNo2, lblCol1_2, lblCol2_2, lblCol3_2, lblCol4_2, lblCol5_2, lblCol6_2, lblEmptySpace2, lblTotal2},
+            New Label() {lblVillage3, lblPropertyNo3, lblCol1_3, lblCol2_3, lblCol3_3, lblCol4_3, lblCol5_3, lblCol6_3, lblEmptySpace3, lblTotal3},
+            New Label() {Nothing, Nothing, lblCol1Gross, lblCol2Gross, lblCol3Gross, lblCol4Gross, lblCol5Gross, lblCol6Gross, lblEmptySpaceGross, lblTotalGross}}
         For r As Integer = 0 To 3
             If r < 3 Then grid(r)(0).Text = If(r < villages.Count, villages(r), "")
             For c As Integer = 0 To cols.Length

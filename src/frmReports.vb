@@ -66,7 +66,7 @@ Partial Public Class frmReport
         tx.Text = frmRep1.lblCol3_3.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol3Gross")
-        tx.Text = frmRep1.lblCol2Gross.Text
+        tx.Text = frmRep1.lblCol3Gross.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol4_1")
         tx.Text = frmRep1.lblCol4_1.Text
@@ -78,16 +78,16 @@ Partial Public Class frmReport
         tx.Text = frmRep1.lblCol4_3.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol4Gross")
-        tx.Text = frmRep1.lblCol4_2.Text
+        tx.Text = frmRep1.lblCol4Gross.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol5_1")
         tx.Text = frmRep1.lblCol5_1.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol5_2")
-        tx.Text = frmRep1.lblCol6_1.Text
+        tx.Text = frmRep1.lblCol5_2.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol5_3")
-        tx.Text = frmRep1.lblCol6_2.Text
+        tx.Text = frmRep1.lblCol5_3.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol5Gross")
         tx.Text = frmRep1.lblCol5Gross.Text
@@ -200,7 +200,7 @@ Partial Public Class frmReport
         tx.Text = frmRepTax.lblCol3_3.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol3Gross")
-        tx.Text = frmRepTax.lblCol2Gross.Text
+        tx.Text = frmRepTax.lblCol3Gross.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol4_1")
         tx.Text = frmRepTax.lblCol4_1.Text
@@ -212,16 +212,16 @@ Partial Public Class frmReport
         tx.Text = frmRepTax.lblCol4_3.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol4Gross")
-        tx.Text = frmRepTax.lblCol4_2.Text
+        tx.Text = frmRepTax.lblCol4Gross.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol5_1")
         tx.Text = frmRepTax.lblCol5_1.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol5_2")
-        tx.Text = frmRepTax.lblCol6_1.Text
+        tx.Text = frmRepTax.lblCol5_2.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol5_3")
-        tx.Text = frmRepTax.lblCol6_2.Text
+        tx.Text = frmRepTax.lblCol5_3.Text
 
         tx = rpt.ReportDefinition.Sections(4).ReportObjects.Item("lblCol5Gross")
         tx.Text = frmRepTax.lblCol5Gross.Text
@@ -303,6 +303,8 @@ Partial Public Class frmReport
             Next
             ds.tblTest.AddtblTestRow(row)
         End While
+        dr.Close()
+        cmd.Dispose()
         ' The report is built only after all rows are read, so SetDataSource receives the complete
         ' table.
         rpt = New rptSummeryTest
