@@ -45,7 +45,7 @@ Public Class frmSMSAlert
             Str(2) = Reader("App_Name")
             Str(3) = Reader("App_PropertyNo")
             Str(4) = Reader("App_MobileNumber").ToString
-            Str(5) = Reader("App_21_Total1")
+            Str(5) = Reader("App_21_Total1").ToString
             dg.Rows.Add(Str)
         End While
         dg.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.DisplayedCells
@@ -207,6 +207,6 @@ Public Class frmSMSAlert
     End Sub
 
     Private Sub btnSendSMSImg_Click(sender As Object, e As EventArgs) Handles btnSendSMSImg.Click
-        Call btnSendSMS_Click(sender, e)
+        If btnSendSMS.Enabled Then Call btnSendSMS_Click(sender, e)
     End Sub
 End Class
