@@ -201,7 +201,7 @@ Partial Public Class frmUpdateOnlineDB
         Dim tmpLOCALDBIDNo As Integer = CInt(lblLocalDBID.Text)
         Dim tmpTaxYr As String = lblSal.Text
 
-        strCondition = "Update tblNamuna9YrWise set N9_PENDINGGHAR=0,N9_DANDGHAR=0,N9_CHALUGHAR=0,N9_TOTALGHAR=0,N9_PENDINGDIWA=0,N9_CHALUDIWA=0,N9_TOTALDIWA=0,N9_PENDINGHELTH=0,N9_CHALUHELTH=0,N9_TOTALHELTH=0,N9_PENDINGWater=0,N9_CHALUWater=0,N9_TOTALWater=0,N9_PENDINGSafai=0,N9_CHALUSafail=0,N9_TOTALSafai=0,N9_WarantFee=0,N9_NoticeFee=0,N9_AllTotal=0,N9_PENDINGWaterVishesh=0,N9_CHALUWaterVishesh=0,N9_TOTALWaterVishesh=0 where N9_N8ID=@tmpN8ID and N9_FYR=@tmpSal"
+        strCondition = "Update tblNamuna9YrWise set N9_PENDINGGHAR=0,N9_DANDGHAR=0,N9_CHALUGHAR=0,N9_TOTALGHAR=0,N9_PENDINGDIWA=0,N9_CHALUDIWA=0,N9_TOTALDIWA=0,N9_PENDINGHELTH=0,N9_CHALUHELTH=0,N9_TOTALHELTH=0,N9_PENDINGWater=0,N9_CHALUWater=0,N9_TOTALWater=0,N9_PENDINGSafai=0,N9_CHALUSafail=0,N9_TOTALSafai=0,N9_PENDINGToilet=0,N9_CHALUToilet=0,N9_TOTALToilet=0,N9_WarantFee=0,N9_NoticeFee=0,N9_AllTotal=0,N9_PENDINGWaterVishesh=0,N9_CHALUWaterVishesh=0,N9_TOTALWaterVishesh=0 where N9_N8ID=@tmpN8ID and N9_FYR=@tmpSal"
 
         ConnectToDatabase()
         cmd = New OleDbCommand(strCondition, cnn)
@@ -369,8 +369,8 @@ Partial Public Class frmUpdateOnlineDB
     End Sub
 
     ''' <summary>
-    ''' The order matters: the receipt is saved from the dues before they are zeroed. All three
-    ''' steps run for either action; only the online flags written differ.
+    ''' The order matters: the receipt is saved from the dues before they are zeroed. The
+    ''' receipt and the zeroing run only for confirm; the online flags are written for either action.
     ''' </summary>
     Private Sub btnUpdateTransaction_Click(sender As Object, e As EventArgs) Handles btnUpdateTransaction.Click
         ' With nothing chosen the Text is empty. A choice is needed because the online flags
@@ -379,14 +379,22 @@ Partial Public Class frmUpdateOnlineDB
             MsgBox("Please select any Action about payment!", MsgBoxStyle.Critical, "Egramsevak Application..")
             Exit Sub
         End If
+        If Not IsNumeric(lblLocalDBID.Text) OrElse Not IsNumeric(lblReceiptNo.Text) Then
+            MsgBox("Please select any payment from the list!", MsgBoxStyle.Critical, "Egramsevak Application..")
+            Exit Sub
+        End If
 
         Me.Cursor = Cursors.WaitCursor
 
-        SaveVasuliDataToTable()
+        If cmbAction.SelectedIndex = 0 Then
+            SaveVasuliDataToTable()
+        End If
 
         UpdateOnlineReceiptData()
 
-        UpdatePavtiToNAmuna9()
+        If cmbAction.SelectedIndex = 0 Then
+            UpdatePavtiToNAmuna9()
+        End If
 
         Me.Cursor = Cursors.Arrow
 
