@@ -29,16 +29,16 @@ Partial Public Class FrmApplicationForm
         Me.lblPlotSide4.Text = Me.txtPlotSide4.Text
 
         Dim ConstructionString As Integer = 0
-        ' Only the last item decides the result. A match sets 2 or 5 and skips the reset, and any
-        ' other item sets 0. So a marker type followed by another type gives 0.
+        ' The first item that matches one of the two texts decides the result, 2 or 5; with no
+        ' match it stays 0.
         For iConstructionString As Integer = 0 To lstConstructionType1.Items.Count - 1
             If lstConstructionType1.Items.Item(iConstructionString).ToString = "iRFkj] bZV] feVVh] fVui=s dk ?kj" Then
                 ConstructionString = 2
-                Continue For
+                Exit For
             End If
             If lstConstructionType1.Items.Item(iConstructionString).ToString = "vkj lh-lh- ¼u;h LyWcdk ?kj½" Then
                 ConstructionString = 5
-                Continue For
+                Exit For
             Else
                 ConstructionString = 0
             End If
@@ -118,7 +118,7 @@ Partial Public Class FrmApplicationForm
 
         ' lstConstructionTypeSide1 and lstConstructionTypeSide2 run parallel to
         ' lstConstructionType1 by index. Item(i) of each side list must exist for every type
-        ' listed. With 0 or more than 3 types no branch runs, and the building tax labels keep
+        ' listed. With more than 3 types no branch runs, and the building tax labels keep
         ' their previous values.
         If Me.lstConstructionType1.Items.Count = 1 Then
             'सबसे पहले मकान का प्रकार देखें.
@@ -297,6 +297,18 @@ Partial Public Class FrmApplicationForm
             If Not Me.lblConstructionAreaSideA5.Text = "" Then
                 Me.lblHomeTax5.Text = CDbl(Me.lblConstructionAreaSideA5.Text) * CDbl(Me.lblConstructionAreaSideB5.Text) * CDbl(Me.lblConstructionAreaSQFTRate5.Text)
             End If
+        ElseIf Me.lstConstructionType1.Items.Count = 0 Then
+            Me.lblConstructionAreaSideA1.Text = ""
+            Me.lblConstructionAreaSideB1.Text = ""
+            Me.lblConstructionAreaSideA2.Text = ""
+            Me.lblConstructionAreaSideB2.Text = ""
+            Me.lblConstructionAreaSideA3.Text = ""
+            Me.lblConstructionAreaSideB3.Text = ""
+            Me.lblHomeTax1.Text = "0"
+            Me.lblHomeTax2.Text = "0"
+            Me.lblHomeTax3.Text = "0"
+            Me.lblHomeTax4.Text = CDbl(Me.lblConstructionAreaSideA4.Text) * CDbl(Me.lblConstructionAreaSideB4.Text) * CDbl(Me.lblConstructionAreaSQFTRate4.Text)
+            Me.lblHomeTax5.Text = CDbl(Me.lblConstructionAreaSideA5.Text) * CDbl(Me.lblConstructionAreaSideB5.Text) * CDbl(Me.lblConstructionAreaSQFTRate5.Text)
         End If
 
         'Now calculate total area
@@ -400,8 +412,7 @@ Partial Public Class FrmApplicationForm
         Dim Health As Double = 0
 
         ' The label text is converted to a number for these comparisons, so it must hold a numeric
-        ' value. A gross below 1, or between 300 and 301, matches no slab, and the charge labels
-        ' keep their previous values.
+        ' value. A gross below 1 matches no slab, and the charge labels keep their previous values.
         If Me.lblConstructionAreaGross.Text >= 1 And Me.lblConstructionAreaGross.Text <= 300 Then
             Elect = CDbl(CheckFieldData("tblElectricityAndHealthTax", "EH_1TO300_Elect", "where EH_ID=1"))
             Health = CDbl(CheckFieldData("tblElectricityAndHealthTax", "EH_1TO300_Health", "where EH_ID=1"))
@@ -413,7 +424,7 @@ Partial Public Class FrmApplicationForm
                 Me.lblElectricTax1.Text = "0.00"
                 Me.lblHealthTax1.Text = "0.00"
             End If
-        ElseIf Me.lblConstructionAreaGross.Text >= 301 And Me.lblConstructionAreaGross.Text <= 700 Then
+        ElseIf Me.lblConstructionAreaGross.Text > 300 And Me.lblConstructionAreaGross.Text <= 700 Then
             Elect = CDbl(CheckFieldData("tblElectricityAndHealthTax", "EH_301TO700_Elect", "where EH_ID=1"))
             Health = CDbl(CheckFieldData("tblElectricityAndHealthTax", "EH_301TO700_Health", "where EH_ID=1"))
             Me.lblElectricTax1.Text = Elect
