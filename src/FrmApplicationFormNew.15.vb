@@ -36,14 +36,15 @@ Partial Public Class FrmApplicationFormNew
 
         Dim tmpVar As Integer = 0
 
-        ' tmpVar is overwritten on every pass, so only the last entry in lstConstructionType1
-        ' decides the Rate_ID used for both upper-floor rates below. An entry matching neither
-        ' text gives 0.
+        ' The first entry in lstConstructionType1 that matches one of the two texts decides the
+        ' Rate_ID used for both upper-floor rates below; with no match it stays 0.
         For vloop As Integer = 0 To lstConstructionType1.Items.Count - 1
             If lstConstructionType1.Items(vloop).ToString = "iRFkj] bZV] feVVh] fVui=s dk ?kj" Then
                 tmpVar = 2
+                Exit For
             ElseIf lstConstructionType1.Items(vloop).ToString = "vkj lh-lh- ¼u;h LyWcdk ?kj½" Then
                 tmpVar = 5
+                Exit For
             Else
                 tmpVar = 0
             End If
