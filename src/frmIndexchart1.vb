@@ -57,7 +57,7 @@ Public Class frmIndexchart1
         dg1.Columns(4).HeaderText = ",dq.k dj #i;s"
 
         ' The same query is reused so the total covers exactly the rows shown in the grid.
-        txtTotal.Text = MODULE1.CalcAmt(qry, "App_GrossTax")
+        txtTotal.Text = MODULE1.CalcAmt(qry, "App_21")
 
     End Sub
 
