@@ -40,7 +40,7 @@ Partial Public Class frmReport
     ''' Shows the report with the saved margins when they are set, as the other fills do.
     ''' </summary>
     Private Sub ShowFilledReport(ByVal rpt As ReportClass, ByVal ds As dsIndex)
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
         rpt.SetDataSource(ds)
         CrystalReportViewer1.ReportSource = rpt
     End Sub

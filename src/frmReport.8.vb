@@ -17,7 +17,7 @@ Partial Public Class frmReport
         If InStr(strSql, "@VarVillage") > 0 Then da.SelectCommand.Parameters.AddWithValue("@VarVillage", VarVillage)
         da.Fill(ds, tableName)
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
         rpt.SetDataSource(ds)
         CrystalReportViewer1.ReportSource = rpt
     End Sub
@@ -44,7 +44,7 @@ Partial Public Class frmReport
         txt1 = rpt.ReportDefinition.Sections(4).ReportObjects("txtTitle")
         txt1.Text = "ग्रामपंचायत % " & frmSplash.lblGram.Text & " तालुका % " & frmSplash.lblTaluka.Text & "  जिल्हा % " & frmSplash.lblDistrict.Text
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
         rpt.SetDataSource(ds)
         CrystalReportViewer1.ReportSource = rpt
     End Sub

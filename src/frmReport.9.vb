@@ -30,7 +30,7 @@ Partial Public Class frmReport
         txt1 = rpt.ReportDefinition.Sections(4).ReportObjects("txtSun2")
         txt1.Text = frmRepGoshwara.txtSun2.Text
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
         rpt.SetDataSource(ds)
         CrystalReportViewer1.ReportSource = rpt
     End Sub
@@ -52,7 +52,7 @@ Partial Public Class frmReport
         txt1 = rpt.ReportDefinition.Sections(4).ReportObjects("txtToDate")
         txt1.Text = toDate.Date
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
         rpt.SetDataSource(ds)
         CrystalReportViewer1.ReportSource = rpt
     End Sub
@@ -78,7 +78,7 @@ Partial Public Class frmReport
         txt1 = rpt.ReportDefinition.Sections(4).ReportObjects("txtToDate")
         txt1.Text = frmNamuna7Report.dtToDate.Value.Date
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
         rpt.SetDataSource(ds)
         CrystalReportViewer1.ReportSource = rpt
     End Sub
@@ -101,7 +101,7 @@ Partial Public Class frmReport
         Else
             rpt = New rptNamuna9
         End If
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
         rpt.SetDataSource(ds)
         CrystalReportViewer1.ReportSource = rpt
     End Sub
