@@ -147,16 +147,16 @@ Partial Public Class MDI
         frmSMSAlert.MdiParent = Me
         frmSMSAlert.MinimizeBox = False
         frmSMSAlert.MaximizeBox = False
-        frmSMSAlert.Show()
         frmSMSAlert.StartPosition = FormStartPosition.CenterParent
+        frmSMSAlert.Show()
     End Sub
 
     Private Sub IMPDATAFRMDBToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles IMPDATAFRMDBToolStripMenuItem.Click
         FrmDataImportFromExcel.MdiParent = Me
         FrmDataImportFromExcel.MinimizeBox = False
         FrmDataImportFromExcel.MaximizeBox = False
-        FrmDataImportFromExcel.Show()
         FrmDataImportFromExcel.StartPosition = FormStartPosition.CenterParent
+        FrmDataImportFromExcel.Show()
     End Sub
 
     Private Sub PictureBox2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles PictureBox2.Click
@@ -174,8 +174,8 @@ Partial Public Class MDI
         frmUpdateGPSetting.MdiParent = Me
         frmUpdateGPSetting.MinimizeBox = False
         frmUpdateGPSetting.MaximizeBox = False
-        frmUpdateGPSetting.Show()
         frmUpdateGPSetting.StartPosition = FormStartPosition.CenterParent
+        frmUpdateGPSetting.Show()
     End Sub
 
     Private Sub ToolStripMenuItem9_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolStripMenuItem9.Click
@@ -191,8 +191,8 @@ Partial Public Class MDI
             frmModifyVillage.MinimizeBox = False
             frmModifyVillage.MaximizeBox = False
             frmModifyVillage.AutoSize = False
-            frmModifyVillage.Show()
             frmModifyVillage.StartPosition = FormStartPosition.CenterParent
+            frmModifyVillage.Show()
         Else
             MsgBox("आपण चुकीचा संकेतांक टाकताय, आपण समोर जाऊ शकत नाही ", vbCritical)
         End If
@@ -217,8 +217,8 @@ Partial Public Class MDI
         frmUploadData.MdiParent = Me
         frmUploadData.MinimizeBox = False
         frmUploadData.MaximizeBox = False
-        frmUploadData.Show()
         frmUploadData.StartPosition = FormStartPosition.CenterParent
+        frmUploadData.Show()
     End Sub
 
     Private Sub ToolUpdateApp_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ToolUpdateApp.Click
@@ -265,8 +265,8 @@ Partial Public Class MDI
         frmSetEnglishDetails.MdiParent = Me
         frmSetEnglishDetails.MinimizeBox = False
         frmSetEnglishDetails.MaximizeBox = False
-        frmSetEnglishDetails.Show()
         frmSetEnglishDetails.StartPosition = FormStartPosition.CenterParent
+        frmSetEnglishDetails.Show()
     End Sub
 
 
@@ -318,8 +318,8 @@ Partial Public Class MDI
         FrmNamuna7Pavti.MdiParent = Me
         FrmNamuna7Pavti.MinimizeBox = False
         FrmNamuna7Pavti.MaximizeBox = False
-        FrmNamuna7Pavti.Show()
         FrmNamuna7Pavti.StartPosition = FormStartPosition.CenterParent
+        FrmNamuna7Pavti.Show()
     End Sub
 
     Private Sub UpdateSpecialPanikarToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles UpdateSpecialPanikarToolStripMenuItem.Click
@@ -447,8 +447,8 @@ Partial Public Class MDI
         frmNamuna10VasuliPavtiEdit.MdiParent = Me
         frmNamuna10VasuliPavtiEdit.MinimizeBox = False
         frmNamuna10VasuliPavtiEdit.MaximizeBox = False
-        frmNamuna10VasuliPavtiEdit.Show()
         frmNamuna10VasuliPavtiEdit.StartPosition = FormStartPosition.CenterParent
+        frmNamuna10VasuliPavtiEdit.Show()
     End Sub
 
     Private Sub ChnageAppMalakImageDataType()
@@ -558,8 +558,8 @@ Partial Public Class MDI
         FrmChangeMalmattaVarnan.MdiParent = Me
         FrmChangeMalmattaVarnan.MinimizeBox = False
         FrmChangeMalmattaVarnan.MaximizeBox = False
-        FrmChangeMalmattaVarnan.Show()
         FrmChangeMalmattaVarnan.StartPosition = FormStartPosition.CenterParent
+        FrmChangeMalmattaVarnan.Show()
     End Sub
 
     Private Sub SetIDToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SetIDToolStripMenuItem.Click

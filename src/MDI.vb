@@ -158,8 +158,8 @@ Partial Public Class MDI
         frmHelp.MaximizeBox = False
         frmHelp.MinimizeBox = False
         frmHelp.StartPosition = FormStartPosition.CenterParent
-        frmHelp.Show()
         frmHelp.StartPosition = FormStartPosition.CenterParent
+        frmHelp.Show()
 
     End Sub
 
@@ -292,8 +292,8 @@ Partial Public Class MDI
         frm8ARegister.MdiParent = Me
         frm8ARegister.MinimizeBox = False
         frm8ARegister.MaximizeBox = False
-        frm8ARegister.Show()
         frm8ARegister.StartPosition = FormStartPosition.CenterParent
+        frm8ARegister.Show()
 
     End Sub
 
