@@ -227,9 +227,14 @@ Partial Public Class FrmApplicationFormNew
 
                 Try
                     Dim stremImg As New IO.FileStream(pthImg & lblFileNameCad.Text, IO.FileMode.Open, IO.FileAccess.Read)
-                    PbAutoCad.Image = Image.FromStream(stremImg)
+                    Try
+                        Using img As Image = Image.FromStream(stremImg)
+                            PbAutoCad.Image = New Bitmap(img)
+                        End Using
+                    Finally
+                        stremImg.Dispose()
+                    End Try
                     PbAutoCad.SizeMode = PictureBoxSizeMode.StretchImage
-                    stremImg.Dispose()
                     stremImg = Nothing
                 Catch ex As Exception
                     PbAutoCad.Image = Nothing
@@ -280,6 +285,7 @@ Partial Public Class FrmApplicationFormNew
             .Add(New OleDbParameter("@tmpNAme", tmpName))
         End With
 
+        Try
         rd = cmd.ExecuteReader
 
         ' Each row adds exactly one item to every list below, so index i in all of them refers to
@@ -329,6 +335,13 @@ Partial Public Class FrmApplicationFormNew
             ' value left from earlier stays in effect.
             tmpisManoraEntry = If(rd.Item("Const_ConstTypeCatagery") = "13", True, False)
         End While
+        Catch
+            If rd IsNot Nothing Then rd.Close()
+            cmd.Dispose()
+            If cnn.State = ConnectionState.Open Then cnn.Close()
+            Me.Cursor = Cursors.Arrow
+            Throw
+        End Try
 
         If cnn.State = ConnectionState.Open Then cnn.Close()
 
