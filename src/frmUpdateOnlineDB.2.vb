@@ -16,12 +16,17 @@ Partial Public Class frmUpdateOnlineDB
         If DRes <> DialogResult.OK Then Exit Sub
         Try
             Dim fs As New FileStream(OFD.FileName, FileMode.Open, FileAccess.Read)
-            pbImage.Image = System.Drawing.Image.FromStream(fs)
+            Try
+                Using img As System.Drawing.Image = System.Drawing.Image.FromStream(fs)
+                    pbImage.Image = New Bitmap(img)
+                End Using
+            Finally
+                fs.Dispose()
+            End Try
             pbImage.SizeMode = PictureBoxSizeMode.StretchImage
             ' The path is set only after the image has decoded, and any failure clears both. This
             ' keeps the preview and the path in step.
             txtQRCodePath.Text = OFD.FileName
-            fs.Dispose()
             OFD = Nothing
             fs = Nothing
         Catch ex As Exception
