@@ -391,6 +391,7 @@ Public Class frmNamuna10Receipt
     End Sub
 
     Private Sub btnSavePaniImg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSavePaniImg.Click
+        CalcTotalFromTWOTxtBox(txtPendingPani1, txtChaluPani1, txtTotalPani1, tmpTxtBox)
         btnSavePani_Click(sender, e)
     End Sub
 
