@@ -23,8 +23,8 @@ Partial Public Class frmNamuna9
             row(24) = CDbl(row(22).ToString()) + CDbl(row(23).ToString())
             row(27) = CDbl(row(25).ToString()) + CDbl(row(26).ToString())
             row(30) = CDbl(row(28).ToString()) + CDbl(row(29).ToString())
-            ' The grand total adds the seven subtotals plus column 32.
-            row(33) = CDbl(row(12).ToString()) + CDbl(row(15).ToString()) + CDbl(row(18).ToString()) + CDbl(row(21).ToString()) + CDbl(row(24).ToString()) + CDbl(row(27).ToString()) + CDbl(row(30).ToString()) + CDbl(row(32).ToString())
+            ' The grand total adds the seven subtotals plus columns 31 and 32.
+            row(33) = CDbl(row(12).ToString()) + CDbl(row(15).ToString()) + CDbl(row(18).ToString()) + CDbl(row(21).ToString()) + CDbl(row(24).ToString()) + CDbl(row(27).ToString()) + CDbl(row(30).ToString()) + CDbl(row(31).ToString()) + CDbl(row(32).ToString())
         Next
     End Sub
     Private Sub btnFill1_Click(sender As Object, ByVal e As System.EventArgs) Handles btnFill1.Click
