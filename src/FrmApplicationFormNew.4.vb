@@ -323,16 +323,16 @@ Partial Public Class FrmApplicationFormNew
 
         Dim emptyArea As Double
         emptyArea = CDbl(lblEmptyPlotAreaSQFT1.Text)
-        ' A fractional area between band edges, or one below 1, matches no band and keeps the
-        ' previous rate text.
-        If (emptyArea >= 1 And emptyArea <= 500) Then
+        If (emptyArea > 0 And emptyArea <= 500) Then
             lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_1To500SqftRate", "where OpenPlot_ID=1")
-        ElseIf (emptyArea >= 501 And emptyArea <= 1000) Then
+        ElseIf (emptyArea > 500 And emptyArea <= 1000) Then
             lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_501To1000SqftRate", "where OpenPlot_ID=1")
-        ElseIf (emptyArea >= 1001 And emptyArea <= 1500) Then
+        ElseIf (emptyArea > 1000 And emptyArea <= 1500) Then
             lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_1001To1500SqftRate", "where OpenPlot_ID=1")
         ElseIf (emptyArea > 1500) Then
             lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_Above1500Rate", "where OpenPlot_ID=1")
+        Else
+            lblEmptyPlotSQFTRate1.Text = "0"
         End If
 
         ' The exemption is applied after the lookup so that it overrides any band rate. Rates 2
