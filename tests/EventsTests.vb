@@ -64,6 +64,17 @@ Public Class EventsTests
         Return CInt(Val(Value("tblApplicationNew", "id", " where App_Name='" & name & "'")))
     End Function
 
+    ''' <summary>One construction row: the kind at that place in the list (Rate_ID - 1), its sides, Add.</summary>
+    Shared Sub AddRow(frm As Form, kind As Integer, side1 As String, side2 As String)
+        Dim cmb = CType(Find(frm, "cmbConstructionType"), ComboBox)
+        cmb.SelectedIndex = kind
+        GetType(ComboBox).GetMethod("OnSelectionChangeCommitted", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(cmb, {EventArgs.Empty})
+        Find(frm, "txtConstructionTypeSide1").Text = side1
+        Find(frm, "txtConstructionTypeSide2").Text = side2
+        If Find(frm, "txtConYear").Enabled Then Find(frm, "txtConYear").Text = "2015"
+        Click(frm, "btnAddItemsImg")
+    End Sub
+
     <Test>
     Public Sub Namuna8EntrySaveSearchUpdateDelete()
         Menu("APPLICATIONFORMNEWToolStripMenuItem")
@@ -116,6 +127,47 @@ Public Class EventsTests
         Click(frm, "btnSearchImg")
         Assert.That(cmbList.Items.Count, [Is].EqualTo(0), "a deleted entry is not listed")
 
+        ' The next entries go to the second village; areas stay in square feet (index 0).
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 1
+        Dim rows = CType(Find(frm, "lstConstructionType1"), ListBox)
+        ' A side that is not a number is refused before any list takes the row.
+        Click(frm, "btnNewImg")
+        Assert.DoesNotThrow(Sub() AddRow(frm, 0, "12a", "20"), "a side of 12a is refused")
+        Assert.That(rows.Items.Count, [Is].EqualTo(0), "and no list takes the row")
+
+        ' A building row (Rate_Type 11) is saved.
+        Click(frm, "btnNewImg")
+        Find(frm, "txtNAme").Text = "गणेश जोशी"
+        AddRow(frm, 5, "10", "20")
+        Assert.DoesNotThrow(Sub() Click(frm, "btnSaveImg"), "a building row saves")
+        Assert.That(Count("Select * from tblApplicationNew where App_Name='गणेश जोशी'"), [Is].EqualTo(1))
+
+        ' A tower row (Rate_Type 13) then a house row: both areas go to square metres.
+        Click(frm, "btnNewImg")
+        Find(frm, "txtNAme").Text = "मनोरा कंपनी"
+        AddRow(frm, 6, "10", "10")
+        AddRow(frm, 0, "10", "20")
+        Click(frm, "btnSaveImg")
+        Assert.That(Val(Value("tblApplicationNew", "App_12_total1", " where App_Name='मनोरा कंपनी'")), [Is].EqualTo(300 / 10.76391041670972).Within(0.01), "300 sq ft in sq m")
+
+        ' An open-land row of 0 x 0 before a house row is dropped, and the entry saves.
+        Click(frm, "btnNewImg")
+        Find(frm, "txtNAme").Text = "शांता पवार"
+        AddRow(frm, 4, "0", "0")
+        AddRow(frm, 0, "10", "20")
+        Assert.DoesNotThrow(Sub() Click(frm, "btnSaveImg"), "the empty open-land row does not stop Save")
+        Assert.That(Count("Select * from tblConstDetails where Const_AppName='शांता पवार'"), [Is].EqualTo(1), "only the house row is stored")
+
+        ' Another entry of an owner already in the owner master updates his wife and mobile there.
+        Click(frm, "btnNewImg")
+        Find(frm, "txtNAme").Text = "गणेश जोशी"
+        Find(frm, "txtWifeName").Text = "सुमन"
+        Find(frm, "txtMobileNumber").Text = "9876543210"
+        AddRow(frm, 0, "10", "20")
+        Click(frm, "btnSaveImg")
+        Assert.That(Value("tblMalakMaster", "Malak_WifeName", " where Malak_Name='गणेश जोशी'"), [Is].EqualTo("सुमन"), "the owner master takes the wife")
+        Assert.That(Value("tblMalakMaster", "Malak_MobileNumber", " where Malak_Name='गणेश जोशी'"), [Is].EqualTo("9876543210"))
+
         Click(frm, "btnExitImg")
         Assert.That(frm.Visible, [Is].False)
     End Sub
@@ -148,6 +200,24 @@ Public Class EventsTests
         Assert.That(Count("Select * from tblApplication where App_Name='dey' and App_Village='" & Villages(1) & "' and App_SrNo=7"), [Is].EqualTo(1), "Save writes the entry")
         Assert.That(Value("tblApplication", "App_ConstructionTypeSide2_1", " where App_Name='dey'"), [Is].EqualTo("12"))
 
+        ' A single-storey house, both second-floor sides empty, saves; it is the same serial and
+        ' name in the first village (the Delete below must leave it).
+        CType(Find(frm, "Button1"), Button).PerformClick()
+        Find(frm, "cmbVillage").Text = Villages(0)
+        Find(frm, "txtSrNo").Text = "7"
+        Find(frm, "txtName").Text = "dey"
+        For Each side In {"txtPlotSide1", "txtPlotSide2", "txtPlotSide3", "txtPlotSide4", "txtPlotTotalCountSide1", "txtPlotTotalCountSide2", "txtPlotTotalCountSide3", "txtPlotTotalCountSide4"}
+            Find(frm, side).Text = "10"
+        Next
+        Find(frm, "txtSecondFloorSide1").Text = ""
+        Find(frm, "txtSecondFloorSide2").Text = ""
+        Find(frm, "cmbConstructionType").Text = Value("tblConstructionRate", "Rate_PropertyDescription", " where Rate_ID=1")
+        Find(frm, "txtConstructionTypeSide1").Text = "10"
+        side2.Text = "12"
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(side2, {New KeyPressEventArgs(ChrW(13))})
+        Assert.DoesNotThrow(Sub() CType(Find(frm, "btnSave"), Button).PerformClick(), "no second floor is no obstacle")
+        Assert.That(Count("Select * from tblApplication where App_Name='dey' and App_Village='" & Villages(0) & "' and App_SrNo=7"), [Is].EqualTo(1))
+
         ' Search panel: district, taluka, gram, village, Search, pick.
         CType(Find(frm, "Button1"), Button).PerformClick()
         CType(Find(frm, "cmbDistrict1"), ComboBox).SelectedIndex = 0
@@ -174,6 +244,7 @@ Public Class EventsTests
 
         CType(Find(frm, "Button4"), Button).PerformClick()
         Assert.That(Value("tblApplication", "App_IsDeleted", " where App_Name='dey'"), [Is].EqualTo("True"), "Delete marks the entry")
+        Assert.That(Value("tblApplication", "App_IsDeleted", " where App_Name='dey' and App_Village='" & Villages(0) & "'"), [Is].EqualTo("False"), "the other village's entry stays")
 
         CType(Find(frm, "BTNEXIT"), Button).PerformClick()
         Assert.That(frm.Visible, [Is].False)
