@@ -296,13 +296,24 @@ Public Class Jobs2Tests
     <Test>
     Public Sub DeathCertificateIsSavedAndPrinted()
         Dim frm As Form = OpenCertificate("Label4", "frmMrutyuchaDakhla")
-        NewAndSave(frm, "tblMrutyuDakhla", Sub() CType(Find(frm, "dtBirthDate"), DateTimePicker).Value = New Date(2024, 3, 25))
+        NewAndSave(frm, "tblMrutyuDakhla", Sub()
+                                               CType(Find(frm, "dtBirthDate"), DateTimePicker).Value = New Date(2024, 3, 25)
+                                               Find(frm, "txtBirthAddress1").Text = "मु. पो. सावरगाव"
+                                               Find(frm, "txtPerAddress1").Text = "मु. पो. पिंपरी"
+                                           End Sub)
         Dim texts As Dictionary(Of String, String) = Nothing, title As String = Nothing
         Dim tables = Viewer(frm, "btnPrint", "Mrutyu", texts, title)
         Assert.That(title, [Is].EqualTo("rptMrutyuDakhla"))
         Assert.That(tables("tblMrutyuDakhla"), [Is].EqualTo(1))
         Dim grid = Find(DefaultForm("frmReport"), "CrystalReportViewer1").Controls.OfType(Of TabControl).First.TabPages(0).Controls.OfType(Of DataGridView).First
         Assert.That(CDate(grid.Rows(0).Cells("MrutyuDOd1").Value), [Is].EqualTo(New Date(2024, 3, 25)))
+
+        ' New with the saved record shown, only the names typed: no addresses of the last person.
+        Click(frm, "btnNEw")
+        Find(frm, "txtChildName1").Text = "गोविंद माने"
+        Find(frm, "txtChildName2").Text = "Govind Mane"
+        Click(frm, "btnSave")
+        Assert.That(Scalar("select MrutyuDeathAddress1||'/'||MrutyuPerAddress1 from tblMrutyuDakhla where MrutyuNAme2='Govind Mane'"), [Is].EqualTo("/"), "birth / permanent address left blank")
     End Sub
 
     ' J41 (its label is hidden in the side menu; a click runs its handler)

@@ -217,6 +217,8 @@ Public Class OnlineTests
                    "values ('R-17','" & GPID & "'," & propId & ",405,405,0,'घरपट्टी','UPI','UPI123456','" & Date.Today.ToString("yyyy-MM-dd") & "',0,0,'" & Year & "')")
         Dim paymentId As Integer = CInt(Online("select ID from tblPaymentTransactionDetails where PAYMENT_TRID='UPI123456'").Rows(0)(0))
         Dim receipts As Integer = EGramsevakPro.CheckTotalRecords("Select * from tblVasuliReceipt", "tblVasuliReceipt")
+        ' Part of the dues is toilet tax (water 50, toilet 10); the total stays 405.
+        EGramsevakPro.ModifyData("update tblNamuna9YrWise set N9_CHALUWater=50,N9_TOTALWater=50,N9_CHALUToilet=10,N9_TOTALToilet=10 where N9_N8ID=" & id)
 
         Dim frm As Form = OpenFromMenu("mnuOnlineDataUpdate", "frmUpdateOnlineDB")
         CType(Find(frm, "TabControl1"), TabControl).SelectedTab = CType(Find(frm, "tblDownloadData"), TabPage)
@@ -243,9 +245,19 @@ Public Class OnlineTests
         Assert.That(CDbl(EGramsevakPro.CheckFieldData("tblVasuliReceipt", "Vasuli_EkunGhar", where)), [Is].EqualTo(300))
         Assert.That(EGramsevakPro.CheckFieldData("tblVasuliReceipt", "Vasuli_AppSRNo", where), [Is].EqualTo("1"))
         Assert.That(CDbl(EGramsevakPro.CheckFieldData("tblNamuna9YrWise", "N9_AllTotal", " where N9_N8ID=" & id)), [Is].EqualTo(0), "the year's dues are paid")
+        Assert.That(CDbl(EGramsevakPro.CheckFieldData("tblNamuna9YrWise", "N9_TOTALToilet", " where N9_N8ID=" & id)), [Is].EqualTo(0), "the toilet dues are paid too")
 
         Click(frm, "btnDownloadData")
         Assert.That(dg.Rows.Count, [Is].EqualTo(0), "a confirmed payment is not downloaded again")
+
+        ' The same dues paid a second time: REJECT writes no receipt.
+        OnlineExec("insert into tblPaymentTransactionDetails(PAYMENT_RECEIPTNO,PAYMENT_GPREGID,PAYMENT_PROPID,PAYMENT_TOTALAMTPAYBLE,PAYMENT_AMOUNTPAID,PAYMENT_BALANCEAMT,PAYMENT_NARRATION,PAYMENT_MODE,PAYMENT_TRID,PAYMENT_DATE,PAYMENT_ISCONFIRMED,PAYMENT_ISDELETED,PAYMENT_YEAR) " &
+                   "values ('R-18','" & GPID & "'," & propId & ",405,405,0,'घरपट्टी','UPI','UPI654321','" & Date.Today.ToString("yyyy-MM-dd") & "',0,0,'" & Year & "')")
+        Click(frm, "btnDownloadData")
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(dg, {New DataGridViewCellEventArgs(2, 0)})
+        CType(Find(frm, "cmbAction"), ComboBox).SelectedIndex = 1
+        Click(frm, "btnUpdateTransaction")
+        Assert.That(EGramsevakPro.CheckTotalRecords("Select * from tblVasuliReceipt", "tblVasuliReceipt"), [Is].EqualTo(receipts + 1), "a rejected payment is not receipted")
     End Sub
 
     ''' <summary>
@@ -319,6 +331,12 @@ Public Class OnlineTests
         Assert.That(sent.Count, [Is].EqualTo(2))
         Assert.That(sent(1).Mobile, [Is].EqualTo("9876543210"))
         Assert.That(sent(1).Text, [Is].EqualTo("ग्रामसभा रविवारी सकाळी १० वाजता आहे."))
+
+        ' A new owner whose tax is not worked out yet (NULL) is listed too.
+        EGramsevakPro.ModifyData("insert into tblApplicationNew(App_SrNo,App_Village,App_PropertyNo,App_Name,App_MobileNumber) values (2,'" & Villages(1) & "','202','बाबू कदम','9123400000')")
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedItem = Villages(1)
+        Assert.That(Sub() Click(frm, "btnShowImg"), Throws.Nothing, "an owner without a total tax does not stop the list")
+        Assert.That(dg.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(2))
         Click(frm, "btnCloseImg")
     End Sub
     ''' <summary>

@@ -125,9 +125,14 @@ Public Class ReportTests
         Assert.That(Find(rep, "txtLeft").Text, [Is].EqualTo("0"), "the report's own margins")
         Find(rep, "txtLeft").Text = "0.5"
         Find(rep, "txtTop").Text = "1"
+        Find(rep, "txtRight").Text = "0.25"
+        Find(rep, "txtBottom").Text = "0.75"
         Click(rep, "btnSetImg")
         Assert.That(ReportSource().PrintOptions.PageMargins.leftMargin, [Is].EqualTo(720))
         Assert.That(ReportSource().PrintOptions.PageMargins.topMargin, [Is].EqualTo(1440))
+        ' Right and bottom each where they were typed.
+        Assert.That(ReportSource().PrintOptions.PageMargins.rightMargin, [Is].EqualTo(360))
+        Assert.That(ReportSource().PrintOptions.PageMargins.bottomMargin, [Is].EqualTo(1080))
         Assert.That(Rows("tblDakhlaRegistar").Rows.Count, [Is].EqualTo(1), "filled again with its rows")
 
         Click(rep, "btnSaveMarjinImg")

@@ -76,6 +76,8 @@ Public Class ReportsTests
         Assert.That(texts("lblVillage2"), [Is].EqualTo(Villages(1)))
         Assert.That(texts("lblTotalGross"), [Is].EqualTo("875"))
         Assert.That(texts("lblCol5Gross"), [Is].EqualTo("60"))
+        ' Health and water grosses, and the second village's special water.
+        Assert.That({texts("lblCol3Gross"), texts("lblCol4Gross"), texts("lblCol5_2")}, [Is].EqualTo({"35", "100", "60"}))
         Assert.That(texts("txtGram"), [Is].EqualTo(Gram))
         Assert.That(texts("txtSun1"), [Is].EqualTo("2024-2025"))
         Click(frm, "btnExit")
@@ -89,6 +91,8 @@ Public Class ReportsTests
         Assert.That(texts("lblVillage1"), [Is].EqualTo(Villages(0)))
         Assert.That(texts("lblTotal2"), [Is].EqualTo("405"))
         Assert.That(texts("lblCol1Gross"), [Is].EqualTo("600"))
+        ' Health and water grosses, and the second village's special water.
+        Assert.That({texts("lblCol3Gross"), texts("lblCol4Gross"), texts("lblCol5_2")}, [Is].EqualTo({"35", "100", "60"}))
         Assert.That(texts("txtsun2"), [Is].EqualTo("2025-2026"))
         Click(frm, "btnExit")
     End Sub
