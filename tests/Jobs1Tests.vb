@@ -262,6 +262,14 @@ Public Class Jobs1Tests
         Assert.That(Value("tblApplicationNew", "App_MalakID", " where id=" & b), [Is].EqualTo("2"))
         Assert.That(Value("tblMalakMaster", "Malak_Name", " where Malak_ID=2"), [Is].EqualTo("सीता जाधव"))
         Click(frm, "btnCloseImg")
+        ' The second village's holders after: its numbers start at 1 too, and get their own master rows.
+        frm = OpenFromMenu("मलमततधरकToolStripMenuItem", "FrmMalakMaster")
+        CType(Find(frm, "cmbVillage"), ComboBox).SelectedIndex = 1
+        Click(frm, "btnShowImg")
+        Click(frm, "btnSetImg")
+        Click(frm, "btnSaveImg")
+        Assert.That(Count("Select * from tblMalakMaster where Malak_ID=1 and Malak_Name='हरी पवार'"), [Is].EqualTo(1), "the second village's holder 1 is in the master")
+        Click(frm, "btnCloseImg")
     End Sub
 
     ''' <summary>
@@ -280,6 +288,7 @@ Public Class Jobs1Tests
         Click(frm, "btnShowImg")
         Assert.That(lst.Items.Count, [Is].EqualTo(3))
         Assert.That(Count("Select * from tblVillageMaster where Village_Name='" & EGramsevakPro.EncodeString("वडगाव") & "' and Village_Gram='" & EGramsevakPro.EncodeString(Gram) & "'"), [Is].EqualTo(1))
+        Assert.That(Value("tblVillageMaster", "Village_ID", " where Village_Name='" & EGramsevakPro.EncodeString("वडगाव") & "'"), [Is].EqualTo("3"), "the next village number, after the two villages")
         frm.Close()
         Dim n8 As Form = OpenFromMenu("APPLICATIONFORMNEWToolStripMenuItem", "FrmApplicationFormNew")
         Assert.That(CType(Find(n8, "cmbVillage"), ComboBox).Items.Cast(Of Object).Select(Function(x) x.ToString), Does.Contain("वडगाव"), "Namuna 8 offers the new village")
@@ -408,8 +417,9 @@ Public Class Jobs1Tests
         Dim frm As Form = Namuna9Year("2024-2025")
         Dim dg1 = CType(Find(frm, "dg1"), DataGridView)
         Assert.That(dg1.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), [Is].EqualTo(2))
-        ' The pending house tax of the first holder, saved.
+        ' The pending house tax of the first holder, saved; the second's pending water tax left empty.
         dg1.Rows(0).Cells(9).Value = 1000
+        dg1.Rows(1).Cells("N9_PENDINGWater").Value = DBNull.Value
         dg1.CurrentCell = dg1.Rows(1).Cells(9)
         Click(frm, "btnUpdateImg")
         Assert.That(N9(a, "2024-2025", "N9_PENDINGGHAR"), [Is].EqualTo(1000))
@@ -433,7 +443,8 @@ Public Class Jobs1Tests
         cmbFromSal.SelectedIndex = cmbFromSal.Items.IndexOf("2024-2025")
         cmbToSal.SelectedIndex = cmbToSal.Items.IndexOf("2025-2026")
         CType(Find(frm, "cbMagilEkun"), RadioButton).Checked = True
-        Click(frm, "PictureBox7")
+        Assert.That(Sub() Click(frm, "PictureBox7"), Throws.Nothing, "an empty amount does not stop the transfer")
+        Assert.That(N9(b, "2025-2026", "N9_PENDINGWater"), [Is].EqualTo(0), "an empty amount is carried as 0")
         Assert.That(N9(a, "2025-2026", "N9_PENDINGGHAR"), [Is].EqualTo(total))
         Assert.That(N9(b, "2025-2026", "N9_PENDINGDIWA"), [Is].EqualTo(N9(b, "2024-2025", "N9_TOTALDIWA")))
         Assert.That(N9(a, "2025-2026", "N9_CHALUGHAR"), [Is].EqualTo(N8(a, "App_17_Total1")), "the year's own tax stays")
@@ -537,6 +548,11 @@ Public Class Jobs1Tests
             Assert.That(ReportShows(b(1))("tblMagniLekh"), [Is].EqualTo(2), b(0) & ": the village's entries")
             Assert.That(TypeName(shown), [Is].EqualTo(b(2)))
         Next
+        ' Sorted by name, only the holders of the first water kind (सामान्य पाणीकर): none, both have a household tap.
+        CType(Find(frm, "cbSortByName"), CheckBox).Checked = True
+        CType(Find(frm, "cmbWC"), ComboBox).SelectedIndex = 0
+        Click(frm, "btnPrint9Gen")
+        Assert.That(ReportShows("Namuna9Gen2020"), Does.Not.ContainKey("tblNamuna9New"), "the water connection chosen is kept")
     End Sub
 
     ''' <summary>
@@ -631,6 +647,17 @@ Public Class Jobs1Tests
         Assert.That(CDbl(dg1.Rows(0).Cells(14).Value), [Is].EqualTo(5), "in the register too")
         Assert.That(CDbl(dg1.Rows(0).Cells(15).Value), [Is].EqualTo(5))
         Click(frm, "imgClosePavti1")
+        ' Changed again while the search shows only the other holder: saved, with no error.
+        Find(frm, "txtName").Text = "सीता"
+        Click(frm, "btnSearchImg")
+        CellClick(dg1, 0, 3)
+        Click(frm, "btnPaymentHistory")
+        CellClick(dgPavti, 0, 1)
+        Find(frm, "txtPavtiBookNo1").Text = "13"
+        Assert.That(AnswerYes(Sub() Click(frm, "btnBadalSave")), [Is].EqualTo("पावती मधील बदल सेव्ह करण्यात आले आहेत, धन्यवाद!" & vbLf), "only the success message")
+        Assert.That(Value("tblVasuliReceipt", "Vasuli_PavtiBookNumber", " where Vasuli_ID=1"), [Is].EqualTo("13"))
+        Click(frm, "imgClosePavti1")
+        Click(frm, "btnShowImg")
 
         ' The year's collection register.
         Click(frm, "btnOpenPrintSettingImg")
@@ -721,6 +748,10 @@ Public Class Jobs1Tests
         txtName.SelectedIndex = txtName.Items.IndexOf("रामराव पाटील")
         Assert.That(Find(frm, "txtPropNo").Text, [Is].EqualTo(Value("tblApplicationNew", "App_PropertyNo", " where id=" & a)), "the holder's property number")
         Find(frm, "cmbPaymentReason").Text = "बांधकाम परवानगी फी"
+        ' No amount: a warning, and nothing saved.
+        Find(frm, "txtAmount").Text = ""
+        Click(frm, "btnSaveGharImg")
+        Assert.That(Count("Select * from tblN7Receipt"), [Is].EqualTo(0), "a receipt without an amount is not saved")
         Find(frm, "txtAmount").Text = "500"
         Find(frm, "txtBookNo").Text = "3"
         Click(frm, "btnSaveGharImg")
@@ -815,5 +846,16 @@ Public Class Jobs1Tests
         Click(acc, "btnPrintImg")
         Assert.That(ReportShows("WithPani")("tblNamuna10Pani"), [Is].EqualTo(1))
         Click(acc, "btnCloseImg")
+
+        ' Another receipt: the amounts typed and the save pictures clicked straight away (no Tab).
+        CellClick(dg1, 0, 2)
+        Click(n9, "btnNamuna10")
+        frm = DefaultForm("frmNamuna10Receipt")
+        Find(frm, "txtChaluGhar1").Text = "7"
+        Click(frm, "btnSaveGharImg")
+        Assert.That(Val(Value("tblNamuna10Receipt", "Receipt_TotalGhar", " where Receipt_ChaluGhar=7")), [Is].EqualTo(7), "the total of the amount typed")
+        Find(frm, "txtChaluPani1").Text = "9"
+        Click(frm, "btnSavePaniImg")
+        Assert.That(Val(Value("tblNamuna10WaterReceipt", "Receipt_TotalPani", " where Receipt_ChaluPani=9")), [Is].EqualTo(9), "the water total too")
     End Sub
 End Class
