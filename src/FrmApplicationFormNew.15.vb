@@ -36,14 +36,15 @@ Partial Public Class FrmApplicationFormNew
 
         Dim tmpVar As Integer = 0
 
-        ' tmpVar is overwritten on every pass, so only the last entry in lstConstructionType1
-        ' decides the Rate_ID used for both upper-floor rates below. An entry matching neither
-        ' text gives 0.
+        ' The first entry in lstConstructionType1 that matches one of the two texts decides the
+        ' Rate_ID used for both upper-floor rates below; with no match it stays 0.
         For vloop As Integer = 0 To lstConstructionType1.Items.Count - 1
             If lstConstructionType1.Items(vloop).ToString = "iRFkj] bZV] feVVh] fVui=s dk ?kj" Then
                 tmpVar = 2
+                Exit For
             ElseIf lstConstructionType1.Items(vloop).ToString = "vkj lh-lh- ¼u;h LyWcdk ?kj½" Then
                 tmpVar = 5
+                Exit For
             Else
                 tmpVar = 0
             End If
@@ -111,8 +112,8 @@ Partial Public Class FrmApplicationFormNew
                 lblConstructionAreaSQFTRate5.Text = 0
             End If
         ElseIf txtSecondFloorSide1.Text = "" And txtSecondFloorSide2.Text = "" Then
-            lblConstructionAreaSideA5.Text = ""
-            lblConstructionAreaSideB5.Text = ""
+            lblConstructionAreaSideA5.Text = "0"
+            lblConstructionAreaSideB5.Text = "0"
             lblSecondFloor.Text = ""
         End If
 
@@ -201,6 +202,10 @@ Partial Public Class FrmApplicationFormNew
             lblConstructionAreaSideB1.Text = lstConstructionTypeSide2.Items(0).ToString
             lblConstructionAreaSideA2.Text = lstConstructionTypeSide1.Items(1).ToString
             lblConstructionAreaSideB2.Text = lstConstructionTypeSide2.Items(1).ToString
+            If cbNoTax.Checked = True Then
+                lblConstructionAreaSQFTRate1.Text = 0
+                lblConstructionAreaSQFTRate2.Text = 0
+            End If
             lblHomeTax1.Text = CDbl(lblConstructionAreaSideA1.Text) * CDbl(lblConstructionAreaSideB1.Text) * CDbl(lblConstructionAreaSQFTRate1.Text)
             lblHomeTax2.Text = CDbl(lblConstructionAreaSideA2.Text) * CDbl(lblConstructionAreaSideB2.Text) * CDbl(lblConstructionAreaSQFTRate2.Text)
             lblHomeTax4.Text = CDbl(lblConstructionAreaSideA4.Text) * CDbl(lblConstructionAreaSideB4.Text) * CDbl(lblConstructionAreaSQFTRate4.Text)
@@ -235,6 +240,8 @@ Partial Public Class FrmApplicationFormNew
             End If
             tmpQ = Nothing
             If cbNoTax.Checked = True Then
+                lblConstructionAreaSQFTRate1.Text = 0
+                lblConstructionAreaSQFTRate2.Text = 0
                 lblConstructionAreaSQFTRate3.Text = 0
             End If
 

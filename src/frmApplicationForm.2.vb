@@ -29,16 +29,16 @@ Partial Public Class FrmApplicationForm
         Me.lblPlotSide4.Text = Me.txtPlotSide4.Text
 
         Dim ConstructionString As Integer = 0
-        ' Only the last item decides the result. A match sets 2 or 5 and skips the reset, and any
-        ' other item sets 0. So a marker type followed by another type gives 0.
+        ' The first item that matches one of the two texts decides the result, 2 or 5; with no
+        ' match it stays 0.
         For iConstructionString As Integer = 0 To lstConstructionType1.Items.Count - 1
             If lstConstructionType1.Items.Item(iConstructionString).ToString = "iRFkj] bZV] feVVh] fVui=s dk ?kj" Then
                 ConstructionString = 2
-                Continue For
+                Exit For
             End If
             If lstConstructionType1.Items.Item(iConstructionString).ToString = "vkj lh-lh- ¼u;h LyWcdk ?kj½" Then
                 ConstructionString = 5
-                Continue For
+                Exit For
             Else
                 ConstructionString = 0
             End If
@@ -110,15 +110,15 @@ Partial Public Class FrmApplicationForm
             End If
 
         ElseIf Me.txtSecondFloorSide1.Text = "" And Me.txtSecondFloorSide2.Text = "" Then
-            Me.lblConstructionAreaSideA5.Text = ""
-            Me.lblConstructionAreaSideB5.Text = ""
+            Me.lblConstructionAreaSideA5.Text = "0"
+            Me.lblConstructionAreaSideB5.Text = "0"
             Me.lblSecondFloor.Text = ""
 
         End If
 
         ' lstConstructionTypeSide1 and lstConstructionTypeSide2 run parallel to
         ' lstConstructionType1 by index. Item(i) of each side list must exist for every type
-        ' listed. With 0 or more than 3 types no branch runs, and the building tax labels keep
+        ' listed. With more than 3 types no branch runs, and the building tax labels keep
         ' their previous values.
         If Me.lstConstructionType1.Items.Count = 1 Then
             'सबसे पहले मकान का प्रकार देखें.
@@ -140,6 +140,12 @@ Partial Public Class FrmApplicationForm
 
             Me.lblConstructionAreaSideA1.Text = Me.lstConstructionTypeSide1.Items.Item(0).ToString
             Me.lblConstructionAreaSideB1.Text = Me.lstConstructionTypeSide2.Items.Item(0).ToString
+            Me.lblConstructionAreaSideA2.Text = ""
+            Me.lblConstructionAreaSideB2.Text = ""
+            Me.lblConstructionAreaSideA3.Text = ""
+            Me.lblConstructionAreaSideB3.Text = ""
+            Me.lblHomeTax2.Text = "0"
+            Me.lblHomeTax3.Text = "0"
 
             'Me.lblConstructionType1.Text ka prakar check karo file me hai ya nahi
             ConstructionRate = CheckFieldDataWithVar("tblConstructionRate", "Rate_ConstructionRate", "where Rate_PropertyDescription=@tmpVar", Me.lblConstructionType1.Text, Nothing)
@@ -208,6 +214,15 @@ Partial Public Class FrmApplicationForm
             End If
             ConstructionRate = Nothing
 
+            If cbNoTax.Checked = True Then
+                lblConstructionAreaSQFTRate1.Text = 0
+                lblConstructionAreaSQFTRate2.Text = 0
+            End If
+
+            Me.lblConstructionAreaSideA3.Text = ""
+            Me.lblConstructionAreaSideB3.Text = ""
+            Me.lblHomeTax3.Text = "0"
+
             Me.lblConstructionAreaSideA1.Text = Me.lstConstructionTypeSide1.Items.Item(0).ToString
             Me.lblConstructionAreaSideB1.Text = Me.lstConstructionTypeSide2.Items.Item(0).ToString
             Me.lblConstructionAreaSideA2.Text = Me.lstConstructionTypeSide1.Items.Item(1).ToString
@@ -253,6 +268,8 @@ Partial Public Class FrmApplicationForm
             ConstructionRate = Nothing
 
             If cbNoTax.Checked = True Then
+                lblConstructionAreaSQFTRate1.Text = 0
+                lblConstructionAreaSQFTRate2.Text = 0
                 lblConstructionAreaSQFTRate3.Text = 0
             End If
 
@@ -280,6 +297,18 @@ Partial Public Class FrmApplicationForm
             If Not Me.lblConstructionAreaSideA5.Text = "" Then
                 Me.lblHomeTax5.Text = CDbl(Me.lblConstructionAreaSideA5.Text) * CDbl(Me.lblConstructionAreaSideB5.Text) * CDbl(Me.lblConstructionAreaSQFTRate5.Text)
             End If
+        ElseIf Me.lstConstructionType1.Items.Count = 0 Then
+            Me.lblConstructionAreaSideA1.Text = ""
+            Me.lblConstructionAreaSideB1.Text = ""
+            Me.lblConstructionAreaSideA2.Text = ""
+            Me.lblConstructionAreaSideB2.Text = ""
+            Me.lblConstructionAreaSideA3.Text = ""
+            Me.lblConstructionAreaSideB3.Text = ""
+            Me.lblHomeTax1.Text = "0"
+            Me.lblHomeTax2.Text = "0"
+            Me.lblHomeTax3.Text = "0"
+            Me.lblHomeTax4.Text = CDbl(Me.lblConstructionAreaSideA4.Text) * CDbl(Me.lblConstructionAreaSideB4.Text) * CDbl(Me.lblConstructionAreaSQFTRate4.Text)
+            Me.lblHomeTax5.Text = CDbl(Me.lblConstructionAreaSideA5.Text) * CDbl(Me.lblConstructionAreaSideB5.Text) * CDbl(Me.lblConstructionAreaSQFTRate5.Text)
         End If
 
         'Now calculate total area
@@ -352,14 +381,16 @@ Partial Public Class FrmApplicationForm
         remaningEmptyPlotArea = CDbl(Me.lblEmptyPlotAreaSQFT1.Text)
 
         'Check Plot Rates
-        If remaningEmptyPlotArea >= 1 And remaningEmptyPlotArea <= 500 Then
+        If remaningEmptyPlotArea > 0 And remaningEmptyPlotArea <= 500 Then
             Me.lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_1To500SqftRate", "where OpenPlot_ID=1")
-        ElseIf remaningEmptyPlotArea >= 501 And remaningEmptyPlotArea <= 1000 Then
+        ElseIf remaningEmptyPlotArea > 500 And remaningEmptyPlotArea <= 1000 Then
             Me.lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_501To1000SqftRate", "where OpenPlot_ID=1")
-        ElseIf remaningEmptyPlotArea >= 1001 And remaningEmptyPlotArea <= 1500 Then
+        ElseIf remaningEmptyPlotArea > 1000 And remaningEmptyPlotArea <= 1500 Then
             Me.lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_1001To1500SqftRate", "where OpenPlot_ID=1")
         ElseIf remaningEmptyPlotArea > 1500 Then
             Me.lblEmptyPlotSQFTRate1.Text = CheckFieldData("tblOpenPlotRAte", "OpenPlot_Above1500Rate", "where OpenPlot_ID=1")
+        Else
+            Me.lblEmptyPlotSQFTRate1.Text = "0"
         End If
 
         ' This comes after the slab lookup so the exemption always overrides the table rate.
@@ -381,8 +412,7 @@ Partial Public Class FrmApplicationForm
         Dim Health As Double = 0
 
         ' The label text is converted to a number for these comparisons, so it must hold a numeric
-        ' value. A gross below 1, or between 300 and 301, matches no slab, and the charge labels
-        ' keep their previous values.
+        ' value. A gross below 1 matches no slab, and the charge labels keep their previous values.
         If Me.lblConstructionAreaGross.Text >= 1 And Me.lblConstructionAreaGross.Text <= 300 Then
             Elect = CDbl(CheckFieldData("tblElectricityAndHealthTax", "EH_1TO300_Elect", "where EH_ID=1"))
             Health = CDbl(CheckFieldData("tblElectricityAndHealthTax", "EH_1TO300_Health", "where EH_ID=1"))
@@ -394,7 +424,7 @@ Partial Public Class FrmApplicationForm
                 Me.lblElectricTax1.Text = "0.00"
                 Me.lblHealthTax1.Text = "0.00"
             End If
-        ElseIf Me.lblConstructionAreaGross.Text >= 301 And Me.lblConstructionAreaGross.Text <= 700 Then
+        ElseIf Me.lblConstructionAreaGross.Text > 300 And Me.lblConstructionAreaGross.Text <= 700 Then
             Elect = CDbl(CheckFieldData("tblElectricityAndHealthTax", "EH_301TO700_Elect", "where EH_ID=1"))
             Health = CDbl(CheckFieldData("tblElectricityAndHealthTax", "EH_301TO700_Health", "where EH_ID=1"))
             Me.lblElectricTax1.Text = Elect

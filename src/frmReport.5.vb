@@ -96,7 +96,7 @@ Partial Public Class frmReport
 
         ' Margins are applied only when tmpMargin is True. Crystal margins are in twips, at 1440
         ' per inch, so 0.5 in a box becomes 720.
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
 
         ' Bind only after all rows and the QR image are in the data set.
         rpt.SetDataSource(objDataset1)
@@ -145,10 +145,12 @@ Partial Public Class frmReport
             Next
             objDataset1.tblToilet.AddtblToiletRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptNoDues
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
 
         rpt.SetDataSource(objDataset1)
         CrystalReportViewer1.ReportSource = rpt
@@ -195,10 +197,12 @@ Partial Public Class frmReport
             Next
             objDataset1.tblWidow.AddtblWidowRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptWidow
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
 
         rpt.SetDataSource(objDataset1)
         CrystalReportViewer1.ReportSource = rpt
@@ -245,10 +249,12 @@ Partial Public Class frmReport
             Next
             objDataset1.tblReceipt.AddtblReceiptRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptReceipt
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
 
         rpt.SetDataSource(objDataset1)
         CrystalReportViewer1.ReportSource = rpt
@@ -298,7 +304,7 @@ Partial Public Class frmReport
 
         Dim rpt As New rptTest
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
 
         rpt.SetDataSource(objDataset1)
         CrystalReportViewer1.ReportSource = rpt
@@ -350,6 +356,8 @@ Partial Public Class frmReport
             Next
             objDataset1.tblDakhlaRegistar.AddtblDakhlaRegistarRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptDakhlaRegister
 
@@ -368,7 +376,7 @@ Partial Public Class frmReport
         ' taluka and district values when the register prints.
         txt1.Text = "ग्रामपंचायत % " & frmSplash.lblGram.Text & " तालुका % " & frmSplash.lblTaluka.Text & "  जिल्हा % " & frmSplash.lblDistrict.Text
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
 
         rpt.SetDataSource(objDataset1)
         CrystalReportViewer1.ReportSource = rpt
@@ -417,10 +425,12 @@ Partial Public Class frmReport
             Next
             objDataset1.tblToilet.AddtblToiletRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptNiradhar
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
 
         rpt.SetDataSource(objDataset1)
         CrystalReportViewer1.ReportSource = rpt
@@ -499,7 +509,7 @@ Partial Public Class frmReport
 
         Dim rpt As New rptVivahNondani
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
 
         rpt.SetDataSource(objDataset1)
         CrystalReportViewer1.ReportSource = rpt
@@ -547,10 +557,12 @@ Partial Public Class frmReport
             Next
             objDataset1.tblToilet.AddtblToiletRow(drow3)
         End While
+        dbReader3.Close()
+        cnn.Close()
 
         Dim rpt As New rptVartnuk
 
-        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtBottom.Text), ConvertInchesToTwips(txtRight.Text)))
+        If tmpMargin = True Then rpt.PrintOptions.ApplyPageMargins(New CrystalDecisions.Shared.PageMargins(ConvertInchesToTwips(txtLeft.Text), ConvertInchesToTwips(txtTop.Text), ConvertInchesToTwips(txtRight.Text), ConvertInchesToTwips(txtBottom.Text)))
 
         rpt.SetDataSource(objDataset1)
         CrystalReportViewer1.ReportSource = rpt
