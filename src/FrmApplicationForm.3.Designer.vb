@@ -1,4 +1,0 @@
-Partial Class FrmApplicationForm
-    Inherits System.Windows.Forms.Form
-
-End Class
