@@ -1,4 +1,0 @@
-Partial Class MDI
-    Inherits System.Windows.Forms.Form
-
-End Class
