@@ -1,4 +1,0 @@
-Partial Class frmNamuna9
-    Inherits System.Windows.Forms.Form
-
-End Class
