@@ -1,4 +1,0 @@
-Partial Class frmRateMaster
-    Inherits System.Windows.Forms.Form
-
-End Class
