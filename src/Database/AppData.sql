@@ -1,4 +1,4 @@
--- AppData.accdb: the program's local database (CnnConnectionString, FrmApplicationFormNew.7.vb:93).
+-- AppData.accdb: the program's local database (CnnConnectionString, FrmApplicationFormNew.UpdateAndReload.vb:93).
 -- Run by the sqlite3 CLI at build time (EGramsevakPro.vbproj, target MakeDatabases) when the
 -- file is missing; the OleDb stand-in opens it through Mono.Data.Sqlite.
 -- Tables and columns are those the code reads and writes. Type names are picked so that
@@ -6,17 +6,17 @@
 -- CURRENCY -> Decimal, YESNO -> Boolean, DATETIME -> DateTime, TEXT -> String, BLOB -> Byte().
 -- Access Memo is TEXT; Yes/No columns are NOT NULL DEFAULT 0 as in Access.
 -- Left out because the program adds them itself: App_MalakImageCad, App_FixTax, App_FixTaxAmt
--- (MDI.3.vb) and tblConfig.Setting_RoundNumber (MDI.2.vb) at start-up, and the table
--- tblN9ColumnSetting (frmNamuna9.21.vb EnsureColumnSettingTableExists).
+-- (MDI.StartupColumns.vb) and tblConfig.Setting_RoundNumber (MDI.SchemaUpdateMenus.vb) at start-up, and the table
+-- tblN9ColumnSetting (frmNamuna9.SchemesAndColumns.vb EnsureColumnSettingTableExists).
 -- "app-assigned": the program numbers these itself (count or count + 1); not unique.
 
 
--- "Select * from table1" (frmReport.5.vb:275), copied BY POSITION into dsIndex.tblTest; columns unknown.
+-- "Select * from table1" (frmReport.CertificateFills.vb:275), copied BY POSITION into dsIndex.tblTest; columns unknown.
 CREATE TABLE table1 (
     ID                          INTEGER PRIMARY KEY AUTOINCREMENT
 );
 
--- Legacy Namuna-8 table. Only read (FrmApplicationForm.3.vb, FrmApplicationFormNew.6.vb:440,
+-- Legacy Namuna-8 table. Only read (FrmApplicationForm.SearchAndDelete.vb, FrmApplicationFormNew.LocationsAndReset.vb:440,
 -- CalcAmt in frmIndexchart1/frmRepGoshwara/frmRepIndex); soft-deleted via App_IsDeleted.
 CREATE TABLE tblApplication (
     ID                          INTEGER PRIMARY KEY AUTOINCREMENT, -- "order by ID"
@@ -63,7 +63,7 @@ CREATE TABLE tblApplication (
 );
 
 -- Main Namuna-8 (property / assessment) table. Column order follows the typed DataSet
--- dsIndex.tblApplicationNew (dsIndex.3.Designer.vb), which matches every column the code uses.
+-- dsIndex.tblApplicationNew (dsIndex.tblApplicationNewInitClass.Designer.vb), which matches every column the code uses.
 -- Amount/area columns are TEXT: the code writes them as quoted strings, compares them with
 -- '0', and wraps them in Val() (frmModifyNamuna8.vb:480) - i.e. they were Text in Access.
 CREATE TABLE tblApplicationNew (
@@ -149,7 +149,7 @@ CREATE TABLE tblApplicationNew (
     App_21                      TEXT,
     App_21_Total1               TEXT,
     App_21_Total2               TEXT,
-    App_IsDeleted               YESNO NOT NULL DEFAULT 0,  -- "App_IsDeleted=No" (FrmApplicationFormNew.11.vb:145)
+    App_IsDeleted               YESNO NOT NULL DEFAULT 0,  -- "App_IsDeleted=No" (FrmApplicationFormNew.SaveAndSearch.vb:145)
     App_ConstructionYear1       TEXT,
     App_ConstructionTotalYear1  TEXT,
     App_WifeName                TEXT,
@@ -199,18 +199,18 @@ CREATE TABLE tblApplicationNew (
     App_IsSafaiKar              YESNO NOT NULL DEFAULT 0,
     App_IsLatrinKar             YESNO NOT NULL DEFAULT 0,
     App_AdharNumber             TEXT,
-    App_MalakImage              TEXT,      -- MEMO: image file name (ALTERed to Memo in MDI.2.vb:452)
+    App_MalakImage              TEXT,      -- MEMO: image file name (ALTERed to Memo in MDI.SchemaUpdateMenus.vb:452)
     App_MapImage                BLOB,      -- OLE Object: QR-code PNG bytes (@ImgDataQR)
     App_KhaliJagaDarIndex       INTEGER,   -- SelectedIndex spliced unquoted
     App_WaterConnection1        TEXT,
     App_20_1                    TEXT,
     App_20_total1_1             TEXT,      -- Val() in SQL
     App_WaterConnectionIndex1   TEXT,      -- unquoted on INSERT, quoted on UPDATE
-    App_UpdatedOnline           YESNO NOT NULL DEFAULT 0,  -- frmUpdateOnlineDB.4.vb adds both in one ALTER
+    App_UpdatedOnline           YESNO NOT NULL DEFAULT 0,  -- frmUpdateOnlineDB.PaymentDownload.vb adds both in one ALTER
     App_UpdatedOnlineDate       DATETIME,
     App_IsDiwakar               YESNO NOT NULL DEFAULT 0,
-    idNew                       INTEGER    -- only MDI.2.vb:570 "Set ID" utility menu writes it
-    -- App_MalakImageCad, App_FixTax, App_FixTaxAmt: added at start-up (MDI.3.vb)
+    idNew                       INTEGER    -- only MDI.SchemaUpdateMenus.vb:570 "Set ID" utility menu writes it
+    -- App_MalakImageCad, App_FixTax, App_FixTaxAmt: added at start-up (MDI.StartupColumns.vb)
 );
 
 CREATE TABLE tblConfig (
@@ -233,7 +233,7 @@ CREATE TABLE tblConfig (
     Setting_MalmattaVarnanTIP   YESNO NOT NULL DEFAULT 0,
     Setting_FormulaNumber       INTEGER,
     Setting_LangSupportMalmattaVarnan TEXT
-    -- Setting_RoundNumber: added at start-up (MDI.2.vb AddFieldAndSetting_RoundNumber)
+    -- Setting_RoundNumber: added at start-up (MDI.SchemaUpdateMenus.vb AddFieldAndSetting_RoundNumber)
 );
 
 -- Namuna-8 construction detail lines (one row per construction item of an application).
@@ -284,7 +284,7 @@ CREATE TABLE tblDakhlaGP (
 -- Certificate register: one row per AddDakhlaRegister(kind, name, date, number, fee,
 -- village, English village) call (frmJanmachaDakhla.vb:42, frmMrutyuchaDakhla.vb:35);
 -- read with "Select * ... where RegDate between" and copied BY POSITION into
--- dsIndex.tblDakhlaRegistar (frmReport.5.vb FillDakhlaRegistar), so the order counts.
+-- dsIndex.tblDakhlaRegistar (frmReport.CertificateFills.vb FillDakhlaRegistar), so the order counts.
 CREATE TABLE tblDakhlaRegister (
     ID                          INTEGER PRIMARY KEY AUTOINCREMENT,
     RegDakhla                   TEXT,      -- certificate kind, e.g. "जन्माचा दाखला"
@@ -713,7 +713,7 @@ CREATE TABLE tblNamuna10WaterReceipt (
 
 -- Namuna-9 demand register, one row per property per financial year
 -- (created by CreateTBLNamuna9Yr, missing module, menu only).
--- DEFAULT 0 on the amounts is what frmNamuna9.16.vb SetDefaultValueZero sets.
+-- DEFAULT 0 on the amounts is what frmNamuna9.RefreshDeleteDefaults.vb SetDefaultValueZero sets.
 CREATE TABLE tblNamuna9YrWise (
     id                          INTEGER PRIMARY KEY AUTOINCREMENT, -- "order by id", -> Vasuli_N9DBID
     N9_ID                       INTEGER,   -- app-assigned (count / row-number subquery), NOT unique across years

@@ -48,7 +48,7 @@ CREATE TABLE tblDebitedPaymentDetails (
     PAYMENT_ISONLINE             BIT
 );
 
--- GP contact and payment settings (frmUpdateOnlineDB.2.vb), one row per GP_REGISTRATIONID.
+-- GP contact and payment settings (frmUpdateOnlineDB.GPDetails.vb), one row per GP_REGISTRATIONID.
 CREATE TABLE tblGPMaster (
     GP_REGISTRATIONID            NVARCHAR(50) COLLATE NOCASE NOT NULL,
     GP_NAME                      NVARCHAR(200) COLLATE NOCASE,
@@ -72,7 +72,7 @@ CREATE TABLE tblGPRegistrationDetails (
     Reg_GPContactNumber          NVARCHAR(50) COLLATE NOCASE
 );
 
--- Payments entered online, confirmed or rejected from the desktop (frmUpdateOnlineDB.4.vb).
+-- Payments entered online, confirmed or rejected from the desktop (frmUpdateOnlineDB.PaymentDownload.vb).
 CREATE TABLE tblPaymentTransactionDetails (
     ID                           INTEGER PRIMARY KEY AUTOINCREMENT,
     PAYMENT_RECEIPTNO            NVARCHAR(50) COLLATE NOCASE,
@@ -92,7 +92,7 @@ CREATE TABLE tblPaymentTransactionDetails (
     PAYMENT_YEAR                 NVARCHAR(20) COLLATE NOCASE
 );
 
--- One row per uploaded local property (frmUpdateOnlineDB.3.vb).
+-- One row per uploaded local property (frmUpdateOnlineDB.PropertyUpload.vb).
 CREATE TABLE TblPropertyMaster (
     ID                           INTEGER PRIMARY KEY AUTOINCREMENT,
     PROP_GPREGID                 NVARCHAR(50) COLLATE NOCASE,
@@ -111,7 +111,7 @@ CREATE TABLE TblPropertyMaster (
     PROP_ISDELETED               BIT
 );
 
--- One row per uploaded property-year (frmUpdateOnlineDB.3.vb).
+-- One row per uploaded property-year (frmUpdateOnlineDB.PropertyUpload.vb).
 CREATE TABLE tblTaxInformationDetails (
     ID                           INTEGER PRIMARY KEY AUTOINCREMENT,
     TAX_GPREGID                  NVARCHAR(50) COLLATE NOCASE,
