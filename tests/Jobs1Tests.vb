@@ -137,7 +137,7 @@ Public Class Jobs1Tests
         Click(frm, "btnExitImg")
     End Sub
 
-    ''' <summary>J1: MASTER › दर चार्ट shows the stored rates and settings; Save writes the changes.</summary>
+    ''' <summary>MASTER › दर चार्ट shows the stored rates and settings; Save writes the changes.</summary>
     <Test>
     Public Sub RateChartShowsAndSavesRatesAndSettings()
         Dim frm As Form = OpenFromMenu("RATECHARTToolStripMenuItem", "frmRateMaster")
@@ -210,7 +210,7 @@ Public Class Jobs1Tests
         Click(frm, "btnExitImg")
     End Sub
 
-    ''' <summary>J2: the scheme tab of the rate chart: New proposes the next number, Save stores the scheme, it is listed; a listed one saved again is changed.</summary>
+    ''' <summary>The scheme tab of the rate chart: New proposes the next number, Save stores the scheme, it is listed; a listed one saved again is changed.</summary>
     <Test>
     Public Sub SchemeMasterSavesANewScheme()
         Dim frm As Form = OpenFromMenu("RATECHARTToolStripMenuItem", "frmRateMaster")
@@ -242,7 +242,7 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' J4: MASTER › नमुना ८ मधील नावे घेणे: Show lists the village's entries, Set numbers the holders
+    ''' MASTER › नमुना ८ मधील नावे घेणे: Show lists the village's entries, Set numbers the holders
     ''' (one number for one name), Save writes the numbers to Namuna 8 and the holder master.
     ''' </summary>
     <Test>
@@ -273,7 +273,7 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' J56: Utility › Add Village opens frmAddVillages only for the hour's code, which stays in force
+    ''' Utility › Add Village opens frmAddVillages only for the hour's code, which stays in force
     ''' (no code is worked out here): the form is opened as the menu opens it behind the code. The
     ''' name typed is added to the panchayat's villages and offered wherever a village is chosen.
     ''' </summary>
@@ -296,7 +296,7 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' J11: ENTRY › नमुना ८ एकत्रित बदल करा: Show lists the village's entries; for the ticked entry
+    ''' ENTRY › नमुना ८ एकत्रित बदल करा: Show lists the village's entries; for the ticked entry
     ''' the chosen water tax is set and light and health tax taken off, and its total is worked out
     ''' again; the other entry is left as it was.
     ''' </summary>
@@ -332,7 +332,7 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' J7: ENTRY › नमुना ८, a saved entry picked, the print panel opened: the 2023 extract of the
+    ''' ENTRY › नमुना ८, a saved entry picked, the print panel opened: the 2023 extract of the
     ''' village with a QR code of each row's values, the transfer form of the entry with its
     ''' construction rows, the Parola extract of the village.
     ''' </summary>
@@ -406,7 +406,7 @@ Public Class Jobs1Tests
     End Function
 
     ''' <summary>
-    ''' J13: Namuna 9's penalty on the pending house tax, notice and warrant fees for the year, and
+    ''' Namuna 9's penalty on the pending house tax, notice and warrant fees for the year, and
     ''' the year's dues carried forward as the next year's arrears.
     ''' </summary>
     <Test>
@@ -451,7 +451,7 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' J14: a scheme of the scheme master applied in Namuna 9 (सूट लावा): the discount is the
+    ''' A scheme of the scheme master applied in Namuna 9 (सूट लावा): the discount is the
     ''' scheme's percent of the year's current taxes of the ticked holders; सूट काढा takes it off.
     ''' </summary>
     <Test>
@@ -490,7 +490,7 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' J15: Namuna 9's column setting (Show/Hide Column): a column unticked and saved stays hidden
+    ''' Namuna 9's column setting (Show/Hide Column): a column unticked and saved stays hidden
     ''' when the register is shown again; the print setting panel opens.
     ''' </summary>
     <Test>
@@ -519,7 +519,7 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' J16: Namuna 9's register prints from the print panel: the register (general and water tax)
+    ''' Namuna 9's register prints from the print panel: the register (general and water tax)
     ''' with the village's entries for the year (made from the old Namuna 9 item), and its second
     ''' pages.
     ''' </summary>
@@ -556,7 +556,7 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' J17: the demand bill (9-K) of the holder picked in the register, or of all with पूर्ण
+    ''' The demand bill (9-K) of the holder picked in the register, or of all with पूर्ण
     ''' प्रिंट; the demand notice (मागणी लेख) of all.
     ''' </summary>
     <Test>
@@ -597,7 +597,7 @@ Public Class Jobs1Tests
     End Function
 
     ''' <summary>
-    ''' J18: a collection taken in Namuna 9: the receipt is saved and the holder's dues for the year
+    ''' A collection taken in Namuna 9: the receipt is saved and the holder's dues for the year
     ''' go down by it; the receipt prints; it is in the receipt history and the collection register;
     ''' changed there, the difference is due again; deleted, the dues come back and the collection
     ''' register leaves it out.
@@ -733,7 +733,7 @@ Public Class Jobs1Tests
     End Function
 
     ''' <summary>
-    ''' J21: ENTRY › नमुना ७ पावती: New numbers the receipt; the village's holder picked, the reason
+    ''' ENTRY › नमुना ७ पावती: New numbers the receipt; the village's holder picked, the reason
     ''' and amount, Save; the receipts of the day are listed, one opened, changed and saved again,
     ''' printed, and deleted.
     ''' </summary>
@@ -789,7 +789,7 @@ Public Class Jobs1Tests
     End Sub
 
     ''' <summary>
-    ''' J19: the older Namuna 10 receipt, from Namuna 9's older register (its buttons are hidden;
+    ''' The older Namuna 10 receipt, from Namuna 9's older register (its buttons are hidden;
     ''' their handlers are what a click runs): the holder picked, the amounts paid, Save house and
     ''' water tax; the register row goes down by them; the receipt prints. REPORTS › नमुना १० हिशोब
     ''' then lists the day's receipts and prints the account.

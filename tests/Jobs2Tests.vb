@@ -6,8 +6,7 @@ Imports Mono.Data.Sqlite
 ''' The reports, the birth and death certificates and the utility jobs, run as a user runs them:
 ''' the program started from frmSplash, each job opened from MDI's menu (the CERTIFICATES side menu
 ''' for certificates), its controls worked, and its result read: the rows in frmReport's viewer,
-''' the totals on the form, the rows written, the file made. One test per job (J numbers of
-''' shared/notes/jobs.md).
+''' the totals on the form, the rows written, the file made. One test per job.
 ''' </summary>
 <TestFixture, RequiresThread(Threading.ApartmentState.STA)>
 Public Class Jobs2Tests
@@ -120,7 +119,6 @@ Public Class Jobs2Tests
         EGramsevakPro.DisconnectDatabase()
     End Sub
 
-    ' J27
     <Test>
     Public Sub RegisterEightAShowsTheVillageOrTheWholePanchayat()
         Dim frm As Form = OpenFromMenu("ARegisterToolStripMenuItem", "frm8ARegister")
@@ -138,7 +136,6 @@ Public Class Jobs2Tests
         Assert.That(EGramsevakPro.DecodeString(EGramsevakPro.varGram), [Is].EqualTo(Gram), "varGram is left encoded")
     End Sub
 
-    ' J29
     <Test>
     Public Sub GoshwaraTotalsTheVillagesTaxAndPrintsTheAbstract()
         Dim frm As Form = OpenFromMenu("गषवरToolStripMenuItem", "frmRepGoshwara")
@@ -155,7 +152,6 @@ Public Class Jobs2Tests
         Assert.That(title, [Is].EqualTo("rptGoshwaraVisheshPanikar"))
     End Sub
 
-    ' J30
     <Test>
     Public Sub OutwardRegisterListsThePrintLogForThePeriod()
         Exec("insert into tblPrintLog(ID) values (1),(2)")
@@ -169,7 +165,6 @@ Public Class Jobs2Tests
         Assert.That(texts("txtFromDate"), [Is].EqualTo(CStr(New Date(2025, 4, 1))))
     End Sub
 
-    ' J32
     <Test, Timeout(60000)>
     Public Sub NamunaSevenRegisterListsAndTotalsTheReceiptsOfThePeriod()
         ' A Namuna 7 receipt, entered through ENTRY › नमुना ७ पावती.
@@ -211,7 +206,6 @@ Public Class Jobs2Tests
         Return t
     End Function
 
-    ' J34
     <Test, Timeout(60000)>
     Public Sub GaothanSchemeDataIsWrittenToAnExcelFile()
         Dim frm As Form = OpenFromMenu("ToolStripMenuItem13", "FrmNamuna8TaxRegister")
@@ -236,7 +230,6 @@ Public Class Jobs2Tests
         End Using
     End Sub
 
-    ' J36
     <Test>
     Public Sub QuickViewShowsNamunaNineAndTheBillOfAHolder()
         Dim mdi As Form = DefaultForm("MDI")
@@ -279,7 +272,6 @@ Public Class Jobs2Tests
         Assert.That(CType(Find(frm, "lstName"), ListBox).SelectedIndex, [Is].EqualTo(before), frm.Name & " picks the new entry")
     End Sub
 
-    ' J38
     <Test>
     Public Sub BirthCertificateIsSavedAndPrinted()
         Dim frm As Form = OpenCertificate("Label3", "frmJanmachaDakhla")
@@ -292,7 +284,7 @@ Public Class Jobs2Tests
         Assert.That(tables("tblJanmDakhla"), [Is].EqualTo(1))
     End Sub
 
-    ' J39: in the culture tests/run.sh and the README's start give (en-IN), the death date is kept as given.
+    ' In the culture tests/run.sh and the README's start give (en-IN), the death date is kept as given.
     <Test>
     Public Sub DeathCertificateIsSavedAndPrinted()
         Dim frm As Form = OpenCertificate("Label4", "frmMrutyuchaDakhla")
@@ -316,7 +308,7 @@ Public Class Jobs2Tests
         Assert.That(Scalar("select MrutyuDeathAddress1||'/'||MrutyuPerAddress1 from tblMrutyuDakhla where MrutyuNAme2='Govind Mane'"), [Is].EqualTo("/"), "birth / permanent address left blank")
     End Sub
 
-    ' J41 (its label is hidden in the side menu; a click runs its handler)
+    ' Its label is hidden in the side menu; a click runs its handler.
     <Test>
     Public Sub BirthRegisterListsTheBirthEntries()
         Dim frm As Form = OpenCertificate("Label3", "frmJanmachaDakhla")
@@ -328,7 +320,6 @@ Public Class Jobs2Tests
         Assert.That(tables("tblJanmDakhla"), [Is].EqualTo(2))
     End Sub
 
-    ' J60
     <Test>
     Public Sub ImportMakesNamunaEightEntriesFromTheImportDatabase()
         ' Serials start at 1: Namuna 8's New proposes the village's count plus the starting number.
@@ -350,7 +341,6 @@ Public Class Jobs2Tests
         Assert.That(Scalar("select count(*) from tblApplicationDataImport where EntryTransfered=1", "dbImportData"), [Is].EqualTo("2"))
     End Sub
 
-    ' J63
     <Test>
     Public Sub BurnCDCopiesTheDatabaseToTheBurnFolder()
         Dim burn As String = Path.Combine(dir, "burn")
@@ -367,7 +357,6 @@ Public Class Jobs2Tests
         Assert.That(IO.File.ReadAllBytes(copy), [Is].EqualTo(IO.File.ReadAllBytes(Path.Combine(dir, "AppData.accdb"))))
     End Sub
 
-    ' J68
     <Test>
     Public Sub UpdateDBBacksUpAndAddsWhatTheDatabaseLacks()
         Exec("drop table tblPrintMarjinSetting")
@@ -380,7 +369,6 @@ Public Class Jobs2Tests
         Assert.That(Scalar("select count(*) from sqlite_master where name='tblImages'"), [Is].EqualTo("1"))
     End Sub
 
-    ' J69
     <Test>
     Public Sub DBToolsAddTheMissingTables()
         Exec("drop table tblPrintMarjinSetting")
@@ -392,7 +380,6 @@ Public Class Jobs2Tests
         Assert.That(Scalar("select count(*) from sqlite_master where name in ('tblPrintMarjinSetting','tblN7Receipt','tblVasuliReceipt')"), [Is].EqualTo("3"))
     End Sub
 
-    ' J70
     <Test>
     Public Sub DBNullRepairSetsEmptyAmountsToZero()
         Exec("update tblApplicationNew set App_18_Total1=NULL where App_PropertyNo='102'")
@@ -403,14 +390,14 @@ Public Class Jobs2Tests
         Assert.That(Scalar("select N9_PENDINGGHAR from tblNamuna9YrWise"), [Is].EqualTo("0"))
     End Sub
 
-    ' J71 (hidden Set ID)
+    ' Hidden Set ID.
     <Test>
     Public Sub SetIDNumbersTheEntriesInOrder()
         Menu("SetIDToolStripMenuItem")
         Assert.That(Scalar("select group_concat(idNew) from (select idNew from tblApplicationNew order by id)"), [Is].EqualTo("335,336,337"))
     End Sub
 
-    ' J75 (the exit picture; the closing is held back here so the tests go on)
+    ' The exit picture; the closing is held back here so the tests go on.
     <Test>
     Public Sub ExitBacksUpTheDatabase()
         Dim stay As FormClosingEventHandler = Sub(s, e) e.Cancel = True
