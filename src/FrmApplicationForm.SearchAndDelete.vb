@@ -445,9 +445,6 @@ Partial Public Class FrmApplicationForm
     ''' One entry is removed from each of the three parallel lists so they stay the same length.
     ''' </summary>
     Private Sub DeleteItemToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteItemToolStripMenuItem.Click
-        Dim cn1 As String = lstConstructionType1.SelectedItem
-        Dim cn2 As String = lstConstructionTypeSide1.SelectedItem
-        Dim cn3 As String = lstConstructionTypeSide2.SelectedItem
         Dim idx As Integer = lstConstructionType1.SelectedIndex
         If idx >= 0 Then
             lstConstructionType1.Items.RemoveAt(idx)

@@ -1,5 +1,4 @@
 Public Class frmMrutyuchaDakhla
-    Const Format As String = "dd/MM/yyyy"
     Dim EditMode As Boolean = False
     Private Sub frmRahiwashiDakhala_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         AddVillageToComboBox("Select * from tblVillageMaster where Village_Gram=@VarGram", cmbPlace1, "Village_Name", True)

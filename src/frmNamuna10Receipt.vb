@@ -74,7 +74,7 @@ Public Class frmNamuna10Receipt
     ''' <summary>
     ''' Runs when the box loses focus, so a cleared box is set to 0 only after the clerk leaves it.
     ''' </summary>
-    Private Sub txtChaluArogya1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChaluArogya1.LostFocus
+    Private Sub txtChaluArogya1_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtChaluArogya1.LostFocus
         CalcTotalFromTWOTxtBox(txtPendingArogya1, txtChaluArogya1, txtTotalArogya1, tmpTxtBox)
     End Sub
 
