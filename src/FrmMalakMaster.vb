@@ -182,8 +182,8 @@ Public Class FrmMalakMaster
     End Sub
 
     ''' <summary>
-    ''' Adds a master row only for holder numbers not yet stored; the first grid row carrying a
-    ''' number supplies its name, wife name and mobile number.
+    ''' Adds a master row only for holder numbers not yet stored for this village; the first grid
+    ''' row carrying a number supplies its name, wife name and mobile number.
     ''' </summary>
     Private Sub SaveDataToMalakMasterNEw()
         Dim tmpMalakID As Integer = 0
