@@ -249,8 +249,7 @@ Partial Public Class FrmApplicationFormNew
         End If
         Dim areaTotal As Double
         ' These bands use the raw side product in square feet, not the square-metre figure. An
-        ' area below 1, or a fraction between 300 and 301 or between 700 and 701, matches no band
-        ' and leaves the labels as they were.
+        ' area below 1 matches no band and leaves the labels as they were.
         areaTotal = CDbl(txtConstructionArea1.Text) * CDbl(txtConstructionArea2.Text)
         Dim Ele300, Ele700, Eleabove700, Health300, Health700, Healthabove700 As Double
         Ele300 = CheckFieldData("tblElectricityAndHealthTax", "EH_1TO300_Elect", " where id=1")
@@ -267,7 +266,7 @@ Partial Public Class FrmApplicationFormNew
                 lblDiwabatti.Text = CStr(Ele300)
                 lblArogyakar.Text = CStr(Health300)
             End If
-        ElseIf areaTotal >= 301 And areaTotal <= 700 Then
+        ElseIf areaTotal > 300 And areaTotal <= 700 Then
             If cbNoTax.Checked = True Then
                 lblDiwabatti.Text = CStr(0)
                 lblArogyakar.Text = CStr(0)
@@ -275,7 +274,7 @@ Partial Public Class FrmApplicationFormNew
                 lblDiwabatti.Text = CStr(Ele700)
                 lblArogyakar.Text = CStr(Health700)
             End If
-        ElseIf areaTotal >= 701 Then
+        ElseIf areaTotal > 700 Then
             If cbNoTax.Checked = True Then
                 lblDiwabatti.Text = CStr(0)
                 lblArogyakar.Text = CStr(0)
