@@ -11,7 +11,7 @@ out=$(mktemp)
 # pointer in SQLite's sqlite3_close_v2 or in libgdiplus's GdipDeleteFont), and its crash reporter
 # can then hang. Such a run is killed, with its X server, and the tests are run once more.
 for attempt in 1 2 3; do
-  timeout -k 10 1200 xvfb-run -a mono "$runner" tests/bin/Debug/net48/EGramsevakPro.Tests.dll --noresult --workers=1 --inprocess "$@" >"$out" 2>&1 &
+  timeout -k 10 1500 xvfb-run -a mono "$runner" tests/bin/Debug/net48/EGramsevakPro.Tests.dll --noresult --workers=1 --inprocess "$@" >"$out" 2>&1 &
   run=$!
   tail -f --pid=$run "$out" &
   while kill -0 $run 2>/dev/null; do
