@@ -240,7 +240,7 @@ Partial Public Class MDI
                 Dim filpath As String = My.Application.Info.DirectoryPath + "\EgramsevakUpdateUtility.exe"
                 ' The updater's address: the EGRAMSEVAK_UPDATE_URL environment variable, or the update host.
                 Dim url As String = Environment.GetEnvironmentVariable("EGRAMSEVAK_UPDATE_URL")
-                If url = "" Then url = "http://www.update-host.example/EgramsevakUpdateUtility.exe"
+                If url = "" Then url = "https://www.update-host.example/EgramsevakUpdateUtility.exe"
                 ' No progress dialog: Mono's Visual Basic runtime builds it without its controls and
                 ' throws NullReferenceException. The timeout is in milliseconds: 30 seconds.
                 My.Computer.Network.DownloadFile(
