@@ -420,8 +420,6 @@ Partial Public Class MDI
             BackupDB()
             UpdateDB()
             MsgBox("आपला डाटाबेस आता अपडेटेड आहे!")
-        Else
-            UpdateDB()
         End If
 
         Me.Cursor = Cursors.Arrow

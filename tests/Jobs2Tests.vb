@@ -363,6 +363,8 @@ Public Class Jobs2Tests
         Exec("drop table tblImages")
         Menu("UPDATEDBToolStripMenuItem")
         Assert.That(Directory.GetFiles(Path.Combine(dir, "Backup"), "AppData_BeforeUpdate_*.accdb").Length, [Is].EqualTo(1), "a copy is taken first")
+        Assert.That(Scalar("select count(*) from sqlite_master where name='tblPrintMarjinSetting'"), [Is].EqualTo("0"), "answered No, nothing is updated")
+        Jobs1Tests.AnswerYes(Sub() Menu("UPDATEDBToolStripMenuItem"))
         Assert.That(Scalar("select count(*) from sqlite_master where name='tblPrintMarjinSetting'"), [Is].EqualTo("1"))
         Exec("drop table tblImages")
         Menu("ADDTBLToolStripMenuItem")
