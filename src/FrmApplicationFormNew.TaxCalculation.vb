@@ -567,7 +567,8 @@ Partial Public Class FrmApplicationFormNew
             End If
             '------------------------
         Else
-            ' An area below 1, including 0, gets no lighting or health tax.
+            ' An area below 1, including 0, gets no lighting or health tax. Sanitation and toilet
+            ' tax take the first band's rates.
             If cbNoTax.Checked Then
                 lblDiwabatti.Text = 0
                 lblArogyakar.Text = 0
@@ -591,13 +592,13 @@ Partial Public Class FrmApplicationFormNew
                 End If
             End If
             If cbSafaiKar.Checked Then
-                SafaiKarAmount = SafaiTaxAbove700
+                SafaiKarAmount = SafaiTax1To300
             Else
                 SafaiKarAmount = 0
             End If
             '-----------------------Toilet
             If cbToiletKar.Checked Then
-                ToiletAmount = ToiletTaxAbove700
+                ToiletAmount = ToiletTax1To300
             Else
                 ToiletAmount = 0
             End If

@@ -473,7 +473,7 @@ Partial Public Class FrmApplicationFormNew
             End If
 
 
-        ElseIf tmpGharDiwaAreaSqMeterTmp >= 301 And tmpGharDiwaAreaSqMeterTmp <= 700 Then
+        ElseIf tmpGharDiwaAreaSqMeterTmp > 300 And tmpGharDiwaAreaSqMeterTmp <= 700 Then
             If cbNoTax.Checked = True Then
                 lblDiwabatti.Text = 0
                 lblArogyakar.Text = 0
@@ -507,7 +507,7 @@ Partial Public Class FrmApplicationFormNew
                 tmpToilet = 0
             End If
 
-        ElseIf tmpGharDiwaAreaSqMeterTmp >= 701 Then
+        ElseIf tmpGharDiwaAreaSqMeterTmp > 700 Then
 
             If cbNoTax.Checked = True Then
                 lblDiwabatti.Text = 0
@@ -532,13 +532,13 @@ Partial Public Class FrmApplicationFormNew
             End If
 
             If cbSafaiKar.Checked = True Then
-                tmpSafaiKar = tmpSafai301To700
+                tmpSafaiKar = tmpSafaiAbove700
             Else
                 tmpSafaiKar = 0
             End If
 
             If cbToiletKar.Checked = True Then
-                tmpToilet = tmpLatrin301To700
+                tmpToilet = tmpLatrinAbove700
             Else
                 tmpToilet = 0
             End If
@@ -573,13 +573,13 @@ Partial Public Class FrmApplicationFormNew
 
             End If
             If cbSafaiKar.Checked = True Then
-                tmpSafaiKar = tmpSafaiAbove700
+                tmpSafaiKar = tmpSafai1To300
             Else
                 tmpSafaiKar = 0
             End If
 
             If cbToiletKar.Checked = True Then
-                tmpToilet = tmpLatrinAbove700
+                tmpToilet = tmpLatrin1To300
             Else
                 tmpToilet = 0
             End If

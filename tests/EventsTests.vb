@@ -168,6 +168,15 @@ Public Class EventsTests
         Assert.That(Value("tblMalakMaster", "Malak_WifeName", " where Malak_Name='गणेश जोशी'"), [Is].EqualTo("सुमन"), "the owner master takes the wife")
         Assert.That(Value("tblMalakMaster", "Malak_MobileNumber", " where Malak_Name='गणेश जोशी'"), [Is].EqualTo("9876543210"))
 
+        ' With no plot area typed (0), a ticked sanitation tax takes the first band's rate.
+        TestDatabase.Exec(Nothing, "update tblElectricityAndHealthTax set EH_1TO300_Safai=10,EH_ABOVE700_Safai=30")
+        Click(frm, "btnNewImg")
+        Find(frm, "txtNAme").Text = "सुरेश माने"
+        CType(Find(frm, "cbSafaiKar"), CheckBox).Checked = True
+        AddRow(frm, 0, "10", "20")
+        Click(frm, "btnSaveImg")
+        Assert.That(Val(Value("tblApplicationNew", "App_SafaiKarEkun", " where App_Name='सुरेश माने'")), [Is].EqualTo(10))
+
         Click(frm, "btnExitImg")
         Assert.That(frm.Visible, [Is].False)
     End Sub
