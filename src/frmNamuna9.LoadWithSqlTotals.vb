@@ -248,7 +248,7 @@ Partial Public Class frmNamuna9
 
         ElseIf AllNondi = True Then
             tmpSql2023 = "Select tblApplicationNew.ID,tblApplicationNew.App_srNo,tblApplicationNew.App_PropertyNo," &
-                       "tblApplicationNew.App_BhogwatdarName,tblApplicationNew.App_Name,tblNamuna9YrWise.N9_ID,tblNamuna9YrWise.N9_VILLAGENAME,tblNamuna9YrWise.N9_FYR,tblNamuna9YrWise.N9_N8ID,tblNamuna9YrWise.N9_PENDINGGHAR,tblNamuna9YrWise.N9_DANDGHAR,tblNamuna9YrWise.N9_CHALUGHAR,tblNamuna9YrWise.N9_TOTALGHAR, tblNamuna9YrWise.N9_PENDINGDIWA,tblNamuna9YrWise.N9_CHALUDIWA,tblNamuna9YrWise.N9_TOTALDIWA, tblNamuna9YrWise.N9_PENDINGHELTH,tblNamuna9YrWise.N9_CHALUHELTH,tblNamuna9YrWise.N9_TOTALHELTH, tblNamuna9YrWise.N9_PENDINGWater,tblNamuna9YrWise.N9_CHALUWater,tblNamuna9YrWise.N9_TOTALWater, tblNamuna9YrWise.N9_PENDINGWaterVishesh,tblNamuna9YrWise.N9_CHALUWaterVishesh,tblNamuna9YrWise.N9_TOTALWaterVishesh, tblNamuna9YrWise.N9_PENDINGSafai,tblNamuna9YrWise.N9_CHALUSafail,tblNamuna9YrWise.N9_TOTALSafai, tblNamuna9YrWise.N9_PENDINGToilet,tblNamuna9YrWise.N9_CHALUToilet,tblNamuna9YrWise.N9_TOTALToilet, tblNamuna9YrWise.N9_WarantFee,tblNamuna9YrWise.N9_NoticeFee,tblNamuna9YrWise.N9_Sut, tblNamuna9YrWise.N9_AllTotal from tblApplicationNew left join tblNamuna9YrWise on tblApplicationNew.ID=tblNamuna9YrWise.N9_N8ID where tblApplicationNew.App_Village=@tmpVillage order by tblApplicationNew.App_srNo asc"
+                       "tblApplicationNew.App_BhogwatdarName,tblApplicationNew.App_Name,tblNamuna9YrWise.N9_ID,tblNamuna9YrWise.N9_VILLAGENAME,tblNamuna9YrWise.N9_FYR,tblNamuna9YrWise.N9_N8ID,tblNamuna9YrWise.N9_PENDINGGHAR,tblNamuna9YrWise.N9_DANDGHAR,tblNamuna9YrWise.N9_CHALUGHAR,tblNamuna9YrWise.N9_TOTALGHAR, tblNamuna9YrWise.N9_PENDINGDIWA,tblNamuna9YrWise.N9_CHALUDIWA,tblNamuna9YrWise.N9_TOTALDIWA, tblNamuna9YrWise.N9_PENDINGHELTH,tblNamuna9YrWise.N9_CHALUHELTH,tblNamuna9YrWise.N9_TOTALHELTH, tblNamuna9YrWise.N9_PENDINGWater,tblNamuna9YrWise.N9_CHALUWater,tblNamuna9YrWise.N9_TOTALWater, tblNamuna9YrWise.N9_PENDINGWaterVishesh,tblNamuna9YrWise.N9_CHALUWaterVishesh,tblNamuna9YrWise.N9_TOTALWaterVishesh, tblNamuna9YrWise.N9_PENDINGSafai,tblNamuna9YrWise.N9_CHALUSafail,tblNamuna9YrWise.N9_TOTALSafai, tblNamuna9YrWise.N9_PENDINGToilet,tblNamuna9YrWise.N9_CHALUToilet,tblNamuna9YrWise.N9_TOTALToilet, tblNamuna9YrWise.N9_WarantFee,tblNamuna9YrWise.N9_NoticeFee,tblNamuna9YrWise.N9_Sut, tblNamuna9YrWise.N9_AllTotal from tblApplicationNew left join tblNamuna9YrWise on ((tblApplicationNew.ID=tblNamuna9YrWise.N9_N8ID) and (tblNamuna9YrWise.N9_FYR=@tmpSal)) where tblApplicationNew.App_Village=@tmpVillage order by tblApplicationNew.App_srNo asc"
         End If
 
         ConnectToDatabase()
@@ -259,6 +259,8 @@ Partial Public Class frmNamuna9
         dataSet = New DataSet
 
         'Fill the DataTable with records from Table.
+        ' All properties: the year sits in the join, before the village, and binds first.
+        If AllNondi = True Then adapter.SelectCommand.Parameters.AddWithValue("@tmpSal", cmbSal.Text)
         adapter.SelectCommand.Parameters.AddWithValue("@tmpVillage", tmpVillage)
         ' OleDb binds parameters by position, not by name. The village value must be added before
         ' the search value, matching the order in which they appear in the SQL.
@@ -332,7 +334,7 @@ Partial Public Class frmNamuna9
             .Columns(33).HeaderText = "सुट"
             .Columns(34).HeaderText = "एकूण"
 
-            .Columns(35).Visible = False
+            If .Columns.Count > 35 Then .Columns(35).Visible = False
 
             If AllNondi = True Then
                 Dim ColCB As New DataGridViewCheckBoxColumn
