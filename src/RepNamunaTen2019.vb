@@ -20,13 +20,13 @@ Public Class RepNamunaTen2019
             ' Null in any one of them makes totall Null.
             SqlString = "Select Receipt_ID,Receipt_Date," & _
             "Receipt_Name,Receipt_PropNo,Receipt_PendingGhar,Receipt_ChaluGhar,Receipt_TotalGhar,Receipt_PendingDiwa,Receipt_ChaluDiwa,Receipt_TotalDiwa,Receipt_PendingArogya,Receipt_ChaluArogya,Receipt_TotalArogya,Receipt_TotalGhar+Receipt_TotalDiwa+ Receipt_TotalArogya as totall" & _
-            " from tblNamuna10Receipt where Receipt_Date between #" & fdt.Date & "# and #" & tdt.Date & "# and Receipt_VillageName=@VarVillage"
+            " from tblNamuna10Receipt where Receipt_Date between #" & Format(fdt, "yyyy-MM-dd") & "# and #" & Format(tdt, "yyyy-MM-dd") & "# and Receipt_VillageName=@VarVillage"
             Dim PrintSql As String = ""
             ' The print query also selects Receipt_SrNo, so its column positions differ from the
             ' display query from index 3 on.
             PrintSql = "Select Receipt_ID,Receipt_Date," & _
             "Receipt_Name,Receipt_SrNo,Receipt_PropNo,Receipt_PendingGhar,Receipt_ChaluGhar,Receipt_TotalGhar,Receipt_PendingDiwa,Receipt_ChaluDiwa,Receipt_TotalDiwa,Receipt_PendingArogya,Receipt_ChaluArogya,Receipt_TotalArogya,Receipt_TotalGhar+Receipt_TotalDiwa+ Receipt_TotalArogya as totall" & _
-            " from tblNamuna10Receipt where Receipt_Date between #" & fdt.Date & "# and #" & tdt.Date & "# and Receipt_VillageName=@VarVillage"
+            " from tblNamuna10Receipt where Receipt_Date between #" & Format(fdt, "yyyy-MM-dd") & "# and #" & Format(tdt, "yyyy-MM-dd") & "# and Receipt_VillageName=@VarVillage"
             lblSql.Text = PrintSql
 
             lblSql.Text = PrintSql
@@ -70,7 +70,7 @@ Public Class RepNamunaTen2019
             ' An aggregate without GROUP BY always returns one row. With no matching receipts,
             ' that row holds Null sums. The ten header texts below follow this SUM order.
             SqlString = "Select sum(Receipt_PendingGhar),sum(Receipt_ChaluGhar),sum(Receipt_TotalGhar),sum(Receipt_PendingDiwa),sum(Receipt_ChaluDiwa),sum(Receipt_TotalDiwa),sum(Receipt_PendingArogya),sum(Receipt_ChaluArogya),sum(Receipt_TotalArogya),sum(+Receipt_TotalGhar + Receipt_TotalDiwa +Receipt_TotalArogya)" & _
-            "from tblNamuna10Receipt where Receipt_Date between #" & fdt.Date & "# and #" & tdt.Date & "# and Receipt_VillageName=@VarVillage"
+            "from tblNamuna10Receipt where Receipt_Date between #" & Format(fdt, "yyyy-MM-dd") & "# and #" & Format(tdt, "yyyy-MM-dd") & "# and Receipt_VillageName=@VarVillage"
             AttachDataGridWithParameter(dg2, SqlString, "tblNamuna10Receipt")
             With dg2
                 .Columns(0).HeaderText = "थकीत घरपट्टी"
@@ -87,10 +87,10 @@ Public Class RepNamunaTen2019
         ElseIf IsPani = True Then
             SqlString = "Select Receipt_ID,Receipt_Date," & _
             "Receipt_Name,Receipt_PropNo,Receipt_PendingPani,Receipt_ChaluPani,Receipt_TotalPani,Receipt_PaniType" & _
-            " from tblNamuna10WaterReceipt where Receipt_Date between #" & fdt.Date & "# and #" & tdt.Date & "# and Receipt_VillageName=@VarVillage"
+            " from tblNamuna10WaterReceipt where Receipt_Date between #" & Format(fdt, "yyyy-MM-dd") & "# and #" & Format(tdt, "yyyy-MM-dd") & "# and Receipt_VillageName=@VarVillage"
             AttachDataGridWithParameter(dg1, SqlString, "tblNamuna10Receipt")
             Dim PrintSql As String = ""
-            PrintSql = "Select * from tblNamuna10WaterReceipt where Receipt_Date between #" & fdt.Date & "# and #" & tdt.Date & "# and Receipt_VillageName=@VarVillage"
+            PrintSql = "Select * from tblNamuna10WaterReceipt where Receipt_Date between #" & Format(fdt, "yyyy-MM-dd") & "# and #" & Format(tdt, "yyyy-MM-dd") & "# and Receipt_VillageName=@VarVillage"
             lblSql.Text = PrintSql
             ' Water rows have eight columns, indexes 0 to 7. The name and water-type columns keep
             ' the default font.
@@ -114,7 +114,7 @@ Public Class RepNamunaTen2019
                 .AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.Fill
             End With
             SqlString = "Select sum(Receipt_PendingPani),sum(Receipt_ChaluPani),sum(Receipt_TotalPani)" & _
-            " from tblNamuna10WaterReceipt where Receipt_Date between #" & fdt.Date & "# and #" & tdt.Date & "# and Receipt_VillageName=@VarVillage"
+            " from tblNamuna10WaterReceipt where Receipt_Date between #" & Format(fdt, "yyyy-MM-dd") & "# and #" & Format(tdt, "yyyy-MM-dd") & "# and Receipt_VillageName=@VarVillage"
             AttachDataGridWithParameter(dg2, SqlString, "tblNamuna10Receipt")
             With dg2
                 .Columns(0).HeaderText = "थकीत पाणीपट्टी"

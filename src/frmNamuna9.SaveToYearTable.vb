@@ -62,6 +62,7 @@ Partial Public Class frmNamuna9
                     Else
                         bAddMode = True
                     End If
+                    rsTempCheck.Close()
                     ' Cells 4 to 28 map in order onto aa1 to aa25. Every one must convert to
                     ' Double, so a blank (DBNull) cell throws before anything is written for this
                     ' row.
@@ -95,13 +96,13 @@ Partial Public Class frmNamuna9
                     If bAddMode = False Then
                         ' OLE DB fills ? markers by position, so @FYR must be added before
                         ' @VillageName here to match the WHERE clause order.
-                        strsql = "Update tblNamuna9YrWise set N9_PENDINGGHAR=" & aa1 & ",N9_DANDGHAR=" & aa2 & ",N9_CHALUGHAR=" & aa3 & ",N9_TOTALGHAR=" & aa4 & ",N9_PENDINGDIWA=" & aa5 & ",N9_CHALUDIWA=" & aa6 & ",N9_TOTALDIWA=" & aa7 & ",N9_PENDINGHELTH=" & aa8 & ",N9_CHALUHELTH=" & aa9 & ",N9_TOTALHELTH=" & aa10 & ",N9_PENDINGWater=" & aa11 & ",N9_CHALUWater=" & aa12 & ",N9_TOTALWater=" & aa13 & ",N9_PENDINGSafai=" & aa17 & ",N9_PENDINGWaterVishesh=" & aa14 & ",N9_CHALUWaterVishesh=" & aa15 & ",N9_TOTALWaterVishesh=" & aa16 & ",N9_CHALUSafail=" & aa18 & ",N9_TOTALSafai=" & aa19 & ",N9_PENDINGToilet=" & aa20 & ",N9_CHALUToilet=" & aa21 & ",N9_TOTALToilet=" & aa22 & ",N9_WarantFee=" & aa23 & ",N9_NoticeFee=" & aa24 & ",N9_AllTotal=" & aa25 & ",N9_ISLastUpdated=#" & isLastUpdated & "# where N9_N8ID=" & iDVal & " and N9_FYR=? and N9_VILLAGENAME=?"
+                        strsql = "Update tblNamuna9YrWise set N9_PENDINGGHAR=" & aa1 & ",N9_DANDGHAR=" & aa2 & ",N9_CHALUGHAR=" & aa3 & ",N9_TOTALGHAR=" & aa4 & ",N9_PENDINGDIWA=" & aa5 & ",N9_CHALUDIWA=" & aa6 & ",N9_TOTALDIWA=" & aa7 & ",N9_PENDINGHELTH=" & aa8 & ",N9_CHALUHELTH=" & aa9 & ",N9_TOTALHELTH=" & aa10 & ",N9_PENDINGWater=" & aa11 & ",N9_CHALUWater=" & aa12 & ",N9_TOTALWater=" & aa13 & ",N9_PENDINGSafai=" & aa17 & ",N9_PENDINGWaterVishesh=" & aa14 & ",N9_CHALUWaterVishesh=" & aa15 & ",N9_TOTALWaterVishesh=" & aa16 & ",N9_CHALUSafail=" & aa18 & ",N9_TOTALSafai=" & aa19 & ",N9_PENDINGToilet=" & aa20 & ",N9_CHALUToilet=" & aa21 & ",N9_TOTALToilet=" & aa22 & ",N9_WarantFee=" & aa23 & ",N9_NoticeFee=" & aa24 & ",N9_AllTotal=" & aa25 & ",N9_ISLastUpdated=#" & Format(isLastUpdated, "yyyy-MM-dd") & "# where N9_N8ID=" & iDVal & " and N9_FYR=? and N9_VILLAGENAME=?"
                         cmd = New OleDbCommand(strsql, cnn)
                         cmd.Parameters.AddWithValue("@FYR", cmbSal.Text)
                         cmd.Parameters.AddWithValue("@VillageName", cmbVillage.Text)
                         cmd.ExecuteNonQuery()
                     Else
-                        Dim bIsModify As Boolean = dr.Cells(26).Value
+                        Dim bIsModify As Boolean = dr.Cells("ColSelect").Value
                         If bIsModify = True Then
                             ' The new N9_ID comes from this call over the whole table, not from a
                             ' per-village or per-year range.
@@ -118,7 +119,7 @@ Partial Public Class frmNamuna9
                             ' connection, matching the order of the three ? markers in VALUES.
                             ' Reordering the column list means reordering those Add calls.
                             strsql = "Insert into tblNamuna9YrWise (N9_ID,N9_VILLAGEID,N9_VILLAGENAME,N9_FYR,N9_N8ID,N9_WATERCON,N9_PENDINGGHAR,N9_DANDGHAR,N9_CHALUGHAR,N9_TOTALGHAR,N9_PENDINGDIWA,N9_CHALUDIWA,N9_TOTALDIWA,N9_PENDINGHELTH,N9_CHALUHELTH,N9_TOTALHELTH,N9_PENDINGWater,N9_CHALUWater,N9_TOTALWater,N9_PENDINGSafai,N9_CHALUSafail,N9_TOTALSafai,N9_PENDINGToilet,N9_CHALUToilet,N9_TOTALToilet,N9_WarantFee,N9_NoticeFee,N9_AllTotal,N9_ISLastUpdated,N9_PENDINGWaterVishesh,N9_CHALUWaterVishesh,N9_TOTALWaterVishesh)" &
-                             "values(" & iVal & "," & iVillageval & ",?,?," & iDVal & ",?," & aa1 & "," & aa2 & "," & aa3 & "," & aa4 & "," & aa5 & "," & aa6 & "," & aa7 & "," & aa8 & "," & aa9 & "," & aa10 & "," & aa11 & "," & aa12 & "," & aa13 & "," & aa17 & "," & aa18 & "," & aa19 & "," & aa20 & "," & aa21 & "," & aa22 & "," & aa23 & "," & aa24 & "," & aa25 & ",#" & isLastUpdated & "#," & aa14 & "," & aa15 & "," & aa16 & ")"
+                             "values(" & iVal & "," & iVillageval & ",?,?," & iDVal & ",?," & aa1 & "," & aa2 & "," & aa3 & "," & aa4 & "," & aa5 & "," & aa6 & "," & aa7 & "," & aa8 & "," & aa9 & "," & aa10 & "," & aa11 & "," & aa12 & "," & aa13 & "," & aa17 & "," & aa18 & "," & aa19 & "," & aa20 & "," & aa21 & "," & aa22 & "," & aa23 & "," & aa24 & "," & aa25 & ",#" & Format(isLastUpdated, "yyyy-MM-dd") & "#," & aa14 & "," & aa15 & "," & aa16 & ")"
                             cmd = New OleDbCommand(strsql, cnn)
                             cmd.Parameters.AddWithValue("@VillageName", cmbVillage.Text)
                             cmd.Parameters.AddWithValue("@FYR", cmbSal.Text)
@@ -146,6 +147,7 @@ Partial Public Class frmNamuna9
                     Else
                         bAddMode = True
                     End If
+                    rsTempCheck.Close()
                     ' Cells 4 to 28 map in order onto aa1 to aa25. Every one must convert to
                     ' Double, so a blank (DBNull) cell throws before anything is written for this
                     ' row.
@@ -180,7 +182,7 @@ Partial Public Class frmNamuna9
                         ' The SET list is in a different order from the cells: the safai values
                         ' (aa17 to aa19) sit around the water vishesh values (aa14 to aa16). Match
                         ' values to columns by name, not by position.
-                        strsql = "Update tblNamuna9YrWise set N9_PENDINGGHAR=" & aa1 & ",N9_DANDGHAR=" & aa2 & ",N9_CHALUGHAR=" & aa3 & ",N9_TOTALGHAR=" & aa4 & ",N9_PENDINGDIWA=" & aa5 & ",N9_CHALUDIWA=" & aa6 & ",N9_TOTALDIWA=" & aa7 & ",N9_PENDINGHELTH=" & aa8 & ",N9_CHALUHELTH=" & aa9 & ",N9_TOTALHELTH=" & aa10 & ",N9_PENDINGWater=" & aa11 & ",N9_CHALUWater=" & aa12 & ",N9_TOTALWater=" & aa13 & ",N9_PENDINGSafai=" & aa17 & ",N9_PENDINGWaterVishesh=" & aa14 & ",N9_CHALUWaterVishesh=" & aa15 & ",N9_TOTALWaterVishesh=" & aa16 & ",N9_CHALUSafail=" & aa18 & ",N9_TOTALSafai=" & aa19 & ",N9_PENDINGToilet=" & aa20 & ",N9_CHALUToilet=" & aa21 & ",N9_TOTALToilet=" & aa22 & ",N9_WarantFee=" & aa23 & ",N9_NoticeFee=" & aa24 & ",N9_AllTotal=" & aa25 & ",N9_ISLastUpdated=#" & isLastUpdated & "# where N9_N8ID=" & iDVal & " and N9_FYR=? and N9_VILLAGENAME=?"
+                        strsql = "Update tblNamuna9YrWise set N9_PENDINGGHAR=" & aa1 & ",N9_DANDGHAR=" & aa2 & ",N9_CHALUGHAR=" & aa3 & ",N9_TOTALGHAR=" & aa4 & ",N9_PENDINGDIWA=" & aa5 & ",N9_CHALUDIWA=" & aa6 & ",N9_TOTALDIWA=" & aa7 & ",N9_PENDINGHELTH=" & aa8 & ",N9_CHALUHELTH=" & aa9 & ",N9_TOTALHELTH=" & aa10 & ",N9_PENDINGWater=" & aa11 & ",N9_CHALUWater=" & aa12 & ",N9_TOTALWater=" & aa13 & ",N9_PENDINGSafai=" & aa17 & ",N9_PENDINGWaterVishesh=" & aa14 & ",N9_CHALUWaterVishesh=" & aa15 & ",N9_TOTALWaterVishesh=" & aa16 & ",N9_CHALUSafail=" & aa18 & ",N9_TOTALSafai=" & aa19 & ",N9_PENDINGToilet=" & aa20 & ",N9_CHALUToilet=" & aa21 & ",N9_TOTALToilet=" & aa22 & ",N9_WarantFee=" & aa23 & ",N9_NoticeFee=" & aa24 & ",N9_AllTotal=" & aa25 & ",N9_ISLastUpdated=#" & Format(isLastUpdated, "yyyy-MM-dd") & "# where N9_N8ID=" & iDVal & " and N9_FYR=? and N9_VILLAGENAME=?"
                         cmd = New OleDbCommand(strsql, cnn)
                         cmd.Parameters.AddWithValue("@FYR", cmbSal.Text)
                         cmd.Parameters.AddWithValue("@VillageName", cmbVillage.Text)
@@ -197,7 +199,7 @@ Partial Public Class frmNamuna9
                             Dim isModify2 As Boolean = False
 
                             strsql = "Insert into tblNamuna9YrWise (N9_ID,N9_VILLAGEID,N9_VILLAGENAME,N9_FYR,N9_N8ID,N9_WATERCON,N9_PENDINGGHAR,N9_DANDGHAR,N9_CHALUGHAR,N9_TOTALGHAR,N9_PENDINGDIWA,N9_CHALUDIWA,N9_TOTALDIWA,N9_PENDINGHELTH,N9_CHALUHELTH,N9_TOTALHELTH,N9_PENDINGWater,N9_CHALUWater,N9_TOTALWater,N9_PENDINGSafai,N9_CHALUSafail,N9_TOTALSafai,N9_PENDINGToilet,N9_CHALUToilet,N9_TOTALToilet,N9_WarantFee,N9_NoticeFee,N9_AllTotal,N9_ISLastUpdated,N9_PENDINGWaterVishesh,N9_CHALUWaterVishesh,N9_TOTALWaterVishesh)" &
-                             "values(" & iVal & "," & iVillageval & ",?,?," & iDVal & ",?," & aa1 & "," & aa2 & "," & aa3 & "," & aa4 & "," & aa5 & "," & aa6 & "," & aa7 & "," & aa8 & "," & aa9 & "," & aa10 & "," & aa11 & "," & aa12 & "," & aa13 & "," & aa17 & "," & aa18 & "," & aa19 & "," & aa20 & "," & aa21 & "," & aa22 & "," & aa23 & "," & aa24 & "," & aa25 & ",#" & isLastUpdated & "#," & aa14 & "," & aa15 & "," & aa16 & ")"
+                             "values(" & iVal & "," & iVillageval & ",?,?," & iDVal & ",?," & aa1 & "," & aa2 & "," & aa3 & "," & aa4 & "," & aa5 & "," & aa6 & "," & aa7 & "," & aa8 & "," & aa9 & "," & aa10 & "," & aa11 & "," & aa12 & "," & aa13 & "," & aa17 & "," & aa18 & "," & aa19 & "," & aa20 & "," & aa21 & "," & aa22 & "," & aa23 & "," & aa24 & "," & aa25 & ",#" & Format(isLastUpdated, "yyyy-MM-dd") & "#," & aa14 & "," & aa15 & "," & aa16 & ")"
                             Call ConnectToDatabase()
                             cmd = New OleDbCommand(strsql, cnn)
                             cmd.Parameters.AddWithValue("@VillageName", cmbVillage.Text)

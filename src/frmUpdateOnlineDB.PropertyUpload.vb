@@ -305,14 +305,14 @@ Partial Public Class frmUpdateOnlineDB
                     Dim IsUpdateOK As Boolean = True
                     ' IsUpdateOK renders as True in the text, and #...# is the Access date
                     ' literal.
-                    Dim strUpdateQuery As String = "Update tblApplicationNew set App_UpdatedOnline=" & IsUpdateOK & ", App_UpdatedOnlineDate=#" & TAX_LASTUPDATED & "# where id=" & PROP_LOCALDBID & ""
+                    Dim strUpdateQuery As String = "Update tblApplicationNew set App_UpdatedOnline=" & IsUpdateOK & ", App_UpdatedOnlineDate=#" & Format(TAX_LASTUPDATED, "yyyy-MM-dd") & "# where id=" & PROP_LOCALDBID & ""
                     myCmd = New OleDbCommand(strUpdateQuery, cnn)
                     myCmd.ExecuteNonQuery()
                     myCmd.Dispose()
 
                     ' This marks every year of this property as uploaded, not only the year chosen
                     ' in cmbSal, because the filter is N9_N8ID alone.
-                    strUpdateQuery = "Update tblNamuna9YrWise set N9_UpdatedOnline=" & IsUpdateOK & ", N9_UpdatedOnlineDate=#" & TAX_LASTUPDATED & "# where N9_N8ID=" & PROP_LOCALDBID & ""
+                    strUpdateQuery = "Update tblNamuna9YrWise set N9_UpdatedOnline=" & IsUpdateOK & ", N9_UpdatedOnlineDate=#" & Format(TAX_LASTUPDATED, "yyyy-MM-dd") & "# where N9_N8ID=" & PROP_LOCALDBID & ""
                     myCmd = New OleDbCommand(strUpdateQuery, cnn)
                     myCmd.ExecuteNonQuery()
                     myCmd.Dispose()
