@@ -76,7 +76,7 @@ Partial Public Class frmNamuna9
                 r.Cells(10).Value = TmpTotal
 
             End If
-            If Me.cbArogya1.Checked = True Then
+            If Me.cbPani1.Checked = True Then
                 tmpGharAkar = CDbl(r.Cells(15).Value)
                 TmpTotal = tmpGharAkar * 0 + tmpGharAkar
                 r.Cells(13).Value = TmpTotal

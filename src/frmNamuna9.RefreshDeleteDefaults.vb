@@ -124,6 +124,7 @@ Partial Public Class frmNamuna9
                         .Cells(34).Value = .Cells(12).Value + .Cells(15).Value + .Cells(18).Value + .Cells(21).Value + .Cells(24).Value + .Cells(27).Value + .Cells(30).Value + .Cells(31).Value + .Cells(32).Value
                     End With
                 End If
+                rd.Close()
             End Using
         Else
             'Namuna 8 Table
@@ -549,17 +550,17 @@ Partial Public Class frmNamuna9
                     ' A checkbox is ticked as soon as the summed fee is above zero. For example, a
                     ' single holder with a notice fee of 10 ticks the notice fee box for the whole
                     ' village and year.
-                    If CDbl(tblrow.Item(0)) > 0 Then
+                    If Not IsDBNull(tblrow.Item(0)) AndAlso CDbl(tblrow.Item(0)) > 0 Then
                         blnWarantFeeAdded = True
                     Else
                         blnWarantFeeAdded = False
                     End If
-                    If CDbl(tblrow.Item(1)) > 0 Then
+                    If Not IsDBNull(tblrow.Item(1)) AndAlso CDbl(tblrow.Item(1)) > 0 Then
                         blnNoticeFeeAdded = True
                     Else
                         blnNoticeFeeAdded = False
                     End If
-                    If CDbl(tblrow.Item(2)) > 0 Then
+                    If Not IsDBNull(tblrow.Item(2)) AndAlso CDbl(tblrow.Item(2)) > 0 Then
                         blnDandAdded = True
                     Else
                         blnDandAdded = False

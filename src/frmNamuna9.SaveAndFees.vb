@@ -41,30 +41,30 @@ Partial Public Class frmNamuna9
         Dim f_SafaiKarEkun As String = ""
         ConnectToDatabase()
         For Each row As DataGridViewRow In dg1.Rows
-            If IsDBNull(row.Cells(3).Value.ToString) Then
+            If IsDBNull(row.Cells(3).Value) Then
                 row.Cells(3).Value = 0
             End If
-            If IsDBNull(row.Cells(4).Value.ToString) Then
+            If IsDBNull(row.Cells(4).Value) Then
                 row.Cells(4).Value = 0
             End If
 
-            If IsDBNull(row.Cells(6).Value.ToString) Then
+            If IsDBNull(row.Cells(6).Value) Then
                 row.Cells(6).Value = 0
             End If
 
-            If IsDBNull(row.Cells(9).Value.ToString) Then
+            If IsDBNull(row.Cells(9).Value) Then
                 row.Cells(9).Value = 0
             End If
-            If IsDBNull(row.Cells(12).Value.ToString) Then
+            If IsDBNull(row.Cells(12).Value) Then
                 row.Cells(12).Value = 0
             End If
-            If IsDBNull(row.Cells(15).Value.ToString) Then
+            If IsDBNull(row.Cells(15).Value) Then
                 row.Cells(15).Value = 0
             End If
-            If IsDBNull(row.Cells(18).Value.ToString) Then
+            If IsDBNull(row.Cells(18).Value) Then
                 row.Cells(18).Value = 0
             End If
-            If IsDBNull(row.Cells(19).Value.ToString) Then
+            If IsDBNull(row.Cells(19).Value) Then
                 row.Cells(19).Value = 0
             End If
 

@@ -448,6 +448,10 @@ Public Class Jobs1Tests
         Assert.That(N9(a, "2025-2026", "N9_PENDINGGHAR"), [Is].EqualTo(total))
         Assert.That(N9(b, "2025-2026", "N9_PENDINGDIWA"), [Is].EqualTo(N9(b, "2024-2025", "N9_TOTALDIWA")))
         Assert.That(N9(a, "2025-2026", "N9_CHALUGHAR"), [Is].EqualTo(N8(a, "App_17_Total1")), "the year's own tax stays")
+
+        ' A year whose fee columns are all empty (Null) still shows.
+        TestDatabase.Exec(Nothing, "update tblNamuna9YrWise set N9_WarantFee=Null,N9_NoticeFee=Null,N9_DANDGHAR=Null where N9_FYR='2025-2026'")
+        Assert.That(Sub() ShowYear(frm, "2025-2026"), Throws.Nothing)
     End Sub
 
     ''' <summary>
