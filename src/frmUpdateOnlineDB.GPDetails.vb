@@ -201,7 +201,10 @@ Partial Public Class frmUpdateOnlineDB
         Try
             objRead = objCMd.ExecuteReader
         Catch ex As Exception
-
+            MsgBox(ex.ToString, vbOKOnly)
+            DisconnectToOnlineDB()
+            Me.Cursor = Cursors.Arrow
+            Exit Sub
         End Try
 
         If (objRead.Read = True) Then

@@ -200,6 +200,16 @@ Public Class OnlineTests
         Assert.That(props.Rows.Count, [Is].EqualTo(2))
         Assert.That(props.Rows(0)("PROP_OWNERNAME"), [Is].EqualTo("रामराव देशमुख"))
         Assert.That(Online("select * from tblTaxInformationDetails where TAX_LOCALDBID in (" & ids & ")").Rows.Count, [Is].EqualTo(2))
+
+        ' The online profile cannot be read: the form says so and still opens.
+        frm.Close()
+        OnlineExec("alter table tblGPMaster rename to tblGPMasterOld")
+        Try
+            frm = OpenFromMenu("mnuOnlineDataUpdate", "frmUpdateOnlineDB")
+            Assert.That(frm.Cursor, [Is].EqualTo(Cursors.Arrow))
+        Finally
+            OnlineExec("alter table tblGPMasterOld rename to tblGPMaster")
+        End Try
     End Sub
 
     ''' <summary>
