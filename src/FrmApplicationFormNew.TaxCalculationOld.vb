@@ -194,11 +194,7 @@ Partial Public Class FrmApplicationFormNew
                 End If
 
                 If tmpRateCatID = "13" Then
-                    ' Sqr is changed for everything after this point. After a category 13 row it
-                    ' stays 1 until a category 12 row sets it back. Later rows' area divisions and
-                    ' the slab area below use whatever value the last such row left. This row's
-                    ' own area was already taken with the previous value.
-                    Sqr = 1
+                    Sqr = 10.76391041670972
                 Else
                     Sqr = 10.76391041670972
                 End If
@@ -220,7 +216,7 @@ Partial Public Class FrmApplicationFormNew
                 End If
                 Dim tmpImaratRate As Double = 0
 
-                If ComboBox1.SelectedItem = 1 Then
+                If ComboBox1.SelectedIndex = 0 Then
                     tmpImaratRate = tmpTotalRateSidesArea / Sqr
                     tmpBuildingRateSqMeter = FormatNumber(tmpBuildingRateSqMeter + tmpTotalRateSidesArea / Sqr, 2)
                 Else
@@ -352,12 +348,11 @@ Partial Public Class FrmApplicationFormNew
 
             End If
             If lstConstructionType1.Items(ik) = "[kkyh tkxk" Then
-                ' Both branches assign the same value. After the loop this holds only the last
-                ' row's after-depreciation value, or the open-land value when there are no rows.
-                ' It becomes lblBhandwaliMulyTotal.
-                tmpWebArogyaKarTipJamin = FormatNumber(lstBhMulyaAfterGhasara.Items(ik), 0)
+                ' Both branches add the row's after-depreciation value to the open-land value. The
+                ' sum becomes lblBhandwaliMulyTotal.
+                tmpWebArogyaKarTipJamin += FormatNumber(lstBhMulyaAfterGhasara.Items(ik), 0)
             Else
-                tmpWebArogyaKarTipJamin = FormatNumber(lstBhMulyaAfterGhasara.Items(ik), 0)
+                tmpWebArogyaKarTipJamin += FormatNumber(lstBhMulyaAfterGhasara.Items(ik), 0)
 
             End If
 
