@@ -172,6 +172,7 @@ Partial Public Class frmNamuna9
         ' Upper bound 25 gives 26 slots, 0 to 25. The grid needs at least 26 columns in this order
         ' before ColSelect.
         Dim row As Object() = New Object(25) {}
+        dg1.DataSource = Nothing
         dg1.Rows.Clear()
         Dim c As Integer = 0
         While rs2020_New.Read

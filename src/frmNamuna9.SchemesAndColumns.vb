@@ -573,6 +573,7 @@ Partial Public Class frmNamuna9
 
             ToggleColumnVisibility(colName, colVisible)
         End While
+        reader.Close()
     End Sub
 
     Private Sub ToggleColumnVisibility(columnName As String, isVisible As Boolean)
