@@ -110,6 +110,12 @@ Partial Public Class frmRateMaster
         End If
         If TxtSchemeDescription.Text.Trim = "" Then TxtSchemeDescription.Text = "-"
         If TxtSchemeDiscount.Text.Trim = "" Then TxtSchemeDiscount.Text = 0
+        ' The scheme number and the discount are stored as numbers, so text in either is refused.
+        If Not IsNumeric(cmbSchemeID.Text) Or Not IsNumeric(TxtSchemeDiscount.Text) Then
+            MsgBox("कृपया योजना क्रमांक व सूट अंकात टाका!", MsgBoxStyle.Critical, "ई-ग्रामसेवक संगणक प्रणाली....")
+            Me.Cursor = Cursors.Arrow
+            Exit Sub
+        End If
         SchemeID = cmbSchemeID.Text
         SchemeName = cmbScheme.Text
         SchemeDescription = TxtSchemeDescription.Text

@@ -47,8 +47,8 @@ Partial Public Class frmReport
             Dim App_21 As String = r("App_21").ToString
 
             ' The area is converted from square feet to square metres (about 10.764 sq ft per sq
-            ' m), so 1076.39 becomes about 100. An empty or non-numeric value throws here.
-            Dim App_9_Total As String = CDbl(r("App_9_Total").ToString) / 10.76391041670972
+            ' m), so 1076.39 becomes about 100. An empty or non-numeric value is left empty.
+            Dim App_9_Total As String = If(IsNumeric(r("App_9_Total")), CStr(CDbl(r("App_9_Total")) / 10.76391041670972), "")
             Dim App_12_total2 As String = r("App_12_total2").ToString
 
             Dim App_10_total1 As String = r("App_10_total1").ToString

@@ -219,6 +219,11 @@ Public Class Jobs1Tests
         Assert.That(Find(frm, "cmbSchemeID").Text, [Is].EqualTo(CStr(before + 1)))
         Find(frm, "cmbScheme").Text = "अभय योजना"
         Find(frm, "TxtSchemeDescription").Text = "थकबाकीवर सूट"
+        ' A discount typed in words is refused, and nothing is saved.
+        Find(frm, "TxtSchemeDiscount").Text = "दहा"
+        Click(frm, "btnSaveScheme")
+        Assert.That(Count("Select * from tblSchemeMaster"), [Is].EqualTo(before))
+        Assert.That(frm.Cursor, [Is].EqualTo(Cursors.Arrow))
         Find(frm, "TxtSchemeDiscount").Text = "10"
         Click(frm, "btnSaveScheme")
         Assert.That(Count("Select * from tblSchemeMaster"), [Is].EqualTo(before + 1))
@@ -356,6 +361,9 @@ Public Class Jobs1Tests
             Dim text As String = String.Join(vbCrLf, {r("id"), r("App_SrNo"), r("App_Name"), r("App_PropertyNo"), r("App_21"), CStr(CDbl(r("App_9_Total")) / 10.76391041670972), r("App_12_total2"), r("App_10_total1")})
             Assert.That(r("App_QRCode"), [Is].EqualTo(CallByName(DefaultForm("frmReport"), "GenerateQRCode", CallType.Method, text)), "the row's QR code")
         Next
+        ' An entry without its area (an older row) still prints, its QR code with the area empty.
+        EGramsevakPro.ModifyData("update tblApplicationNew set App_9_Total=Null where id=" & a)
+        Assert.That(shows("btnPrintRangeImg", "Summery New 2023", "RptSummeryNew2023").Rows.Count, [Is].EqualTo(2))
         t = shows("btnPrintFormImg", "Ferkar", "RptFerakarni")
         Assert.That(t.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("id"))), [Is].EqualTo({a}), "the entry")
         Assert.That(t.Rows(0)("App_FerBandhkamPrakar").ToString, Does.StartWith(CType(Find(frm, "lstConstructionType1"), ListBox).Items(0)))
