@@ -36,10 +36,10 @@ Public Class frmJanmachaDakhla
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Call SaveData()
-        ' This fixed fee of 20 is logged on every save, including saves of an edited record.
+        ' This fixed fee of 20 is logged when a new record is saved, not when one is edited.
         Dim varCharge As Double = 20
         ' SaveData runs first, so if it throws, no register entry is written.
-        Call AddDakhlaRegister("जन्माचा दाखला", txtChildName1.Text, dtRegDAte.Value.Date, txtID.Text, varCharge, cmbPlace1.Text, cmbPlace2.Text)
+        If EditMode = False Then Call AddDakhlaRegister("जन्माचा दाखला", txtChildName1.Text, dtRegDAte.Value.Date, txtID.Text, varCharge, cmbPlace1.Text, cmbPlace2.Text)
         MsgBox("दाखला साठविण्यात आला आहे, धन्यवाद !", vbInformation, "ई-ग्रामसेवक संगणक प्रणाली")
 
         Dim str As String

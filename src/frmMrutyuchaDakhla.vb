@@ -28,10 +28,9 @@ Public Class frmMrutyuchaDakhla
         SaveData()
         Dim varPrice As Double = 20
 
-        ' This runs for edits as well, so each save of an existing record also adds a register
-        ' entry with the fee of 20. It comes after SaveData, so if SaveData throws, nothing is
-        ' logged and no message is shown.
-        AddDakhlaRegister("मृत्यूचा दाखला", txtChildName1.Text, dtRegDAte.Value.Date, txtID.Text, varPrice, cmbPlace1.Text, cmbPlace2.Text)
+        ' Only a new certificate adds a register entry with the fee of 20. It comes after SaveData,
+        ' so if SaveData throws, nothing is logged and no message is shown.
+        If EditMode = False Then AddDakhlaRegister("मृत्यूचा दाखला", txtChildName1.Text, dtRegDAte.Value.Date, txtID.Text, varPrice, cmbPlace1.Text, cmbPlace2.Text)
         MsgBox("दाखला साठविण्यात आला आहे, धन्यवाद !", MsgBoxStyle.Information, "ई-ग्रामसेवक संगणक प्रणाली")
         If EditMode = False Then
             Dim strSql As String = "Select * from tblMrutyuDakhla order by id asc"

@@ -65,9 +65,9 @@ Public Class frmVivah
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Call SaveData()
-        ' The fixed fee of 20 is logged on every save, as on the birth and death certificates.
+        ' The fixed fee of 20 is logged when a new certificate is saved, not when one is edited.
         Dim varCharge As Double = 20
-        Call AddDakhlaRegister("विवाहाचा दाखला", txtPatiName1.Text, dtRegDAte.Value.Date, txtID.Text, varCharge, cmbPlace1.Text, cmbPlace2.Text)
+        If EditMode = False Then Call AddDakhlaRegister("विवाहाचा दाखला", txtPatiName1.Text, dtRegDAte.Value.Date, txtID.Text, varCharge, cmbPlace1.Text, cmbPlace2.Text)
         MsgBox("दाखला साठविण्यात आला आहे, धन्यवाद !", vbInformation, "ई-ग्रामसेवक संगणक प्रणाली")
         Call FillList()
         ' A new row is last in the list. Selecting it reloads it and sets EditMode, so a second save

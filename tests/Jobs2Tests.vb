@@ -300,6 +300,16 @@ Public Class Jobs2Tests
         Dim grid = Find(DefaultForm("frmReport"), "CrystalReportViewer1").Controls.OfType(Of TabControl).First.TabPages(0).Controls.OfType(Of DataGridView).First
         Assert.That(CDate(grid.Rows(0).Cells("MrutyuDOd1").Value), [Is].EqualTo(New Date(2024, 3, 25)))
 
+        ' The saved certificate picked again, changed and saved: the same row, and no second fee.
+        Dim fees As String = Scalar("select count(*) from tblDakhlaRegister")
+        Dim lstName = CType(Find(frm, "lstName"), ListBox)
+        lstName.SelectedIndex = -1
+        lstName.SelectedIndex = 0
+        Find(frm, "txtChildName2").Text = "Ramrao Patil"
+        Click(frm, "btnSave")
+        Assert.That(Scalar("select MrutyuNAme2 from tblMrutyuDakhla"), [Is].EqualTo("Ramrao Patil"))
+        Assert.That(Scalar("select count(*) from tblDakhlaRegister"), [Is].EqualTo(fees), "an edit logs no fee")
+
         ' New with the saved record shown, only the names typed: no addresses of the last person.
         Click(frm, "btnNEw")
         Find(frm, "txtChildName1").Text = "गोविंद माने"
